@@ -1,0 +1,5 @@
+Option Strict On
+
+Partial Public Class clsPW220
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class cntDTC
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chbNAV_MFD1_Right As System.Windows.Forms.CheckBox
+    Friend WithEvents chbNAV_MFD1_Center As System.Windows.Forms.CheckBox
+    Friend WithEvents chbNAV_MFD1_Left As System.Windows.Forms.CheckBox
+    Friend WithEvents cboNAV1_Right As System.Windows.Forms.ComboBox
+    Friend WithEvents cboNAV1_Center As System.Windows.Forms.ComboBox
+    Friend WithEvents cboNAV1_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents grpA_G As System.Windows.Forms.GroupBox
+    Friend WithEvents lblAG_MFD4 As System.Windows.Forms.Label
+    Friend WithEvents chbAG_MFD4_Right As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD4_Center As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD4_Left As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAG4_Right As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG4_Center As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG4_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAG_MFD3 As System.Windows.Forms.Label
+    Friend WithEvents chbAG_MFD3_Right As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD3_Center As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD3_Left As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAG3_Right As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG3_Center As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG3_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAG_MFD2 As System.Windows.Forms.Label
+    Friend WithEvents chbAG_MFD2_Right As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD2_Center As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD2_Left As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAG2_Right As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG2_Center As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG2_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAG_MFD1 As System.Windows.Forms.Label
+    Friend WithEvents chbAG_MFD1_Right As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD1_Center As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAG_MFD1_Left As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAG1_Right As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG1_Center As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAG1_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents grpA_A As System.Windows.Forms.GroupBox
+    Friend WithEvents cboAA1_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAA_MFD4 As System.Windows.Forms.Label
+    Friend WithEvents chbAA_MFD4_Right As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAA_MFD4_Center As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAA_MFD4_Left As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAA4_Right As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAA4_Center As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAA4_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAA_MFD3 As System.Windows.Forms.Label
+    Friend WithEvents lblAA_MFD1 As System.Windows.Forms.Label
+    Friend WithEvents chbAA_MFD3_Right As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAA_MFD3_Center As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAA_MFD3_Left As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAA3_Right As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAA3_Center As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAA3_Left As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAA_MFD2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,8 @@
+Partial Public Class cntHADB
+    Inherits System.Windows.Forms.UserControl
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class
