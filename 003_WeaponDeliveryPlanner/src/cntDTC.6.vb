@@ -1,5 +1,5 @@
 Imports DorveTo
-Imports dbwdp
+Imports Database
 
 Partial Public Class cntDTC
     Inherits System.Windows.Forms.UserControl

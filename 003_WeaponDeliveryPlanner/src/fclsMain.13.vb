@@ -3,7 +3,7 @@ Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging
 Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
-Imports dbwdp
+Imports Database
 Imports System.IO
 
 Partial Public Class fclsMain

@@ -9,7 +9,7 @@ Imports System.Math
 
 Imports DorveTo
 Imports MILDial
-Imports dbwdp
+Imports Database
 
 Partial Public Class fclsMain
     Inherits System.Windows.Forms.Form

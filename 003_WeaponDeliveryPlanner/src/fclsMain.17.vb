@@ -1,6 +1,6 @@
 Option Strict Off
 
-Imports dbwdp
+Imports Database
 Imports DorveTo
 Imports DorveTo.F4Structs
 

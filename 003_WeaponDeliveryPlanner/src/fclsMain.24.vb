@@ -5,7 +5,7 @@ Imports System.Drawing.Imaging
 Imports System.IO.Ports
 Imports MILDial.Dial
 
-Imports dbwdp
+Imports Database
 Imports DorveTo
 
 Partial Public Class fclsMain

@@ -19,10 +19,10 @@ Partial Public Class fclsMain
     Private Sub fclsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim blnReturnMoveWindow As Boolean
-        Dim tmpTheaterTable As dbwdp.Theater
-        Dim tmpAirportTable As dbwdp.Airport
-        Dim tmpCountryTable As dbwdp.Country
-        Dim tmpAreaTable As dbwdp.Area
+        Dim tmpTheaterTable As Database.Theater
+        Dim tmpAirportTable As Database.Airport
+        Dim tmpCountryTable As Database.Country
+        Dim tmpAreaTable As Database.Area
 
         If blnDebug = True Then
             MessageBox.Show("Start Main")
@@ -72,10 +72,10 @@ Partial Public Class fclsMain
         strSystems_file = ProgramPath & "\Files\System\SYS.sts"
         strWeapons_file = ProgramPath & "\Files\Weapons\WPN.wpn"
 
-        tmpTheaterTable = New dbwdp.Theater
-        tmpCountryTable = New dbwdp.Country
-        tmpAirportTable = New dbwdp.Airport
-        tmpAreaTable = New dbwdp.Area
+        tmpTheaterTable = New Database.Theater
+        tmpCountryTable = New Database.Country
+        tmpAirportTable = New Database.Airport
+        tmpAreaTable = New Database.Area
 
         'First lets load all tables
         If File.Exists(DatabasePath & "Theater.dat") Then

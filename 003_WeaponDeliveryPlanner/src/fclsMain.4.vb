@@ -3,8 +3,8 @@ Option Explicit On
 
 Imports DorveTo
 Imports MILDial
-Imports dbwdp
-Imports dbwdp.DatabaseStructs
+Imports Database
+Imports Database.DatabaseStructs
 Imports LzssManaged.vb
 
 Partial Public Class fclsMain

@@ -4,8 +4,8 @@ Imports DorveTo.F4Utils
 Imports DorveTo.F4Functions
 Imports DorveTo.F4Consts
 Imports DorveTo.F4Structs
-Imports Dbwdp.DatabaseFunctions
-Imports Dbwdp.DatabaseStructs
+Imports Database.DatabaseFunctions
+Imports Database.DatabaseStructs
 Imports DorveTo
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
