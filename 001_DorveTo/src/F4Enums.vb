@@ -1,0 +1,5 @@
+''' <summary>
+''' Holder of the game's enumerations; imported by Lists.vb and the planner, nothing is read from it yet.
+''' </summary>
+Public Class F4Enums
+End Class
