@@ -408,8 +408,8 @@ Public Class F4Structs
 
     ''' <summary>68 bytes in the campaign file.</summary>
     Public Structure SquadInfo
-        Public X As Single
-        Public Y As Single
+        Public X As Integer
+        Public Y As Integer
         Public id As VU_ID
         Public descriptionIndex As Short
         Public nameId As Short

@@ -8,7 +8,7 @@ Imports System.IO
 Partial Public Class clsLoadDTC
 
     ' ini file handler
-    Private objIni As clsIni
+    Private objIni As New clsIni
 
 
     ''' <summary>

@@ -41,8 +41,8 @@ Partial Public Class cntDataCard
         fclsMain.intTheaterBase = fclsMain.TheaterTable(fclsMain.intTheaterRow).base                     'here is the path to the data
         ' The control is named after the theater, and the same text is selected in tscTheater, so
         ' the theater list and this card refer to one theater.
-        Name = FixName(fclsMain.TheaterTable(fclsMain.intTheaterRow).name)                  'the name of the control
-        fclsMain.tscTheater.SelectedItem = FixName(fclsMain.TheaterTable(fclsMain.intTheaterRow).name)   'so the selected theater is linked to this datacard
+        Name = L.FixName(fclsMain.TheaterTable(fclsMain.intTheaterRow).name)                  'the name of the control
+        fclsMain.tscTheater.SelectedItem = L.FixName(fclsMain.TheaterTable(fclsMain.intTheaterRow).name)   'so the selected theater is linked to this datacard
 
         'here will the name of the mission be read from the datacard
         Try
@@ -142,6 +142,7 @@ Partial Public Class cntDataCard
         End Try
 
 skip1:
+        ReadBriefing(BriefingfName)
         'weatther
         lblAtis1.Text = ini.INIRead(fName, "Weather", "Line1")
         lblAtis2.Text = ini.INIRead(fName, "Weather", "Line2")

@@ -13,17 +13,17 @@ Partial Public Class cntDataCard
     ''' </summary>
     Dim arrBriefing(500) As String
     Dim blnCloseProgram As Boolean = False
-    Dim strPart As String = "", strTask(2) As String
+    Dim strPart As String = ""
     Dim arrApt(2, 9)
     Dim tblFlight(5) As Flight
-    Dim strPackage(4, 6)
-    Dim tblApt(3) As Airport
-    Dim Packages(5) As Package
-    Dim strNames(4) As String
+    Public strPackage(4, 6)
+    Public tblApt(3) As Airport
+    Public Packages(5) As Package
+    Public strNames(4) As String
     ''' <summary>
     ''' Each steerpoint array has 11 entries, 0 to 10.
     ''' </summary>
-    Dim arrSTPT1(10), arrSTPT2(10), arrSTPT3(10), arrSTPT4(10), arrSTPT5(10), arrSTPT6(10), arrSTPT7(10), arrSTPT8(10), arrSTPT9(10), arrSTPT10(10), arrSTPT11(10), arrSTPT12(10), arrSTPT13(10), arrSTPT14(10), arrSTPT15(10), arrSTPT16(10), arrSTPT17(10), arrSTPT18(10), arrSTPT19(10), arrSTPT20(10), arrSTPT21(10), arrSTPT22(10), arrSTPT23(10), arrSTPT24(10) As String
+    Public arrSTPT1(10), arrSTPT2(10), arrSTPT3(10), arrSTPT4(10), arrSTPT5(10), arrSTPT6(10), arrSTPT7(10), arrSTPT8(10), arrSTPT9(10), arrSTPT10(10), arrSTPT11(10), arrSTPT12(10), arrSTPT13(10), arrSTPT14(10), arrSTPT15(10), arrSTPT16(10), arrSTPT17(10), arrSTPT18(10), arrSTPT19(10), arrSTPT20(10), arrSTPT21(10), arrSTPT22(10), arrSTPT23(10), arrSTPT24(10) As String
     ''' <summary>
     ''' VB array bounds are upper bounds, so FlightPlan(24) holds 25 entries, 0 to 24. Index 24
     ''' lines up with arrSTPT24.
@@ -31,8 +31,8 @@ Partial Public Class cntDataCard
     Dim FlightPlan(24) As F4Structs.Flightplan
     Dim AltnFuel As Single = 1000
     Dim arrOrdLines(100) As String
-    Dim strOrdnanceNr1(6, 4), strOrdnanceNr2(6, 4), strOrdnanceNr3(6, 4), strOrdnanceNr4(6, 4) As String
-    Dim strWeather(6) As String
+    Public strOrdnanceNr1(6, 4), strOrdnanceNr2(6, 4), strOrdnanceNr3(6, 4), strOrdnanceNr4(6, 4) As String
+    Public strWeather(6) As String
     Dim tblWeather(4) As Weather
     Dim blnWth As Boolean = False
     Dim FirstTanker As Integer = -1

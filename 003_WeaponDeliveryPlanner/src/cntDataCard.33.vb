@@ -96,7 +96,7 @@ Partial Public Class cntDataCard
         fclsMain.SAMs()
         fclsMain.Draw(False)
     End Sub
-    Private Function GetNrOfAc(ByVal FltNr As Integer) As Integer
+    Public Function GetNrOfAc(ByVal FltNr As Integer) As Integer
         Dim i As Integer
         ' -1 counts as a full four-ship. Otherwise the highest set slot decides, so only slot 3
         ' set still returns 4.

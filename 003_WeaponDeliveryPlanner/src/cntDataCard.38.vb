@@ -58,7 +58,7 @@ Partial Public Class cntDataCard
                 ' Selectors count from 1, while FlightPlan and waypoints index from 0. STPT 3
                 ' reads item 2. The same offset must be used for FlightPlan and waypoints, or the
                 ' action and the position will come from different steerpoints.
-                lblCommFunc1.Text = L.ActionString(FlightPlan.Item(numRouteStpt1.Value - 1).Action)
+                lblCommFunc1.Text = L.ActionString(FlightPlan(numRouteStpt1.Value - 1).Action)
                 lblCommName1.Text = ("STPT " & numRouteStpt1.Value)
 
                 ' Bullseye Swing mode
@@ -83,8 +83,8 @@ Partial Public Class cntDataCard
                     lblCommLon1.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat1.Text = FlightPlan.Item(numRouteStpt1.Value - 1).Latitude
-                    lblCommLon1.Text = FlightPlan.Item(numRouteStpt1.Value - 1).Longtitude
+                    lblCommLat1.Text = FlightPlan(numRouteStpt1.Value - 1).Latitude
+                    lblCommLon1.Text = FlightPlan(numRouteStpt1.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -104,7 +104,7 @@ Partial Public Class cntDataCard
                 lblCommLat2.Text = ""
                 lblCommLon2.Text = ""
             Else
-                lblCommFunc2.Text = L.ActionString(FlightPlan.Item(numRouteStpt2.Value - 1).Action)
+                lblCommFunc2.Text = L.ActionString(FlightPlan(numRouteStpt2.Value - 1).Action)
                 lblCommName2.Text = ("STPT " & numRouteStpt2.Value)
 
                 ' Bullseye Swing mode
@@ -122,8 +122,8 @@ Partial Public Class cntDataCard
                     lblCommLon2.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat2.Text = FlightPlan.Item(numRouteStpt2.Value - 1).Latitude
-                    lblCommLon2.Text = FlightPlan.Item(numRouteStpt2.Value - 1).Longtitude
+                    lblCommLat2.Text = FlightPlan(numRouteStpt2.Value - 1).Latitude
+                    lblCommLon2.Text = FlightPlan(numRouteStpt2.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -141,7 +141,7 @@ Partial Public Class cntDataCard
                 lblCommLat3.Text = ""
                 lblCommLon3.Text = ""
             Else
-                lblCommFunc3.Text = L.ActionString(FlightPlan.Item(numRouteStpt3.Value - 1).Action)
+                lblCommFunc3.Text = L.ActionString(FlightPlan(numRouteStpt3.Value - 1).Action)
                 lblCommName3.Text = ("STPT " & numRouteStpt3.Value)
                 ' Bullseye Swing mode
                 Dim fltBrg As Single
@@ -158,8 +158,8 @@ Partial Public Class cntDataCard
                     lblCommLon3.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat3.Text = FlightPlan.Item(numRouteStpt3.Value - 1).Latitude
-                    lblCommLon3.Text = FlightPlan.Item(numRouteStpt3.Value - 1).Longtitude
+                    lblCommLat3.Text = FlightPlan(numRouteStpt3.Value - 1).Latitude
+                    lblCommLon3.Text = FlightPlan(numRouteStpt3.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -177,7 +177,7 @@ Partial Public Class cntDataCard
                 lblCommLat4.Text = ""
                 lblCommLon4.Text = ""
             Else
-                lblCommFunc4.Text = L.ActionString(FlightPlan.Item(numRouteStpt4.Value - 1).Action)
+                lblCommFunc4.Text = L.ActionString(FlightPlan(numRouteStpt4.Value - 1).Action)
                 lblCommName4.Text = ("STPT " & numRouteStpt4.Value)
                 ' Bullseye Swing mode
                 Dim fltBrg As Single
@@ -194,8 +194,8 @@ Partial Public Class cntDataCard
                     lblCommLon4.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat4.Text = FlightPlan.Item(numRouteStpt4.Value - 1).Latitude
-                    lblCommLon4.Text = FlightPlan.Item(numRouteStpt4.Value - 1).Longtitude
+                    lblCommLat4.Text = FlightPlan(numRouteStpt4.Value - 1).Latitude
+                    lblCommLon4.Text = FlightPlan(numRouteStpt4.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -213,7 +213,7 @@ Partial Public Class cntDataCard
                 lblCommLat5.Text = ""
                 lblCommLon5.Text = ""
             Else
-                lblCommFunc5.Text = L.ActionString(FlightPlan.Item(numRouteStpt5.Value - 1).Action)
+                lblCommFunc5.Text = L.ActionString(FlightPlan(numRouteStpt5.Value - 1).Action)
                 lblCommName5.Text = ("STPT " & numRouteStpt5.Value)
                 ' Bullseye Swing mode
                 Dim fltBrg As Single
@@ -230,8 +230,8 @@ Partial Public Class cntDataCard
                     lblCommLon5.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat5.Text = FlightPlan.Item(numRouteStpt5.Value - 1).Latitude
-                    lblCommLon5.Text = FlightPlan.Item(numRouteStpt5.Value - 1).Longtitude
+                    lblCommLat5.Text = FlightPlan(numRouteStpt5.Value - 1).Latitude
+                    lblCommLon5.Text = FlightPlan(numRouteStpt5.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -249,7 +249,7 @@ Partial Public Class cntDataCard
                 lblCommLat6.Text = ""
                 lblCommLon6.Text = ""
             Else
-                lblCommFunc6.Text = L.ActionString(FlightPlan.Item(numRouteStpt6.Value - 1).Action)
+                lblCommFunc6.Text = L.ActionString(FlightPlan(numRouteStpt6.Value - 1).Action)
                 lblCommName6.Text = ("STPT " & numRouteStpt6.Value)
                 ' Bullseye Swing mode
                 Dim fltBrg As Single
@@ -266,8 +266,8 @@ Partial Public Class cntDataCard
                     lblCommLon6.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat6.Text = FlightPlan.Item(numRouteStpt6.Value - 1).Latitude
-                    lblCommLon6.Text = FlightPlan.Item(numRouteStpt6.Value - 1).Longtitude
+                    lblCommLat6.Text = FlightPlan(numRouteStpt6.Value - 1).Latitude
+                    lblCommLon6.Text = FlightPlan(numRouteStpt6.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -285,7 +285,7 @@ Partial Public Class cntDataCard
                 lblCommLat7.Text = ""
                 lblCommLon7.Text = ""
             Else
-                lblCommFunc7.Text = L.ActionString(FlightPlan.Item(numRouteStpt7.Value - 1).Action)
+                lblCommFunc7.Text = L.ActionString(FlightPlan(numRouteStpt7.Value - 1).Action)
                 lblCommName7.Text = ("STPT " & numRouteStpt7.Value)
                 ' Bullseye Swing mode
                 Dim fltBrg As Single
@@ -302,8 +302,8 @@ Partial Public Class cntDataCard
                     lblCommLon7.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat7.Text = FlightPlan.Item(numRouteStpt7.Value - 1).Latitude
-                    lblCommLon7.Text = FlightPlan.Item(numRouteStpt7.Value - 1).Longtitude
+                    lblCommLat7.Text = FlightPlan(numRouteStpt7.Value - 1).Latitude
+                    lblCommLon7.Text = FlightPlan(numRouteStpt7.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -321,7 +321,7 @@ Partial Public Class cntDataCard
                 lblCommLat8.Text = ""
                 lblCommLon8.Text = ""
             Else
-                lblCommFunc8.Text = L.ActionString(FlightPlan.Item(numRouteStpt8.Value - 1).Action)
+                lblCommFunc8.Text = L.ActionString(FlightPlan(numRouteStpt8.Value - 1).Action)
                 lblCommName8.Text = ("STPT " & numRouteStpt8.Value)
                 ' Bullseye Swing mode
                 Dim fltBrg As Single
@@ -338,8 +338,8 @@ Partial Public Class cntDataCard
                     lblCommLon8.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat8.Text = FlightPlan.Item(numRouteStpt8.Value - 1).Latitude
-                    lblCommLon8.Text = FlightPlan.Item(numRouteStpt8.Value - 1).Longtitude
+                    lblCommLat8.Text = FlightPlan(numRouteStpt8.Value - 1).Latitude
+                    lblCommLon8.Text = FlightPlan(numRouteStpt8.Value - 1).Longtitude
                 End If
             End If
         Else
@@ -357,7 +357,7 @@ Partial Public Class cntDataCard
                 lblCommLat9.Text = ""
                 lblCommLon9.Text = ""
             Else
-                lblCommFunc9.Text = L.ActionString(FlightPlan.Item(numRouteStpt9.Value - 1).Action)
+                lblCommFunc9.Text = L.ActionString(FlightPlan(numRouteStpt9.Value - 1).Action)
                 lblCommName9.Text = ("STPT " & numRouteStpt9.Value)
                 ' Bullseye Swing mode
                 Dim fltBrg As Single
@@ -374,8 +374,8 @@ Partial Public Class cntDataCard
                     lblCommLon9.Text = Format(fltDst, "#0.0") & " nm"
 
                 Else  ' take the Lat Lon directly
-                    lblCommLat9.Text = FlightPlan.Item(numRouteStpt9.Value - 1).Latitude
-                    lblCommLon9.Text = FlightPlan.Item(numRouteStpt9.Value - 1).Longtitude
+                    lblCommLat9.Text = FlightPlan(numRouteStpt9.Value - 1).Latitude
+                    lblCommLon9.Text = FlightPlan(numRouteStpt9.Value - 1).Longtitude
                 End If
             End If
         Else

@@ -330,7 +330,7 @@ Partial Public Class cntDataCard
 
          ' The Single products are rounded to whole pixels when they become the Bitmap size, so
          ' one side can land a pixel off the exact ratio.
-         resized_bitmap = New Bitmap(bmpReformPlan.Width * Scale, bmpReformPlan.Height * Scale)
+         resized_bitmap = New Bitmap(CInt(bmpReformPlan.Width * Scale), CInt(bmpReformPlan.Height * Scale))
          new_gr = Graphics.FromImage(resized_bitmap)
 
          ' The destination is one pixel wider and taller than the new bitmap, so the scaled
@@ -367,7 +367,7 @@ Partial Public Class cntDataCard
              Scale = 1 / Scale_x
          End If
 
-         resized_bitmap = New Bitmap(bmpHoldingPlan.Width * Scale, bmpHoldingPlan.Height * Scale)
+         resized_bitmap = New Bitmap(CInt(bmpHoldingPlan.Width * Scale), CInt(bmpHoldingPlan.Height * Scale))
          new_gr = Graphics.FromImage(resized_bitmap)
 
          new_gr.DrawImage(bmpHoldingPlan, 0, 0, resized_bitmap.Width + 1, resized_bitmap.Height + 1)
@@ -397,7 +397,7 @@ Partial Public Class cntDataCard
              Scale = 1 / Scale_x
          End If
 
-         resized_bitmap = New Bitmap(bmpIngressPlan.Width * Scale, bmpIngressPlan.Height * Scale)
+         resized_bitmap = New Bitmap(CInt(bmpIngressPlan.Width * Scale), CInt(bmpIngressPlan.Height * Scale))
          new_gr = Graphics.FromImage(resized_bitmap)
 
          new_gr.DrawImage(bmpIngressPlan, 0, 0, resized_bitmap.Width + 1, resized_bitmap.Height + 1)
@@ -427,7 +427,7 @@ Partial Public Class cntDataCard
              Scale = 1 / Scale_x
          End If
 
-         resized_bitmap = New Bitmap(bmpTargetPlan.Width * Scale, bmpTargetPlan.Height * Scale)
+         resized_bitmap = New Bitmap(CInt(bmpTargetPlan.Width * Scale), CInt(bmpTargetPlan.Height * Scale))
          new_gr = Graphics.FromImage(resized_bitmap)
 
          new_gr.DrawImage(bmpTargetPlan, 0, 0, resized_bitmap.Width + 1, resized_bitmap.Height + 1)

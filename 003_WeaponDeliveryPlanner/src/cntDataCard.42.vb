@@ -724,7 +724,7 @@ Partial Public Class cntDataCard
     ''' <param name="Tgt">vu-id code</param>
     ''' <returns>Target description as string</returns>
     ''' ------------------------------------------------------------------------
-    Private Function GetTgtName(Tgt As DorveTo.F4Structs.VU_ID) As String
+    Public Function GetTgtName(Tgt As DorveTo.F4Structs.VU_ID) As String
         ' An id with num_ 0 returns an empty name without calling GetObjTName.
         If Tgt.num_ = 0 Then
             Return ("")

@@ -132,7 +132,7 @@ Partial Public Class cntDataCard
    Private AltnILS1, AltnILS2, AltnILS3, AltnILS4 As String
    Public strMission As String
    Public strCallsign As String
-   Public strTask() As String
+   Public strTask(2) As String
    Private blnFillFlight As Boolean
    ''' <summary>
    ''' SelPilotSeat starts at 0 until it is set.

@@ -21,7 +21,7 @@ Partial Public Class cntHADB
     ''' <summary>
     ''' This is only the starting value. ChangePullingG replaces it with the trackbar value.
     ''' </summary>
-    Private intPullingGs As Integer = 3 'G
+    Public intPullingGs As Integer = 3 'G
 
     '***
     '* Variables needed for factoring and zooming the plot.
@@ -31,7 +31,7 @@ Partial Public Class cntHADB
     Private intZoomFactor As Integer = 40000 'Zoom, Higher number - less Zoom, Smaller number - More Zoom.
     '**
 
-    Private strDTC As String = "None"
+    Public strDTC As String = "None"
 
     Private blnGettingCoords As Boolean = False
 

@@ -68,7 +68,7 @@ Partial Public Class cntHADB
         Try
             If PicturePath = Nothing Then Exit Sub
             'Picture path for departure
-            picProfile.BackgroundImage = Image.FromFile(PicturePath)
+            picProfile.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(PicturePath)))
         Catch A As Exception
             MessageBox.Show("An error has occurred with loading the correct picture! Error: " & A.Message, "HADB", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

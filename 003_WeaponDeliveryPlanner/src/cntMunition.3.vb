@@ -182,6 +182,11 @@ Partial Public Class cntMunition
         Call Programflow()
     End Sub
 
+    ' The G's box starts disabled and no calculation reads its value yet; like the other boxes, a change recomputes.
+    Private Sub cboGs_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboGs.SelectedIndexChanged
+        Call Programflow()
+    End Sub
+
     ''' <summary>
     ''' bei klick wird zwischen OPFOR und NATO gewechselt
     ''' </summary>

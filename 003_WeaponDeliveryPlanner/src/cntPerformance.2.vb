@@ -16,15 +16,15 @@ Partial Public Class cntPerformance
     ''' </summary>
     Private ProgramPath As String = My.Application.Info.DirectoryPath
     Private Meteo As New clsMeteo
-    Private intEmpty As Integer = 0                               'Empty weight
-    Private intIntFuel As Integer = 0                             'Internal fuel
-    Private intExtFuel As Integer = 0                             'Loadout weight
+    Public intEmpty As Integer = 0                                'Empty weight
+    Public intIntFuel As Integer = 0                              'Internal fuel
+    Public intExtFuel As Integer = 0                              'Loadout weight
     Private intBlockFuel As Integer = 0                           'Block fuel
-    Private intTotalFuel As Integer = 0                           'Total fuel
-    Private intLoadout As Integer = 0                             'Loadout weight
-    Private intDrag As Integer = 0                                'Loadout Drag
+    Public intTotalFuel As Integer = 0                            'Total fuel
+    Public intLoadout As Integer = 0                              'Loadout weight
+    Public intDrag As Integer = 0                                 'Loadout Drag
     Private intGrossWt As Integer = 0                             'Gross weight
-    Private intMax As Integer = 0                                 'Aircraft maximum takeoff weight (MTOW)
+    Public intMax As Integer = 0                                  'Aircraft maximum takeoff weight (MTOW)
     Private dblTOFactor As Double = 0                             'Takeoff safety factor
     Private CurrentEngine As Integer = 0                          'Current Engine selected
     Private intEngDry As Integer = 0                              'Engine Dry engine thrust

@@ -165,6 +165,14 @@ Partial Public Class cntPerformance
 			MessageBox.Show("Aircraft not found, Check loadout!")
 		End If
 
+		' The type's engine picks the performance charts; its vehicle gives the weights.
+		CurrentEngine = A.Engine(cboType.Text)
+		intAC = fclsMain.SelVeh
+		If fclsMain.VehicleDataEntries IsNot Nothing AndAlso fclsMain.SelVeh < fclsMain.VehicleDataEntries.Length Then
+			intEmpty = fclsMain.VehicleDataEntries(fclsMain.SelVeh).EmptyWt
+			intMax = fclsMain.VehicleDataEntries(fclsMain.SelVeh).MaxWt
+		End If
+
 		' Initialize loadout
 		Array.Clear(fclsMain.LoadoutTable, 0, 10)
 		' Every type change empties the loadout, drag and external fuel, even when the type is

@@ -25,20 +25,20 @@ Partial Public Class cntPopUp
     Private strIP_STPT_deg As String = "" 'Saves the IP STPT Nord and East
 
 
-    Private intIngressAlt As Integer = 100 'Saves the selected IngressAlt
+    Public intIngressAlt As Integer = 100 'Saves the selected IngressAlt
 
-    Private intDiveAngleDeg As Integer = 30 'Saves the selected DiveAngle
+    Public intDiveAngleDeg As Integer = 30 'Saves the selected DiveAngle
 
-    Private intCAS As Integer = 500 'Saves the selected CAS
+    Public intCAS As Integer = 500 'Saves the selected CAS
     Private intTAS As Integer = 550 'Speed in TAS Kts
 
-    Private intReleaseHeight As Integer = 3000 'Saves the selected ReleaseHeight
+    Public intReleaseHeight As Integer = 3000 'Saves the selected ReleaseHeight
 
-    Private intTrackingTime As Integer = 5 'Saves the selected TrackingTime
+    Public intTrackingTime As Integer = 5 'Saves the selected TrackingTime
 
-    Private dblPullingGs As Double = 3.0 'Saves the selected PullG
+    Public dblPullingGs As Double = 3.0 'Saves the selected PullG
 
-    Private intAttackHeadingDeg As Integer = 0 'Saves the selected AttackHdg
+    Public intAttackHeadingDeg As Integer = 0 'Saves the selected AttackHdg
     Private dblAttackHeadingRad As Double = 0.0 'Degree to Rad
     Private intAttackBrgDeg As Integer = 0 'Opposite to AttackHdg
     Private dblAttackBrgRad As Double = 0.0 'Degree to Rad
@@ -65,7 +65,7 @@ Partial Public Class cntPopUp
     Private dblT2_VIPPUP(1) As Double 'Saves Turn2VIPPUP position X,Y
     Private dblT2_VRP(1) As Double 'Saves Turn2VRP position X,Y
     Private dblT2_VRPPUP(1) As Double 'Saves Turn2VRPPUP position X,Y
-    Private strDTC As String = "None" 'Saves which DTC can be used
+    Public strDTC As String = "None" 'Saves which DTC can be used
     Private blnMouseHold As Boolean
 
     Private blnGotTGT As Boolean = False

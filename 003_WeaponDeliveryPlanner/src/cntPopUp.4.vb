@@ -270,7 +270,7 @@ Partial Public Class cntPopUp
 
         ' On failure the message is shown and picProfile keeps its previous image.
         Try
-            picProfile.Image = Image.FromFile(strRight)
+            picProfile.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(strRight)))
             picProfile.BackgroundImageLayout = ImageLayout.Stretch
         Catch ex As Exception
             MessageBox.Show("An error has occurred with loading the correct picture! Error: " & ex.Message, "PopUp", MessageBoxButtons.OK, MessageBoxIcon.Error)

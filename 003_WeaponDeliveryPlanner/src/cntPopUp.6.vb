@@ -1,4 +1,5 @@
 Imports System.Convert
+Imports WeaponDeliveryPlanner.clsPhyconst
 Imports System.IO
 Imports System.Math
 Imports System.Array

@@ -1465,7 +1465,7 @@ Partial Class cntTOSS
         Me.trbIngrHeight.AutoSize = False
         Me.trbIngrHeight.LargeChange = 100
         Me.trbIngrHeight.Location = New System.Drawing.Point(139, 67)
-        Me.trbIngrHeight.Maximum = 1
+        Me.trbIngrHeight.Maximum = 100
         Me.trbIngrHeight.Minimum = 1
         Me.trbIngrHeight.Name = "trbIngrHeight"
         Me.trbIngrHeight.Size = New System.Drawing.Size(230, 22)

@@ -31,6 +31,42 @@ Public Class fclsFed
         AddHandler Me.Load, AddressOf fclsFed_Load
     End Sub
 
+    ''' <summary>
+    ''' The caller sets SelObj (object data row), SelObjective (objective row) and TgtBld. The
+    ''' objective's centre in feet (north in ObjX, east in ObjY, the half kilometre added as for
+    ''' the map's objectives) anchors the grid and the recon map, which opens on the whole
+    ''' picture.
+    ''' </summary>
+    Private Sub fclsFed_Load(ByVal sender As Object, ByVal e As EventArgs)
+        ObjX = (fclsMain.ObjectiveTable(SelObjective).y + 0.5F) * P.KM_TO_FT
+        ObjY = (fclsMain.ObjectiveTable(SelObjective).x + 0.5F) * P.KM_TO_FT
+        FindObjDeltaRow()
+        FillDataGrid()
+        fclsMain.MapZoom = cntImageControl.ZoomFactor
+        fclsMain.MapPoint = cntImageControl.DrawingBoard1.Origin
+        DrawRecon()
+    End Sub
+
+    ''' <summary>
+    ''' Moving over the recon map updates the position labels and the feature under the mouse,
+    ''' through the main form's MousePos, MapPoint and MapZoom as SetPosLabels reads them.
+    ''' </summary>
+    Private Sub cntImageControl_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cntImageControl.MouseMove
+        fclsMain.MousePos = e.Location
+        fclsMain.MapPoint = cntImageControl.DrawingBoard1.Origin
+        fclsMain.MapZoom = cntImageControl.ZoomFactor
+        SetPosLabels()
+    End Sub
+
+    ''' <summary>
+    ''' A click on a feature opens the select list there (MouseContact shows it while SelectObj
+    ''' is set).
+    ''' </summary>
+    Private Sub cntImageControl_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cntImageControl.MouseClick
+        fclsMain.SelectObj = True
+        SetPosLabels()
+    End Sub
+
     Private Sub chbShowAll_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbShowAll.CheckedChanged
         FillDataGrid()
         ' DrawRecon ends by resetting the view origin to fclsMain.MapPoint. The current pan
@@ -716,7 +752,8 @@ FNDCraterEffect:
         Dim ZoomTop As Double
         Dim StrString As String
         Dim CoordStr As String
-        ZoomTop = fclsMain.MapZoom * fclsMain.ZoomLimit
+        ' The recon map's ZoomFactor is screen pixels per map pixel.
+        ZoomTop = cntImageControl.ZoomFactor
 
         ' This is the inverse of the transform in DrawRecon. Screen pixels are divided by the
         ' total zoom, the map origin is added, the 1024 centring is removed, and the result is

@@ -99,15 +99,15 @@ Partial Public Class fclsLoadout
         Else
             VehID = fclsMain.SelVeh
         End If
-        fclsMain.Hardpoint.Hpt_1 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(1)
-        fclsMain.Hardpoint.Hpt_2 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(2)
-        fclsMain.Hardpoint.Hpt_3 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(3)
-        fclsMain.Hardpoint.Hpt_4 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(4)
-        fclsMain.Hardpoint.Hpt_5 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(5)
-        fclsMain.Hardpoint.Hpt_6 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(6)
-        fclsMain.Hardpoint.Hpt_7 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(7)
-        fclsMain.Hardpoint.Hpt_8 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(8)
-        fclsMain.Hardpoint.Hpt_9 = fclsMain.VehicleDataEntries(VehID).Weapon.Item(9)
+        fclsMain.Hardpoint.Hpt_1 = fclsMain.VehicleDataEntries(VehID).Weapon(1)
+        fclsMain.Hardpoint.Hpt_2 = fclsMain.VehicleDataEntries(VehID).Weapon(2)
+        fclsMain.Hardpoint.Hpt_3 = fclsMain.VehicleDataEntries(VehID).Weapon(3)
+        fclsMain.Hardpoint.Hpt_4 = fclsMain.VehicleDataEntries(VehID).Weapon(4)
+        fclsMain.Hardpoint.Hpt_5 = fclsMain.VehicleDataEntries(VehID).Weapon(5)
+        fclsMain.Hardpoint.Hpt_6 = fclsMain.VehicleDataEntries(VehID).Weapon(6)
+        fclsMain.Hardpoint.Hpt_7 = fclsMain.VehicleDataEntries(VehID).Weapon(7)
+        fclsMain.Hardpoint.Hpt_8 = fclsMain.VehicleDataEntries(VehID).Weapon(8)
+        fclsMain.Hardpoint.Hpt_9 = fclsMain.VehicleDataEntries(VehID).Weapon(9)
     End Sub
 
     ' this function tries to find a RackObject ID that is in both the aircraft's and the weapon's rackgroup

@@ -84,7 +84,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam0, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconWhite, BeaconPosX - (IconNavBeaconWhite.Width / 2), BeaconPosY - (IconNavBeaconWhite.Height / 2), IconNavBeaconWhite.Width, IconNavBeaconWhite.Height)
+                g.DrawImage(IconNavBeaconWhite, CInt(BeaconPosX - (IconNavBeaconWhite.Width / 2)), CInt(BeaconPosY - (IconNavBeaconWhite.Height / 2)), IconNavBeaconWhite.Width, IconNavBeaconWhite.Height)
             End If
         ElseIf TeamColor = 1 Then
             ' Color for Green Beacons
@@ -95,7 +95,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam1, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconGreen, BeaconPosX - (IconNavBeaconGreen.Width / 2), BeaconPosY - (IconNavBeaconGreen.Height / 2), IconNavBeaconGreen.Width, IconNavBeaconGreen.Height)
+                g.DrawImage(IconNavBeaconGreen, CInt(BeaconPosX - (IconNavBeaconGreen.Width / 2)), CInt(BeaconPosY - (IconNavBeaconGreen.Height / 2)), IconNavBeaconGreen.Width, IconNavBeaconGreen.Height)
             End If
             ' Color for Blue Beacons
         ElseIf TeamColor = 2 Then
@@ -106,7 +106,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam2, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconBlue, BeaconPosX - (IconNavBeaconBlue.Width / 2), BeaconPosY - (IconNavBeaconBlue.Height / 2), IconNavBeaconBlue.Width, IconNavBeaconBlue.Height)
+                g.DrawImage(IconNavBeaconBlue, CInt(BeaconPosX - (IconNavBeaconBlue.Width / 2)), CInt(BeaconPosY - (IconNavBeaconBlue.Height / 2)), IconNavBeaconBlue.Width, IconNavBeaconBlue.Height)
             End If
             ' Color for Brown Beacons
         ElseIf TeamColor = 3 Then
@@ -117,7 +117,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam3, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconBrown, BeaconPosX - (IconNavBeaconBrown.Width / 2), BeaconPosY - (IconNavBeaconBrown.Height / 2), IconNavBeaconBrown.Width, IconNavBeaconBrown.Height)
+                g.DrawImage(IconNavBeaconBrown, CInt(BeaconPosX - (IconNavBeaconBrown.Width / 2)), CInt(BeaconPosY - (IconNavBeaconBrown.Height / 2)), IconNavBeaconBrown.Width, IconNavBeaconBrown.Height)
             End If
             ' Color for Orange Beacons
         ElseIf TeamColor = 4 Then
@@ -128,7 +128,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam4, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconOrange, BeaconPosX - (IconNavBeaconOrange.Width / 2), BeaconPosY - (IconNavBeaconOrange.Height / 2), IconNavBeaconOrange.Width, IconNavBeaconOrange.Height)
+                g.DrawImage(IconNavBeaconOrange, CInt(BeaconPosX - (IconNavBeaconOrange.Width / 2)), CInt(BeaconPosY - (IconNavBeaconOrange.Height / 2)), IconNavBeaconOrange.Width, IconNavBeaconOrange.Height)
             End If
             ' Color for Yellow Beacons
         ElseIf TeamColor = 5 Then
@@ -139,7 +139,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam5, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconYellow, BeaconPosX - (IconNavBeaconYellow.Width / 2), BeaconPosY - (IconNavBeaconYellow.Height / 2), IconNavBeaconYellow.Width, IconNavBeaconYellow.Height)
+                g.DrawImage(IconNavBeaconYellow, CInt(BeaconPosX - (IconNavBeaconYellow.Width / 2)), CInt(BeaconPosY - (IconNavBeaconYellow.Height / 2)), IconNavBeaconYellow.Width, IconNavBeaconYellow.Height)
             End If
             ' Color for Red Beacons
         ElseIf TeamColor = 6 Then
@@ -150,7 +150,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam6, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconRed, BeaconPosX - (IconNavBeaconRed.Width / 2), BeaconPosY - (IconNavBeaconRed.Height / 2), IconNavBeaconRed.Width, IconNavBeaconRed.Height)
+                g.DrawImage(IconNavBeaconRed, CInt(BeaconPosX - (IconNavBeaconRed.Width / 2)), CInt(BeaconPosY - (IconNavBeaconRed.Height / 2)), IconNavBeaconRed.Width, IconNavBeaconRed.Height)
             End If
             ' Color for Gray Beacons
         ElseIf TeamColor = 7 Then
@@ -161,7 +161,7 @@ Partial Public Class fclsMain
                 g.FillRectangle(BrushTeam7, BeaconPosX + 1, BeaconPosY - 2, 1, 1)
             Else
                 ' Draw the Nav Beacon Symbol
-                g.DrawImage(IconNavBeaconGray, BeaconPosX - (IconNavBeaconGray.Width / 2), BeaconPosY - (IconNavBeaconGray.Height / 2), IconNavBeaconGray.Width, IconNavBeaconGray.Height)
+                g.DrawImage(IconNavBeaconGray, CInt(BeaconPosX - (IconNavBeaconGray.Width / 2)), CInt(BeaconPosY - (IconNavBeaconGray.Height / 2)), IconNavBeaconGray.Width, IconNavBeaconGray.Height)
             End If
         End If
 

@@ -130,8 +130,8 @@ Partial Public Class fclsMain
             HalfWayPoint = P.HalfWay(PT1, PT2)
             tblCampSTPT(STPT).HalfWayX = HalfWayPoint.X
             tblCampSTPT(STPT).HalfWayY = HalfWayPoint.Y
-            ' Track is stored after scaling by P.RTD.
-            tblCampSTPT(STPT).Track = P.RTD * P.Track(PT1, PT2)
+            ' Track is stored in degrees, as for the mission table.
+            tblCampSTPT(STPT).Track = P.Track(PT1, PT2)
             tblCampSTPT(STPT).Distance = P.Distance(PT1, PT2)
         Next STPT
     End Sub
@@ -396,6 +396,31 @@ Partial Public Class fclsMain
         ' Hovering over the map hides the selection and tanker lists.
         lsbSelect.Visible = False
         lsbTanker.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Moving over the map keeps MousePos, MapPoint and MapZoom with the map control and updates
+    ''' the position labels.
+    ''' </summary>
+    Private Sub cntMap_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cntMap.MouseMove
+        MousePos = e.Location
+        MapPoint = cntMap.Origin
+        MapZoom = cntMap.ZoomFactor
+        SetPosLabels()
+    End Sub
+
+    ''' <summary>
+    ''' A left click while measuring sets a measure point, a right click opens lsbSelect (PPT,
+    ''' Line 1-4, Set Bullseye) at the mouse. Both take positions in grpMap, the labels' parent.
+    ''' </summary>
+    Private Sub cntMap_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cntMap.MouseClick
+        If e.Button = MouseButtons.Left Then
+            If blnMeasure Then MeasurePoints(e.X + cntMap.Left, e.Y + cntMap.Top)
+        ElseIf e.Button = MouseButtons.Right Then
+            lsbSelect.Location = New Point(e.X + cntMap.Left, e.Y + cntMap.Top)
+            lsbSelect.Visible = True
+            lsbSelect.BringToFront()
+        End If
     End Sub
     Public Sub MeasurePoints(ByVal MouseX As Integer, ByVal MouseY As Integer)
 

@@ -113,9 +113,9 @@ Partial Public Class fclsMain
                 Dim strSpeed As String = "unknown"
                 ' Depart time and speed come from the selected flight only when it has this many
                 ' waypoints. Otherwise they stay "unknown".
-                If SelFlightNr <> -1 AndAlso planned < CType(FlightTable.Item(SelFlightNr), Unit).numWaypoints Then
-                    strTime = L.GetTimeDay(CType(FlightTable.Item(SelFlightNr), Unit).waypoints(planned).Depart)
-                    strSpeed = CStr(CType(FlightTable.Item(SelFlightNr), Unit).waypoints(planned).Speed)
+                If SelFlightNr <> -1 AndAlso planned < CType(FlightTable(SelFlightNr), Unit).numWaypoints Then
+                    strTime = L.GetTimeDay(CType(FlightTable(SelFlightNr), Unit).waypoints(planned).Depart)
+                    strSpeed = CStr(CType(FlightTable(SelFlightNr), Unit).waypoints(planned).Speed)
                 End If
 
                 ' The callsign checkbox chooses the campaign tables, otherwise the mission tables.

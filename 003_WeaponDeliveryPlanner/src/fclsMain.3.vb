@@ -16,7 +16,7 @@ Partial Public Class fclsMain
     ''' Runs behind the splash screen: the form stays hidden and the splash progress bar advances
     ''' until the data card view is built, then the form is shown and the splash is closed.
     ''' </summary>
-    Private Sub fclsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fclsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim blnReturnMoveWindow As Boolean
         Dim tmpTheaterTable As Database.Theater
@@ -137,7 +137,7 @@ Partial Public Class fclsMain
         ' MaximumSize is set before the move, so the 5000-pixel width requested below is bounded
         ' by it.
         Me.MaximumSize = New Size(1980, 1200)
-        blnReturnMoveWindow = MoveWindow(Me.Handle, Me.Left, Me.Top, 5000, 500, True)
+        Me.SetBounds(Me.Left, Me.Top, 5000, 500)
         Call SetScreen()
         ' Raised before the theater combo selection is changed below.
         blnAllowThrChange = True
@@ -265,7 +265,7 @@ Partial Public Class fclsMain
     ''' Shown is raised after Load has completed, so the last mission opens with the main window
     ''' already visible. strLastTeFile has been defaulted in Load when it was empty.
     ''' </summary>
-    Private Sub fclsMain_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fclsMain_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
         'This code Automatically loads last ATO
         If AutoLoadLastMission Then
@@ -276,7 +276,7 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' The tray icon is hidden and disposed before the settings are written.
     ''' </summary>
-    Private Sub fclsMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub fclsMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         trayicon.Visible = False
         trayicon.Dispose()

@@ -56,6 +56,7 @@ Partial Public Class fclsMain
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub PrintDialog()
+        If pdoc Is Nothing Then pdoc = New PrintDocument
         Dim pdialog As New PrintDialog()
         pdialog.UseEXDialog = True 'For vista this should be set
         ' Attaching pdoc lets the printer chosen in the dialog apply to the document that gets
@@ -78,6 +79,7 @@ Partial Public Class fclsMain
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub PrintPreview()
+        If pdoc Is Nothing Then pdoc = New PrintDocument
         Dim ppDialog As New PrintPreviewDialog()
         Try
             ' Must run before the preview renders pages, so the preview uses the same margins and

@@ -83,8 +83,8 @@ Partial Public Class fclsMain
 #End Region
 
     Private P As clsPhyconst
-    Private L As DorveTo.CampLib
-    Private C As clsCoordinates
+    Private L As New DorveTo.CampLib
+    Private C As New clsCoordinates
 
     'Global definitions
     Public TITLE As String
@@ -172,7 +172,7 @@ Partial Public Class fclsMain
     Private strWDPName As String
     Public CurrentCard As Integer
     'Printing
-    Public ProgramPath As String
+    Public ProgramPath As String = My.Application.Info.DirectoryPath
     Public AtoExp As Boolean
     Public blnThrFound As Boolean
     Public blnAllowThrChange As Boolean
@@ -185,7 +185,7 @@ Partial Public Class fclsMain
     Public tileSet As String
     Public prevObjectdir As String
     Public PptPath As String
-    Public DatabasePath As String
+    Public DatabasePath As String = My.Application.Info.DirectoryPath & "\Database\"
     Public DataCardPath As String
     Public blnSetupFile As Boolean
     Private strPaperName As String
@@ -1075,7 +1075,7 @@ Partial Public Class fclsMain
     Private HALFCELLSIZE As Single
     Private HALFCELLS As Single
     Private VPSHIFT As Single
-    Public WeatherTable() As Weather
+    Public WeatherTable() As cntDataCard.Weather
     Public CellState() As CellState
     Private WxMapfName As String
     Private WxFileVersion As Integer

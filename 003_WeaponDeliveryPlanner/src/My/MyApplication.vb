@@ -9,6 +9,9 @@ Namespace My
     ' NetworkAvailabilityChanged: Raised when the network connection is connected or disconnected.
     Partial Friend Class MyApplication
 
+        ' The launcher the registry search found, for fclsMain.FalconLoc; "" when none.
+        Friend FoundInstall As String = ""
+
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             ' True selects the Benchmark Sims lookups and Launcher.exe. False selects the Lead
             ' Pursuit lookup and FalconAF.exe.
@@ -20,9 +23,8 @@ Namespace My
             ' only through the explicit Update and Refresh calls below.
             fclsStartPicture.Show()
 
-            ' "." resolves against the current working directory, so Setup.ini is read and written
-            ' wherever the process was started from, not necessarily beside the executable.
-            Dim appPath As String = System.IO.Path.GetFullPath(".")
+            ' Setup.ini lies beside the executable, where fclsMain reads and writes it.
+            Dim appPath As String = My.Application.Info.DirectoryPath
             Dim strPath As String = appPath & "\Setup.ini"
             If Not System.IO.File.Exists(strPath) Then
                 fclsStartPicture.pnlSetup.Visible = True
@@ -222,6 +224,7 @@ Namespace My
 
                         result &= "\Launcher.exe"
                         If System.IO.File.Exists(result) Then
+                            FoundInstall = result
                             Dim finalInstall As String
                             ' Long paths are shortened for the label. The first 40 characters are
                             ' kept, then "... ", then Mid from Length-20 to the end, which is the

@@ -1,0 +1,28 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class clsPW200
+    Inherits clsEngine
+
+    ''' <summary>
+    ''' This engine has no acceleration check/refusal chart of its own; it reads the chart of the
+    ''' F100-PW-229 (clsPW229), the charted engine of the same family. Off the chart it returns
+    ''' 0.
+    ''' </summary>
+    Public Function AccRefusal(ByVal AB As Boolean, ByVal TOFactor As Double, ByVal GrossWt As Double) As Double
+        Dim Chart As New clsPW229
+        AccRefusal = Chart.AccRefusal(AB, TOFactor, GrossWt)
+    End Function
+
+    Public Function RefusalSpeed(ByVal AB As Boolean, ByVal TOFactor As Double, ByVal GrossWt As Double, ByVal RunwayLenght As Integer, ByVal HWC As Double) As Double
+        ' Runway correction applies to the weight-based value, then wind to that result.
+        Dim Refusal As Double
+        'Airspeed for Specific Aircraft Weight and Pitch Alternate
+        Refusal = AccRefusal(AB, TOFactor, GrossWt)
+        'Runway length correction
+        RefusalSpeed = RwyRefusal(AB, Refusal, RunwayLenght)
+        'Wind Correction
+        RefusalSpeed = RefusalWindCorrection(RefusalSpeed, HWC)
+    End Function
+
+End Class

@@ -1,0 +1,201 @@
+Option Strict Off
+Imports System.IO
+Imports DorveTo
+Imports DorveTo.F4Structs
+
+Partial Public Class fclsMain
+    Inherits System.Windows.Forms.Form
+
+#Region "-- Load Campaign / TE --"
+
+    ''' <summary>
+    ''' Empties the campaign tables and the flight selection, so nothing of the last mission stays
+    ''' behind. The tables become empty arrays (Length 0), CampaignTable keeps one empty entry.
+    ''' </summary>
+    Public Sub ClearTables()
+        ReDim CampaignTable(0)
+        ReDim ObjectiveTable(-1)
+        ReDim ObjectiveDeltaTable(-1)
+        ReDim TeamBasicInfoTable(-1)
+        ReDim SquadInfoTable(-1)
+        ReDim PersistantTable(-1)
+        ReDim PilotsTable(-1)
+        ReDim CallsignTable(-1)
+        ReDim PoliticalTable(-1)
+        ReDim UnitTable(-1)
+        ReDim SquadronTable(-1)
+        ReDim FlightTable(-1)
+        ReDim PackageTable(-1)
+        ReDim BrigadeTable(-1)
+        ReDim BattalionTable(-1)
+        ReDim TaskForceTable(-1)
+        ReDim TeamTable(-1)
+        ReDim EmbeddedFileInfoTabel(-1)
+        ObjNr = 0
+        UnitNR = 0
+        FlightNR = 0
+        SquadNR = 0
+        PackageNR = 0
+        BrigadeNR = 0
+        BattalionNR = 0
+        TaskForceNR = 0
+        TeamNr = 0
+        numEmbeddedFiles = 0
+        NumTeEntries = 0
+        NumCmpEntries = 0
+        NumObdEntries = 0
+        NumUniEntries = 0
+        NumTeaEntries = 0
+        NumPstEntries = 0
+        NumEvtEntries = 0
+        NumPltEntries = 0
+        NumCallEntries = 0
+        NumPolEntries = 0
+        SelFlightNr = -1
+        SelPackageNr = -1
+    End Sub
+
+    ''' <summary>
+    ''' Reads TeFile, a packed archive (the layout GetObj reads), into the campaign tables: the
+    ''' .ver entry gives the file version, then the .cmp (campaign), .tea (teams), .uni (units),
+    ''' .obd (objective deltas), .pst (persistent objects), .evt, .plt (pilots and callsigns) and
+    ''' .pol (political) entries are read through DorveTo's readers, and GetObj reads the
+    ''' objectives. The per-kind unit tables keep the unit file's order.
+    ''' </summary>
+    Public Sub LoadTE()
+        If Not File.Exists(TeFile) Then
+            MessageBox.Show("Could not find: " & TeFile)
+            Return
+        End If
+        Dim byCont() As Byte = File.ReadAllBytes(TeFile)
+        Dim intPosition As Integer
+
+        'the directory: offset at byte 0, then the entry count and the entries
+        DirectorOffset = BitConverter.ToUInt32(byCont, 0)
+        intPosition = CInt(DirectorOffset)
+        numEmbeddedFiles = BitConverter.ToInt32(byCont, intPosition)
+        intPosition += 4
+        NumTeEntries = numEmbeddedFiles
+        ReDim EmbeddedFileInfoTabel(numEmbeddedFiles - 1)
+        For i As Integer = 0 To numEmbeddedFiles - 1
+            Dim bytSize As Byte = byCont(intPosition)
+            intPosition += 1
+            EmbeddedFileInfoTabel(i).FileName = System.Text.Encoding.Default.GetString(byCont, intPosition, bytSize)
+            intPosition += bytSize
+            EmbeddedFileInfoTabel(i).Offset = BitConverter.ToUInt32(byCont, intPosition)
+            intPosition += 4
+            EmbeddedFileInfoTabel(i).Length = BitConverter.ToUInt32(byCont, intPosition)
+            intPosition += 4
+        Next i
+
+        ' The version entry holds the version as text, for example "73". Without one, 73 is used,
+        ' as in GetObj.
+        intFileVer = 73
+        For i As Integer = 0 To numEmbeddedFiles - 1
+            If EntryExtension(i) = ".VER" Then
+                Dim strVer As String = System.Text.Encoding.Default.GetString(EntryBytes(byCont, i)).Replace(Chr(0), "").Trim
+                If IsNumeric(strVer) Then intFileVer = CInt(strVer)
+            End If
+        Next i
+        FileVersion = CShort(intFileVer)
+
+        For i As Integer = 0 To numEmbeddedFiles - 1
+            Select Case EntryExtension(i)
+                Case ".CMP"
+                    ' Int32 compressed size, Int32 uncompressed size, then the LZSS data.
+                    Dim entry() As Byte = EntryBytes(byCont, i)
+                    Dim cmpSize As Integer = BitConverter.ToInt32(entry, 0)
+                    Dim ucmpSize As Integer = BitConverter.ToInt32(entry, 4)
+                    Dim CmpBuff(cmpSize - 1) As Byte
+                    Array.Copy(entry, 8, CmpBuff, 0, cmpSize)
+                    Dim cmp As New CmpFile(Lzss.Codec.Decompress(CmpBuff, ucmpSize), intFileVer)
+                    ReDim CampaignTable(0)
+                    CampaignTable(0) = cmp.campaign
+                    TeamBasicInfoTable = cmp.teamBasicInfo
+                    SquadInfoTable = cmp.campaign.SquadInfo
+                    NumCmpEntries = 1
+                Case ".TEA"
+                    Dim tea As New TeaFile(EntryBytes(byCont, i), intFileVer)
+                    TeamTable = tea.teams
+                    TeamNr = tea.numTeams
+                    NumTeaEntries = tea.numTeams
+                Case ".UNI"
+                    ' The unit records are told apart by the class table, so LoadFalconDatabase
+                    ' must have run.
+                    Dim uni As New UniFile(EntryBytes(byCont, i), intFileVer, classTableEntries)
+                    UnitTable = uni.units
+                    UnitNR = uni.numUnits
+                    NumUniEntries = uni.numUnits
+                    For Each thisUnit As Unit In uni.units
+                        If TypeOf thisUnit Is Flight Then
+                            ReDim Preserve FlightTable(FlightNR)
+                            FlightTable(FlightNR) = CType(thisUnit, Flight)
+                            FlightNR += 1
+                        ElseIf TypeOf thisUnit Is Package Then
+                            ReDim Preserve PackageTable(PackageNR)
+                            PackageTable(PackageNR) = CType(thisUnit, Package)
+                            PackageNR += 1
+                        ElseIf TypeOf thisUnit Is Squadron Then
+                            ReDim Preserve SquadronTable(SquadNR)
+                            SquadronTable(SquadNR) = CType(thisUnit, Squadron)
+                            SquadNR += 1
+                        ElseIf TypeOf thisUnit Is Battalion Then
+                            ReDim Preserve BattalionTable(BattalionNR)
+                            BattalionTable(BattalionNR) = CType(thisUnit, Battalion)
+                            BattalionNR += 1
+                        ElseIf TypeOf thisUnit Is Brigade Then
+                            ReDim Preserve BrigadeTable(BrigadeNR)
+                            BrigadeTable(BrigadeNR) = CType(thisUnit, Brigade)
+                            BrigadeNR += 1
+                        ElseIf TypeOf thisUnit Is TaskForce Then
+                            ReDim Preserve TaskForceTable(TaskForceNR)
+                            TaskForceTable(TaskForceNR) = CType(thisUnit, TaskForce)
+                            TaskForceNR += 1
+                        End If
+                    Next
+                Case ".OBD"
+                    Dim obd As New ObdFile(EntryBytes(byCont, i), intFileVer)
+                    If Not IsNothing(obd.deltas) Then ObjectiveDeltaTable = obd.deltas
+                    NumObdEntries = ObjectiveDeltaTable.Length
+                Case ".PST"
+                    Dim pst As New PstFile(EntryBytes(byCont, i), intFileVer)
+                    If Not IsNothing(pst.persistantObjects) Then PersistantTable = pst.persistantObjects
+                    NumPstEntries = PersistantTable.Length
+                Case ".EVT"
+                    Dim evt As New EvtFile(EntryBytes(byCont, i), intFileVer)
+                    NumEvtEntries = evt.numEvents
+                Case ".PLT"
+                    Dim plt As New PilFile(EntryBytes(byCont, i), intFileVer)
+                    PilotsTable = plt.pilots
+                    CallsignTable = plt.callsigns
+                    NumPltEntries = plt.numPilots
+                    NumCallEntries = plt.numCallsigns
+                Case ".POL"
+                    Dim pol As New PolFile(EntryBytes(byCont, i), intFileVer)
+                    PoliticalTable = pol.political
+                    NumPolEntries = pol.numObjectives
+            End Select
+        Next i
+
+        GetObj(TeFile)
+    End Sub
+
+    ''' <summary>
+    ''' Upper-case extension of archive entry i, for example ".CMP".
+    ''' </summary>
+    Private Function EntryExtension(ByVal i As Integer) As String
+        Return Path.GetExtension(EmbeddedFileInfoTabel(i).FileName).ToUpperInvariant
+    End Function
+
+    ''' <summary>
+    ''' The bytes of archive entry i.
+    ''' </summary>
+    Private Function EntryBytes(ByVal byCont() As Byte, ByVal i As Integer) As Byte()
+        Dim bytes(CInt(EmbeddedFileInfoTabel(i).Length) - 1) As Byte
+        Array.Copy(byCont, CLng(EmbeddedFileInfoTabel(i).Offset), bytes, 0, bytes.Length)
+        Return bytes
+    End Function
+
+#End Region
+
+End Class

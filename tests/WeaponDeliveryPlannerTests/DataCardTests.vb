@@ -1,0 +1,91 @@
+Imports System.Linq
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports WeaponDeliveryPlanner
+
+''' <summary>
+''' The data card page (cntDataCard) as fclsMain holds it, and clsSortData, which sorts a briefing
+''' text into the card.
+''' </summary>
+Public Class DataCardTests
+
+    ' fclsMain's default instance, the one the program's own code reaches as fclsMain.
+    Private Shared Function MainForm() As fclsMain
+        Dim myProject As Type = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject")
+        Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
+        Return CType(parent.Controls.Find(name, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub BriefingText_SortsIntoTheCard()
+        Dim card As cntDataCard = Find(Of cntDataCard)(MainForm(), "cntDataCard")
+        Dim fName As String = Path.Combine(Path.GetTempPath(), "Strike_Viper1.txt")
+        File.WriteAllLines(fName, {
+            "Mission: Strike",
+            "Your Task: Strike (Diverted)",
+            "Time on Target: 12:30:00",
+            "",
+            "Package 1234",
+            "Viper1 (4) Viper F-16C-52 Strike Bridge",
+            "Eagle2 (2) Eagle F-15C Escort",
+            "",
+            "Steerpoints",
+            "STPT Takeoff 1 08:00:00 350 090 45M 0.0",
+            "STPT Push Pt 2 08:10:00 420 045 150M 42.5",
+            "",
+            "Weather",
+            "Wind: 270 deg @ 10kts.",
+            "Temp: 15 deg C.",
+            "Visibility: 10 km"})
+
+        card.ReadBriefing(fName)
+
+        Assert.Equal({"Strike", "12:30:00"}, {card.strTask(0), card.strTask(1)})
+        ' Package row: first word, aircraft, callsign, type, slot, rest, F-16 flag.
+        Assert.Equal({"Viper1", "4", "Viper", "F-16C-52", "1", "Bridge", "1"},
+                     Enumerable.Range(0, 7).Select(Function(c) CStr(card.strPackage(0, c))).ToArray())
+        Assert.Equal("Eagle2", CStr(card.strPackage(1, 0)))
+        Assert.Null(card.strPackage(1, 6))
+        Assert.Equal("Viper1", Find(Of RadioButton)(card, "rbnCallsign1").Text)
+        ' Steerpoint rows: descriptor, number, ETA, speed, heading, altitude (45M = 4500), distance.
+        Assert.Equal({"Takeoff", "1", "08:00:00", "350", "090", "4500", "0.0"}, card.arrSTPT1.Take(7).ToArray())
+        Assert.Equal({"Push Pt", "2", "15000", "42.5"}, {card.arrSTPT2(0), card.arrSTPT2(1), card.arrSTPT2(5), card.arrSTPT2(6)})
+        ' Wind and temperature go to the card and to the performance page; the visibility line is
+        ' one Weather does not know, and nothing takes it.
+        Assert.Equal({"270", "10", "15"}, {card.strWeather(1), card.strWeather(2), card.strWeather(3)})
+        Assert.Equal("270", Find(Of TextBox)(MainForm(), "txtWindDir").Text)
+        Assert.Null(card.strWeather(0))
+        File.Delete(fName)
+    End Sub
+
+    <Fact>
+    Public Sub BackupCard_SaveThenLoad_RoundTrips()
+        Dim card As cntDataCard = Find(Of cntDataCard)(MainForm(), "cntDataCard")
+        Dim fName As String = Path.Combine(Path.GetTempPath(), "Viper1.bdc")
+        If File.Exists(fName) Then File.Delete(fName)
+        Dim fields As String() = {"txtBrfSituation1", "lblBrfMission", "txtBrfNotes12", "txtBfuel", "txtRwy1", "lblRwyTaxiTime1", "lblCommFunc3"}
+        For Each f As String In fields
+            Find(Of Control)(card, f).Text = f & " value"
+        Next
+        Find(Of NumericUpDown)(card, "numRouteStpt3").Value = 7
+
+        card.GetType().GetMethod("SaveDataCard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {fName})
+        For Each f As String In fields
+            Find(Of Control)(card, f).Text = ""
+        Next
+        Find(Of NumericUpDown)(card, "numRouteStpt3").Value = 1
+        card.LoadBriefingCard(fName)
+        card.LoadCommCard(fName)
+
+        For Each f As String In fields
+            Assert.Equal(f & " value", Find(Of Control)(card, f).Text)
+        Next
+        Assert.Equal(7D, Find(Of NumericUpDown)(card, "numRouteStpt3").Value)
+        File.Delete(fName)
+    End Sub
+
+End Class

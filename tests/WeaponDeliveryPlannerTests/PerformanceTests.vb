@@ -1,0 +1,54 @@
+Imports Xunit
+Imports WeaponDeliveryPlanner
+
+''' <summary>
+''' The engine classes as cntPerformance.DoCalculations calls them: a climb index read off the
+''' chart at a breakpoint and between breakpoints (both ways through Interpolate), the 0 of an
+''' input off the chart, and the engine the aircraft type picks.
+''' </summary>
+Public Class PerformanceTests
+
+    ' Per engine: the chart rows of the MilClimbIndex table at 15000 and 20000 ft, at 30000 and
+    ' 32000 lb. At 20000 ft / 30000 lb the 20000 ft entry is read; 17500 ft / 31000 lb lies half
+    ' way in both directions, so the expected figure is the mean of the four entries.
+    <Theory>
+    <InlineData(100, 1.3, 1.0, 1.3, 1.08, 1.41)>
+    <InlineData(129, 1.3, 1.0, 1.3, 1.08, 1.41)>
+    <InlineData(200, 2.45, 1.77, 2.45, 1.95, 2.63)>
+    <InlineData(220, 1.98, 1.45, 1.98, 1.58, 2.12)>
+    <InlineData(229, 1.28, 0.93, 1.28, 1.0, 1.35)>
+    Public Sub MilClimbIndex_ReadsTheChart(ByVal engine As Integer, ByVal at20000 As Double,
+                                           ByVal a15k30 As Double, ByVal a20k30 As Double,
+                                           ByVal a15k32 As Double, ByVal a20k32 As Double)
+        Dim obj As Object = NewEngine(engine)
+        Assert.Equal(at20000, CDbl(obj.MilClimbIndex(30000, 20000)), 6)
+        Assert.Equal((a15k30 + a20k30 + a15k32 + a20k32) / 4, CDbl(obj.MilClimbIndex(31000, 17500)), 6)
+    End Sub
+
+    <Fact>
+    Public Sub OffTheChart_GivesZero()
+        ' The take-off factor chart ends at 10000 ft; the refusal speed built on it stays 0.
+        Dim obj As New clsPW200
+        Dim factor As Double = obj.TakeoffFactor(12000, 15, 1)
+        Assert.Equal(0.0, factor)
+        Assert.Equal(0.0, obj.RefusalSpeed(False, factor, 30000, 7850, 10))
+    End Sub
+
+    <Fact>
+    Public Sub AircraftType_PicksItsEngine()
+        Dim A As New clsAircraftData
+        Assert.Equal(100, A.Engine("F-16C-40"))
+        Assert.Equal(229, A.Engine("F-16C-52"))
+    End Sub
+
+    Private Function NewEngine(ByVal engine As Integer) As Object
+        Select Case engine
+            Case 100 : Return New clsGE100
+            Case 129 : Return New clsGE129
+            Case 200 : Return New clsPW200
+            Case 220 : Return New clsPW220
+            Case Else : Return New clsPW229
+        End Select
+    End Function
+
+End Class
