@@ -254,11 +254,11 @@ Public Module SharedDeclarations
 
     Public Structure Camp_ICP
         Public MasterMode As Integer
-        Public AlowAGL As Integer
+        Public AlowAGL As Single
         Public AlowMSL As Integer
         Public AlowTFAdv As Integer
         Public ManualWingspan As Integer
-        Public BingoFuel As Integer
+        Public BingoFuel As Single
     End Structure
 
     Public Structure Camp_Laser

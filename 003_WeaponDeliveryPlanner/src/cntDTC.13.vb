@@ -236,14 +236,14 @@ Partial Public Class cntDTC
         ChangeSTPT()
     End Sub
 
-    Private Sub btnLineCampaign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLineCampaign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLineCampaign.Click
         ' The flag is set before Camp_TE is called, so code run during that call sees the campaign
         ' selection rather than the previous one.
         blnCamp_TE = True
         Camp_TE()
     End Sub
 
-    Private Sub btnLineTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLineTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLineTE.Click
         ' Same ordering as btnLineCampaign_Click, with False selecting the mission lines.
         blnCamp_TE = False
         Camp_TE()
@@ -254,19 +254,19 @@ Partial Public Class cntDTC
         ClearLines()
     End Sub
 
-    Private Sub btnSaveDtcLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveDtcLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveDtcLine.Click
         ' Callsign data is written first, then the TE data. This handler sets no saved flag
         ' itself.
         fclsMain.SaveCallsign_DTC(True)
         fclsMain.SaveTE_DTC("Both")
     End Sub
 
-    Private Sub btnSave_Line_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Line_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave_Line.Click
         ' The "line" argument selects what Save_File writes. Neither saved flag is touched here.
         Save_File("line")
     End Sub
 
-    Private Sub btnLoad_Line_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoad_Line_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad_Line.Click
         ' No result from Open_File is checked, so the matching flag is marked unsaved after every
         ' load attempt, including a cancelled one.
         Open_File("line")
@@ -282,7 +282,7 @@ Partial Public Class cntDTC
         Check_Saved_Status()
     End Sub
 
-    Private Sub btnChangeArea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnChangeArea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeArea.Click
         ' The dialog is modal, so InsertArea and the flag change below run only after the user
         ' closes it.
         Dim fclsForm As New fclsChangeLine

@@ -211,28 +211,28 @@ Partial Public Class cntDTC
 
     End Function
 
-    Private Sub btnPPTCampaign_Click(sender As Object, e As EventArgs)
+    Private Sub btnPPTCampaign_Click(sender As Object, e As EventArgs) Handles btnPPTCampaign.Click
         ' The flag is set before Camp_TE runs, and it also decides which table CreateTgtList draws
         ' later.
         blnCamp_TE = True
         Camp_TE()
     End Sub
 
-    Private Sub btnPptTE_Click(sender As Object, e As EventArgs)
+    Private Sub btnPptTE_Click(sender As Object, e As EventArgs) Handles btnPptTE.Click
         blnCamp_TE = False
         Camp_TE()
     End Sub
 
-    Private Sub btnSaveDtcPpt_Click(sender As Object, e As EventArgs)
+    Private Sub btnSaveDtcPpt_Click(sender As Object, e As EventArgs) Handles btnSaveDtcPpt.Click
         fclsMain.SaveCallsign_DTC(True)
         fclsMain.SaveTE_DTC("Both")
     End Sub
 
-    Private Sub btnSave_PPT_Click(sender As Object, e As EventArgs)
+    Private Sub btnSave_PPT_Click(sender As Object, e As EventArgs) Handles btnSave_PPT.Click
         Save_File("ppt")
     End Sub
 
-    Private Sub btnLoad_PPT_Click(sender As Object, e As EventArgs)
+    Private Sub btnLoad_PPT_Click(sender As Object, e As EventArgs) Handles btnLoad_PPT.Click
         Open_File("ppt")
 
         ' The enabled state of btnCampaign decides which saved flag is cleared. Keep this test in
@@ -246,7 +246,7 @@ Partial Public Class cntDTC
         Check_Saved_Status()
     End Sub
 
-    Private Sub btnClearPPT_Click(sender As Object, e As EventArgs)
+    Private Sub btnClearPPT_Click(sender As Object, e As EventArgs) Handles btnClearPPT.Click
         ClearPPT()
 
         ' Same flag choice as after loading, so the status check sees the cleared set as unsaved.

@@ -1,3 +1,4 @@
+Imports WeaponDeliveryPlanner.clsPhyconst
 Imports System.Data.OleDb
 Imports System.IO
 

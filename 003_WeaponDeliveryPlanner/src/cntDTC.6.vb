@@ -159,7 +159,11 @@ Partial Public Class cntDTC
         mxtBI_F6.Culture = New Globalization.CultureInfo("en-US")
         mxtSI_F6.Culture = New Globalization.CultureInfo("en-US")
 
+        ' Mono's MaskedTextBox drops its text when Culture changes, and ArrayComms (run by the
+        ' cboTACAN default below) reads this box as a number, so its text is put back.
+        Dim strIlsFreq As String = mxtILS_FREQ.Text
         mxtILS_FREQ.Culture = New Globalization.CultureInfo("en-US")
+        mxtILS_FREQ.Text = strIlsFreq
 
 
         mxtP1_C1_AD1.Culture = New Globalization.CultureInfo("en-US")

@@ -66,7 +66,7 @@ Partial Public Class cntTOSS
     Private intBombRange As Integer
     Private strBombType As String
     Private intAimOffDist As Integer
-    Private intAngleOff As Integer
+    Public intAngleOff As Integer
     Public intAttackHeadingDeg As Integer
     Private intAttackBearingDeg As Integer
     Private intApproachHeadingDeg As Integer

@@ -449,7 +449,7 @@ Partial Public Class fclsMain
         ini.INIWrite(strIniFileName, "TOSS", "ReleaseAngle", CStr(cntTOSS.intReleaseAngleDeg))
         ini.INIWrite(strIniFileName, "TOSS", "ReleaseCAS", CStr(cntTOSS.intReleaseCAS))
         ini.INIWrite(strIniFileName, "TOSS", "ReleaseHeight", CStr(cntTOSS.intReleaseHeight))
-        ini.INIWrite(strIniFileName, "TOSS", "AngleOff", CStr(cntTOSS.intAttackHeadingDeg))
+        ini.INIWrite(strIniFileName, "TOSS", "AngleOff", CStr(cntTOSS.intAngleOff))
         ini.INIWrite(strIniFileName, "TOSS", "AttackHdg", CStr(cntTOSS.intAttackHeadingDeg))
         ini.INIWrite(strIniFileName, "TOSS", "Waypoint", CStr(cntTOSS.numWaypoint.Value))
 

@@ -519,6 +519,8 @@ SkipWCD:
                                 If IsNumeric(tempword) Then
                                     ' A non-numeric value leaves MaxRackGroups as it was.
                                     MaxRackGroups = CInt(tempword)
+                                    ' FillGroup widens the second dimension to each group's count.
+                                    ReDim RackGroupTable(MaxRackGroups, 0)
                                 End If
                             Case "NumRacks"
                                 Dim tempword As String = Mid(readline, 10, 6)
@@ -526,6 +528,7 @@ SkipWCD:
                                 If IsNumeric(tempword) Then
                                     ' A non-numeric value leaves MaxRackObjects as it was.
                                     MaxRackObjects = CInt(tempword)
+                                    ReDim RackObjectTable(MaxRackObjects)
                                 End If
                         End Select
 
@@ -760,8 +763,9 @@ SkipWCD:
             N = CInt(word)
         End If
         ' Column 0 holds the entry count and columns 1 to the count hold the entries, so a count
-        ' of 3 fills columns 0 through 3. RackGroupTable must be sized for both, or the index
-        ' error ends rack parsing in the caller's empty catch.
+        ' of 3 fills columns 0 through 3. The table is widened here to the largest count so far;
+        ' a group past NumGroups still ends rack parsing in the caller's empty catch.
+        If N > UBound(RackGroupTable, 2) Then ReDim Preserve RackGroupTable(UBound(RackGroupTable, 1), N)
         RackGroupTable(grp, 0) = N
         parsedline = Mid(parsedline, A, parsedline.Length)
         parsedline = Trim(parsedline)

@@ -114,6 +114,12 @@ Partial Public Class fclsMain
                     TeamBasicInfoTable = cmp.teamBasicInfo
                     SquadInfoTable = cmp.campaign.SquadInfo
                     NumCmpEntries = 1
+                    ' The theater's size in km and feet, as the map draws it: a size below 1024
+                    ' counts as 1024, or 2048 on a large theater (DrawAirbase's rule).
+                    GameWorldW = If(cmp.campaign.TheaterSizeX < 1024, If(blnLargeThr, 2048, 1024), CInt(cmp.campaign.TheaterSizeX))
+                    GameWorldH = If(cmp.campaign.TheaterSizeY < 1024, If(blnLargeThr, 2048, 1024), CInt(cmp.campaign.TheaterSizeY))
+                    CampW = GameWorldW * P.KM_TO_FT
+                    CampH = GameWorldH * P.KM_TO_FT
                 Case ".TEA"
                     Dim tea As New TeaFile(EntryBytes(byCont, i), intFileVer)
                     TeamTable = tea.teams
@@ -197,5 +203,27 @@ Partial Public Class fclsMain
     End Function
 
 #End Region
+
+#Region "-- Weather --"
+
+    ''' <summary>
+    ''' The mission's weather file (fName, the .twx beside the TE file) into WeatherTable and the
+    ''' data card's BasicWeather. NOT WRITTEN YET: the file's layout is not in the planner's code,
+    ''' so this always answers False ("no weather read") and the data card builds no ATIS.
+    ''' </summary>
+    Public Function ReadWeather(ByVal fName As String) As Boolean
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The weather map (WxFmapFile) of weather model 3 into the WeatherType, Pressure,
+    ''' Temperature, WindSpeed and WindHeading grids. NOT WRITTEN YET (layout unknown, see
+    ''' ReadWeather); it is only called after ReadWeather answered True.
+    ''' </summary>
+    Public Sub GetFmap()
+    End Sub
+
+#End Region
+
 
 End Class

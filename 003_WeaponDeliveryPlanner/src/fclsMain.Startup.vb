@@ -100,6 +100,12 @@ Partial Public Class fclsMain
         Dim strIniFileName As String = ProgramPath & "\Setup.ini"
         Dim strValue As String
 
+        ' No mission is loaded yet: the campaign tables, the theater's stations and the range
+        ' database (ppt.ini, read with a mission) start empty.
+        Call ClearTables()
+        ReDim arrStatIls(-1)
+        ReDim PPT(-1)
+
         'Main
         Try
             blnVersion = CBool(ini.INIRead(strIniFileName, "Main", "Version"))
@@ -343,7 +349,7 @@ Partial Public Class fclsMain
 
     ''' <summary>
     ''' Looks for the simulator's Launcher.exe in FalconDir of Setup.ini, then where the splash
-    ''' found it in the registry, and sets strFalconLoc, strFalconDir and the found flags.
+    ''' found it in the registry, and sets strFalconLoc, strFalconDir, sounddir and the found flags.
     ''' </summary>
     Private Sub FalconLoc()
         strFalconLoc = strFalconDir & "\Launcher.exe"
@@ -354,6 +360,8 @@ Partial Public Class fclsMain
         blnFalconFound = File.Exists(strFalconLoc)
         blnFalconInstalled = blnFalconFound
         strLastFalconDir = strFalconDir
+        ' the simulator's sounds (the threat tones are read from sounddir & "twi\")
+        sounddir = strFalconDir & "\data\sounds\"
     End Sub
 
     ''' <summary>
@@ -411,8 +419,8 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' Makes the theater chosen in the theater box the current one: its row and ID in the
     ''' theater table, the folders of the same theater in the simulator (named through
-    ''' StupidThrNames.txt where the simulator names it differently), the simulator's data of that
-    ''' theater, and its map.
+    ''' StupidThrNames.txt where the simulator names it differently), the simulator's data and
+    ''' stations of that theater, and its map.
     ''' </summary>
     Public Sub SetTheater()
         If tscTheater.SelectedIndex = -1 Then Exit Sub
@@ -453,6 +461,7 @@ Partial Public Class fclsMain
             tileSet = arrTheaters(ThrNr).tileset
             Call LoadFalconDatabase()
             prevObjectdir = objectdir
+            Call ReadStationsIls()
         End If
 
         Call LoadMap()

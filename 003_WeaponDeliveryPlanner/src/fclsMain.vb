@@ -987,7 +987,7 @@ Partial Public Class fclsMain
     'Global Loadout Variables
     Public Hardpoint As Hardpoints
     Public StoresList() As StoresStr
-    Public LoadoutTable() As Loadout
+    Public LoadoutTable(15) As Loadout
     Public LeadTable() As Lead
     Public SelVeh As Integer
     Public MaxRackGroups As Integer

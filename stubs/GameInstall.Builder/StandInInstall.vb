@@ -24,9 +24,15 @@ Public Class StandInInstall
     Public Const CampaignDir As String = "campaign/save"
     Public Const ObjectDir As String = "terrdata/objects"
     Public Const TerrainDir As String = "terrdata/standin/terrain"
+    ''' <summary>The sound folder, below the installation (the planner's fclsMain.sounddir points at it).</summary>
+    Public Const SoundDir As String = "data/sounds"
+    ''' <summary>The Threats page's tone files (the File and File Acq names of its database, as .ogg).</summary>
+    Public Shared ReadOnly ThreatTones() As String = {"sa2", "SA2acq", "sa6", "zsu23"}
+    Public Const FeetPerKm As Single = 3279.98F
 
-    ' Terrain: posts 1000 ft apart at level 0, 3 levels, 16 x 16 posts per block, 256 posts a side.
-    Public Const FeetBetweenL0Posts As Single = 1000
+    ' Terrain: posts 4 km apart at level 0, 3 levels, 16 x 16 posts per block, 256 posts a side:
+    ' a theater of 1024 x 1024 km, the size the planner's map draws.
+    Public Const FeetBetweenL0Posts As Single = 4 * FeetPerKm
     Public Const NumLODs As Integer = 3
     Public Const PostsPerSide As Integer = 256
 
@@ -74,8 +80,14 @@ Public Class StandInInstall
     Public Const CT_AIRBASE As Short = 0, CT_SAMSITE As Short = 1, CT_BRIDGE_OBJ As Short = 2
     Public Const CT_RUNWAY As Short = 3, CT_HANGAR As Short = 4, CT_BRIDGE As Short = 5, CT_SAM_FEATURE As Short = 6
     Public Const CT_FLIGHT As Short = 7, CT_PACKAGE As Short = 8, CT_SQUADRON As Short = 9, CT_SAM_BATTALION As Short = 10
-    Public Const CT_FIGHTER As Short = 11, CT_SAM_LAUNCHER As Short = 12, CT_SAM_RADAR As Short = 13
-    Public Const CT_FIRST_TRUCK As Short = 14 ' 14 to 20: seven trucks, so the vehicle table has 10 records
+    Public Const CT_FIGHTER As Short = 11, CT_SAM_LAUNCHER As Short = 12, CT_SAM_RADAR As Short = 13, CT_FIGHTER_B As Short = 14
+    Public Const CT_FIRST_TRUCK As Short = 15 ' 15 to 20: six trucks, so the vehicle table has 10 records
+    ' The fighters are named as the Performance page's aircraft types (looked up by name from
+    ' vehicle 1 on): F-16C-52 is the type its list selects by default, F-16C-50 CCIP the entry at
+    ' index 9 (Setup.ini [Performance] Type=9, the program's default) of the list it fills at start.
+    Public Const FighterName As String = "F-16C-52", FighterBName As String = "F-16C-50 CCIP"
+    ' Vehicle table rows (a class entry's dataType): the fighters from row 1 on.
+    Public Const VCD_SAM_RADAR As Short = 0, VCD_FIGHTER As Short = 1, VCD_FIGHTER_B As Short = 2, VCD_SAM_LAUNCHER As Short = 3
     Public Const CT_BOMB As Short = 21, CT_AAM As Short = 22, CT_FUEL_TANK As Short = 23, CT_SAM_MISSILE As Short = 24
 
     Public Sub New(repoRoot As String)
@@ -110,8 +122,9 @@ Public Class StandInInstall
 
     ''' <summary>Terrain elevation in feet at a point (feet north and east of the south-west corner): a hill in the middle.</summary>
     Public Shared Function Elevation(feetNorth As Double, feetEast As Double) As Integer
-        Dim dn As Double = (feetNorth - 128000) / 40000
-        Dim de As Double = (feetEast - 128000) / 40000
+        Dim half As Double = PostsPerSide * FeetBetweenL0Posts / 2
+        Dim dn As Double = (feetNorth - half) / (half / 3.2)
+        Dim de As Double = (feetEast - half) / (half / 3.2)
         Return CInt(200 + 2800 * Math.Exp(-(dn * dn + de * de)))
     End Function
 
@@ -141,8 +154,8 @@ Public Class StandInInstall
             ClassEntry(Land, Objective, 1, 0, 0), ClassEntry(Land, Objective, 31, 0, 1), ClassEntry(Land, Objective, 6, 0, 2),
             ClassEntry(Land, Feature, 11, 0, 0), ClassEntry(Land, Feature, 45, 0, 1), ClassEntry(Land, Feature, 16, 0, 2), ClassEntry(Land, Feature, 33, 0, 3),
             ClassEntry(Air, UnitCls, 1, 0, 0), ClassEntry(Air, UnitCls, 2, 0, 1), ClassEntry(Air, UnitCls, 3, 0, 2), ClassEntry(Land, UnitCls, 1, 1, 3),
-            ClassEntry(Air, Vehicle, 1, 0, 0), ClassEntry(Land, Vehicle, 3, 0, 1), ClassEntry(Land, Vehicle, 4, 0, 2),
-            ClassEntry(Land, Vehicle, 4, 0, 3), ClassEntry(Land, Vehicle, 4, 0, 4), ClassEntry(Land, Vehicle, 4, 0, 5), ClassEntry(Land, Vehicle, 4, 0, 6),
+            ClassEntry(Air, Vehicle, 1, 0, VCD_FIGHTER), ClassEntry(Land, Vehicle, 3, 0, VCD_SAM_LAUNCHER), ClassEntry(Land, Vehicle, 4, 0, VCD_SAM_RADAR),
+            ClassEntry(Air, Vehicle, 1, 0, VCD_FIGHTER_B), ClassEntry(Land, Vehicle, 4, 0, 4), ClassEntry(Land, Vehicle, 4, 0, 5), ClassEntry(Land, Vehicle, 4, 0, 6),
             ClassEntry(Land, Vehicle, 4, 0, 7), ClassEntry(Land, Vehicle, 4, 0, 8), ClassEntry(Land, Vehicle, 4, 0, 9),
             ClassEntry(Air, Vehicle, 2, 0, 0), ClassEntry(Air, Vehicle, 6, 0, 1), ClassEntry(Air, Vehicle, 4, 0, 2), ClassEntry(Air, Vehicle, 6, 0, 3)}
 
@@ -157,15 +170,18 @@ Public Class StandInInstall
                        Ucd(CT_SAM_BATTALION, "SAM Battalion", {CT_SAM_RADAR, CT_SAM_LAUNCHER, CT_SAM_LAUNCHER}, 2, 1)}
 
         ReDim Vehicles(9)
-        Vehicles(0) = Vcd(CT_FIGHTER, "Fighter", "FGT", 0, 22)
-        Vehicles(1) = Vcd(CT_SAM_LAUNCHER, "SAM Launcher", "SAML", 0, CT_SAM_MISSILE)
-        Vehicles(2) = Vcd(CT_SAM_RADAR, "SAM Radar", "SAMR", 0, 0)
-        For i = 3 To 9
-            Vehicles(i) = Vcd(CShort(CT_FIRST_TRUCK + i - 3), "Truck " & (i - 2), "TRK", 0, 0)
+        Vehicles(VCD_SAM_RADAR) = Vcd(CT_SAM_RADAR, "SAM Radar", "SAMR", 0, 0)
+        Vehicles(VCD_FIGHTER) = Vcd(CT_FIGHTER, FighterName, "F16", 0, 22)
+        Vehicles(VCD_FIGHTER_B) = Vcd(CT_FIGHTER_B, FighterBName, "F16", 0, 22)
+        Vehicles(VCD_SAM_LAUNCHER) = Vcd(CT_SAM_LAUNCHER, "SAM Launcher", "SAML", 0, CT_SAM_MISSILE)
+        For i = 4 To 9
+            Vehicles(i) = Vcd(CShort(CT_FIRST_TRUCK + i - 4), "Truck " & (i - 3), "TRK", 0, 0)
         Next
-        Vehicles(0).MaxSpeed = 1200 : Vehicles(0).CruiseAlt = 25000 : Vehicles(0).CallsignIndex = 0 : Vehicles(0).CallsignSlots = 2
-        Vehicles(0).MaxWt = 42000 : Vehicles(0).EmptyWt = 19000 : Vehicles(0).FuelWt = 7000 : Vehicles(0).NumberOfPilots = 1
-        Vehicles(1).RadarType = 0 : Vehicles(2).RadarType = 0
+        For Each f In {VCD_FIGHTER, VCD_FIGHTER_B}
+            Vehicles(f).MaxSpeed = 1200 : Vehicles(f).CruiseAlt = 25000 : Vehicles(f).CallsignIndex = 0 : Vehicles(f).CallsignSlots = 2
+            Vehicles(f).MaxWt = 42300 : Vehicles(f).EmptyWt = 19000 : Vehicles(f).FuelWt = 7000 : Vehicles(f).NumberOfPilots = 1
+        Next
+        Vehicles(VCD_SAM_LAUNCHER).RadarType = 0 : Vehicles(VCD_SAM_RADAR).RadarType = 0
 
         Weapons = {Wcd(CT_BOMB, "Bomb 500", 500, 0), Wcd(CT_AAM, "AAM Radar", 90, 30), Wcd(CT_FUEL_TANK, "Fuel Tank 370", 2800, 0), Wcd(CT_SAM_MISSILE, "SAM Missile", 200, 25)}
 
@@ -334,11 +350,11 @@ Public Class StandInInstall
     Private Sub MakeCampaign()
         Const Hour As UInteger = 3600000UI
         ' Objectives: two airbases of team 1 and 2, a SAM site and a bridge of team 2.
-        Objectives = {Obj(CT_AIRBASE, 1, 20, 20, 1, 1, 2), Obj(CT_AIRBASE, 2, 60, 58, 2, 2, 2),
-                      Obj(CT_SAMSITE, 3, 45, 44, 2, 3, 1), Obj(CT_BRIDGE_OBJ, 4, 38, 52, 2, 4, 1)}
+        Objectives = {Obj(CT_AIRBASE, 1, 200, 200, 1, 1, 2), Obj(CT_AIRBASE, 2, 600, 580, 2, 2, 2),
+                      Obj(CT_SAMSITE, 3, 450, 440, 2, 3, 1), Obj(CT_BRIDGE_OBJ, 4, 380, 520, 2, 4, 1)}
 
         Dim sq As New NewSquadron
-        Place(sq, CT_SQUADRON, 101, 20, 20, 1)
+        Place(sq, CT_SQUADRON, 101, 200, 200, 1)
         sq.name_id = 1 : sq.numWaypoints = 0 : sq.waypoints = {}
         sq.fuel = 50000 : sq.specialty = 1 : sq.stores = New Byte(Squadron.NUM_STORES - 1) {}
         sq.stores(0) = 40 : sq.stores(1) = 20 : sq.stores(2) = 10
@@ -352,14 +368,14 @@ Public Class StandInInstall
         Dim flights(1) As Flight
         For f = 0 To 1
             Dim fl As New NewFlight
-            Place(fl, CT_FLIGHT, CUInt(103 + f), 20, 20, 1)
+            Place(fl, CT_FLIGHT, CUInt(103 + f), 200, 200, 1)
             fl.z = 0 : fl.name_id = CShort(f + 1)
             Dim target As UInteger = If(f = 0, 3UI, 4UI)
-            Dim tx As Short = If(f = 0, 45S, 38S), ty As Short = If(f = 0, 44S, 52S)
+            Dim tx As Short = If(f = 0, 450S, 380S), ty As Short = If(f = 0, 440S, 520S)
             fl.numWaypoints = 4
-            fl.waypoints = {Wp(20, 20, 0, 8 * Hour, 1, 0), Wp(30, 30, -20000, 8 * Hour + 600000UI, 0, 0),
+            fl.waypoints = {Wp(200, 200, 0, 8 * Hour, 1, 0), Wp(300, 300, -20000, 8 * Hour + 600000UI, 0, 0),
                             Wp(tx, ty, -15000, 8 * Hour + 1500000UI, If(f = 0, CByte(19), CByte(17)), target),
-                            Wp(20, 20, 0, 9 * Hour, 7, 0)}
+                            Wp(200, 200, 0, 9 * Hour, 7, 0)}
             fl.time_on_target = 8 * Hour + 1500000UI : fl.mission_over_time = 9 * Hour
             fl.mission = If(f = 0, CByte(19), CByte(17)) : fl.priority = 80 : fl.mission_target = CShort(target)
             Dim lo As New LoadoutStruct
@@ -375,18 +391,18 @@ Public Class StandInInstall
         Next
 
         Dim pk As New NewPackage
-        Place(pk, CT_PACKAGE, 102, 20, 20, 1)
+        Place(pk, CT_PACKAGE, 102, 200, 200, 1)
         pk.elements = 2 : pk.element = {Vid(103), Vid(104)} : pk.flights = 2
         pk.takeoff = 8 * Hour : pk.tp_time = 8 * Hour + 1500000UI : pk.wait_for = 0
-        pk.num_ingress_waypoints = 1 : pk.ingress_waypoints = {Wp(30, 30, -20000, 8 * Hour + 600000UI, 0, 0)}
-        pk.num_egress_waypoints = 1 : pk.egress_waypoints = {Wp(25, 25, -20000, 8 * Hour + 2400000UI, 0, 0)}
+        pk.num_ingress_waypoints = 1 : pk.ingress_waypoints = {Wp(300, 300, -20000, 8 * Hour + 600000UI, 0, 0)}
+        pk.num_egress_waypoints = 1 : pk.egress_waypoints = {Wp(250, 250, -20000, 8 * Hour + 2400000UI, 0, 0)}
         Dim mr As New MissionRequest
         mr.requesterID = Vid(1) : mr.targetID = Vid(3) : mr.who = 1 : mr.vs = 2 : mr.tot = 8 * Hour + 1500000UI
-        mr.tx = 45 : mr.ty = 44 : mr.mission = 19 : mr.priority = 80 : mr.slots = {0, 1, 0, 0}
+        mr.tx = 450 : mr.ty = 440 : mr.mission = 19 : mr.priority = 80 : mr.slots = {0, 1, 0, 0}
         pk.mis_request = mr
 
         Dim bn As New NewBattalion
-        Place(bn, CT_SAM_BATTALION, 105, 45, 44, 2)
+        Place(bn, CT_SAM_BATTALION, 105, 450, 440, 2)
         bn.name_id = 1 : bn.numWaypoints = 0 : bn.waypoints = {} : bn.roster = &HFFF
         bn.orders = 1 : bn.aobj = Vid(3) : bn.parent_id = Vid(0) : bn.last_obj = Vid(3) : bn.supply = 100 : bn.morale = 100
 
@@ -435,14 +451,14 @@ Public Class StandInInstall
         Dim c As New CampaignClassDataType
         c.CurrentTime = 7 * Hour : c.StartTime = 6 * Hour : c.TE_number_teams = 2
         c.TE_number_aircraft = New Integer(7) {} : c.TE_number_f16s = New Integer(7) {} : c.TE_team_pts = New Integer(7) {}
-        c.TheaterSizeX = CShort(PostsPerSide * FeetBetweenL0Posts / 3279.98) : c.TheaterSizeY = c.TheaterSizeX
-        c.CurrentDay = 1 : c.ActiveTeam = 1 : c.BullseyeX = 40 : c.BullseyeY = 40
+        c.TheaterSizeX = CShort(PostsPerSide * FeetBetweenL0Posts / FeetPerKm) : c.TheaterSizeY = c.TheaterSizeX
+        c.CurrentDay = 1 : c.ActiveTeam = 1 : c.BullseyeX = 400 : c.BullseyeY = 400
         c.TheaterName = TheaterName : c.Scenario = "Stand-in strike" : c.SaveFile = "standin" : c.UIName = "Stand-in"
         c.PlayerSquadronID = Vid(101)
         c.NumRecentEventEntries = 0 : c.RecentEventEntries = {} : c.NumPriorityEventEntries = 0 : c.PriorityEventEntries = {}
         c.CampMapSize = 0 : c.CampMap = {}
         Dim si As New SquadInfo
-        si.X = 20 : si.Y = 20 : si.id = Vid(101) : si.nameId = 1 : si.specialty = 1 : si.currentStrength = 12 : si.country = 1
+        si.X = 200 : si.Y = 200 : si.id = Vid(101) : si.nameId = 1 : si.specialty = 1 : si.currentStrength = 12 : si.country = 1
         si.airbaseName = Chars("Blue Airbase", 40)
         c.NumAvailableSquadrons = 1 : c.SquadInfo = {si} : c.Tempo = 50
         Campaign = c
@@ -463,7 +479,7 @@ Public Class StandInInstall
         CallsignEntries(1).No = 1 : CallsignEntries(1).Name = "Viper"
 
         Dim crater As New PersistantObject
-        crater.x = 38.2F : crater.y = 52.1F : crater.unionData.num_ = 4 : crater.unionData.creator_ = 1 : crater.visType = 7
+        crater.x = 380.2F : crater.y = 520.1F : crater.unionData.num_ = 4 : crater.unionData.creator_ = 1 : crater.visType = 7
         Persistents = {crater}
         Dim ev As New CampEvent
         ev.id = 1 : ev.flags = 0
@@ -505,6 +521,8 @@ Public Class StandInInstall
             "objectdir " & ObjectDir,
             "terraindir " & TerrainDir.Substring(0, TerrainDir.Length - "/terrain".Length),
             "artdir art"})
+        ' The art folder's resource index: only looked for (an empty marker), so the art folder is taken as written.
+        put("data/art/resource/campmap.idx", New Byte() {})
 
         ' Object database: the project's writers where it has them, the readers' layouts elsewhere.
         put("data/" & TableFile("ct"), Table(ClassEntries, 8, Sub(b, e)
@@ -563,17 +581,42 @@ Public Class StandInInstall
 
         ' User: the config file and the callsign's file (where older and newer installations keep them).
         putText("User/Config/" & ConfigFileName, {"// stand-in config file: only the tile set is read", "set g_sTileSet """""})
-        Dim callsignIni() As String = {"; stand-in callsign file: the data cartridge of " & CallsignName, "[STPT]",
-                                       "target_0=20000.000000, 20000.000000, -0.000000, 1",
-                                       "target_1=30000.000000, 30000.000000, -20000.000000, 0"}
-        putText("User/Config/" & CallsignName & ".ini", callsignIni)
-        putText("config/" & CallsignName & ".ini", callsignIni)
+        putText("User/Config/" & CallsignName & ".ini", CallsignIni())
+        putText("config/" & CallsignName & ".ini", CallsignIni())
+
+        ' Sound: the threat warning tones the Threats page hands to the sound library.
+        For Each tone In ThreatTones
+            putText(SoundDir & "/twi/" & tone & ".ogg", {"stand-in threat tone " & tone & ": no audio, only named as the Threats page's tone files"})
+        Next
 
         ' The planner's own database files (its Database folder), through 002's writers.
         WriteProgramDatabase(Path.Combine(installDir, "Database"))
         written.AddRange({"Database/Theater.dat", "Database/Country.dat", "Database/Airport.dat", "Database/Area.dat", "Database/FedInfo.dat"})
 
         Return written
+    End Function
+
+    ''' <summary>
+    ''' The callsign's file, in the layout the DTC page saves it (clsSaveDTC): flight 1's steerpoints
+    ''' in feet, the SAM site as pre-planned threat, the airbases' radios and navaid, and a few
+    ''' cockpit settings.
+    ''' </summary>
+    Public Function CallsignIni() As String()
+        Dim fmt = Function(v As Double) v.ToString("0.000000", Globalization.CultureInfo.InvariantCulture)
+        Dim lines As New List(Of String) From {"; stand-in callsign file: the data cartridge of " & CallsignName, "[STPT]"}
+        Dim wps() As WayPoint = Units(2).waypoints
+        For i = 0 To wps.Length - 1
+            lines.Add("target_" & i & "=" & fmt(wps(i).GridX * FeetPerKm) & ", " & fmt(wps(i).GridY * FeetPerKm) & ", " & fmt(-Math.Abs(wps(i).GridZ)) & ", " & wps(i).Action)
+        Next
+        lines.Add("ppt_0=" & fmt(Objectives(2).x * FeetPerKm) & ", " & fmt(Objectives(2).y * FeetPerKm) & ", " & fmt(0) & ", 25, SAM")
+        lines.AddRange({"[EWS]", "Reqjam=1", "Reqctr=1", "Bingo=1", "Fdbk=1", "Flare Bingo=10", "Chaff Bingo=10",
+                        "PGM 0 Chaff BQ=2", "PGM 0 Chaff BI=0.5", "PGM 0 Flare BQ=2", "PGM 0 Flare BI=0.5", "PGM 0 Comment=Stand-in",
+                        "[Bullseye]", "BullseyeInfoOnMFD=1",
+                        "[Radio]", "UHF_1=292300", "UHF_2=275800", "VHF_1=126200", "VHF_2=124600", "UHF_COMMENT_1=Blue Airbase", "UHF_COMMENT_2=Red Airbase",
+                        "[COMMS]", "Comm1=1", "Comm2=1", "TACAN Channel=30", "TACAN Band=0", "TACAN Domain=0", "ILS Frequency=10830", "ILS CRS=90",
+                        "[Hud]", "Scales=1", "Brightness=1", "Velocity=1", "Alt=1",
+                        "[ICP]", "MasterMode=1", "Alow AGL=300", "Alow MSL=10000", "Alow TFAdv=400", "Bingo_Fuel=1500"})
+        Return lines.ToArray()
     End Function
 
     ''' <summary>Int16 count, then each record as fill adds it (recordSize bytes each).</summary>
@@ -700,9 +743,9 @@ Public Class StandInInstall
     Public Sub WriteProgramDatabase(dir As String)
         Directory.CreateDirectory(dir)
         Dim thr As New DatabaseStructs.Theater With {.id = 1, .base = 1, .name = Chars(TheaterName, 20), .NameIdx = Chars("STANDIN", 20),
-            .Map = Chars("StandIn", 20), .location = Chars("Stand-in theater", 60), .defLat = 37.5F, .defLong = 127.5F,
+            .Map = Chars("StandIn", 20), .location = Chars("Stand-in theater", 60), .defLat = 41.6F, .defLong = 133.1F,
             .height = PostsPerSide * FeetBetweenL0Posts, .ThrSize = CShort(Campaign.TheaterSizeX), .width = PostsPerSide * FeetBetweenL0Posts,
-            .north = 37.7F, .south = 37.0F, .west = 127.0F, .east = 127.9F}
+            .north = 46.2F, .south = 37.0F, .west = 127.0F, .east = 139.2F}
         Call New Theater().WriteTheater({thr}, 1, 1, Path.Combine(dir, "Theater.dat"))
         Call New Country().WriteCountry({New DatabaseStructs.Country With {.id = 1, .name = Chars("Blue", 20), .theaterId = 1},
                                          New DatabaseStructs.Country With {.id = 2, .name = Chars("Red", 20), .theaterId = 1}}, 2, Path.Combine(dir, "Country.dat"))
@@ -712,19 +755,19 @@ Public Class StandInInstall
             Dim rws(3) As DatabaseStructs.Runway
             For r = 0 To 3
                 rws(r) = New DatabaseStructs.Runway With {.nr = Chars(If(r = 0, "09", If(r = 1, "27", "")), 3), .coarse = If(r = 1, 270S, 90S),
-                    .thressholdX = ob.x * 3279.98F, .thressholdY = ob.y * 3279.98F, .centerX = ob.x * 3279.98F, .centerY = ob.y * 3279.98F,
+                    .thressholdX = ob.x * FeetPerKm, .thressholdY = ob.y * FeetPerKm, .centerX = ob.x * FeetPerKm, .centerY = ob.y * FeetPerKm,
                     .toda = 9000, .lda = 9000, .width = 150, .ilsFreq = If(r < 2, 10830 + 120 * a, 0)}
             Next
             airports(a) = New DatabaseStructs.Airport With {.id = CShort(a + 1), .countryId = CShort(a + 1), .name = Chars(If(a = 0, "Blue Airbase", "Red Airbase"), 30),
-                .campId = ob.campId, .objType = 1, .type = 1, .x = ob.x * 3279.98F, .y = ob.y * 3279.98F, .z = CShort(Elevation(ob.x * 3279.98F, ob.y * 3279.98F)),
+                .campId = ob.campId, .objType = 1, .type = 1, .x = ob.x * FeetPerKm, .y = ob.y * FeetPerKm, .z = CShort(Elevation(ob.x * FeetPerKm, ob.y * FeetPerKm)),
                 .uhf = 292300 - 16500 * a, .vhf = 126200 - 1600 * a, .tcnChnl = CShort(30 + 15 * a), .tcnBand = Chars("X", 10), .tcnCallsign = 1,
                 .tcnRange = 100, .tcnType = 1, .layout = Chars("StandIn", 255), .runway = rws, .TL = 18, .Icao = Chars(If(a = 0, "ZZBA", "ZZRA"), 4),
                 .Iata = Chars(If(a = 0, "ZBA", "ZRA"), 3)}
         Next
         Call New Airport().WriteAirport(airports, 2, Path.Combine(dir, "Airport.dat"))
         Call New Area().WriteArea({New DatabaseStructs.Area With {.id = 1, .TheaterId = 1, .name = Chars("Strike box", 20),
-            .Point1_X = 140000, .Point1_Y = 140000, .Point2_X = 160000, .Point2_Y = 140000, .Point3_X = 160000, .Point3_Y = 160000,
-            .Point4_X = 140000, .Point4_Y = 160000, .Point5_X = 140000, .Point5_Y = 140000}}, 1, Path.Combine(dir, "Area.dat"))
+            .Point1_X = 1400000, .Point1_Y = 1400000, .Point2_X = 1600000, .Point2_Y = 1400000, .Point3_X = 1600000, .Point3_Y = 1600000,
+            .Point4_X = 1400000, .Point4_Y = 1600000, .Point5_X = 1400000, .Point5_Y = 1400000}}, 1, Path.Combine(dir, "Area.dat"))
         Call New FeatureInfo().WriteFeatureInfo({
             New DatabaseStructs.FedInfo With {.Ignore = 0, .Name = Chars("Runway", 30), .Shape = 2, .Size = 4, .Lenght = 9000, .Width = 150, .Color = Chars("Gray", 11)},
             New DatabaseStructs.FedInfo With {.Ignore = 0, .Name = Chars("Hangar", 30), .Shape = 2, .Size = 2, .Lenght = 200, .Width = 150, .Color = Chars("Gray", 11)}},
@@ -734,20 +777,24 @@ Public Class StandInInstall
     Private Function ReadMe() As String()
         Return {
             "Stand-in game installation for the Weapon Delivery Planner (generated by stubs/GameInstall.Builder; do not edit).",
-            "It stands in for the simulator's installation, which cannot be had here: one theater (" & TheaterName & "),",
+            "It stands in for the simulator's installation, which cannot be had here: one theater (" & TheaterName & ", 1024 x 1024 km),",
             "two airbases with runways, a SAM site, a bridge, two teams and one package of two flights, in the layouts the",
             "planner's readers read. Files:",
-            "  Launcher.exe                      empty marker: the planner checks that it exists",
+            "  Launcher.exe                      empty marker: the planner checks that it exists (no version: 0.0.0)",
             "  theater.lst, Data/Terrdata/theaterdefinition/theater.lst   the theater list",
             "  data/" & TdfFile & "   the theater definition (folders below data/)",
+            "  data/art/resource/campmap.idx     empty marker: the planner checks that the art folder holds it",
             "  data/" & ObjectDir & "/" & TablePrefix & ".*    the object database tables (Int16 count + fixed records), rack.dat",
+            "    aircraft: " & FighterName & " (the squadron's) and " & FighterBName & ", named as the Performance page's types",
             "  data/" & TerrainDir & "/theater.map, theater.L0-2, .O0-2   terrain (elevation from level 2)",
             "  data/" & CampaignDir & "/stations+ils.dat   navaids",
             "  data/" & CampaignDir & "/" & TeFileName & "   campaign archive (.ver .cmp .obj .uni .tea .pol .plt .pst .evt)",
+            "  " & SoundDir & "/twi/*.ogg              threat tones (text placeholders, no audio)",
             "  User/Config/" & ConfigFileName & "   config (tile set)",
             "  User/Config/" & CallsignName & ".ini, config/" & CallsignName & ".ini   the callsign's data cartridge",
-            "  Database/*.dat                    the planner's own Database files for this theater (copy beside the program)",
-            "The planner lower-cases the terrain path, so the installation must be reached through a lower-case path."}
+            "  Database/*.dat                    the planner's own Database files for this theater (the program ships the same)",
+            "The planner lower-cases the terrain path, so the installation must be reached through an all-lower-case path",
+            "(stubs/start.sh makes it in /tmp/wdp-gameinstall-<uid>)."}
     End Function
 
 #End Region ' Writing

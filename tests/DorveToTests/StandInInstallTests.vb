@@ -10,7 +10,8 @@ Imports GameInstall.Builder
 Public Class StandInInstallTests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "StandIn_" & Guid.NewGuid().ToString("N"))
+    ' All lower case, as the planner reaches the installation (it lower-cases the terrain path).
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "wdp-standin-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
 
     Public Sub New()
@@ -34,7 +35,7 @@ Public Class StandInInstallTests
         Assert.Equal(CShort(10031), New ObjectTable().ReadObjectTable(t("ocd"))(1).IconIndex)
         Assert.Single(New AcDefTable().ReadFalconACD(t("acd")))
         Assert.Single(New PtHeaderDataTable().ReadPtHeaderTable(t("phd")))
-        Assert.Equal("Fighter", New String(New VehicleTable().ReadVehicleTable(t("vcd"))(0).Name).TrimEnd(Chr(0)))
+        Assert.Equal(StandInInstall.FighterName, New String(New VehicleTable().ReadVehicleTable(t("vcd"))(StandInInstall.VCD_FIGHTER).Name).TrimEnd(Chr(0)))
         Assert.Equal(CUShort(2800), New WeaponTable().ReadWeaponTable(t("wcd"))(2).Weight)
         Assert.Equal(CByte(2), New WeaponListData().ReadWLDTable(t("wld"))(0).Quantity(1))
         Assert.Equal(4, New SimWeaponTable().ReadSimWpnTable(t("swd")).Length)
@@ -52,7 +53,8 @@ Public Class StandInInstallTests
         db.TheaterDotMap = New TheaterDotMapFileReader().ReadTheaterDotMapFile(terrainDir & "theater.map")
         ReDim db.TheaterDotLxFiles(2)
         db.TheaterDotLxFiles(2) = New TheaterDotLxFileReader().LoadTheaterDotLxFile(2, terrainDir, "")
-        Assert.Equal(CSng(StandInInstall.Elevation(128000, 132000)), New TerrainHeightCalculator().CalculateTerrainHeight(128000, 132000, db))
+        Dim l2Post As Single = StandInInstall.FeetBetweenL0Posts * 4
+        Assert.Equal(StandInInstall.Elevation(32 * l2Post, 33 * l2Post), New TerrainHeightCalculator().CalculateTerrainHeight(32 * l2Post, 33 * l2Post, db), 0)
     End Sub
 
     <Fact>

@@ -1,0 +1,141 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports WeaponDeliveryPlanner
+
+''' <summary>
+''' The attack planners (Pop Up, HADB, TOSS), each shown on a form as fclsMain shows it: its Load reads Setup.ini, and
+''' CampTE, as the DTC page calls it, takes the target steerpoint (5) and the IP before it from fclsMain.tblCampSTPT.
+''' </summary>
+Public Class PlannerTests
+
+    ' fclsMain's default instance, the one the program's own code reaches as fclsMain.
+    Private Shared Function MainForm() As fclsMain
+        Dim myProject As Type = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject")
+        Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
+    End Function
+
+    Private Shared Function Lbl(ByVal page As Control, ByVal name As String) As Label
+        Return CType(page.Controls.Find(name, True)(0), Label)
+    End Function
+
+    ' Setup.ini as the program's first run writes it; the IP (index 3) lies 100000 ft west of the target (index 4).
+    Private Shared Function Shown(ByVal page As UserControl, ByVal withIP As Boolean) As Form
+        Dim main As fclsMain = MainForm()
+        Dim setupFile As String = Path.Combine(main.ProgramPath, "Setup.ini")
+        File.WriteAllText(setupFile, String.Join(vbCrLf, {
+            "[PopUp]", "Ref=False", "Profile=True", "Bomb=True", "IngressAlt=100", "DiveAngle=30", "Cas=500", "ReleaseHeight=5000",
+            "TrackingTime=5", "PullingGs=3", "Turn=True", "AttackHdg=0", "VIPtoPUP=3", "OA2toAO=0", "Waypoint=5",
+            "[HADB]", "Bomb=True", "CAS=450", "ReleaseHeight=12000", "TrackingTime=5", "DiveAngle=30", "IngressCAS=350",
+            "PullingGs=3", "Turn=Right", "VRPtoPUP=3", "AngleOff=60", "AttackHdg=0", "HighLow=60", "Waypoint=5",
+            "[TOSS]", "Ref=False", "Delivery=False", "LAT=True", "DiveAngle=0", "IngressCAS=500", "IngressHeight=500", "PullingGs=3",
+            "Turn=Right", "OA2toPUP=3", "ReleaseAngle=30", "ReleaseCAS=450", "ReleaseHeight=1500", "AngleOff=30", "AttackHdg=0", "Waypoint=5"}))
+        Dim stpts(24) As Camp_STPT
+        If withIP Then
+            stpts(3).FalconX = 1000000 : stpts(3).FalconY = 1000000
+        End If
+        stpts(4).FalconX = 1000000 : stpts(4).FalconY = 1100000
+        main.tblCampSTPT = stpts
+
+        Dim frm As New Form With {.Size = New Drawing.Size(1300, 800)}
+        frm.Controls.Add(page)
+        Try
+            frm.Show()
+            Application.DoEvents()
+        Finally
+            File.Delete(setupFile)
+        End Try
+        Dim p As Object = page
+        p.strDTC = "Camp"
+        p.CampTE()
+        Return frm
+    End Function
+
+    Private Shared Function Rng(ByVal page As Control, ByVal name As String) As Integer
+        Return CInt(Lbl(page, name).Text)
+    End Function
+
+    <Fact>
+    Public Sub PopUp_ReleaseRangeAndAimOffFromBallistics()
+        Dim page As New cntPopUp
+        Using frm = Shown(page, True)
+            Dim tas As Integer = CInt(New cntPerformance().TAS(page.intCAS, page.intReleaseHeight))
+            Dim b As New clsBallistics
+            Dim range As Integer = CInt(b.Bombrange(-page.intDiveAngleDeg, tas, page.intReleaseHeight, "Low"))
+            Assert.Equal(b.TOF, CDbl(Lbl(page, "lblBombTime").Text))
+            ' aim-off: where the dive line meets the ground, less the bomb range
+            Assert.Equal(CInt(page.intReleaseHeight / Math.Tan(page.intDiveAngleDeg * clsPhyconst.DTR) - range), Rng(page, "lblAODval"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HADB_ReleaseRangeAndOffsetAimpointsFromBallistics()
+        Dim page As New cntHADB
+        Using frm = Shown(page, True)
+            Dim tas As Integer = CInt(New cntPerformance().TAS(page.intCAS, page.intReleaseHeight))
+            Dim range As Integer = CInt(New clsBallistics().Bombrange(-page.intDiveAngleDeg, tas, page.intReleaseHeight, "Low"))
+            Assert.Equal(range, Rng(page, "lblBombrangeVal"))
+            ' OA1 at the bomb range short of the target, OA2 at the aim-off distance beyond it
+            Assert.Equal(range, Rng(page, "lblOA1rng"))
+            Assert.Equal(CInt(page.intReleaseHeight / Math.Tan(2 * Math.PI / 360 * page.intDiveAngleDeg) - range), Rng(page, "lblOA2rng"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TOSS_ReleaseRangeAndPullUpFromBallistics()
+        Dim page As New cntTOSS
+        Using frm = Shown(page, True)
+            Dim tas As Integer = CInt(New cntPerformance().TAS(page.intReleaseCAS, page.intReleaseHeight))
+            ' tossed: the release angle goes in climbing
+            Dim range As Integer = CInt(New clsBallistics().Bombrange(page.intReleaseAngleDeg, tas, page.intReleaseHeight, "Low"))
+            Assert.Equal(range, Rng(page, "lblBombrangeVal"))
+            ' the pull-up lies beyond the release range, OA2 the OA2-to-PUP distance before it
+            Assert.True(Rng(page, "lblPUPrng") > range)
+            Assert.Equal(CInt(page.intOA2toVRPPUPnm * clsPhyconst.NM_TO_FT), Rng(page, "lblOA2rng") - Rng(page, "lblPUPrng"))
+        End Using
+    End Sub
+
+    ' The offsets a planner saves are the ones the DTC page takes for its profile (VRP mode: steerpoint 5).
+    <Theory>
+    <InlineData("PopUp", "lblVIPrng")>
+    <InlineData("HADB", "lblVRPrng")>
+    <InlineData("TOSS", "lblVIPrng")>
+    Public Sub SavedNavOffsets_AreTheOnesTheDtcReads(ByVal profile As String, ByVal vrpLabel As String)
+        Dim page As UserControl = CType(Activator.CreateInstance(GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.cnt" & profile)), UserControl)
+        Using frm = Shown(page, True)
+            Dim main As fclsMain = MainForm()
+            Dim dtc As Object = main.Controls.Find("cntDTC", True)(0)
+            dtc.strProfile = profile
+            dtc.Profiles()
+            Assert.Equal(2, main.CampNavOffsets.Modesel)
+            Assert.Equal(5, main.CampNavOffsets.VRP.Stpt)
+            Assert.Equal(Rng(page, vrpLabel), main.CampNavOffsets.VRP.Range)
+            Assert.True(main.CampNavOffsets.VRP.Range > 0)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TOSS_SteerpointWithoutIP_FallsBackToVRP()
+        Dim page As New cntTOSS
+        Using frm = Shown(page, True)
+            Dim main As fclsMain = MainForm()
+            ' VIP reference while the IP is there
+            Dim pnl As Control = page.Controls.Find("pnlRefDown", True)(0)
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pnl, {EventArgs.Empty})
+            Assert.True(page.blnRef)
+            Assert.Equal(1, main.TOSSNavOffsets.Modesel)
+            Assert.Equal(100000, main.TOSSNavOffsets.VIP.Range)
+
+            ' the steerpoint before the target is empty: no VIP, the reference goes back to VRP and the IP's aimpoints are 0
+            main.tblCampSTPT(3).FalconX = 0 : main.tblCampSTPT(3).FalconY = 0
+            page.CampTE()
+            Assert.False(page.blnRef)
+            Assert.False(Lbl(page, "lblIP_N").Visible)
+            Assert.Equal(2, main.TOSSNavOffsets.Modesel)
+            Assert.Equal(0, main.TOSSNavOffsets.OA1_1.Range)
+            Assert.Equal(0, main.TOSSNavOffsets.OA2_1.Range)
+            Assert.True(main.TOSSNavOffsets.VRP.Range > 0)
+        End Using
+    End Sub
+
+End Class
