@@ -32,19 +32,13 @@ Partial Public Class cntDTC
         Dim C As Integer = -1
         Dim intAptRow As Integer
         Dim CountryRow As Integer
-        Dim chr As Char
         Dim ctry As Integer
         Dim x As Integer
-        Dim strCoord As String
-        Dim intNorthL As Integer
-        Dim intEastL As Integer
         Dim CarrierObjNr As Integer
         Dim ClassRow As Integer
         Dim CarrierNr As Integer
         Dim ElvCampAirport As Single
         Dim AreaCheck As Single
-        Dim strNorth As String
-        Dim strEast As String
 
         Dim OuterMarker As String
         Dim MiddleMarker As String
@@ -61,7 +55,7 @@ Partial Public Class cntDTC
                 fclsMain.cntDataCard.tblApt(Row).X = 0
                 fclsMain.cntDataCard.tblApt(Row).Y = 0
             Else
-                CarrierObjNr = fclsMain.GetCarrierObjNr(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(CarrierStpt).TargetID) 'get the objective index of the carrier from the selected flight's arrival point
+                CarrierObjNr = fclsMain.GetCarrierObjNr(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(CarrierStpt).TargetID) 'get the objective index of the carrier from the selected flight's steerpoint CarrierStpt
                 If fclsMain.IsCarrierObjective(CarrierObjNr) Then 'just a little check to make sure the TargetID points to a carrier objective index
                     ' The class row is entityType minus 100. A result of -1 is skipped.
                     ClassRow = fclsMain.ObjectiveTable(CarrierObjNr).entityType - 100

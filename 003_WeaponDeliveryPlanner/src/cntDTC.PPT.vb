@@ -177,8 +177,11 @@ Partial Public Class cntDTC
         ofd.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' Writes the list to the campaign's ppt.ini, as CreatePpt and fclsChangePPT do.
+    ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        SavePPT(lblPPTfile.Text)
+        SavePPT(fclsMain.campaigndir & "ppt.ini")
     End Sub
 
     Private Sub btnSavePersonal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePersonal.Click

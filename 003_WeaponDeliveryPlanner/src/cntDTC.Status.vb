@@ -44,8 +44,8 @@ Partial Public Class cntDTC
             If blnMissionDtcLoaded Then GetMissionCoords()
         End If
 
-        ' The cockpit tabs hold callsign data only.
-        If blnCallsignDtcLoaded Then
+        ' The cockpit tabs hold callsign data only, and exist only with the DTC version (SetVersion).
+        If blnCallsignDtcLoaded And blnVersion Then
             FillEWS()
             FillMFD()
             FillRadiodata()

@@ -28,6 +28,17 @@ Partial Public Class cntDataCard
             pnlBrief.Width = 634
             pnlBrief.Height = 950
 
+            'Buttons: the page leaves no room beside it, so they go below the left column
+            btnSaveCodewords.Location = New Point(8, 840)
+            btnLoadCodewords.Location = New Point(8, 868)
+            btnSavePackageTiming.Location = New Point(8, 902)
+            btnLoadPackageTiming.Location = New Point(8, 930)
+            For Each btn As Button In New Button() {btnSaveCodewords, btnLoadCodewords, btnSavePackageTiming, btnLoadPackageTiming}
+                btn.Font = New Font(btn.Font.FontFamily, 12, FontStyle.Regular)
+                btn.Width = 142
+                btn.Height = 28
+            Next
+
             SetCommScreen1920Left()
             SetCommScreen1920Right()
             SetBrief1920()

@@ -129,6 +129,46 @@ Partial Public Class fclsMain
             End If
         End If
 
+        FillABCoords()
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills tblABCoords, the airbases (objType 1) and airstrips (objType 2) the map draws, from
+    ''' the theater's rows of the airport database: position in feet (x north, y east), name,
+    ''' ICAO/IATA, TACAN ("75X", empty when the airport has none or a Y band, as the DTC shows it)
+    ''' and UHF/VHF in MHz ("0.000" when absent).
+    ''' </summary>
+    Private Sub FillABCoords()
+        ReDim tblABCoords(-1)
+        If IsNothing(AirportTable) Then Exit Sub
+
+        For i As Integer = 0 To numAirports - 1
+            ' The airport belongs to the theater when its country's theater has the current base,
+            ' the test the data card makes.
+            Dim CountryRow As Integer = GetCountryRow(AirportTable(i).countryId)
+            Dim TheaterRow As Integer = GetTheaterRow(CountryTable(CountryRow).theaterID)
+            If TheaterTable(TheaterRow).base <> intTheaterBase Then Continue For
+
+            Dim n As Integer = tblABCoords.Length
+            ReDim Preserve tblABCoords(n)
+            With tblABCoords(n)
+                .ID = AirportTable(i).id
+                .objType = AirportTable(i).objType
+                .FalconX = AirportTable(i).x
+                .FalconY = AirportTable(i).y
+                .Name = L.FixName(New String(AirportTable(i).name))
+                .ICAO = L.FixName(New String(AirportTable(i).Icao))
+                .IATA = L.FixName(New String(AirportTable(i).Iata))
+                .UHF = Format(AirportTable(i).uhf / 1000, "0.000")
+                .VHF = Format(AirportTable(i).vhf / 1000, "0.000")
+                If AirportTable(i).tcnRange <= 0 OrElse L.FixName(New String(AirportTable(i).tcnBand)) = "Y" Then
+                    .TCN = ""
+                Else
+                    .TCN = AirportTable(i).tcnChnl & L.FixName(New String(AirportTable(i).tcnBand))
+                End If
+            End With
+        Next i
     End Sub
 
     ''' <summary>

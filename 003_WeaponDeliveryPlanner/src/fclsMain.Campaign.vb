@@ -184,6 +184,9 @@ Partial Public Class fclsMain
         Next i
 
         GetObj(TeFile)
+        ' The navaids are the objectives that stations+ils.dat names, so they follow the new
+        ' objective table.
+        If Not IsNothing(arrStatIls) Then PopulateNavaids()
     End Sub
 
     ''' <summary>

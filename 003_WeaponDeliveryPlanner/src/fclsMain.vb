@@ -1127,12 +1127,12 @@ Partial Public Class fclsMain
     ''' TE_STPT. Those arrays cannot be assigned to each other and must be copied element by
     ''' element. The PPT and Target tables share one element type in both sets.
     ''' </summary>
-    Public tblCampSTPT() As Camp_STPT  'Camp STPT
-    Public tblCampPPT() As Camp_PPT  'Camp PPT
-    Public tblCampLine() As Camp_Line  'Camp Line
-    Public tblCampTgt() As Camp_TGT  'Camp Target
-    Public tblCampOpen() As Camp_STPT  'Camp Open
-    Public tblCampHpn() As Camp_STPT  'Camp Hpn
+    Public tblCampSTPT(24) As Camp_STPT  'Camp STPT
+    Public tblCampPPT(14) As Camp_PPT  'Camp PPT
+    Public tblCampLine(19) As Camp_Line  'Camp Line
+    Public tblCampTgt(99) As Camp_TGT  'Camp Target
+    Public tblCampOpen(8) As Camp_STPT  'Camp Open
+    Public tblCampHpn(9) As Camp_STPT  'Camp Hpn
     Public CampEWS As Camp_EWS
     Public CampMFD As Camp_MFD_Mode
     Public CampBullsEye As Camp_Bullseye
@@ -1152,11 +1152,11 @@ Partial Public Class fclsMain
     Public CampLightning As Camp_intLightning
     'Mission Variables
     Public MissionTitle As String
-    Public tblMissionSTPT() As TE_STPT  'Mission STPT
-    Public tblMissionPPT() As Camp_PPT  'Mission PPT
-    Public tblMissionLine() As TE_Line  'Mission Line
-    Public tblMissionTgt() As Camp_TGT  'Mission Target
-    Public tblMissionOpen() As TE_STPT  'Mission Open
-    Public tblMissionHpn() As TE_STPT  'Mission Hpn
+    Public tblMissionSTPT(24) As TE_STPT  'Mission STPT
+    Public tblMissionPPT(14) As Camp_PPT  'Mission PPT
+    Public tblMissionLine(19) As TE_Line  'Mission Line
+    Public tblMissionTgt(99) As Camp_TGT  'Mission Target
+    Public tblMissionOpen(8) As TE_STPT  'Mission Open
+    Public tblMissionHpn(9) As TE_STPT  'Mission Hpn
 
 End Class

@@ -73,6 +73,7 @@ Public Class StandInInstall
     Public TeamMask As Byte = 6
     Public PilotEntries() As Pilots
     Public CallsignEntries() As Callsigns
+    Public ObjectiveDeltas() As ObjectiveDeltas
     Public Persistents() As PersistantObject
     Public Events() As CampEvent
 
@@ -307,6 +308,11 @@ Public Class StandInInstall
             MyBase.New()
         End Sub
     End Class
+    Private Class NewObjDelta : Inherits ObjectiveDeltas
+        Public Sub New()
+            MyBase.New()
+        End Sub
+    End Class
     Private Class NewATM : Inherits AirTaskingManager
         Public Sub New()
             MyBase.New()
@@ -477,6 +483,11 @@ Public Class StandInInstall
         ReDim CallsignEntries(1)
         CallsignEntries(0).No = 1 : CallsignEntries(0).Name = "Cobra"
         CallsignEntries(1).No = 1 : CallsignEntries(1).Name = "Viper"
+
+        ' The bridge, hit: half its supply and fuel, one loss, its span at 50 %.
+        Dim od As New NewObjDelta
+        od.id = Vid(4) : od.owner = 2 : od.supply = 50 : od.fuel = 50 : od.losses = 1 : od.numFstatus = 1 : od.fStatus = {50}
+        ObjectiveDeltas = {od}
 
         Dim crater As New PersistantObject
         crater.x = 380.2F : crater.y = 520.1F : crater.unionData.num_ = 4 : crater.unionData.creator_ = 1 : crater.visType = 7
@@ -709,6 +720,15 @@ Public Class StandInInstall
         Next
         entries.Add(New KeyValuePair(Of String, Byte())("standin.uni", Packed(CShort(Units.Length), uniData.ToArray())))
 
+        ' .obd: Int32 compressed size, Int16 count, Int32 uncompressed size, LZSS data (ObdFile's header).
+        Dim obdData As New List(Of Byte)
+        For Each d In ObjectiveDeltas
+            obdData.AddRange(w.ObjDeltas(d, Version))
+        Next
+        Dim obdPacked As Byte() = Lzss.Codec.Compress(obdData.ToArray())
+        entries.Add(New KeyValuePair(Of String, Byte())("standin.obd", BitConverter.GetBytes(obdPacked.Length).Concat(BitConverter.GetBytes(CShort(ObjectiveDeltas.Length))) _
+            .Concat(BitConverter.GetBytes(obdData.Count)).Concat(obdPacked).ToArray()))
+
         entries.Add(New KeyValuePair(Of String, Byte())("standin.tea", w.Team(Teams, Version, AirTaskingManagers, GroundTaskingManagers, NavalTaskingManagers)))
         entries.Add(New KeyValuePair(Of String, Byte())("standin.pol", w.PoliticalFile(Politics, TeamMask)))
         entries.Add(New KeyValuePair(Of String, Byte())("standin.plt", w.PilotsFile(PilotEntries, CallsignEntries)))
@@ -788,7 +808,7 @@ Public Class StandInInstall
             "    aircraft: " & FighterName & " (the squadron's) and " & FighterBName & ", named as the Performance page's types",
             "  data/" & TerrainDir & "/theater.map, theater.L0-2, .O0-2   terrain (elevation from level 2)",
             "  data/" & CampaignDir & "/stations+ils.dat   navaids",
-            "  data/" & CampaignDir & "/" & TeFileName & "   campaign archive (.ver .cmp .obj .uni .tea .pol .plt .pst .evt)",
+            "  data/" & CampaignDir & "/" & TeFileName & "   campaign archive (.ver .cmp .obj .uni .obd .tea .pol .plt .pst .evt)",
             "  " & SoundDir & "/twi/*.ogg              threat tones (text placeholders, no audio)",
             "  User/Config/" & ConfigFileName & "   config (tile set)",
             "  User/Config/" & CallsignName & ".ini, config/" & CallsignName & ".ini   the callsign's data cartridge",

@@ -93,6 +93,7 @@ Public Class StandInInstallTests
         Assert.Equal(CShort(4), tea.teams(1).stance(2))
         Assert.Equal(CShort(90), New PolFile(entries(".pol"), v).political(0).priority(2))
         Assert.Equal(standIn.CallsignEntries.Length, New PilFile(entries(".plt"), v).callsigns.Length)
+        Assert.Equal(CByte(50), New ObdFile(entries(".obd"), v).deltas(0).fStatus(0))
         Assert.Single(New PstFile(entries(".pst"), v).persistantObjects)
         Assert.Single(New EvtFile(entries(".evt"), v).campEvents)
     End Sub
