@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts the planner on the stand-in game installation (stubs/GameInstall.Builder), the stand-in for the
-# simulator's installation: builds the solution when the program or the builder is missing, makes the stand-in
+# simulator's installation: builds the solution (and the bass stand-in) when not built yet, makes the stand-in
 # (again when its builder is newer), points the program's Setup.ini at it and starts the program under Mono, under
 # Xvfb when there is no display. The planner lower-cases the terrain path, so the stand-in lives in an all-lower-case
 # folder outside the clone: /tmp/wdp-gameinstall-<uid>, or WDP_GAMEINSTALL.
@@ -13,7 +13,8 @@ case "$install" in
 esac
 bin=003_WeaponDeliveryPlanner/src/bin/Debug/net48
 builder=stubs/GameInstall.Builder/bin/Debug/net48
-if [ ! -f "$bin/WeaponDeliveryPlanner.exe" ] || [ ! -f "$builder/GameInstall.Builder.exe" ]; then
+[ -f stubs/Bass/libbass.so ] || gcc -shared -fPIC -o stubs/Bass/libbass.so stubs/Bass/bass.c
+if [ ! -f "$bin/WeaponDeliveryPlanner.exe" ] || [ ! -f "$bin/libbass.so" ] || [ ! -f "$builder/GameInstall.Builder.exe" ]; then
   dotnet build WeaponDeliveryPlanner.slnx
 fi
 if [ ! -f "$install/README.txt" ] || [ -n "$(find "$builder" -type f -newer "$install/README.txt")" ]; then
@@ -21,20 +22,20 @@ if [ ! -f "$install/README.txt" ] || [ -n "$(find "$builder" -type f -newer "$in
 fi
 
 # Setup.ini beside the program ([Main] as fclsMain.Setup reads it): the installation, its callsign (the one .ini of
-# User/Config), theater 1 (the stand-in's row of Database\Theater.dat) and its campaign file. Other keys stay as they
-# are; a new file also gets the program's default aircraft type index.
+# User/Config) and theater 1 (the stand-in's row of Database\Theater.dat); with TE empty the program opens the
+# installation's default campaign file, which the stand-in holds. Other keys stay as they are; a new file starts as
+# the program's own first-run file (the lines My/MyApplication.vb writes).
 callsign=$(basename "$(ls "$install"/User/Config/*.ini | head -n 1)" .ini)
-te=$(ls "$install"/data/campaign/save/*.tac | head -n 1)
-python3 - "$bin/Setup.ini" "$install" "$callsign" "$te" <<'PY'
-import os, sys
-setup, install, callsign, te = sys.argv[1:]
+python3 - "$bin/Setup.ini" "$install" "$callsign" 003_WeaponDeliveryPlanner/src/My/MyApplication.vb <<'PY'
+import os, re, sys
+setup, install, callsign, app = sys.argv[1:]
 values = [('Main', 'Version', 'True'), ('Main', 'FalconDir', install), ('Main', 'Username', callsign),
-          ('Main', 'Theater', '1'), ('Main', 'TE', te)]
-lines = []
+          ('Main', 'Theater', '1')]
 if os.path.exists(setup):
     lines = open(setup, encoding='latin-1').read().splitlines()
 else:
-    values.append(('Performance', 'Type', '9'))
+    first_run = re.search(r'Dim SetupFile As String = (.*?)\n\s*\n', open(app, encoding='utf-8-sig').read(), re.S).group(1)
+    lines = re.findall(r'"([^"]*)"', first_run)
 for section, key, value in values:
     current, end, done = None, None, False
     for i, line in enumerate(lines):

@@ -175,7 +175,7 @@ Partial Public Class cntDTC
         End If
         ' The ILS frequency is stored in hundredths, e.g. "110.30" becomes 11030. A "0" fallback
         ' stores 0.
-        fclsMain.CampComm.ILSFrequency = CInt(CDbl(Me.mxtILS_FREQ.Text) * 100)
+        fclsMain.CampComm.ILSFrequency = CInt(Val(Replace(Me.mxtILS_FREQ.Text, " ", "")) * 100)
 
         If Not IsNumeric(Me.mxtILS_CRS.Text) Then
             Me.mxtILS_CRS.Text = "0"

@@ -474,13 +474,13 @@ Partial Public Class cntDataCard
         B = CreateJpgData()
         If Not IsNothing(B) Then
             If strExt = ".jpg" Then
-                B.Save(fName, Imaging.ImageFormat.Jpeg)
+                SaveImage(B, fName, Imaging.ImageFormat.Jpeg)
                 SaveData = True
             ElseIf strExt = ".bmp" Then
-                B.Save(fName, Imaging.ImageFormat.Bmp)
+                SaveImage(B, fName, Imaging.ImageFormat.Bmp)
                 SaveData = True
             ElseIf strExt = ".png" Then
-                B.Save(fName, Imaging.ImageFormat.Png)
+                SaveImage(B, fName, Imaging.ImageFormat.Png)
                 SaveData = True
             End If
         End If
@@ -515,13 +515,13 @@ Partial Public Class cntDataCard
         g.Dispose()
 
         If strExt = ".jpg" Then
-            bmp.Save(fName, Imaging.ImageFormat.Jpeg)
+            SaveImage(bmp, fName, Imaging.ImageFormat.Jpeg)
             SaveDataA5Left = True
         ElseIf strExt = ".bmp" Then
-            bmp.Save(fName, Imaging.ImageFormat.Bmp)
+            SaveImage(bmp, fName, Imaging.ImageFormat.Bmp)
             SaveDataA5Left = True
         ElseIf strExt = ".png" Then
-            bmp.Save(fName, Imaging.ImageFormat.Png)
+            SaveImage(bmp, fName, Imaging.ImageFormat.Png)
             SaveDataA5Left = True
         End If
 
@@ -555,13 +555,13 @@ Partial Public Class cntDataCard
         g.Dispose()
 
         If strExt = ".jpg" Then
-            bmp.Save(fName, Imaging.ImageFormat.Jpeg)
+            SaveImage(bmp, fName, Imaging.ImageFormat.Jpeg)
             SaveDataA5Right = True
         ElseIf strExt = ".bmp" Then
-            bmp.Save(fName, Imaging.ImageFormat.Bmp)
+            SaveImage(bmp, fName, Imaging.ImageFormat.Bmp)
             SaveDataA5Right = True
         ElseIf strExt = ".png" Then
-            bmp.Save(fName, Imaging.ImageFormat.Png)
+            SaveImage(bmp, fName, Imaging.ImageFormat.Png)
             SaveDataA5Right = True
         End If
         B.Dispose()

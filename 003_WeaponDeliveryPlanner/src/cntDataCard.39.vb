@@ -314,7 +314,7 @@ Partial Public Class cntDataCard
 
       ' A path that does not exist leaves the field and the picture box as they were.
       If File.Exists(fName) Then
-         bmpReformPlan = Bitmap.FromFile(fName)
+         bmpReformPlan = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fName)))
 
          ' Each ratio says how many times the picture overflows that side of the area. Taking the
          ' reciprocal of the larger ratio fits the whole picture inside 369 x 260 with its aspect
@@ -355,7 +355,7 @@ Partial Public Class cntDataCard
       Dim new_gr As Graphics
 
       If File.Exists(fName) Then
-         bmpHoldingPlan = Bitmap.FromFile(fName)
+         bmpHoldingPlan = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fName)))
 
          ' Same fit as the reform plan but into 767 x 261. For example, 1534 x 261 gives Scale_x 2
          ' and ends at 767 x 130.
@@ -385,7 +385,7 @@ Partial Public Class cntDataCard
       Dim new_gr As Graphics
 
       If File.Exists(fName) Then
-         bmpIngressPlan = Bitmap.FromFile(fName)
+         bmpIngressPlan = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fName)))
 
          ' Same fit into 762 x 202. For example, 381 x 101 gives Scale 2 and is enlarged to
          ' exactly 762 x 202.
@@ -415,7 +415,7 @@ Partial Public Class cntDataCard
       Dim new_gr As Graphics
 
       If File.Exists(fName) Then
-         bmpTargetPlan = Bitmap.FromFile(fName)
+         bmpTargetPlan = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fName)))
 
          ' Same fit into 762 x 174. For example, 1524 x 174 gives Scale_x 2, Scale 0.5 and ends at
          ' 762 x 87.
@@ -455,13 +455,13 @@ Partial Public Class cntDataCard
       ' file; ".JPG", ".jpeg" or any other extension writes nothing and returns the Boolean
       ' default False. The picture is still built and disposed either way.
       If Ext = ".jpg" Then
-         Pic.Save(fName, System.Drawing.Imaging.ImageFormat.Jpeg)
+         SaveImage(Pic, fName, System.Drawing.Imaging.ImageFormat.Jpeg)
          SaveComm = True
       ElseIf Ext = ".bmp" Then
-         Pic.Save(fName, System.Drawing.Imaging.ImageFormat.Bmp)
+         SaveImage(Pic, fName, System.Drawing.Imaging.ImageFormat.Bmp)
          SaveComm = True
       ElseIf Ext = ".png" Then
-         Pic.Save(fName, System.Drawing.Imaging.ImageFormat.Png)
+         SaveImage(Pic, fName, System.Drawing.Imaging.ImageFormat.Png)
          SaveComm = True
       End If
 
@@ -502,13 +502,13 @@ Partial Public Class cntDataCard
       Grph.Dispose()
 
       If Ext = ".jpg" Then
-         Cnvs.Save(fName, System.Drawing.Imaging.ImageFormat.Jpeg)
+         SaveImage(Cnvs, fName, System.Drawing.Imaging.ImageFormat.Jpeg)
          SaveCommA5Left = True
       ElseIf Ext = ".bmp" Then
-         Cnvs.Save(fName, System.Drawing.Imaging.ImageFormat.Bmp)
+         SaveImage(Cnvs, fName, System.Drawing.Imaging.ImageFormat.Bmp)
          SaveCommA5Left = True
       ElseIf Ext = ".png" Then
-         Cnvs.Save(fName, System.Drawing.Imaging.ImageFormat.Png)
+         SaveImage(Cnvs, fName, System.Drawing.Imaging.ImageFormat.Png)
          SaveCommA5Left = True
       End If
 
@@ -546,13 +546,13 @@ Partial Public Class cntDataCard
       Grph.Dispose()
 
       If Ext = ".jpg" Then
-         Cnvs.Save(fName, System.Drawing.Imaging.ImageFormat.Jpeg)
+         SaveImage(Cnvs, fName, System.Drawing.Imaging.ImageFormat.Jpeg)
          SaveCommA5Right = True
       ElseIf Ext = ".bmp" Then
-         Cnvs.Save(fName, System.Drawing.Imaging.ImageFormat.Bmp)
+         SaveImage(Cnvs, fName, System.Drawing.Imaging.ImageFormat.Bmp)
          SaveCommA5Right = True
       ElseIf Ext = ".png" Then
-         Cnvs.Save(fName, System.Drawing.Imaging.ImageFormat.Png)
+         SaveImage(Cnvs, fName, System.Drawing.Imaging.ImageFormat.Png)
          SaveCommA5Right = True
       End If
 

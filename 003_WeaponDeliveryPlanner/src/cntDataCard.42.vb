@@ -649,13 +649,13 @@ Partial Public Class cntDataCard
         ' Only .jpg, .bmp and .png are matched; any other extension, including .jpeg, saves
         ' nothing and returns False.
         If ext = ".jpg" Then
-            sbmp.Save(fName, System.Drawing.Imaging.ImageFormat.Jpeg)
+            SaveImage(sbmp, fName, System.Drawing.Imaging.ImageFormat.Jpeg)
             SaveBriefing = True
         ElseIf ext = ".bmp" Then
-            sbmp.Save(fName, System.Drawing.Imaging.ImageFormat.Bmp)
+            SaveImage(sbmp, fName, System.Drawing.Imaging.ImageFormat.Bmp)
             SaveBriefing = True
         ElseIf ext = ".png" Then
-            sbmp.Save(fName, System.Drawing.Imaging.ImageFormat.Png)
+            SaveImage(sbmp, fName, System.Drawing.Imaging.ImageFormat.Png)
             SaveBriefing = True
         End If
         ' Disposed after the save, so the caller never receives the rendered bitmap.
@@ -679,13 +679,13 @@ Partial Public Class cntDataCard
         ' Only .jpg, .bmp and .png are matched; any other extension saves nothing and returns
         ' False.
         If ext = ".jpg" Then
-            bgImage.Save(fName, System.Drawing.Imaging.ImageFormat.Jpeg)
+            SaveImage(bgImage, fName, System.Drawing.Imaging.ImageFormat.Jpeg)
             SaveWx = True
         ElseIf ext = ".bmp" Then
-            bgImage.Save(fName, System.Drawing.Imaging.ImageFormat.Bmp)
+            SaveImage(bgImage, fName, System.Drawing.Imaging.ImageFormat.Bmp)
             SaveWx = True
         ElseIf ext = ".png" Then
-            bgImage.Save(fName, System.Drawing.Imaging.ImageFormat.Png)
+            SaveImage(bgImage, fName, System.Drawing.Imaging.ImageFormat.Png)
             SaveWx = True
         End If
         bgImage.Dispose()

@@ -1,38 +1,44 @@
 Partial Public Class cntDataCard
     Inherits System.Windows.Forms.UserControl
 
+    ' The flight whose steerpoints the route selectors were last set to (-1: none yet).
+    Private intRouteFlight As Integer = -1
+
     Public Sub HideTaxi()
         numTaxi1.Visible = False
         numTaxi2.Visible = False
     End Sub
 
     ''' <summary>
-    ''' Lets the nine route selectors reach only the selected flight's steerpoints (1 up to its
-    ''' number of waypoints, at most 24). The chosen values stay, so a card just loaded keeps its
-    ''' route; a value above a shorter flight's last steerpoint drops to that steerpoint.
+    ''' Gives the nine route rows of the coordination card the selected flight's first steerpoints,
+    ''' row n steerpoint n; rows past the flight's last steerpoint get 0, which FillFltPlan leaves
+    ''' empty. This happens once per selected flight, so a route chosen on the card or read back by
+    ''' LoadCommCard stays when the card is filled again for the same flight.
     ''' </summary>
     Private Sub SetRouteStpts()
-        Dim intNMax As Integer = 24
+        Dim intNMax As Integer = 0
+        Dim arrRoute() As NumericUpDown = {numRouteStpt1, numRouteStpt2, numRouteStpt3, numRouteStpt4, numRouteStpt5, numRouteStpt6, numRouteStpt7, numRouteStpt8, numRouteStpt9}
 
-        If fclsMain.blnLoaded And fclsMain.blnMissionLoaded And fclsMain.SelFlightNr <> -1 Then
-            Try
-                If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints > 0 Then
-                    intNMax = Math.Min(24, CInt(fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints))
-                End If
-            Catch ex As Exception
-                intNMax = 24
-            End Try
-        End If
+        If fclsMain.blnLoaded = False Then Exit Sub
+        If fclsMain.blnMissionLoaded = False Then Exit Sub
+        If fclsMain.SelFlightNr = -1 Then Exit Sub
+        If fclsMain.SelFlightNr = intRouteFlight Then Exit Sub
 
-        numRouteStpt1.Maximum = intNMax
-        numRouteStpt2.Maximum = intNMax
-        numRouteStpt3.Maximum = intNMax
-        numRouteStpt4.Maximum = intNMax
-        numRouteStpt5.Maximum = intNMax
-        numRouteStpt6.Maximum = intNMax
-        numRouteStpt7.Maximum = intNMax
-        numRouteStpt8.Maximum = intNMax
-        numRouteStpt9.Maximum = intNMax
+        ' As in FillFltPlan, a flight that cannot be read counts as one without waypoints.
+        Try
+            intNMax = fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints
+        Catch ex As Exception
+            Exit Sub
+        End Try
+        intRouteFlight = fclsMain.SelFlightNr
+
+        For i As Integer = 0 To arrRoute.Length - 1
+            If i + 1 <= intNMax Then
+                arrRoute(i).Value = i + 1
+            Else
+                arrRoute(i).Value = 0
+            End If
+        Next
     End Sub
 
 End Class

@@ -14,7 +14,7 @@ Public Class fclsChart
     Private Sub fclsChart_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' Without the file the chart stays blank, but the tooltip still shows the expected path.
         If IO.File.Exists(fclsMain.strLayoutLoc) Then
-            picChart.BackgroundImage = Image.FromFile(fclsMain.strLayoutLoc)
+            picChart.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fclsMain.strLayoutLoc)))
         End If
         Call SetToolTip()
     End Sub

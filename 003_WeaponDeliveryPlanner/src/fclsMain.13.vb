@@ -79,7 +79,7 @@ Partial Public Class fclsMain
             End If
         End If
 
-        bitThrMap = New Bitmap(MapNameU)
+        bitThrMap = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(MapNameU)))
         ' Only a map exactly 2048 pixels wide is doubled; any other width is loaded as it is.
         If blnLargeMap AndAlso bitThrMap.Width = 2048 Then
             Dim NewSize As System.Drawing.Size
@@ -116,7 +116,7 @@ Partial Public Class fclsMain
             End If
         End If
 
-        bitThrMapWhite = New Bitmap(MapNameU)
+        bitThrMapWhite = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(MapNameU)))
         If blnLargeMap Then
             If bitThrMapWhite.Width = 2048 Then
                 Dim NewSize As System.Drawing.Size

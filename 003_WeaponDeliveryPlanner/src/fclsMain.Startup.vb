@@ -349,7 +349,8 @@ Partial Public Class fclsMain
 
     ''' <summary>
     ''' Looks for the simulator's Launcher.exe in FalconDir of Setup.ini, then where the splash
-    ''' found it in the registry, and sets strFalconLoc, strFalconDir, sounddir and the found flags.
+    ''' found it in the registry, and sets strFalconLoc, strFalconDir, the default campaigndir, sounddir and
+    ''' the found flags.
     ''' </summary>
     Private Sub FalconLoc()
         strFalconLoc = strFalconDir & "\Launcher.exe"
@@ -360,6 +361,8 @@ Partial Public Class fclsMain
         blnFalconFound = File.Exists(strFalconLoc)
         blnFalconInstalled = blnFalconFound
         strLastFalconDir = strFalconDir
+        ' the installation's campaign folder until SetTheater sets the theater's own (as ReadTdf's default)
+        campaigndir = strFalconDir & "\data\campaign\save\"
         ' the simulator's sounds (the threat tones are read from sounddir & "twi\")
         sounddir = strFalconDir & "\data\sounds\"
     End Sub
@@ -419,8 +422,8 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' Makes the theater chosen in the theater box the current one: its row and ID in the
     ''' theater table, the folders of the same theater in the simulator (named through
-    ''' StupidThrNames.txt where the simulator names it differently), the simulator's data and
-    ''' stations of that theater, and its map.
+    ''' StupidThrNames.txt where the simulator names it differently), the simulator's data, terrain
+    ''' and stations of that theater, and its map.
     ''' </summary>
     Public Sub SetTheater()
         If tscTheater.SelectedIndex = -1 Then Exit Sub
@@ -461,6 +464,7 @@ Partial Public Class fclsMain
             tileSet = arrTheaters(ThrNr).tileset
             Call LoadFalconDatabase()
             prevObjectdir = objectdir
+            terrainLoaded = CreateTerrainDB(terraindir)
             Call ReadStationsIls()
         End If
 

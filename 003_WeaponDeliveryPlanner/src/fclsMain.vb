@@ -267,8 +267,8 @@ Partial Public Class fclsMain
     ''' Integer, so it can only hold a whole-number factor; the reverse factor below is Double so a
     ''' fraction is not truncated.
     ''' </summary>
-    Public DEG_TO_MIN As Integer
-    Public MIN_TO_DEG As Double
+    Public DEG_TO_MIN As Integer = 60
+    Public MIN_TO_DEG As Double = 1 / 60
     Public FALCON_ORIGIN_LAT As Double
     Public FALCON_ORIGIN_LONG As Double
     ''' <summary>
@@ -1050,7 +1050,7 @@ Partial Public Class fclsMain
     Public SelSquadNr As Integer
     Public SelSquadName As String
     'Selected Flight (Kneeboard)
-    Public SelFlightNr As Integer
+    Public SelFlightNr As Integer = -1
     Public SelFlightID As VU_ID
     Public SelFlightName As String
     Public SelWpt As Integer

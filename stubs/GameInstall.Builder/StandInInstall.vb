@@ -517,8 +517,8 @@ Public Class StandInInstall
                           put(rel, Encoding.ASCII.GetBytes(String.Join(vbCrLf, lines) & vbCrLf))
                       End Sub
 
-        ' Start: the launcher the planner looks for (an empty marker) and the notes.
-        put("Launcher.exe", New Byte() {})
+        ' Start: the launcher the planner looks for (a marker) and the notes.
+        putText("Launcher.exe", {"stand-in launcher (not a program): the planner only checks that it exists and reads no version from it"})
         putText("README.txt", ReadMe())
 
         ' Theater list (at the root and where newer installations keep it) and the theater definition.
@@ -532,8 +532,8 @@ Public Class StandInInstall
             "objectdir " & ObjectDir,
             "terraindir " & TerrainDir.Substring(0, TerrainDir.Length - "/terrain".Length),
             "artdir art"})
-        ' The art folder's resource index: only looked for (an empty marker), so the art folder is taken as written.
-        put("data/art/resource/campmap.idx", New Byte() {})
+        ' The art folder's resource index: only looked for (a marker), so the art folder is taken as written.
+        putText("data/art/resource/campmap.idx", {"stand-in art resource index (no content): the planner only checks that it exists"})
 
         ' Object database: the project's writers where it has them, the readers' layouts elsewhere.
         put("data/" & TableFile("ct"), Table(ClassEntries, 8, Sub(b, e)
@@ -800,10 +800,10 @@ Public Class StandInInstall
             "It stands in for the simulator's installation, which cannot be had here: one theater (" & TheaterName & ", 1024 x 1024 km),",
             "two airbases with runways, a SAM site, a bridge, two teams and one package of two flights, in the layouts the",
             "planner's readers read. Files:",
-            "  Launcher.exe                      empty marker: the planner checks that it exists (no version: 0.0.0)",
+            "  Launcher.exe                      text marker: the planner checks that it exists (no version: 0.0.0)",
             "  theater.lst, Data/Terrdata/theaterdefinition/theater.lst   the theater list",
             "  data/" & TdfFile & "   the theater definition (folders below data/)",
-            "  data/art/resource/campmap.idx     empty marker: the planner checks that the art folder holds it",
+            "  data/art/resource/campmap.idx     text marker: the planner checks that the art folder holds it",
             "  data/" & ObjectDir & "/" & TablePrefix & ".*    the object database tables (Int16 count + fixed records), rack.dat",
             "    aircraft: " & FighterName & " (the squadron's) and " & FighterBName & ", named as the Performance page's types",
             "  data/" & TerrainDir & "/theater.map, theater.L0-2, .O0-2   terrain (elevation from level 2)",

@@ -6,7 +6,7 @@ Imports WeaponDeliveryPlanner
 ''' <summary>
 ''' The program's start as My.Application runs it: the main window's default instance is shown, so its Load reads
 ''' Setup.ini from the program folder, finds the simulator's installation (the stand-in, written by the test) and loads
-''' the program's theater and the simulator's data of it; the tray menu's Exit closes it and Setup.ini is written back.
+''' the program's theater and the simulator's data of it; the tray menu puts the window back where it started and its Exit closes it, writing Setup.ini back.
 ''' </summary>
 Public Class StartTests
 
@@ -18,6 +18,10 @@ Public Class StartTests
         Return CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
     End Function
 
+    Private Shared Function TrayItem(ByVal frm As fclsMain, ByVal name As String) As ToolStripMenuItem
+        Return CType(GetType(fclsMain).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), ToolStripMenuItem)
+    End Function
+
     <Fact>
     Public Sub StartReadsSetupFindsTheInstallationLoadsTheTheaterAndExitWritesSetup()
         ' All lower case: the planner lower-cases the terrain path.
@@ -27,7 +31,7 @@ Public Class StartTests
         Dim setupFile = Path.Combine(frm.ProgramPath, "Setup.ini")
         ' Keys as the program's first-run file spells them ("UserName", "Drag =1.0"): read without regard to case and spaces.
         File.WriteAllText(setupFile, String.Join(vbCrLf, {
-            "[Main]", "Version=True", "Screen=1280x960", "Theater=1", "FalconDir=" & install, "UserName=StandIn", "Airport=1",
+            "[Main]", "Version=True", "Screen=1280x960", "SaveLoc=True", "StartLocX=40", "StartLocY=30", "Theater=1", "FalconDir=" & install, "UserName=StandIn", "Airport=1",
             "Names=1,2,0,0", "Recent0=last.tac",
             "[Map]", "TextColor=1", "Airports=1",
             "[PopUp]", "Ref=False", "Profile=True", "Bomb=True", "IngressAlt=100", "DiveAngle=30", "Cas=500", "ReleaseHeight=5000",
@@ -53,11 +57,16 @@ Public Class StartTests
             Assert.NotNull(frm.bitThrMap)
             Assert.EndsWith("\data\campaign\save\", frm.campaigndir)
             Assert.True(frm.blnFalconDb)
+            Assert.True(frm.terrainLoaded)
             Assert.NotEmpty(frm.arrStatIls)
             Assert.True(frm.Visible)
 
-            CType(GetType(fclsMain).GetProperty("mnuTrayExit", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm),
-                  ToolStripMenuItem).PerformClick()
+            ' the tray menu: back to the start location, then exit
+            Assert.Equal(New Drawing.Point(40, 30), frm.Location)
+            frm.Location = New Drawing.Point(300, 200)
+            TrayItem(frm, "mnuTrayLoc").PerformClick()
+            Assert.Equal(New Drawing.Point(40, 30), frm.Location)
+            TrayItem(frm, "mnuTrayExit").PerformClick()
             Assert.True(frm.IsDisposed)
             Dim ini As New clsIni
             Assert.Equal("StandIn", ini.INIRead(setupFile, "Main", "Username"))
