@@ -8,8 +8,9 @@ Partial Public Class cntDataCard
     ''' its lines into the card. "Mission:" lines go to Mission, lines opening with "Your" or
     ''' "Time" to Task. A title line opens a block that runs to the next empty line: after
     ''' "Package" every line goes to Package (the title is line 1, the flights 2 to 6), after
-    ''' "Steerpoints" to STPT (1 to 24), after "Ordnance" to OrdnanceLead (LeadTable rows 0 up) and
-    ''' after "Weather" to Weather. Any other line is skipped. An .html briefing is not read.
+    ''' "Steerpoints" to STPT (1 to 24) and after "Ordnance" to OrdnanceLead (LeadTable rows 0 up).
+    ''' Every other line goes to Weather, which takes the lines it knows by their label (Wind:,
+    ''' Temp:, Cloud Base:, ...) and skips the rest. An .html briefing is not read.
     ''' </summary>
     Public Sub ReadBriefing(ByVal fName As String)
         Dim objSort As New clsSortData
@@ -47,9 +48,11 @@ Partial Public Class cntDataCard
                             objSort.Mission(strLine)
                         Case "Your", "Time"
                             objSort.Task(strLine, strWord)
-                        Case "Package", "Steerpoints", "Ordnance", "Weather"
+                        Case "Package", "Steerpoints", "Ordnance"
                             strPart = strWord
                             intNr = 0
+                        Case Else
+                            objSort.Weather(strLine)
                     End Select
                 End If
                 Select Case strPart
@@ -67,8 +70,6 @@ Partial Public Class cntDataCard
                             intOrdLineC += 1
                         End If
                         intNr += 1
-                    Case "Weather"
-                        objSort.Weather(strLine)
                 End Select
             End If
         Next

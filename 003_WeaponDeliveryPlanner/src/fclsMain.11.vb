@@ -26,6 +26,7 @@ Partial Public Class fclsMain
 		' ReconLossTime is indexed by classNr, the unit's MoveType, and this method fills only
 		' indices 0 to 7. Vehicle units keep a spot for a full campaign hour; Air and Sea count as
 		' lost after one campaign minute.
+		ReDim ReconLossTime(7)
 		ReconLossTime(0) = L.CampaignHours	' Veh
 		ReconLossTime(1) = 20 * L.CampaignMinutes	' Soft
 		ReconLossTime(2) = 10 * L.CampaignMinutes	' Arty

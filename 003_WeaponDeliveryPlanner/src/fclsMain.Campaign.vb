@@ -10,7 +10,8 @@ Partial Public Class fclsMain
 
     ''' <summary>
     ''' Empties the campaign tables and the flight selection, so nothing of the last mission stays
-    ''' behind. The tables become empty arrays (Length 0), CampaignTable keeps one empty entry.
+    ''' behind (no mission is loaded until LoadTE). The tables become empty arrays (Length 0),
+    ''' CampaignTable keeps one empty entry.
     ''' </summary>
     Public Sub ClearTables()
         ReDim CampaignTable(0)
@@ -31,6 +32,23 @@ Partial Public Class fclsMain
         ReDim TaskForceTable(-1)
         ReDim TeamTable(-1)
         ReDim EmbeddedFileInfoTabel(-1)
+        ' The SAM and radar lists SAMs and ReadSearchRadars build from the campaign go with it.
+        ReDim tblAF_PPT(-1)
+        ReDim tblCheat_PptNoSpot(-1)
+        ReDim tblCheat_PptOnMove(-1)
+        ReDim tblCheat_PptInActive(-1)
+        ReDim tblSamNoRadar(-1)
+        ReDim tblSamOwnSide(-1)
+        ReDim tblEnemySearchRadar(-1)
+        ReDim tblFriendlySearchRadar(-1)
+        nmbOfPPT = 0
+        nmbOfCheatPPTNoSpot = 0
+        nmbOfCheatPPTOnMove = 0
+        nmbOfCheatPPTInActive = 0
+        nmbOfSamNoRadar = 0
+        nmbOfSamOwnSide = 0
+        nmbOfEnemySearchRadar = 0
+        nmbOfFriendlySearchRadar = 0
         ObjNr = 0
         UnitNR = 0
         FlightNR = 0
@@ -53,6 +71,7 @@ Partial Public Class fclsMain
         NumPolEntries = 0
         SelFlightNr = -1
         SelPackageNr = -1
+        blnMissionLoaded = False
     End Sub
 
     ''' <summary>
@@ -187,6 +206,8 @@ Partial Public Class fclsMain
         ' The navaids are the objectives that stations+ils.dat names, so they follow the new
         ' objective table.
         If Not IsNothing(arrStatIls) Then PopulateNavaids()
+        ' The data card, the SAM lists and the map's mission buttons wait for this.
+        blnMissionLoaded = True
     End Sub
 
     ''' <summary>
