@@ -851,6 +851,8 @@ NextStep:
                 chbElm5.Enabled = True
             End If
         End If
+        ' A flight is selected now, so Auto PPT (disabled by MapAtStartup) has its route.
+        btnAutoPPT.Enabled = True
     End Sub
 #End Region
     ''' <summary>

@@ -986,6 +986,10 @@ Partial Public Class fclsMain
                 ' above 32767.
                 CampaignTable(0).BullseyeX = CType(CurPos.X / 2, Short)
                 CampaignTable(0).BullseyeY = CType((bitThrMap.Width - CurPos.Y) / 2, Short)
+                ' The moved bullseye can now be saved into the TE file (the button starts hidden
+                ' and disabled).
+                btnSaveBullseye.Visible = True
+                btnSaveBullseye.Enabled = True
                 MapPoint = cntMap.Origin
                 Draw(False)
                 ' Returning here skips the fclsLines dialog and the unsaved marking.
