@@ -320,8 +320,9 @@ Partial Public Class fclsMain
                 cmpSize = CmpBuff.Length
 
                 ' The buffer is written back at its original length, so the recompressed data plus
-                ' its two 8-byte size fields must fit between TmpOffset and the end of the buffer.
-                If cmpSize > Buff.Length - TmpOffset - 8 Then
+                ' its two 4-byte size fields must fit in the entry's own slot (its directory
+                ' length), or they would overwrite the entry that follows.
+                If CLng(cmpSize) + 8 > CLng(uncS) Then
                     Exit Sub
                 End If
 

@@ -170,9 +170,11 @@ Partial Public Class fclsMain
     End Function
 
     ''' <summary>
-    ''' Target id number of waypoint Stpt of the selected flight; 0 means none.
+    ''' Target id number of waypoint Stpt of the selected flight; 0 means none, also when the
+    ''' flight has no such waypoint (the alternate after a landing on its last waypoint).
     ''' </summary>
     Public Function GetTargetIdNum(ByVal Stpt As Integer) As Integer
+        If Stpt < 0 OrElse Stpt >= FlightTable(SelFlightNr).numWaypoints Then Return 0
         Return CInt(FlightTable(SelFlightNr).waypoints(Stpt).TargetID.num_)
     End Function
 

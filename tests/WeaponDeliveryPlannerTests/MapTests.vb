@@ -94,8 +94,8 @@ Public Class MapTests
 
     ''' <summary>
     ''' A TE archive: Int32 directory offset, the directory (Int32 count, then name length, name,
-    ''' UInt32 offset, UInt32 length per entry) and the entries, the .cmp last with room behind it
-    ''' for the recompressed data to grow.
+    ''' UInt32 offset, UInt32 length per entry) and the entries; the .cmp slot has room behind
+    ''' its data for the recompressed data to grow.
     ''' </summary>
     Private Function WriteTE(ByVal bullsX As Short, ByVal bullsY As Short) As String
         Dim entries As New List(Of KeyValuePair(Of String, Byte()))
@@ -118,7 +118,6 @@ Public Class MapTests
             dir.AddRange(BitConverter.GetBytes(CUInt(e.Value.Length)))
             data.AddRange(e.Value)
         Next
-        data.AddRange(New Byte(63) {})
 
         Dim file As String = IO.Path.GetTempFileName()
         IO.File.WriteAllBytes(file, BitConverter.GetBytes(4).Concat(dir).Concat(data).ToArray())
@@ -138,7 +137,7 @@ Public Class MapTests
         Next
         Dim raw As Byte() = w.Cmp({c}, tbi, 73)
         Dim packed As Byte() = Lzss.Codec.Compress(raw)
-        Return BitConverter.GetBytes(packed.Length).Concat(BitConverter.GetBytes(raw.Length)).Concat(packed).ToArray()
+        Return BitConverter.GetBytes(packed.Length).Concat(BitConverter.GetBytes(raw.Length)).Concat(packed).Concat(New Byte(63) {}).ToArray()
     End Function
 
     ''' <summary>Int16 count, Int32 uncompressed size, Int32 compressed size, LZSS data.</summary>
