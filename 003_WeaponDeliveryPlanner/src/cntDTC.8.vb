@@ -599,7 +599,7 @@ Partial Class cntDTC
             blnCallsignSaved = True
         End If
 
-        Check_Saved_Status()
+        Check_DTC()
 
         fclsMain.Cursor = Cursors.Arrow
 
@@ -713,6 +713,7 @@ Partial Class cntDTC
         blnCamp_TE = False
 
         Camp_TE()
+        Check_DTC()
 
         fclsMain.Cursor = Cursors.Arrow
 

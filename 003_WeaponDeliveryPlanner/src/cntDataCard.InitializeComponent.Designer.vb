@@ -1221,6 +1221,7 @@ Partial Class cntDataCard
         'pnlWx
         '
         Me.pnlWx.BackColor = System.Drawing.Color.White
+        Me.pnlWx.BackgroundImage = CType(resources.GetObject("pnlWx.BackgroundImage"), System.Drawing.Image)
         Me.pnlWx.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.pnlWx.Location = New System.Drawing.Point(572, 7)
         Me.pnlWx.Name = "pnlWx"

@@ -589,6 +589,8 @@ Public Class StandInInstall
             "1 30 X 108300 100 1 292300 126200",
             "2 45 X 109500 100 1 275800 124600"})
         put("data/" & CampaignDir & "/" & TeFileName, CampaignArchive())
+        ' The range list (code, range in nm, name) the planner reads beside a mission file.
+        putText("data/" & CampaignDir & "/ppt.ini", {"SAM 25 SAM site"})
 
         ' User: the config file and the callsign's file (where older and newer installations keep them).
         putText("User/Config/" & ConfigFileName, {"// stand-in config file: only the tile set is read", "set g_sTileSet """""})
@@ -621,7 +623,7 @@ Public Class StandInInstall
         Next
         lines.Add("ppt_0=" & fmt(Objectives(2).x * FeetPerKm) & ", " & fmt(Objectives(2).y * FeetPerKm) & ", " & fmt(0) & ", 25, SAM")
         lines.AddRange({"[EWS]", "Reqjam=1", "Reqctr=1", "Bingo=1", "Fdbk=1", "Flare Bingo=10", "Chaff Bingo=10",
-                        "PGM 0 Chaff BQ=2", "PGM 0 Chaff BI=0.5", "PGM 0 Flare BQ=2", "PGM 0 Flare BI=0.5", "PGM 0 Comment=Stand-in",
+                        "PGM 0 Chaff BQ=2", "PGM 0 Chaff BI=500", "PGM 0 Flare BQ=2", "PGM 0 Flare BI=500", "PGM 0 Comment=Stand-in",
                         "[Bullseye]", "BullseyeInfoOnMFD=1",
                         "[Radio]", "UHF_1=292300", "UHF_2=275800", "VHF_1=126200", "VHF_2=124600", "UHF_COMMENT_1=Blue Airbase", "UHF_COMMENT_2=Red Airbase",
                         "[COMMS]", "Comm1=1", "Comm2=1", "TACAN Channel=30", "TACAN Band=0", "TACAN Domain=0", "ILS Frequency=10830", "ILS CRS=90",
@@ -808,6 +810,7 @@ Public Class StandInInstall
             "    aircraft: " & FighterName & " (the squadron's) and " & FighterBName & ", named as the Performance page's types",
             "  data/" & TerrainDir & "/theater.map, theater.L0-2, .O0-2   terrain (elevation from level 2)",
             "  data/" & CampaignDir & "/stations+ils.dat   navaids",
+            "  data/" & CampaignDir & "/ppt.ini   pre-planned threat ranges (code, range nm, name)",
             "  data/" & CampaignDir & "/" & TeFileName & "   campaign archive (.ver .cmp .obj .uni .obd .tea .pol .plt .pst .evt)",
             "  " & SoundDir & "/twi/*.ogg              threat tones (text placeholders, no audio)",
             "  User/Config/" & ConfigFileName & "   config (tile set)",

@@ -113,6 +113,20 @@ Public Class DtcTests
     End Sub
 
     <Fact>
+    Public Sub CallsignFile_GetFromThePage_ShowsItLoaded()
+        Dim m As fclsMain = MainForm()
+        Dim f As String = EmptyDtc()
+        Try
+            Dim dtc As cntDTC = Find(Of cntDTC)(m, "cntDTC")
+            m.strLastCallsignFile = f
+            dtc.GetCampFile()
+            Assert.Equal("Data Loaded", Find(Of Label)(dtc, "lblCampLoaded").Text)
+        Finally
+            File.Delete(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MissionFile_RoundTripsAndNumbersHarpoonFrom89()
         Dim m As fclsMain = MainForm()
         Dim empty As String = EmptyDtc()

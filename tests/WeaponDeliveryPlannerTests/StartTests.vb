@@ -15,6 +15,8 @@ Public Class StartTests
         Dim forms = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject") _
             .GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         forms.GetType().GetProperty("fclsMain").SetValue(forms, Nothing)
+        ' and a new start picture: the pages' Loads in earlier tests have filled its progress bar, which the start steps on
+        forms.GetType().GetProperty("fclsStartPicture").SetValue(forms, Nothing)
         Return CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
     End Function
 
