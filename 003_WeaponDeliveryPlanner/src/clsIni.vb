@@ -9,13 +9,16 @@ Imports System.Text
 ''' </summary>
 Public Class clsIni
 
+    ' The files are ANSI text as the simulator reads them: Windows-1252, with no byte-order mark.
+    Private Shared ReadOnly IniEncoding As Encoding = Encoding.GetEncoding(1252)
+
     ''' <summary>
     ''' The value of Key in Section, or "" when the file, section or key is absent.
     ''' </summary>
     Public Function INIRead(ByVal FileName As String, ByVal Section As String, ByVal Key As String) As String
         If Not File.Exists(FileName) Then Return ""
         Dim blnInSection As Boolean = False
-        For Each strLine As String In File.ReadAllLines(FileName, Encoding.Default)
+        For Each strLine As String In File.ReadAllLines(FileName, IniEncoding)
             Dim strSection As String = GetSection(strLine)
             If strSection IsNot Nothing Then
                 blnInSection = SameName(strSection, Section)
@@ -35,7 +38,7 @@ Public Class clsIni
     ''' </summary>
     Public Sub INIWrite(ByVal FileName As String, ByVal Section As String, ByVal Key As String, ByVal Value As String)
         Dim Lines As New List(Of String)
-        If File.Exists(FileName) Then Lines.AddRange(File.ReadAllLines(FileName, Encoding.Default))
+        If File.Exists(FileName) Then Lines.AddRange(File.ReadAllLines(FileName, IniEncoding))
         Dim strNewLine As String = Key & "=" & Value
         Dim intSectionEnd As Integer = -1
         Dim blnInSection As Boolean = False
@@ -48,7 +51,7 @@ Public Class clsIni
                 Dim intEq As Integer = Lines(i).IndexOf("="c)
                 If intEq > 0 AndAlso Not IsComment(Lines(i)) AndAlso SameName(Lines(i).Substring(0, intEq), Key) Then
                     Lines(i) = strNewLine
-                    File.WriteAllLines(FileName, Lines.ToArray(), Encoding.Default)
+                    File.WriteAllLines(FileName, Lines.ToArray(), IniEncoding)
                     Exit Sub
                 End If
                 If Lines(i).Trim() <> "" Then intSectionEnd = i
@@ -61,7 +64,7 @@ Public Class clsIni
             Lines.Add("[" & Section & "]")
             Lines.Add(strNewLine)
         End If
-        File.WriteAllLines(FileName, Lines.ToArray(), Encoding.Default)
+        File.WriteAllLines(FileName, Lines.ToArray(), IniEncoding)
     End Sub
 
     ''' <summary>
@@ -71,7 +74,7 @@ Public Class clsIni
         If Not File.Exists(FileName) Then Exit Sub
         Dim Lines As New List(Of String)
         Dim blnInSection As Boolean = False
-        For Each strLine As String In File.ReadAllLines(FileName, Encoding.Default)
+        For Each strLine As String In File.ReadAllLines(FileName, IniEncoding)
             Dim strSection As String = GetSection(strLine)
             If strSection IsNot Nothing Then
                 blnInSection = SameName(strSection, Section)
@@ -83,7 +86,7 @@ Public Class clsIni
             End If
             Lines.Add(strLine)
         Next
-        File.WriteAllLines(FileName, Lines.ToArray(), Encoding.Default)
+        File.WriteAllLines(FileName, Lines.ToArray(), IniEncoding)
     End Sub
 
     'The name of a "[Section]" line, or Nothing for any other line

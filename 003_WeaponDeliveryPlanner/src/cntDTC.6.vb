@@ -164,6 +164,9 @@ Partial Public Class cntDTC
         Dim strIlsFreq As String = mxtILS_FREQ.Text
         mxtILS_FREQ.Culture = New Globalization.CultureInfo("en-US")
         mxtILS_FREQ.Text = strIlsFreq
+        ' Windows draws masked boxes in WindowText; Mono gives them their group's White ForeColor,
+        ' white on the white box, so they get WindowText as on Windows.
+        SetMaskedForeColor(Me)
 
 
         mxtP1_C1_AD1.Culture = New Globalization.CultureInfo("en-US")

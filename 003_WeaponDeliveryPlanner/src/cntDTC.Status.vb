@@ -139,6 +139,16 @@ Partial Public Class cntDTC
     End Sub
 
     ''' <summary>
+    ''' Every masked box under parent draws its text in WindowText.
+    ''' </summary>
+    Private Sub SetMaskedForeColor(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            If TypeOf c Is MaskedTextBox Then c.ForeColor = SystemColors.WindowText
+            SetMaskedForeColor(c)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Passes the DTC data to the data card: EWS programs, attack type and weapon profile, as
     ''' the end of cntDataCard.FillDataCard does.
     ''' </summary>
