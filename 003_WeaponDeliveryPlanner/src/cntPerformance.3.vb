@@ -364,6 +364,7 @@ Partial Public Class cntPerformance
     Public Sub ProgramFlow()
         If Me.blnLoaded = False Then Return
         ' Uses the elevation and temperature last stored in intElv and dblTempC.
+        ISA_Dev = Meteo.IsaDev(intElv, dblTempC)
         Me.lblISA_Dev.Text = "ISA dev: " & Meteo.IsaDev(intElv, dblTempC)
         Weights()
         Temp()

@@ -1876,7 +1876,7 @@ Partial Class cntPopUp
         Me.lblVrpToPupVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVrpToPupVal.Location = New System.Drawing.Point(379, 271)
         Me.lblVrpToPupVal.Name = "lblVrpToPupVal"
-        Me.lblVrpToPupVal.Size = New System.Drawing.Size(39, 13)
+        Me.lblVrpToPupVal.Size = New System.Drawing.Size(39, 16)
         Me.lblVrpToPupVal.TabIndex = 166
         Me.lblVrpToPupVal.Text = "5"
         Me.lblVrpToPupVal.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1899,7 +1899,7 @@ Partial Class cntPopUp
         Me.lblAttackHdgVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAttackHdgVal.Location = New System.Drawing.Point(379, 213)
         Me.lblAttackHdgVal.Name = "lblAttackHdgVal"
-        Me.lblAttackHdgVal.Size = New System.Drawing.Size(39, 13)
+        Me.lblAttackHdgVal.Size = New System.Drawing.Size(39, 16)
         Me.lblAttackHdgVal.TabIndex = 164
         Me.lblAttackHdgVal.Text = "5"
         Me.lblAttackHdgVal.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1921,7 +1921,7 @@ Partial Class cntPopUp
         Me.lblGVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblGVal.Location = New System.Drawing.Point(379, 166)
         Me.lblGVal.Name = "lblGVal"
-        Me.lblGVal.Size = New System.Drawing.Size(39, 13)
+        Me.lblGVal.Size = New System.Drawing.Size(39, 16)
         Me.lblGVal.TabIndex = 162
         Me.lblGVal.Text = "5"
         Me.lblGVal.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1944,7 +1944,7 @@ Partial Class cntPopUp
         Me.lblTrackingTimeVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTrackingTimeVal.Location = New System.Drawing.Point(379, 142)
         Me.lblTrackingTimeVal.Name = "lblTrackingTimeVal"
-        Me.lblTrackingTimeVal.Size = New System.Drawing.Size(39, 13)
+        Me.lblTrackingTimeVal.Size = New System.Drawing.Size(39, 16)
         Me.lblTrackingTimeVal.TabIndex = 160
         Me.lblTrackingTimeVal.Text = "5"
         Me.lblTrackingTimeVal.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1966,7 +1966,7 @@ Partial Class cntPopUp
         Me.lblCasVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCasVal.Location = New System.Drawing.Point(379, 94)
         Me.lblCasVal.Name = "lblCasVal"
-        Me.lblCasVal.Size = New System.Drawing.Size(39, 13)
+        Me.lblCasVal.Size = New System.Drawing.Size(39, 16)
         Me.lblCasVal.TabIndex = 158
         Me.lblCasVal.Text = "300"
         Me.lblCasVal.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1989,7 +1989,7 @@ Partial Class cntPopUp
         Me.lblDiveAngleVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblDiveAngleVal.Location = New System.Drawing.Point(379, 70)
         Me.lblDiveAngleVal.Name = "lblDiveAngleVal"
-        Me.lblDiveAngleVal.Size = New System.Drawing.Size(39, 13)
+        Me.lblDiveAngleVal.Size = New System.Drawing.Size(39, 16)
         Me.lblDiveAngleVal.TabIndex = 156
         Me.lblDiveAngleVal.Text = "30"
         Me.lblDiveAngleVal.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -2012,7 +2012,7 @@ Partial Class cntPopUp
         Me.lblIngressHeightVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblIngressHeightVal.Location = New System.Drawing.Point(379, 46)
         Me.lblIngressHeightVal.Name = "lblIngressHeightVal"
-        Me.lblIngressHeightVal.Size = New System.Drawing.Size(39, 13)
+        Me.lblIngressHeightVal.Size = New System.Drawing.Size(39, 16)
         Me.lblIngressHeightVal.TabIndex = 154
         Me.lblIngressHeightVal.Text = "300"
         Me.lblIngressHeightVal.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -2035,7 +2035,7 @@ Partial Class cntPopUp
         Me.lblReleaseHeightVal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblReleaseHeightVal.Location = New System.Drawing.Point(369, 118)
         Me.lblReleaseHeightVal.Name = "lblReleaseHeightVal"
-        Me.lblReleaseHeightVal.Size = New System.Drawing.Size(49, 13)
+        Me.lblReleaseHeightVal.Size = New System.Drawing.Size(49, 16)
         Me.lblReleaseHeightVal.TabIndex = 152
         Me.lblReleaseHeightVal.Text = "10000"
         Me.lblReleaseHeightVal.TextAlign = System.Drawing.ContentAlignment.TopRight

@@ -986,7 +986,7 @@ Partial Public Class fclsMain
 
     'Global Loadout Variables
     Public Hardpoint As Hardpoints
-    Public StoresList() As StoresStr
+    Public StoresList(500) As StoresStr
     Public LoadoutTable(15) As Loadout
     Public LeadTable() As Lead
     Public SelVeh As Integer

@@ -41,6 +41,35 @@ Public Class PerformanceTests
         Assert.Equal(229, A.Engine("F-16C-52"))
     End Sub
 
+    ' The page as fclsMain shows it: the Mil climb to the cruise altitude (25000 ft) is read with the ISA deviation of
+    ' the field (elevation 0, 35 C: ISA +20), not the standard day.
+    <Fact>
+    Public Sub Climb_IsCorrectedForTheFieldIsaDeviation()
+        Dim myProject As Type = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject")
+        Dim forms As Object = myProject.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim main As fclsMain = CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
+        Dim setupFile As String = IO.Path.Combine(main.ProgramPath, "Setup.ini")
+        IO.File.WriteAllText(setupFile, "[Main]" & vbCrLf & "Version=False" & vbCrLf & "[Performance]" & vbCrLf & "Temp=15")
+        Dim page As New cntPerformance
+        Using frm As New Windows.Forms.Form
+            frm.Controls.Add(page)
+            Try
+                frm.Show()
+                Windows.Forms.Application.DoEvents()
+            Finally
+                IO.File.Delete(setupFile)
+            End Try
+            GetType(cntPerformance).GetField("CurrentEngine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(page, 229)
+            page.intEmpty = 20000 : page.intTotalFuel = 6000
+            page.Controls.Find("txtTemp", True)(0).Text = "35"
+            Dim obj As New clsPW229
+            Dim gross As Integer = 26000
+            Dim dist As Double = obj.MilClimbDistance(obj.MilClimbIndex(gross, 25000), 0, 20) - obj.MilClimbDistance(obj.MilClimbIndex(gross, 0), 0, 20)
+            Assert.NotEqual(obj.MilClimbDistance(obj.MilClimbIndex(gross, 25000), 0, 0), dist)
+            Assert.Equal(Format(dist, "#0.0"), page.Controls.Find("lblDistMil_val", True)(0).Text)
+        End Using
+    End Sub
+
     Private Function NewEngine(ByVal engine As Integer) As Object
         Select Case engine
             Case 100 : Return New clsGE100
