@@ -91,6 +91,7 @@ Partial Public Class cntDTC
                 Return
             End If
             fclsMain.cntDataCard.tblApt(Row).Name = L.FixName(CStr(fclsMain.AirportTable(intAptRow).name))
+            fclsMain.cntDataCard.tblApt(Row).CampId = TE ' the weather list finds the airbase's objective by it
             Try
                 ' If reading the position fails, it falls back to 0 so the card is still filled.
                 fclsMain.cntDataCard.tblApt(Row).X = fclsMain.AirportTable(intAptRow).x

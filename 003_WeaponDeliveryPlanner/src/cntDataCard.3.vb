@@ -33,7 +33,7 @@ Partial Public Class cntDataCard
     Dim arrOrdLines(100) As String
     Public strOrdnanceNr1(6, 4), strOrdnanceNr2(6, 4), strOrdnanceNr3(6, 4), strOrdnanceNr4(6, 4) As String
     Public strWeather(6) As String
-    Dim tblWeather(4) As Weather
+    Friend tblWeather(4) As Weather
     Dim blnWth As Boolean = False
     Dim FirstTanker As Integer = -1
     Dim SecondTanker As Integer = -1

@@ -322,7 +322,7 @@ Partial Public Class cntDataCard
             Next
 
             If InList = False Then
-                If fclsMain.tscTheater.Text <> "Korea" Then fclsMain.tscTheater.SelectedItem = "Korea"
+                If fclsMain.tscTheater.Text <> "Korea" And fclsMain.tscTheater.Items.Contains("Korea") Then fclsMain.tscTheater.SelectedItem = "Korea"
             End If
 
             '----------------------------------------------------

@@ -96,7 +96,7 @@ Partial Public Class cntPerformance
                 lblTODA_Val.Text = ""
                 lblLDA_Val.Text = ""
                 lblWidth_Val.Text = ""
-				fclsMain.cntDataCard.tblApt(0).ILS = ""
+				fclsMain.cntDataCard.tblApt(0).ILS = 0
 		End Select
 
 		' Only the Case Else branch leaves a value blank, so gray marks "no runway selected".

@@ -417,6 +417,7 @@ Partial Public Class fclsMain
         If e.Button = MouseButtons.Left Then
             If blnMeasure Then MeasurePoints(e.X + cntMap.Left, e.Y + cntMap.Top)
         ElseIf e.Button = MouseButtons.Right Then
+            FixFeet = CurFeet ' the spot a PPT is added at (fclsPPT)
             lsbSelect.Location = New Point(e.X + cntMap.Left, e.Y + cntMap.Top)
             lsbSelect.Visible = True
             lsbSelect.BringToFront()

@@ -980,12 +980,10 @@ Partial Public Class fclsMain
             ElseIf lsbSelect.SelectedItem = "Line 4" Then
                 intLine = 4
             ElseIf lsbSelect.SelectedItem = "Set Bullseye" Then
-                ' Map pixels are halved, and Y is flipped using bitThrMap.Width, so the bitmap is
-                ' treated as square. CurPos (1000, 600) on a 2048-wide map gives BullseyeX 500 and
-                ' BullseyeY 724. CType to Short rounds halves to even (500.5 gives 500) and throws
-                ' above 32767.
-                CampaignTable(0).BullseyeX = CType(CurPos.X / 2, Short)
-                CampaignTable(0).BullseyeY = CType((bitThrMap.Width - CurPos.Y) / 2, Short)
+                ' CurPos is already in theater km, Y counted from the south edge (SetPosLabels),
+                ' the units of the bullseye. CType to Short rounds halves to even (500.5 gives 500).
+                CampaignTable(0).BullseyeX = CType(CurPos.X, Short)
+                CampaignTable(0).BullseyeY = CType(CurPos.Y, Short)
                 ' The moved bullseye can now be saved into the TE file (the button starts hidden
                 ' and disabled).
                 btnSaveBullseye.Visible = True

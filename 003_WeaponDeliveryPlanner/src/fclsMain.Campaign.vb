@@ -231,20 +231,98 @@ Partial Public Class fclsMain
 #Region "-- Weather --"
 
     ''' <summary>
-    ''' The mission's weather file (fName, the .twx beside the TE file) into WeatherTable and the
-    ''' data card's BasicWeather. NOT WRITTEN YET: the file's layout is not in the planner's code,
-    ''' so this always answers False ("no weather read") and the data card builds no ATIS.
+    ''' The mission's weather file (fName, the .twx beside the TE file) into WeatherTable (the data
+    ''' card's tblWeather), the card's BasicWeather and CellState. The file is an ini file:
+    ''' [Basic] Model, ShiftTime and ShiftType (five comma-separated values each), CellType and
+    ''' CellBase (one value per weather cell, 128 a row as the card reads them: Y * 128 + X); [Weather0]
+    ''' (Type = the current weather type) and [Weather1] to [Weather4] (one per weather type) with
+    ''' the Weather fields the card reads. Answers False when the file is missing.
     ''' </summary>
     Public Function ReadWeather(ByVal fName As String) As Boolean
-        Return False
+        If Not File.Exists(fName) Then Return False
+        Dim ini As New clsIni
+        Dim Num = Function(sec As String, key As String) Val(ini.INIRead(fName, sec, key))
+        Dim List = Function(key As String) ini.INIRead(fName, "Basic", key).Split(","c)
+
+        cntDataCard.BasicWeather.Model = CLng(Num("Basic", "Model"))
+        ReDim cntDataCard.BasicWeather.ShiftTime(4)
+        ReDim cntDataCard.BasicWeather.ShiftType(4)
+        For i As Integer = 0 To 4
+            cntDataCard.BasicWeather.ShiftTime(i) = CLng(Val(List("ShiftTime")(i)))
+            cntDataCard.BasicWeather.ShiftType(i) = CLng(Val(List("ShiftType")(i)))
+        Next
+
+        Dim CellType() As String = List("CellType")
+        Dim CellBase() As String = List("CellBase")
+        ReDim CellState(CellType.Length - 1)
+        For i As Integer = 0 To CellState.Length - 1
+            CellState(i).Type = CInt(Val(CellType(i)))
+            CellState(i).BaseAltitude = CInt(Val(CellBase(i)))
+        Next
+
+        ReDim WeatherTable(4)
+        For i As Integer = 0 To 4
+            Dim sec As String = "Weather" & i
+            WeatherTable(i).Type = CInt(Num(sec, "Type"))
+            WeatherTable(i).WindDir = CLng(Num(sec, "WindDir"))
+            WeatherTable(i).WindMaxSpdNight = CLng(Num(sec, "WindMaxSpdNight"))
+            WeatherTable(i).WindMaxSpdDawn = CLng(Num(sec, "WindMaxSpdDawn"))
+            WeatherTable(i).WindMaxSpdDay = CLng(Num(sec, "WindMaxSpdDay"))
+            WeatherTable(i).FogStart = CSng(Num(sec, "FogStart"))
+            WeatherTable(i).FogEnd = CSng(Num(sec, "FogEnd"))
+            WeatherTable(i).StratusLayer = CInt(Num(sec, "StratusLayer"))
+            WeatherTable(i).CumulusLayer = CInt(Num(sec, "CumulusLayer"))
+            WeatherTable(i).TempNight = CLng(Num(sec, "TempNight"))
+            WeatherTable(i).TempDawn = CLng(Num(sec, "TempDawn"))
+            WeatherTable(i).TempDay = CLng(Num(sec, "TempDay"))
+            WeatherTable(i).QnhNight = CLng(Num(sec, "QnhNight"))
+            WeatherTable(i).QnhDawn = CLng(Num(sec, "QnhDawn"))
+            WeatherTable(i).QnhDay = CLng(Num(sec, "QnhDay"))
+            WeatherTable(i).CloudBase = CInt(Num(sec, "CloudBase"))
+            WeatherTable(i).CloudType = CInt(Num(sec, "CloudType"))
+            WeatherTable(i).HumidityNight = CLng(Num(sec, "HumidityNight"))
+        Next
+        cntDataCard.tblWeather = WeatherTable
+        ' Model 3 also reads its weather map: the flight selection (cntDataCard.18) reads the grids
+        ' after ReadWeather alone.
+        If cntDataCard.BasicWeather.Model = 3 Then GetFmap()
+        Return True
     End Function
 
     ''' <summary>
-    ''' The weather map (WxFmapFile) of weather model 3 into the WeatherType, Pressure,
-    ''' Temperature, WindSpeed and WindHeading grids. NOT WRITTEN YET (layout unknown, see
-    ''' ReadWeather); it is only called after ReadWeather answered True.
+    ''' The weather map of weather model 3 (WxFmapFile, the .fmap beside the TE file, an ini file
+    ''' like the .twx) into the WeatherType, Pressure, Temperature, WindSpeed and WindHeading grids:
+    ''' [Map] XCells, YCells and one key per grid (one value per cell, row by row: cell = Y * XCells
+    ''' + X). The grids are sized 0 to XCells and 0 to YCells, the range the data card's GetCell
+    ''' gives. ReadWeather calls it for model 3, and so do the data card's callers after it.
     ''' </summary>
     Public Sub GetFmap()
+        If Not File.Exists(WxFmapFile) Then Exit Sub
+        Dim ini As New clsIni
+        Dim XCells As Integer = CInt(Val(ini.INIRead(WxFmapFile, "Map", "XCells")))
+        Dim YCells As Integer = CInt(Val(ini.INIRead(WxFmapFile, "Map", "YCells")))
+        Dim Types() As String = ini.INIRead(WxFmapFile, "Map", "WeatherType").Split(","c)
+        Dim Pressures() As String = ini.INIRead(WxFmapFile, "Map", "Pressure").Split(","c)
+        Dim Temperatures() As String = ini.INIRead(WxFmapFile, "Map", "Temperature").Split(","c)
+        Dim Speeds() As String = ini.INIRead(WxFmapFile, "Map", "WindSpeed").Split(","c)
+        Dim Headings() As String = ini.INIRead(WxFmapFile, "Map", "WindHeading").Split(","c)
+        ReDim WeatherType(XCells, YCells)
+        ReDim Pressure(XCells, YCells)
+        ReDim Temperature(XCells, YCells)
+        ReDim WindSpeed(XCells, YCells)
+        ReDim WindHeading(XCells, YCells)
+        For Y As Integer = 0 To YCells - 1
+            For X As Integer = 0 To XCells - 1
+                Dim n As Integer = Y * XCells + X
+                WeatherType(X, Y) = CInt(Val(Types(n)))
+                Pressure(X, Y) = CInt(Val(Pressures(n)))
+                Temperature(X, Y) = CSng(Val(Temperatures(n)))
+                WindSpeed(X, Y) = CSng(Val(Speeds(n)))
+                WindHeading(X, Y) = CSng(Val(Headings(n)))
+            Next
+        Next
+        TheaterXCells = XCells
+        TheaterYCells = YCells
     End Sub
 
 #End Region

@@ -914,10 +914,10 @@ Partial Public Class fclsMain
     Public strChart3 As String
     Public strChart4 As String
     Public strLayoutLoc As String
-    Public intAreaRow1 As Integer
-    Public intAreaRow2 As Integer
-    Public intAreaRow3 As Integer
-    Public intAreaRow4 As Integer
+    Public intAreaRow1 As Integer = -1
+    Public intAreaRow2 As Integer = -1
+    Public intAreaRow3 As Integer = -1
+    Public intAreaRow4 As Integer = -1
     'Database
     Public numTheaters As Integer
     Public numCountries As Integer

@@ -1,5 +1,5 @@
 ' Stand-in for the game's installation: the records of a small installation (one theater, two
-' airbases, a SAM site, a bridge, two teams, one package of two flights) and the code that writes
+' airbases, a SAM site, a bridge, two teams, one package of two flights, a tanker) and the code that writes
 ' them in the files and folders the planner reads, through the project's own writers where they
 ' exist (001's CreateByteArray, Lzss and table writers, 002's Write* methods).
 Imports System.Text
@@ -171,9 +171,9 @@ Public Class StandInInstall
                        Ucd(CT_SAM_BATTALION, "SAM Battalion", {CT_SAM_RADAR, CT_SAM_LAUNCHER, CT_SAM_LAUNCHER}, 2, 1)}
 
         ReDim Vehicles(9)
-        Vehicles(VCD_SAM_RADAR) = Vcd(CT_SAM_RADAR, "SAM Radar", "SAMR", 0, 0)
-        Vehicles(VCD_FIGHTER) = Vcd(CT_FIGHTER, FighterName, "F16", 0, 22)
-        Vehicles(VCD_FIGHTER_B) = Vcd(CT_FIGHTER_B, FighterBName, "F16", 0, 22)
+        Vehicles(VCD_SAM_RADAR) = Vcd(CT_SAM_RADAR, "SA-6", "SAMR", 0, 0)
+        Vehicles(VCD_FIGHTER) = Vcd(CT_FIGHTER, FighterName, "F16", 0, 0)
+        Vehicles(VCD_FIGHTER_B) = Vcd(CT_FIGHTER_B, FighterBName, "F16", 0, 0)
         Vehicles(VCD_SAM_LAUNCHER) = Vcd(CT_SAM_LAUNCHER, "SAM Launcher", "SAML", 0, CT_SAM_MISSILE)
         For i = 4 To 9
             Vehicles(i) = Vcd(CShort(CT_FIRST_TRUCK + i - 4), "Truck " & (i - 3), "TRK", 0, 0)
@@ -185,6 +185,8 @@ Public Class StandInInstall
         Vehicles(VCD_SAM_LAUNCHER).RadarType = 0 : Vehicles(VCD_SAM_RADAR).RadarType = 0
 
         Weapons = {Wcd(CT_BOMB, "Bomb 500", 500, 0), Wcd(CT_AAM, "AAM Radar", 90, 30), Wcd(CT_FUEL_TANK, "Fuel Tank 370", 2800, 0), Wcd(CT_SAM_MISSILE, "SAM Missile", 200, 25)}
+
+        For si = 0 To Weapons.Length - 1 : Weapons(si).SimDataIdx = CShort(si) : Next
 
         Dim wl As New WeaponListDataType
         wl.Name = Chars("Fighter stores", 16) : wl.WeaponID = New Short(63) {} : wl.Quantity = New Byte(63) {}
@@ -348,7 +350,7 @@ Public Class StandInInstall
         w.GridX = x : w.GridY = y : w.GridZ = z : w.Arrive = arrive : w.Depart = arrive : w.Action = action : w.Formation = 1
         w.haves = 1
         If target <> 0 Then
-            w.haves = 3 : w.TargetID = Vid(target) : w.TargetBuilding = 255
+            w.haves = 3 : w.TargetID = Vid(target) : w.TargetBuilding = 0
         End If
         Return w
     End Function
@@ -378,10 +380,10 @@ Public Class StandInInstall
             fl.z = 0 : fl.name_id = CShort(f + 1)
             Dim target As UInteger = If(f = 0, 3UI, 4UI)
             Dim tx As Short = If(f = 0, 450S, 380S), ty As Short = If(f = 0, 440S, 520S)
-            fl.numWaypoints = 4
-            fl.waypoints = {Wp(200, 200, 0, 8 * Hour, 1, 0), Wp(300, 300, -20000, 8 * Hour + 600000UI, 0, 0),
-                            Wp(tx, ty, -15000, 8 * Hour + 1500000UI, If(f = 0, CByte(19), CByte(17)), target),
-                            Wp(200, 200, 0, 9 * Hour, 7, 0)}
+            fl.numWaypoints = 5
+            fl.waypoints = {Wp(200, 200, 0, 8 * Hour, 1, 1), Wp(300, 300, -2000, 8 * Hour + 600000UI, 0, 0),
+                            Wp(tx, ty, -1500, 8 * Hour + 1500000UI, If(f = 0, CByte(19), CByte(17)), target),
+                            Wp(200, 200, 0, 9 * Hour, 7, 1), Wp(600, 580, 0, 9 * Hour + 1800000UI, 7, 2)}
             fl.time_on_target = 8 * Hour + 1500000UI : fl.mission_over_time = 9 * Hour
             fl.mission = If(f = 0, CByte(19), CByte(17)) : fl.priority = 80 : fl.mission_target = CShort(target)
             Dim lo As New LoadoutStruct
@@ -400,19 +402,45 @@ Public Class StandInInstall
         Place(pk, CT_PACKAGE, 102, 200, 200, 1)
         pk.elements = 2 : pk.element = {Vid(103), Vid(104)} : pk.flights = 2
         pk.takeoff = 8 * Hour : pk.tp_time = 8 * Hour + 1500000UI : pk.wait_for = 0
-        pk.num_ingress_waypoints = 1 : pk.ingress_waypoints = {Wp(300, 300, -20000, 8 * Hour + 600000UI, 0, 0)}
-        pk.num_egress_waypoints = 1 : pk.egress_waypoints = {Wp(250, 250, -20000, 8 * Hour + 2400000UI, 0, 0)}
+        pk.num_ingress_waypoints = 1 : pk.ingress_waypoints = {Wp(300, 300, -2000, 8 * Hour + 600000UI, 0, 0)}
+        pk.num_egress_waypoints = 1 : pk.egress_waypoints = {Wp(250, 250, -2000, 8 * Hour + 2400000UI, 0, 0)}
         Dim mr As New MissionRequest
         mr.requesterID = Vid(1) : mr.targetID = Vid(3) : mr.who = 1 : mr.vs = 2 : mr.tot = 8 * Hour + 1500000UI
         mr.tx = 450 : mr.ty = 440 : mr.mission = 19 : mr.priority = 80 : mr.slots = {0, 1, 0, 0}
         pk.mis_request = mr
 
+        ' A tanker of team 1 in its own package: mission 28 (refuelling), its track from the orbit
+        ' waypoint (action 24) to the next one, as the map's tanker list reads it.
+        Dim tk As New NewFlight
+        Place(tk, CT_FLIGHT, 107, 200, 200, 1)
+        tk.z = 0 : tk.name_id = 3 : tk.numWaypoints = 5
+        tk.waypoints = {Wp(200, 200, 0, 7 * Hour, 1, 1), Wp(300, 150, -2500, 7 * Hour + 900000UI, 24, 0),
+                        Wp(400, 150, -2500, 10 * Hour, 0, 0), Wp(200, 200, 0, 11 * Hour, 7, 1), Wp(600, 580, 0, 11 * Hour + 1800000UI, 7, 2)}
+        tk.time_on_target = 7 * Hour + 900000UI : tk.mission_over_time = 10 * Hour
+        tk.mission = 28 : tk.priority = 50 : tk.mission_target = 0
+        Dim tlo As New LoadoutStruct
+        tlo.WeaponID = New Short(15) {} : tlo.WeaponCount = New Byte(15) {}
+        tk.loadouts = 1 : tk.loadout = {tlo}
+        tk.package = Vid(106) : tk.squadron = Vid(101) : tk.requester = Vid(0)
+        tk.slots = {0, 255, 255, 255} : tk.pilots = {4, 255, 255, 255}
+        tk.plane_stats = {1, 0, 0, 0} : tk.player_slots = {255, 255, 255, 255}
+        tk.last_player_slot = 255 : tk.callsign_id = 2 : tk.callsign_num = 1
+        Dim tpk As New NewPackage
+        Place(tpk, CT_PACKAGE, 106, 200, 200, 1)
+        tpk.elements = 1 : tpk.element = {Vid(107)} : tpk.flights = 1
+        tpk.takeoff = 7 * Hour : tpk.tp_time = 7 * Hour + 900000UI : tpk.wait_for = 0
+        tpk.num_ingress_waypoints = 0 : tpk.ingress_waypoints = {} : tpk.num_egress_waypoints = 0 : tpk.egress_waypoints = {}
+        Dim tmr As New MissionRequest
+        tmr.requesterID = Vid(1) : tmr.targetID = Vid(0) : tmr.who = 1 : tmr.vs = 2 : tmr.tot = 7 * Hour + 900000UI
+        tmr.tx = 300 : tmr.ty = 150 : tmr.mission = 28 : tmr.priority = 50 : tmr.slots = {0, 0, 0, 0}
+        tpk.mis_request = tmr
+
         Dim bn As New NewBattalion
         Place(bn, CT_SAM_BATTALION, 105, 450, 440, 2)
-        bn.name_id = 1 : bn.numWaypoints = 0 : bn.waypoints = {} : bn.roster = &HFFF
+        bn.name_id = 1 : bn.numWaypoints = 0 : bn.waypoints = {} : bn.roster = &HFFF : bn.spotted = 2 : bn.spotTime = 7 * Hour
         bn.orders = 1 : bn.aobj = Vid(3) : bn.parent_id = Vid(0) : bn.last_obj = Vid(3) : bn.supply = 100 : bn.morale = 100
 
-        Units = {sq, pk, flights(0), flights(1), bn}
+        Units = {sq, pk, flights(0), flights(1), bn, tpk, tk}
 
         ' Teams 1 (blue) and 2 (red); team 0 is the neutral slot the team indexes start with.
         ReDim Teams(2), AirTaskingManagers(2), GroundTaskingManagers(2), NavalTaskingManagers(2)
@@ -480,9 +508,10 @@ Public Class StandInInstall
         For i = 0 To 685
             PilotEntries(i).Usage = 0 : PilotEntries(i).Voice = CByte(i Mod 12) : PilotEntries(i).Photo = CByte(i Mod 30)
         Next
-        ReDim CallsignEntries(1)
+        ReDim CallsignEntries(2)
         CallsignEntries(0).No = 1 : CallsignEntries(0).Name = "Cobra"
         CallsignEntries(1).No = 1 : CallsignEntries(1).Name = "Viper"
+        CallsignEntries(2).No = 1 : CallsignEntries(2).Name = "Texaco"
 
         ' The bridge, hit: half its supply and fuel, one loss, its span at 50 %.
         Dim od As New NewObjDelta
@@ -589,8 +618,13 @@ Public Class StandInInstall
             "1 30 X 108300 100 1 292300 126200",
             "2 45 X 109500 100 1 275800 124600"})
         put("data/" & CampaignDir & "/" & TeFileName, CampaignArchive())
-        ' The range list (code, range in nm, name) the planner reads beside a mission file.
-        putText("data/" & CampaignDir & "/ppt.ini", {"SAM 25 SAM site"})
+        ' The mission's weather beside it (fclsMain.ReadWeather / GetFmap): weather model 3 with its map.
+        Dim missionBase As String = "data/" & CampaignDir & "/" & Path.GetFileNameWithoutExtension(TeFileName)
+        putText(missionBase & ".twx", WeatherIni())
+        putText(missionBase & ".fmap", WeatherMapIni())
+        ' The range list (code, range in nm, name) the planner reads beside a mission file; SA-6 is the
+        ' name of the SAM battalion's radar vehicle, which the map's SA-6 box looks up.
+        putText("data/" & CampaignDir & "/ppt.ini", {"SAM 25 SAM site", "6 24 SA-6"})
 
         ' User: the config file and the callsign's file (where older and newer installations keep them).
         putText("User/Config/" & ConfigFileName, {"// stand-in config file: only the tile set is read", "set g_sTileSet """""})
@@ -619,7 +653,7 @@ Public Class StandInInstall
         Dim lines As New List(Of String) From {"; stand-in callsign file: the data cartridge of " & CallsignName, "[STPT]"}
         Dim wps() As WayPoint = Units(2).waypoints
         For i = 0 To wps.Length - 1
-            lines.Add("target_" & i & "=" & fmt(wps(i).GridX * FeetPerKm) & ", " & fmt(wps(i).GridY * FeetPerKm) & ", " & fmt(-Math.Abs(wps(i).GridZ)) & ", " & wps(i).Action)
+            lines.Add("target_" & i & "=" & fmt(wps(i).GridX * FeetPerKm) & ", " & fmt(wps(i).GridY * FeetPerKm) & ", " & fmt(-Math.Abs(wps(i).GridZ) * 10) & ", " & wps(i).Action)
         Next
         lines.Add("ppt_0=" & fmt(Objectives(2).x * FeetPerKm) & ", " & fmt(Objectives(2).y * FeetPerKm) & ", " & fmt(0) & ", 25, SAM")
         lines.AddRange({"[EWS]", "Reqjam=1", "Reqctr=1", "Bingo=1", "Fdbk=1", "Flare Bingo=10", "Chaff Bingo=10",
@@ -630,6 +664,34 @@ Public Class StandInInstall
                         "[Hud]", "Scales=1", "Brightness=1", "Velocity=1", "Alt=1",
                         "[ICP]", "MasterMode=1", "Alow AGL=300", "Alow MSL=10000", "Alow TFAdv=400", "Bingo_Fuel=1500"})
         Return lines.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The mission's weather file (.twx) in the layout the planner's ReadWeather reads: [Basic] with
+    ''' the model, five weather shifts and the 128 x 128 weather cells, [Weather0] (the current type,
+    ''' fair) and one section per weather type 1 (sunny) to 4 (inclement).
+    ''' </summary>
+    Public Function WeatherIni() As String()
+        Const Hour As Long = 3600000
+        Dim cells As String = String.Join(",", Enumerable.Repeat("2", 128 * 128))
+        Dim bases As String = String.Join(",", Enumerable.Repeat("70", 128 * 128))
+        Dim lines As New List(Of String) From {"; stand-in weather of the mission (the planner's ReadWeather layout)", "[Basic]", "Model=3",
+            "ShiftTime=" & String.Join(",", {6 * Hour, 9 * Hour, 12 * Hour, 15 * Hour, 18 * Hour}.Select(Function(t) t.ToString())),
+            "ShiftType=2,2,3,2,1", "CellType=" & cells, "CellBase=" & bases}
+        Dim visibility() As Integer = {30000, 60000, 30000, 12000, 3000}
+        For t = 0 To 4
+            lines.AddRange({"[Weather" & t & "]", "Type=" & If(t = 0, 2, t), "WindDir=270", "WindMaxSpdNight=8", "WindMaxSpdDawn=10", "WindMaxSpdDay=15",
+                            "FogStart=0", "FogEnd=" & visibility(t), "StratusLayer=20000", "CumulusLayer=7000", "TempNight=8", "TempDawn=10", "TempDay=16",
+                            "QnhNight=1013", "QnhDawn=1013", "QnhDay=1012", "CloudBase=70", "CloudType=" & If(t = 0, 2, t), "HumidityNight=60"})
+        Next
+        Return lines.ToArray()
+    End Function
+
+    ''' <summary>The weather map of model 3 (.fmap): 32 x 32 cells of fair weather, 1013 hPa, 15 C, wind 270 at 10 kt.</summary>
+    Public Function WeatherMapIni() As String()
+        Dim grid = Function(v As String) String.Join(",", Enumerable.Repeat(v, 32 * 32))
+        Return {"; stand-in weather map (the planner's GetFmap layout)", "[Map]", "XCells=32", "YCells=32", "WeatherType=" & grid("2"),
+                "Pressure=" & grid("1013"), "Temperature=" & grid("15"), "WindSpeed=" & grid("10"), "WindHeading=" & grid("270")}
     End Function
 
     ''' <summary>Int16 count, then each record as fill adds it (recordSize bytes each).</summary>
@@ -700,7 +762,8 @@ Public Class StandInInstall
 
         Dim cmp As Byte() = w.Cmp({Campaign}, TeamInfo, Version)
         Dim cmpPacked As Byte() = Lzss.Codec.Compress(cmp)
-        entries.Add(New KeyValuePair(Of String, Byte())("standin.cmp", BitConverter.GetBytes(cmpPacked.Length).Concat(BitConverter.GetBytes(cmp.Length)).Concat(cmpPacked).ToArray()))
+        entries.Add(New KeyValuePair(Of String, Byte())("standin.cmp", BitConverter.GetBytes(cmpPacked.Length).Concat(BitConverter.GetBytes(cmp.Length)).Concat(cmpPacked) _
+            .Concat(New Byte(63) {}).ToArray())) ' 64 spare bytes: Save Bullseye recompresses the block in place, within this slot
 
         Dim objData As New List(Of Byte)
         For Each o In Objectives
@@ -811,6 +874,7 @@ Public Class StandInInstall
             "  data/" & TerrainDir & "/theater.map, theater.L0-2, .O0-2   terrain (elevation from level 2)",
             "  data/" & CampaignDir & "/stations+ils.dat   navaids",
             "  data/" & CampaignDir & "/ppt.ini   pre-planned threat ranges (code, range nm, name)",
+            "  data/" & CampaignDir & "/<campaign file name>.twx, .fmap   the mission's weather and weather map (ini files)",
             "  data/" & CampaignDir & "/" & TeFileName & "   campaign archive (.ver .cmp .obj .uni .obd .tea .pol .plt .pst .evt)",
             "  " & SoundDir & "/twi/*.ogg              threat tones (text placeholders, no audio)",
             "  User/Config/" & ConfigFileName & "   config (tile set)",

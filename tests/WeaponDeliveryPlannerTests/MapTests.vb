@@ -75,6 +75,35 @@ Public Class MapTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ReadWeather_ReadsTheMissionWeatherAndItsMap()
+        Dim twx As String = IO.Path.GetTempFileName(), fmap As String = IO.Path.GetTempFileName()
+        Try
+            IO.File.WriteAllLines(twx, {"[Basic]", "Model=3", "ShiftTime=1,2,3,4,5", "ShiftType=2,2,3,2,1", "CellType=1,4", "CellBase=70,30",
+                                        "[Weather0]", "Type=2", "[Weather4]", "Type=4", "FogEnd=3000", "QnhDay=1009"})
+            IO.File.WriteAllLines(fmap, {"[Map]", "XCells=2", "YCells=1", "WeatherType=1,4", "Pressure=1013,1009",
+                                         "Temperature=15,9", "WindSpeed=10,25", "WindHeading=270,180"})
+            Using f As New fclsMain
+                f.WxFmapFile = fmap
+                Assert.True(f.ReadWeather(twx))
+                Dim card As cntDataCard = CType(f.Controls.Find("cntDataCard", True)(0), cntDataCard)
+                Assert.Equal(3L, card.BasicWeather.Model)
+                Assert.Equal(3L, card.BasicWeather.ShiftType(2))
+                Assert.Equal(30, f.CellState(1).BaseAltitude)
+                Assert.Equal(2, f.WeatherTable(0).Type)
+                Assert.Equal(3000.0F, f.WeatherTable(4).FogEnd)
+                Assert.Equal(1009L, f.WeatherTable(4).QnhDay)
+                ' Model 3: the weather map is read too, cell (X, Y) from row Y.
+                Assert.Equal(1009, f.Pressure(1, 0))
+                Assert.Equal(180.0F, f.WindHeading(1, 0))
+                Assert.False(f.ReadWeather(twx & ".missing"))
+            End Using
+        Finally
+            IO.File.Delete(twx)
+            IO.File.Delete(fmap)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Open Mission's order: ClearTables, then LoadTE. The class table marks entity types 1100
     ''' and 1101 as an air unit flight and package, as LoadFalconDatabase would read them.
