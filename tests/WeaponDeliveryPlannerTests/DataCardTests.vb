@@ -1,6 +1,7 @@
 Imports System.Linq
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports GameInstall.Builder
 Imports WeaponDeliveryPlanner
 
 ''' <summary>
@@ -86,6 +87,65 @@ Public Class DataCardTests
         Next
         Assert.Equal(7D, Find(Of NumericUpDown)(card, "numRouteStpt3").Value)
         File.Delete(fName)
+    End Sub
+
+    ' Runs action while the modal windows it opens are answered: the flight list picks flight 104
+    ' (the package's second flight) as its tree does on a click; message boxes and the loadout
+    ' window are closed.
+    Private Shared Sub AnsweringDialogs(ByVal main As fclsMain, ByVal action As Action)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If frm.Modal AndAlso TypeOf frm Is fclsSelection Then
+                                           main.SelFlightID = main.FlightTable(1).id
+                                           main.SelFlightNr = main.GetFlightNr(main.SelFlightID)
+                                           frm.DialogResult = DialogResult.OK
+                                       ElseIf frm.Modal Then
+                                           frm.Close()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CardFromTheMission_ShowsTheFlightsSteerpointsCallsignsAndLoadout()
+        ' The stand-in installation (its TE holds one package of two flights), started on as the program does.
+        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-card-" & Guid.NewGuid().ToString("N"))
+        Dim standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
+        standIn.Write(install)
+        Dim main As fclsMain = StartTests.NewMainForm()
+        Dim setupFile As String = Path.Combine(main.ProgramPath, "Setup.ini")
+        File.WriteAllText(setupFile, String.Join(vbCrLf, {
+            "[Main]", "Version=True", "Screen=1280x960", "Theater=1", "FalconDir=" & install, "UserName=StandIn", "Airport=1", "Recent0=last.tac",
+            "[HADB]", "Input=False", "Version=True", "Bomb=True", "Turn=Right",
+            "[TOSS]", "Ref=False", "Delivery=False", "LAT=True", "Turn=Right",
+            "[PopUp]", "Ref=False", "Profile=True", "Bomb=True", "Turn=True",
+            "[Performance]", "Type=9", "Fuel=No Tank", "Drag =1.0"}))
+        Try
+            AnsweringDialogs(main, Sub() main.Show())
+            Dim card As cntDataCard = Find(Of cntDataCard)(main, "cntDataCard")
+            ' Open Mission on the TE, then the card's Select Flight button
+            AnsweringDialogs(main, Sub() card.OpenFile(main.campaigndir & standIn.TeFileName))
+            AnsweringDialogs(main, Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
+
+            ' The flight plan rows: actions and the strike's time over the steerpoint.
+            Assert.Equal({"TakeOff", "Nav", "Strike", "Land"}, {1, 2, 3, 4}.Select(Function(i) Find(Of Label)(card, "lblAction" & i).Text).ToArray())
+            Assert.Equal("08:25:00", Find(Of Label)(card, "lblTOS3").Text.Trim())
+            ' Callsigns: the selected flight is the package's second, its callsign heads the card; the
+            ' coordination card lists both flights with their tasks.
+            Assert.True(Find(Of RadioButton)(card, "rbnCallsign2").Checked)
+            Assert.Equal(Find(Of RadioButton)(card, "rbnCallsign2").Text, Find(Of Label)(card, "lblCallsign1").Text)
+            Assert.Equal({"FAC", "Stealth Strike"}, {Find(Of Label)(card, "lblCommTask1").Text, Find(Of Label)(card, "lblCommTask2").Text})
+            ' Loadout: the flight's fuel tank, as the loadout window hands it to the card.
+            Assert.Equal("1x TANK", Find(Of Label)(card, "lblTanks").Text)
+        Finally
+            main.Dispose()
+            File.Delete(setupFile)
+            Directory.Delete(install, True)
+        End Try
     End Sub
 
 End Class

@@ -9,14 +9,6 @@ Imports WeaponDeliveryPlanner
 ''' </summary>
 Public Class StandInReaderTests
 
-    ' A new default instance (My.Forms.fclsMain), which the readers reach by the class name; it is not shown.
-    Private Shared Function NewMainForm() As fclsMain
-        Dim forms = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject") _
-            .GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        forms.GetType().GetProperty("fclsMain").SetValue(forms, Nothing)
-        Return CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
-    End Function
-
     Private Shared Function Run(frm As fclsMain, name As String, ParamArray args As Object()) As Object
         Return GetType(fclsMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, args)
     End Function
@@ -27,7 +19,7 @@ Public Class StandInReaderTests
         Dim install = Path.Combine(Path.GetTempPath(), "wdp-readers-" & Guid.NewGuid().ToString("N"))
         Dim standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
         standIn.Write(install)
-        Dim frm = NewMainForm()
+        Dim frm = StartTests.NewMainForm()
         Try
             frm.strFalconDir = install
             frm.blnFalconFound = True

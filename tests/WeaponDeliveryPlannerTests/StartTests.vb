@@ -11,7 +11,7 @@ Imports WeaponDeliveryPlanner
 Public Class StartTests
 
     ' A new default instance (My.Forms.fclsMain), which the pages reach by the class name, not yet shown.
-    Private Shared Function NewMainForm() As fclsMain
+    Friend Shared Function NewMainForm() As fclsMain
         Dim forms = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject") _
             .GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         forms.GetType().GetProperty("fclsMain").SetValue(forms, Nothing)
