@@ -110,7 +110,7 @@ Partial Public Class cntTOSS
     End Sub
 
     ''' <summary>
-    ''' OA1 marks the pull-up point (the BMS label fill shows the PUP values for it).
+    ''' OA1 marks the pull-up point (FillLabelsBMS shows the PUP values for it).
     ''' </summary>
     Private Sub OA1()
         intOA1ToTgt = intVRPPUPToTgt
