@@ -418,7 +418,7 @@ Partial Class cntDTC
         Dim ofd As New SaveFileDialog
         With ofd
             .Title = "Save TE.ini File"
-            .InitialDirectory = fclsMain.strFalconDir & fclsMain.strMissionLoc
+            .InitialDirectory = fclsMain.campaigndir
             ' Only the file name of the current mission is offered here. The folder comes from
             ' InitialDirectory.
             .FileName = IO.Path.GetFileName(fclsMain.strMissionFile)
@@ -610,7 +610,7 @@ Partial Class cntDTC
         Dim ofd As New OpenFileDialog
         With ofd
             .Title = "Open TE.ini File"
-            .InitialDirectory = fclsMain.strMissionLoc
+            .InitialDirectory = fclsMain.campaigndir
             .FileName = IO.Path.GetFileName(fclsMain.strMissionFile)
             .DefaultExt = ".ini"
             .Filter = "Mission DTC File|*.ini"

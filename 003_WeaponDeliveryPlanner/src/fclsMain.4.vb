@@ -481,6 +481,7 @@ Partial Public Class fclsMain
                 End If
             End If
         End If
+        cntDTC.lblPilotName.Text = strUserName
         Dim strBuffer As Char
         Dim counter As Integer = 1
         ' strNames is consumed below, so after a call it holds only the text after the third

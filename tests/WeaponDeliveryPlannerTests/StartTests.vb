@@ -50,6 +50,7 @@ Public Class StartTests
 
             ' Setup read
             Assert.Equal("StandIn", frm.strUserName)
+            Assert.Equal("StandIn", frm.Controls.Find("lblPilotName", True)(0).Text)
             Assert.Equal(1, frm.intAirportID)
             Assert.Equal(2, frm.intWing1)
             ' the installation found, the theater loaded: the program's table and map, the simulator's folders and data
