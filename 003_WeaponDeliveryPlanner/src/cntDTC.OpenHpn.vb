@@ -128,84 +128,65 @@ Partial Public Class cntDTC
     ''' As CopySTPTMtoC, for the nine open steerpoints.
     ''' </summary>
     Public Sub CopyOpenMtoC()
-        For i As Integer = 0 To fclsMain.tblMissionOpen.Length - 1
-            fclsMain.tblCampOpen(i).Action = CInt(fclsMain.tblMissionOpen(i).Action)
-            fclsMain.tblCampOpen(i).Distance = fclsMain.tblMissionOpen(i).Distance
-            fclsMain.tblCampOpen(i).FalconX = fclsMain.tblMissionOpen(i).FalconX
-            fclsMain.tblCampOpen(i).FalconY = fclsMain.tblMissionOpen(i).FalconY
-            fclsMain.tblCampOpen(i).FalconZ = fclsMain.tblMissionOpen(i).FalconZ
-            fclsMain.tblCampOpen(i).North = fclsMain.tblMissionOpen(i).North
-            fclsMain.tblCampOpen(i).East = fclsMain.tblMissionOpen(i).East
-            fclsMain.tblCampOpen(i).HalfWayX = fclsMain.tblMissionOpen(i).HalfWayX
-            fclsMain.tblCampOpen(i).HalfWayY = fclsMain.tblMissionOpen(i).HalfWayY
-            fclsMain.tblCampOpen(i).Track = fclsMain.tblMissionOpen(i).Track
-            fclsMain.tblCampOpen(i).Target = fclsMain.tblMissionOpen(i).Target
-        Next i
-        blnCallsignSaved = False
-        Check_Saved_Status()
-        Camp_TE()
+        CopyMtoC(fclsMain.tblMissionOpen, fclsMain.tblCampOpen)
     End Sub
 
     ''' <summary>
     ''' As CopySTPTCtoM, for the nine open steerpoints.
     ''' </summary>
     Public Sub CopyOpenCtoM()
-        For i As Integer = 0 To fclsMain.tblMissionOpen.Length - 1
-            fclsMain.tblMissionOpen(i).Action = CStr(fclsMain.tblCampOpen(i).Action)
-            fclsMain.tblMissionOpen(i).Distance = fclsMain.tblCampOpen(i).Distance
-            fclsMain.tblMissionOpen(i).FalconX = fclsMain.tblCampOpen(i).FalconX
-            fclsMain.tblMissionOpen(i).FalconY = fclsMain.tblCampOpen(i).FalconY
-            fclsMain.tblMissionOpen(i).FalconZ = fclsMain.tblCampOpen(i).FalconZ
-            fclsMain.tblMissionOpen(i).North = fclsMain.tblCampOpen(i).North
-            fclsMain.tblMissionOpen(i).East = fclsMain.tblCampOpen(i).East
-            fclsMain.tblMissionOpen(i).HalfWayX = fclsMain.tblCampOpen(i).HalfWayX
-            fclsMain.tblMissionOpen(i).HalfWayY = fclsMain.tblCampOpen(i).HalfWayY
-            fclsMain.tblMissionOpen(i).Track = fclsMain.tblCampOpen(i).Track
-            fclsMain.tblMissionOpen(i).Target = fclsMain.tblCampOpen(i).Target
-        Next i
-        blnMissionSaved = False
-        Check_Saved_Status()
-        Camp_TE()
+        CopyCtoM(fclsMain.tblCampOpen, fclsMain.tblMissionOpen)
     End Sub
 
     ''' <summary>
     ''' As CopySTPTMtoC, for the ten Harpoon steerpoints.
     ''' </summary>
     Public Sub CopyHpnMtoC()
-        For i As Integer = 0 To fclsMain.tblMissionHpn.Length - 1
-            fclsMain.tblCampHpn(i).Action = CInt(fclsMain.tblMissionHpn(i).Action)
-            fclsMain.tblCampHpn(i).Distance = fclsMain.tblMissionHpn(i).Distance
-            fclsMain.tblCampHpn(i).FalconX = fclsMain.tblMissionHpn(i).FalconX
-            fclsMain.tblCampHpn(i).FalconY = fclsMain.tblMissionHpn(i).FalconY
-            fclsMain.tblCampHpn(i).FalconZ = fclsMain.tblMissionHpn(i).FalconZ
-            fclsMain.tblCampHpn(i).North = fclsMain.tblMissionHpn(i).North
-            fclsMain.tblCampHpn(i).East = fclsMain.tblMissionHpn(i).East
-            fclsMain.tblCampHpn(i).HalfWayX = fclsMain.tblMissionHpn(i).HalfWayX
-            fclsMain.tblCampHpn(i).HalfWayY = fclsMain.tblMissionHpn(i).HalfWayY
-            fclsMain.tblCampHpn(i).Track = fclsMain.tblMissionHpn(i).Track
-            fclsMain.tblCampHpn(i).Target = fclsMain.tblMissionHpn(i).Target
-        Next i
-        blnCallsignSaved = False
-        Check_Saved_Status()
-        Camp_TE()
+        CopyMtoC(fclsMain.tblMissionHpn, fclsMain.tblCampHpn)
     End Sub
 
     ''' <summary>
     ''' As CopySTPTCtoM, for the ten Harpoon steerpoints.
     ''' </summary>
     Public Sub CopyHpnCtoM()
-        For i As Integer = 0 To fclsMain.tblMissionHpn.Length - 1
-            fclsMain.tblMissionHpn(i).Action = CStr(fclsMain.tblCampHpn(i).Action)
-            fclsMain.tblMissionHpn(i).Distance = fclsMain.tblCampHpn(i).Distance
-            fclsMain.tblMissionHpn(i).FalconX = fclsMain.tblCampHpn(i).FalconX
-            fclsMain.tblMissionHpn(i).FalconY = fclsMain.tblCampHpn(i).FalconY
-            fclsMain.tblMissionHpn(i).FalconZ = fclsMain.tblCampHpn(i).FalconZ
-            fclsMain.tblMissionHpn(i).North = fclsMain.tblCampHpn(i).North
-            fclsMain.tblMissionHpn(i).East = fclsMain.tblCampHpn(i).East
-            fclsMain.tblMissionHpn(i).HalfWayX = fclsMain.tblCampHpn(i).HalfWayX
-            fclsMain.tblMissionHpn(i).HalfWayY = fclsMain.tblCampHpn(i).HalfWayY
-            fclsMain.tblMissionHpn(i).Track = fclsMain.tblCampHpn(i).Track
-            fclsMain.tblMissionHpn(i).Target = fclsMain.tblCampHpn(i).Target
+        CopyCtoM(fclsMain.tblCampHpn, fclsMain.tblMissionHpn)
+    End Sub
+
+    ' Copies a mission table into the callsign table element by element (the two element types can't be assigned to
+    ' each other), then marks the callsign file unsaved.
+    Private Sub CopyMtoC(ByVal Mission() As TE_STPT, ByVal Camp() As Camp_STPT)
+        For i As Integer = 0 To Mission.Length - 1
+            Camp(i).Action = CInt(Mission(i).Action)
+            Camp(i).Distance = Mission(i).Distance
+            Camp(i).FalconX = Mission(i).FalconX
+            Camp(i).FalconY = Mission(i).FalconY
+            Camp(i).FalconZ = Mission(i).FalconZ
+            Camp(i).North = Mission(i).North
+            Camp(i).East = Mission(i).East
+            Camp(i).HalfWayX = Mission(i).HalfWayX
+            Camp(i).HalfWayY = Mission(i).HalfWayY
+            Camp(i).Track = Mission(i).Track
+            Camp(i).Target = Mission(i).Target
+        Next i
+        blnCallsignSaved = False
+        Check_Saved_Status()
+        Camp_TE()
+    End Sub
+
+    ' The reverse of CopyMtoC; marks the mission file unsaved.
+    Private Sub CopyCtoM(ByVal Camp() As Camp_STPT, ByVal Mission() As TE_STPT)
+        For i As Integer = 0 To Mission.Length - 1
+            Mission(i).Action = CStr(Camp(i).Action)
+            Mission(i).Distance = Camp(i).Distance
+            Mission(i).FalconX = Camp(i).FalconX
+            Mission(i).FalconY = Camp(i).FalconY
+            Mission(i).FalconZ = Camp(i).FalconZ
+            Mission(i).North = Camp(i).North
+            Mission(i).East = Camp(i).East
+            Mission(i).HalfWayX = Camp(i).HalfWayX
+            Mission(i).HalfWayY = Camp(i).HalfWayY
+            Mission(i).Track = Camp(i).Track
+            Mission(i).Target = Camp(i).Target
         Next i
         blnMissionSaved = False
         Check_Saved_Status()
