@@ -10,36 +10,14 @@ Partial Public Class fclsMain
     ''' Index of the flight with this id in FlightTable, or -1.
     ''' </summary>
     Public Function GetFlightNr(ByVal ID As DorveTo.F4Structs.VU_ID) As Integer
-        Dim n As Integer = -1
-
-        If IsNothing(FlightTable) Then Return n
-
-        For i As Integer = 0 To FlightTable.Length - 1
-            If FlightTable(i).id.num_ = ID.num_ AndAlso FlightTable(i).id.creator_ = ID.creator_ Then
-                n = i
-                Exit For
-            End If
-        Next i
-
-        Return n
+        Return IndexOfId(FlightTable, ID)
     End Function
 
     ''' <summary>
     ''' Index of the package with this id in PackageTable, or -1.
     ''' </summary>
     Public Function GetPackageNr(ByVal ID As DorveTo.F4Structs.VU_ID) As Integer
-        Dim n As Integer = -1
-
-        If IsNothing(PackageTable) Then Return n
-
-        For i As Integer = 0 To PackageTable.Length - 1
-            If PackageTable(i).id.num_ = ID.num_ AndAlso PackageTable(i).id.creator_ = ID.creator_ Then
-                n = i
-                Exit For
-            End If
-        Next i
-
-        Return n
+        Return IndexOfId(PackageTable, ID)
     End Function
 
     ''' <summary>
@@ -47,37 +25,25 @@ Partial Public Class fclsMain
     ''' squadron infos in the same order as the squadrons, so the index also serves SquadInfoTable.
     ''' </summary>
     Public Function GetSquadNr(ByVal ID As DorveTo.F4Structs.VU_ID) As Integer
-        Dim n As Integer = -1
-
-        If IsNothing(SquadronTable) Then Return n
-
-        For i As Integer = 0 To SquadronTable.Length - 1
-            If SquadronTable(i).id.num_ = ID.num_ AndAlso SquadronTable(i).id.creator_ = ID.creator_ Then
-                n = i
-                Exit For
-            End If
-        Next i
-
-        Return n
+        Return IndexOfId(SquadronTable, ID)
     End Function
 
     ''' <summary>
     ''' Index of the unit with this id in UnitTable (every unit of the unit file), or -1.
     ''' </summary>
     Public Function GetUnitNrinUnitFile(ByVal ID As DorveTo.F4Structs.VU_ID) As Integer
-        Dim n As Integer = -1
+        Return IndexOfId(UnitTable, ID)
+    End Function
 
-        If IsNothing(UnitTable) Then Return n
+    ' Index of the entity with this id in one of the campaign tables, or -1 (also when the table is not loaded).
+    Private Function IndexOfId(ByVal Table() As DorveTo.CampaignBase, ByVal ID As DorveTo.F4Structs.VU_ID) As Integer
+        If IsNothing(Table) Then Return -1
 
-        For i As Integer = 0 To UnitTable.Length - 1
-            If CType(UnitTable(i), DorveTo.CampaignBase).id.num_ = ID.num_ AndAlso _
-                    CType(UnitTable(i), DorveTo.CampaignBase).id.creator_ = ID.creator_ Then
-                n = i
-                Exit For
-            End If
+        For i As Integer = 0 To Table.Length - 1
+            If Table(i).id.num_ = ID.num_ AndAlso Table(i).id.creator_ = ID.creator_ Then Return i
         Next i
 
-        Return n
+        Return -1
     End Function
 
     ''' <summary>
