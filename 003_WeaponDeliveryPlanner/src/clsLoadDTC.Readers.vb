@@ -199,15 +199,7 @@ Partial Public Class clsLoadDTC
     Public Sub GetCallsignOpen(ByVal fName As String)
         If Not File.Exists(fName) Then Exit Sub
         InitCallsignTables()
-        Dim sField() As String
-        For i As Integer = 0 To 8
-            sField = SplitValue(objIni.INIRead(fName, "STPT", "target_" & i + 80))
-            fclsMain.tblCampOpen(i).FalconX = ToSingle(sField(0))
-            fclsMain.tblCampOpen(i).FalconY = ToSingle(sField(1))
-            fclsMain.tblCampOpen(i).FalconZ = ToSingle(sField(2))
-            If IsNumeric(sField(3)) Then fclsMain.tblCampOpen(i).Action = CInt(sField(3)) Else fclsMain.tblCampOpen(i).Action = 0
-            fclsMain.tblCampOpen(i).Target = sField(4)
-        Next i
+        ReadCallsignStpts(fName, fclsMain.tblCampOpen, 80, 9)
     End Sub
 
     '+++ HARPOON STPT +++
@@ -218,15 +210,7 @@ Partial Public Class clsLoadDTC
     Public Sub GetCallsignHarpoon(ByVal fName As String)
         If Not File.Exists(fName) Then Exit Sub
         InitCallsignTables()
-        Dim sField() As String
-        For i As Integer = 0 To 9
-            sField = SplitValue(objIni.INIRead(fName, "STPT", "target_" & i + 90))
-            fclsMain.tblCampHpn(i).FalconX = ToSingle(sField(0))
-            fclsMain.tblCampHpn(i).FalconY = ToSingle(sField(1))
-            fclsMain.tblCampHpn(i).FalconZ = ToSingle(sField(2))
-            If IsNumeric(sField(3)) Then fclsMain.tblCampHpn(i).Action = CInt(sField(3)) Else fclsMain.tblCampHpn(i).Action = 0
-            fclsMain.tblCampHpn(i).Target = sField(4)
-        Next i
+        ReadCallsignStpts(fName, fclsMain.tblCampHpn, 90, 10)
     End Sub
 
     '+++ EWS +++
@@ -287,15 +271,7 @@ Partial Public Class clsLoadDTC
     Public Sub GetMissionSTPT(ByVal fName As String)
         If Not File.Exists(fName) Then Exit Sub
         InitMissionTables()
-        Dim sField() As String
-        For i As Integer = 0 To 23
-            sField = SplitValue(objIni.INIRead(fName, "STPT", "target_" & i))
-            fclsMain.tblMissionSTPT(i).FalconX = ToSingle(sField(0))
-            fclsMain.tblMissionSTPT(i).FalconY = ToSingle(sField(1))
-            fclsMain.tblMissionSTPT(i).FalconZ = ToSingle(sField(2))
-            If IsNumeric(sField(3)) Then fclsMain.tblMissionSTPT(i).Action = sField(3) Else fclsMain.tblMissionSTPT(i).Action = "0"
-            fclsMain.tblMissionSTPT(i).Target = sField(4)
-        Next i
+        ReadMissionStpts(fName, fclsMain.tblMissionSTPT, 0, 24)
     End Sub
 
     ''' <summary>
@@ -354,15 +330,7 @@ Partial Public Class clsLoadDTC
     Public Sub GetMissionOpen(ByVal fName As String)
         If Not File.Exists(fName) Then Exit Sub
         InitMissionTables()
-        Dim sField() As String
-        For i As Integer = 0 To 8
-            sField = SplitValue(objIni.INIRead(fName, "STPT", "target_" & i + 80))
-            fclsMain.tblMissionOpen(i).FalconX = ToSingle(sField(0))
-            fclsMain.tblMissionOpen(i).FalconY = ToSingle(sField(1))
-            fclsMain.tblMissionOpen(i).FalconZ = ToSingle(sField(2))
-            If IsNumeric(sField(3)) Then fclsMain.tblMissionOpen(i).Action = sField(3) Else fclsMain.tblMissionOpen(i).Action = "0"
-            fclsMain.tblMissionOpen(i).Target = sField(4)
-        Next i
+        ReadMissionStpts(fName, fclsMain.tblMissionOpen, 80, 9)
     End Sub
 
     ''' <summary>
@@ -372,14 +340,32 @@ Partial Public Class clsLoadDTC
     Public Sub GetMissionHarpoon(ByVal fName As String)
         If Not File.Exists(fName) Then Exit Sub
         InitMissionTables()
+        ReadMissionStpts(fName, fclsMain.tblMissionHpn, 89, 10)
+    End Sub
+
+    ' Reads Count steerpoints "X, Y, Z, action, target" from target_First on into a callsign table.
+    Private Sub ReadCallsignStpts(ByVal fName As String, ByVal Table() As Camp_STPT, ByVal First As Integer, ByVal Count As Integer)
         Dim sField() As String
-        For i As Integer = 0 To 9
-            sField = SplitValue(objIni.INIRead(fName, "STPT", "target_" & i + 89))
-            fclsMain.tblMissionHpn(i).FalconX = ToSingle(sField(0))
-            fclsMain.tblMissionHpn(i).FalconY = ToSingle(sField(1))
-            fclsMain.tblMissionHpn(i).FalconZ = ToSingle(sField(2))
-            If IsNumeric(sField(3)) Then fclsMain.tblMissionHpn(i).Action = sField(3) Else fclsMain.tblMissionHpn(i).Action = "0"
-            fclsMain.tblMissionHpn(i).Target = sField(4)
+        For i As Integer = 0 To Count - 1
+            sField = SplitValue(objIni.INIRead(fName, "STPT", "target_" & i + First))
+            Table(i).FalconX = ToSingle(sField(0))
+            Table(i).FalconY = ToSingle(sField(1))
+            Table(i).FalconZ = ToSingle(sField(2))
+            If IsNumeric(sField(3)) Then Table(i).Action = CInt(sField(3)) Else Table(i).Action = 0
+            Table(i).Target = sField(4)
+        Next i
+    End Sub
+
+    ' As ReadCallsignStpts, into a mission table, which keeps the action as text.
+    Private Sub ReadMissionStpts(ByVal fName As String, ByVal Table() As TE_STPT, ByVal First As Integer, ByVal Count As Integer)
+        Dim sField() As String
+        For i As Integer = 0 To Count - 1
+            sField = SplitValue(objIni.INIRead(fName, "STPT", "target_" & i + First))
+            Table(i).FalconX = ToSingle(sField(0))
+            Table(i).FalconY = ToSingle(sField(1))
+            Table(i).FalconZ = ToSingle(sField(2))
+            If IsNumeric(sField(3)) Then Table(i).Action = sField(3) Else Table(i).Action = "0"
+            Table(i).Target = sField(4)
         Next i
     End Sub
 
