@@ -79,7 +79,8 @@ Partial Public Class fclsMain
     ''' .ver entry gives the file version, then the .cmp (campaign), .tea (teams), .uni (units),
     ''' .obd (objective deltas), .pst (persistent objects), .evt, .plt (pilots and callsigns) and
     ''' .pol (political) entries are read through DorveTo's readers, and GetObj reads the
-    ''' objectives. The per-kind unit tables keep the unit file's order.
+    ''' objectives, ReadTexts the objective and callsign names. The per-kind unit tables keep the
+    ''' unit file's order.
     ''' </summary>
     Public Sub LoadTE()
         If Not File.Exists(TeFile) Then
@@ -203,11 +204,44 @@ Partial Public Class fclsMain
         Next i
 
         GetObj(TeFile)
+        ' The names, from the object folder: objective name id n is objects text n, callsign id n
+        ' is strings text n.
+        ObjectsIdxFile = objectdir & "objects.idx"
+        ObjectsWchFile = objectdir & "objects.wch"
+        ReadTexts(ObjectsIdxFile, ObjectsWchFile, ObjectsIndex, ObjectsText)
+        StringIdxFile = objectdir & "strings.idx"
+        StringWchFile = objectdir & "strings.wch"
+        ReadTexts(StringIdxFile, StringWchFile, StringIndex, StringText)
+        For i As Integer = 0 To Math.Min(CallsignTable.Length, StringText.Length) - 1
+            CallsignTable(i).Name = StringText(i)
+        Next i
         ' The navaids are the objectives that stations+ils.dat names, so they follow the new
         ' objective table.
         If Not IsNothing(arrStatIls) Then PopulateNavaids()
         ' The data card, the SAM lists and the map's mission buttons wait for this.
         blnMissionLoaded = True
+    End Sub
+
+    ''' <summary>
+    ''' The texts of IdxFile (one Int32 per text: where it starts in WchFile) and WchFile (the texts
+    ''' one after another, each up to the next one's start) into Index and Text. Missing files give
+    ''' no texts.
+    ''' </summary>
+    Private Sub ReadTexts(ByVal IdxFile As String, ByVal WchFile As String, ByRef Index() As Integer, ByRef Text() As String)
+        Index = New Integer() {}
+        Text = New String() {}
+        If Not (File.Exists(IdxFile) AndAlso File.Exists(WchFile)) Then Return
+        Dim byIdx() As Byte = File.ReadAllBytes(IdxFile)
+        Dim byWch() As Byte = File.ReadAllBytes(WchFile)
+        ReDim Index(byIdx.Length \ 4 - 1)
+        ReDim Text(Index.Length - 1)
+        For i As Integer = 0 To Index.Length - 1
+            Index(i) = BitConverter.ToInt32(byIdx, i * 4)
+        Next i
+        For i As Integer = 0 To Index.Length - 1
+            Dim intEnd As Integer = If(i < Index.Length - 1, Index(i + 1), byWch.Length)
+            Text(i) = System.Text.Encoding.Default.GetString(byWch, Index(i), intEnd - Index(i))
+        Next i
     End Sub
 
     ''' <summary>

@@ -73,6 +73,8 @@ Public Class StandInInstall
     Public TeamMask As Byte = 6
     Public PilotEntries() As Pilots
     Public CallsignEntries() As Callsigns
+    ''' <summary>The objectives' names, by name id (0: no name).</summary>
+    Public ObjectiveNames() As String = {"", "Blue Airbase", "Red Airbase", "Hill SAM Site", "River Bridge"}
     Public ObjectiveDeltas() As ObjectiveDeltas
     Public Persistents() As PersistantObject
     Public Events() As CampEvent
@@ -606,6 +608,10 @@ Public Class StandInInstall
         putText("data/" & ObjectDir & "/rack.dat", {
             "# stand-in rack table: NumGroups/NumRacks, then GroupN count members..., RackN class-table-id max-occupancy",
             "NumGroups 2", "NumRacks 2", "Group0 1 0", "Group1 2 0 1", "Rack0 " & CT_BOMB & " 3", "Rack1 " & CT_AAM & " 1"})
+        ' The names (the planner's ReadTexts): objective name id n is objects text n, callsign id n strings text n.
+        Dim callsignNames() As String = CallsignEntries.Select(Function(c) c.Name).ToArray()
+        put("data/" & ObjectDir & "/objects.idx", TextIndex(ObjectiveNames)) : put("data/" & ObjectDir & "/objects.wch", Encoding.ASCII.GetBytes(String.Concat(ObjectiveNames)))
+        put("data/" & ObjectDir & "/strings.idx", TextIndex(callsignNames)) : put("data/" & ObjectDir & "/strings.wch", Encoding.ASCII.GetBytes(String.Concat(callsignNames)))
 
         ' Terrain.
         For Each f In TerrainFiles()
@@ -702,6 +708,15 @@ Public Class StandInInstall
             Dim before As Integer = b.Count
             fill(b, r)
             If b.Count - before <> recordSize Then Throw New InvalidDataException(GetType(T).Name & " record is " & (b.Count - before) & " bytes, not " & recordSize)
+        Next
+        Return b.ToArray()
+    End Function
+
+    ''' <summary>Each text's Int32 start in the texts written one after another (an .idx of ReadTexts).</summary>
+    Private Shared Function TextIndex(texts As String()) As Byte()
+        Dim b As New List(Of Byte), start As Integer = 0
+        For Each t In texts
+            b.AddRange(BitConverter.GetBytes(start)) : start += t.Length
         Next
         Return b.ToArray()
     End Function
@@ -870,6 +885,7 @@ Public Class StandInInstall
             "  data/" & TdfFile & "   the theater definition (folders below data/)",
             "  data/art/resource/campmap.idx     text marker: the planner checks that the art folder holds it",
             "  data/" & ObjectDir & "/" & TablePrefix & ".*    the object database tables (Int16 count + fixed records), rack.dat",
+            "  data/" & ObjectDir & "/objects.idx, .wch, strings.idx, .wch   the objective and callsign names",
             "    aircraft: " & FighterName & " (the squadron's) and " & FighterBName & ", named as the Performance page's types",
             "  data/" & TerrainDir & "/theater.map, theater.L0-2, .O0-2   terrain (elevation from level 2)",
             "  data/" & CampaignDir & "/stations+ils.dat   navaids",

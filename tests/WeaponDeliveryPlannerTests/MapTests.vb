@@ -37,6 +37,31 @@ Public Class MapTests
     End Sub
 
     <Fact>
+    Public Sub LoadTE_NamesTheObjectivesAndCallsignsFromTheInstallation()
+        Dim install = IO.Path.Combine(IO.Path.GetTempPath(), "wdp-names-" & Guid.NewGuid().ToString("N"))
+        Dim standIn As New GameInstall.Builder.StandInInstall(GameInstall.Builder.StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
+        standIn.Write(install)
+        Try
+            Using f As fclsMain = StartTests.NewMainForm()
+                f.strFalconDir = install
+                f.blnFalconFound = True
+                f.blnVersion = True
+                f.ReadTdf(install & "\Data\Terrdata\theaterdefinition\theater.lst")
+                f.objectdir = f.arrTheaters(0).objectdir
+                f.GetType().GetMethod("LoadFalconDatabase", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {})
+                f.TeFile = f.arrTheaters(0).campaigndir & standIn.TeFileName
+                f.ClearTables()
+                f.LoadTE()
+                ' Flight 1 strikes the SAM site; its callsign is the first.
+                Assert.Equal("Hill SAM Site", f.GetObjTName(f.FlightTable(0).waypoints(2).TargetID))
+                Assert.Equal("Cobra", f.CallsignTable(f.FlightTable(0).callsign_id).Name)
+            End Using
+        Finally
+            IO.Directory.Delete(install, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SaveBullseye_PatchesTheCampaignEntry()
         Dim file As String = WriteTE(100, 200)
         Try
