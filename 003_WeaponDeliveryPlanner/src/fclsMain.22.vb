@@ -399,10 +399,10 @@ Partial Public Class fclsMain
     End Sub
 
     ''' <summary>
-    ''' Moving over the map keeps MousePos, MapPoint and MapZoom with the map control and updates
-    ''' the position labels.
+    ''' Moving over the map, or turning the wheel that zooms it, keeps MousePos, MapPoint and
+    ''' MapZoom with the map control and updates the position labels.
     ''' </summary>
-    Private Sub cntMap_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cntMap.MouseMove
+    Private Sub cntMap_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cntMap.MouseMove, cntMap.MouseWheel
         MousePos = e.Location
         MapPoint = cntMap.Origin
         MapZoom = cntMap.ZoomFactor

@@ -593,10 +593,14 @@ Partial Public Class fclsMain
 
     Private Sub btnZoomOut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnZoomOut.Click
         cntMap.ZoomOut()
+        MapZoom = cntMap.ZoomFactor
+        MapPoint = cntMap.Origin
     End Sub
 
     Private Sub btnZoomIn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnZoomIn.Click
         cntMap.ZoomIn()
+        MapZoom = cntMap.ZoomFactor
+        MapPoint = cntMap.Origin
     End Sub
 
     Private Sub btnChangeArea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnChangeArea.Click
