@@ -230,6 +230,7 @@ Public Class DrawingBoard
             Else
                 _Image = New Bitmap(value)
             End If
+            KeepInImage()
             Invalidate()
         End Set
     End Property
@@ -240,6 +241,7 @@ Public Class DrawingBoard
         End Get
         Set(ByVal value As Point)
             _Origin = value
+            KeepInImage()
             Invalidate()
         End Set
     End Property
@@ -250,6 +252,7 @@ Public Class DrawingBoard
         End Get
         Set(ByVal value As Double)
             If value > 0 Then _ZoomFactor = value
+            KeepInImage()
             Invalidate()
         End Set
     End Property
@@ -263,7 +266,19 @@ Public Class DrawingBoard
         Dim imgY As Double = _Origin.Y + Pos.Y / _ZoomFactor
         _ZoomFactor = NewZoom
         _Origin = New Point(CInt(imgX - Pos.X / _ZoomFactor), CInt(imgY - Pos.Y / _ZoomFactor))
+        KeepInImage()
         Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the view on the image: the zoom no lower than the one at which the image covers the
+    ''' board, the origin no further out than the image's edges.
+    ''' </summary>
+    Private Sub KeepInImage()
+        If IsNothing(_Image) OrElse Me.Width = 0 OrElse Me.Height = 0 Then Return
+        _ZoomFactor = Math.Max(_ZoomFactor, Math.Max(Me.Width / _Image.Width, Me.Height / _Image.Height))
+        _Origin.X = Math.Max(0, Math.Min(_Origin.X, CInt(Math.Floor(_Image.Width - Me.Width / _ZoomFactor))))
+        _Origin.Y = Math.Max(0, Math.Min(_Origin.Y, CInt(Math.Floor(_Image.Height - Me.Height / _ZoomFactor))))
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
@@ -308,6 +323,7 @@ Public Class DrawingBoard
             If Panned OrElse Math.Abs(dx) > 3 OrElse Math.Abs(dy) > 3 Then
                 Panned = True
                 _Origin = New Point(CInt(PanOrigin.X - dx / _ZoomFactor), CInt(PanOrigin.Y - dy / _ZoomFactor))
+                KeepInImage()
                 Invalidate()
             End If
         End If

@@ -163,7 +163,8 @@ Partial Public Class fclsMain
 
         ' With Option Strict Off the Double is rounded to Integer, using banker's rounding.
         iW = (Me.cntMap.Image.Width * ScaleFactor)
-        iH = (Me.cntMap.Image.Height * ScaleFactor)
+        ' The height goes by the control's own: font scaling (as under Mono) can leave it not square.
+        iH = (Me.cntMap.Image.Height * ScaleFactor * Me.cntMap.Height / Me.cntMap.Width)
 
         'Use a try statement and return value in case the system is out of resources during the save operation.
         Try
