@@ -9,9 +9,9 @@ Partial Public Class fclsMain
 #Region "-- Load Campaign / TE --"
 
     ''' <summary>
-    ''' Empties the campaign tables and the flight selection, so nothing of the last mission stays
-    ''' behind (no mission is loaded until LoadTE). The tables become empty arrays (Length 0),
-    ''' CampaignTable keeps one empty entry.
+    ''' Empties the campaign tables, the flight selection and the map's package boxes, so nothing
+    ''' of the last mission stays behind (no mission is loaded until LoadTE). The tables become
+    ''' empty arrays (Length 0), CampaignTable keeps one empty entry.
     ''' </summary>
     Public Sub ClearTables()
         ReDim CampaignTable(0)
@@ -71,6 +71,12 @@ Partial Public Class fclsMain
         NumPolEntries = 0
         SelFlightNr = -1
         SelPackageNr = -1
+        ' The map's package boxes draw the selected flight's package: they go with the selection.
+        chbElm1.Checked = False
+        chbElm2.Checked = False
+        chbElm3.Checked = False
+        chbElm4.Checked = False
+        chbElm5.Checked = False
         blnMissionLoaded = False
     End Sub
 
