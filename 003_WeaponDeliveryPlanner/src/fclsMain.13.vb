@@ -296,8 +296,8 @@ Partial Public Class fclsMain
         ' and a 4096 map give 0.25.
         ZoomLimit = cntMap.Width / bitTest.Width
 
-        ' The zoom never goes below ZoomLimit, where the whole map width shows.
-        If MapZoom < ZoomLimit Then MapZoom = ZoomLimit
+        ' The zoom never goes below 1, whatever ZoomLimit is.
+        If MapZoom < 1 Then MapZoom = 1
 
         cntMap.Image = bitTest
         cntMap.ZoomFactor = MapZoom

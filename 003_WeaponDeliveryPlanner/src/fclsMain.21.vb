@@ -527,7 +527,7 @@ NextStep:
             ' ZoomLimit is the control width over the bitmap width. For example, 800 / 3200 gives
             ' 0.25.
             ZoomLimit = CDbl(cntMap.Width) / CDbl(BmpFile3.Width)
-            If (MapZoom < ZoomLimit) Then MapZoom = ZoomLimit
+            If (MapZoom < 1.0R) Then MapZoom = 1.0R
             cntMap.Image = CType(BmpFile3, Image)
             cntMap.ZoomFactor = Me.MapZoom
             cntMap.Origin = Me.MapPoint
