@@ -92,11 +92,15 @@ Partial Public Class cntDataCard
       ini.INIWrite(fName, "Flight", "Element_LND", txtElement_Lnd.Text)
       ini.INIWrite(fName, "Flight", "Wing4_LND", txtWing4_Lnd.Text)
 
-      ' The Note keys take their text from the _Lsr text boxes.
-      ini.INIWrite(fName, "Flight", "Lead_Note", txtLead_Lsr.Text)
-      ini.INIWrite(fName, "Flight", "Wing1_Note", txtWing1_Lsr.Text)
-      ini.INIWrite(fName, "Flight", "Element_Note", txtElement_lsr.Text)
-      ini.INIWrite(fName, "Flight", "Wing4_Note", txtWing4_Lsr.Text)
+      ini.INIWrite(fName, "Flight", "Lead_Lsr", txtLead_Lsr.Text)
+      ini.INIWrite(fName, "Flight", "Wing1_Lsr", txtWing1_Lsr.Text)
+      ini.INIWrite(fName, "Flight", "Element_Lsr", txtElement_lsr.Text)
+      ini.INIWrite(fName, "Flight", "Wing4_Lsr", txtWing4_Lsr.Text)
+
+      ini.INIWrite(fName, "Flight", "Lead_Mode23", txtLead_Mode23.Text)
+      ini.INIWrite(fName, "Flight", "Wing1_Mode23", txtWing1_Mode23.Text)
+      ini.INIWrite(fName, "Flight", "Element_Mode23", txtElement_Mode23.Text)
+      ini.INIWrite(fName, "Flight", "Wing4_Mode23", txtWing4_Mode23.Text)
 
 
       ini.INIWrite(fName, "Package", "CallSign1", rbnCallsign1.Text)

@@ -110,9 +110,9 @@ Public Class DataCardTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub CardFromTheMission_ShowsTheFlightsSteerpointsCallsignsAndLoadout()
-        ' The stand-in installation (its TE holds one package of two flights), started on as the program does.
+    ' Runs check on the card of the program started on the stand-in installation (its TE holds one package of two
+    ' flights), after Open Mission on the TE and the card's Select Flight.
+    Private Shared Sub OnTheMission(ByVal check As Action(Of fclsMain, cntDataCard))
         Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-card-" & Guid.NewGuid().ToString("N"))
         Dim standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
         standIn.Write(install)
@@ -130,22 +130,47 @@ Public Class DataCardTests
             ' Open Mission on the TE, then the card's Select Flight button
             AnsweringDialogs(main, Sub() card.OpenFile(main.campaigndir & standIn.TeFileName))
             AnsweringDialogs(main, Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
-
-            ' The flight plan rows: actions and the strike's time over the steerpoint.
-            Assert.Equal({"TakeOff", "Nav", "Strike", "Land"}, {1, 2, 3, 4}.Select(Function(i) Find(Of Label)(card, "lblAction" & i).Text).ToArray())
-            Assert.Equal("08:25:00", Find(Of Label)(card, "lblTOS3").Text.Trim())
-            ' Callsigns: the selected flight is the package's second, its callsign heads the card; the
-            ' coordination card lists both flights with their tasks.
-            Assert.True(Find(Of RadioButton)(card, "rbnCallsign2").Checked)
-            Assert.Equal(Find(Of RadioButton)(card, "rbnCallsign2").Text, Find(Of Label)(card, "lblCallsign1").Text)
-            Assert.Equal({"FAC", "Stealth Strike"}, {Find(Of Label)(card, "lblCommTask1").Text, Find(Of Label)(card, "lblCommTask2").Text})
-            ' Loadout: the flight's fuel tank, as the loadout window hands it to the card.
-            Assert.Equal("1x TANK", Find(Of Label)(card, "lblTanks").Text)
+            check(main, card)
         Finally
             main.Dispose()
             File.Delete(setupFile)
             Directory.Delete(install, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub CardFromTheMission_ShowsTheFlightsSteerpointsCallsignsAndLoadout()
+        OnTheMission(Sub(main, card)
+                         ' The flight plan rows: actions and the strike's time over the steerpoint.
+                         Assert.Equal({"TakeOff", "Nav", "Strike", "Land"}, {1, 2, 3, 4}.Select(Function(i) Find(Of Label)(card, "lblAction" & i).Text).ToArray())
+                         Assert.Equal("08:25:00", Find(Of Label)(card, "lblTOS3").Text.Trim())
+                         ' Callsigns: the selected flight is the package's second, its callsign heads the card; the
+                         ' coordination card lists both flights with their tasks.
+                         Assert.True(Find(Of RadioButton)(card, "rbnCallsign2").Checked)
+                         Assert.Equal(Find(Of RadioButton)(card, "rbnCallsign2").Text, Find(Of Label)(card, "lblCallsign1").Text)
+                         Assert.Equal({"FAC", "Stealth Strike"}, {Find(Of Label)(card, "lblCommTask1").Text, Find(Of Label)(card, "lblCommTask2").Text})
+                         ' Loadout: the flight's fuel tank, as the loadout window hands it to the card.
+                         Assert.Equal("1x TANK", Find(Of Label)(card, "lblTanks").Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveThenLoadDataCard_KeepsTheLaserAndMode3Codes()
+        OnTheMission(Sub(main, card)
+                         Dim boxes As String() = {"txtLead_Lsr", "txtWing1_Lsr", "txtLead_Mode23", "txtWing1_Mode23"}
+                         Dim codes As String() = {"1511", "1522", "4001", "4002"}
+                         Dim fName As String = Path.Combine(Path.GetTempPath(), "card.bdc")
+                         For i As Integer = 0 To 3
+                             Find(Of TextBox)(card, boxes(i)).Text = codes(i)
+                         Next
+                         card.GetType().GetMethod("SaveDataCard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {fName})
+                         For Each b As String In boxes
+                             Find(Of TextBox)(card, b).Text = ""
+                         Next
+                         AnsweringDialogs(main, Sub() card.LoadDataCard(fName))
+                         Assert.Equal(codes, boxes.Select(Function(b) Find(Of TextBox)(card, b).Text).ToArray())
+                         File.Delete(fName)
+                     End Sub)
     End Sub
 
 End Class
