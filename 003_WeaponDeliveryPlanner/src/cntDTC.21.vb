@@ -171,13 +171,13 @@ Partial Public Class cntDTC
         ' The comparison is case-sensitive, so ".JPG" or ".Png" match nothing and the method
         ' returns False. Save exceptions are not caught here.
         If strExt = ".jpg" Then
-            bmp.Save(fName, Imaging.ImageFormat.Jpeg)
+            fclsMain.cntDataCard.SaveImage(bmp, fName, Imaging.ImageFormat.Jpeg)
             blnDone = True
         ElseIf strExt = ".bmp" Then
-            bmp.Save(fName, Imaging.ImageFormat.Bmp)
+            fclsMain.cntDataCard.SaveImage(bmp, fName, Imaging.ImageFormat.Bmp)
             blnDone = True
         ElseIf strExt = ".png" Then
-            bmp.Save(fName, Imaging.ImageFormat.Png)
+            fclsMain.cntDataCard.SaveImage(bmp, fName, Imaging.ImageFormat.Png)
             blnDone = True
         End If
 
@@ -197,13 +197,13 @@ Partial Public Class cntDTC
         If strExt = "" Then strExt = ".jpg"
 
         If strExt = ".jpg" Then
-            bmp.Save(fName, Imaging.ImageFormat.Jpeg)
+            fclsMain.cntDataCard.SaveImage(bmp, fName, Imaging.ImageFormat.Jpeg)
             blnDone = True
         ElseIf strExt = ".bmp" Then
-            bmp.Save(fName, Imaging.ImageFormat.Bmp)
+            fclsMain.cntDataCard.SaveImage(bmp, fName, Imaging.ImageFormat.Bmp)
             blnDone = True
         ElseIf strExt = ".png" Then
-            bmp.Save(fName, Imaging.ImageFormat.Png)
+            fclsMain.cntDataCard.SaveImage(bmp, fName, Imaging.ImageFormat.Png)
             blnDone = True
         End If
 

@@ -47,7 +47,7 @@ Partial Public Class cntDataCard
     ''' Writes a page picture through a file stream. Image.Save(path) would hand the path to GDI+
     ''' as it stands, where the "\" of the card paths is not taken as a folder separator under Mono.
     ''' </summary>
-    Private Sub SaveImage(ByVal Pic As System.Drawing.Image, ByVal fName As String, ByVal Format As System.Drawing.Imaging.ImageFormat)
+    Friend Sub SaveImage(ByVal Pic As System.Drawing.Image, ByVal fName As String, ByVal Format As System.Drawing.Imaging.ImageFormat)
         Using fs As New IO.FileStream(fName, IO.FileMode.Create)
             Pic.Save(fs, Format)
         End Using

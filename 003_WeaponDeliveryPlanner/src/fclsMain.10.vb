@@ -117,13 +117,13 @@ Partial Public Class fclsMain
 
             If Not IsNothing(myBitmap) Then
                 If sAns = ".bmp" Then
-                    myBitmap.Save(fName, System.Drawing.Imaging.ImageFormat.Bmp)
+                    cntDataCard.SaveImage(myBitmap, fName, System.Drawing.Imaging.ImageFormat.Bmp)
                     Return fName
                 ElseIf sAns = ".jpg" Then
-                    myBitmap.Save(fName, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    cntDataCard.SaveImage(myBitmap, fName, System.Drawing.Imaging.ImageFormat.Jpeg)
                     Return fName
                 ElseIf sAns = ".png" Then
-                    myBitmap.Save(fName, System.Drawing.Imaging.ImageFormat.Png)
+                    cntDataCard.SaveImage(myBitmap, fName, System.Drawing.Imaging.ImageFormat.Png)
                     Return fName
                 Else
                     Return ""
