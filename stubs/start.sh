@@ -58,6 +58,8 @@ for section, key, value in values:
 open(setup, 'w', encoding='latin-1', newline='\r\n').write('\n'.join(lines) + '\n')
 PY
 
+# The file explorer's stand-in (stubs/Explorer), which the Cards Directory button starts.
+export PATH="$PWD/stubs/Explorer:$PATH"
 echo "stand-in game installation: $install"
 cd "$bin"
 xvfb=(xvfb-run -a)

@@ -577,7 +577,9 @@ Partial Public Class cntDataCard
         Else
             Path = fclsMain.ProgramPath & "\Datacards\"
         End If
-        System.Diagnostics.Process.Start("Explorer.exe", Path)
+        ' Mono's Process.Start reads a "\" that ends the argument as an unfinished escape and throws: the folder is
+        ' handed on without it.
+        System.Diagnostics.Process.Start("Explorer.exe", Path.TrimEnd("\"c))
     End Sub
 
 #End Region
