@@ -437,49 +437,51 @@ Partial Public Class cntDataCard
 
     ''' <summary>
     ''' All nine selectors share one full refresh, so clicking any of them redraws every row.
+    ''' Mono raises no Click for the spinners' arrows, so a changed value refreshes too; the designer's
+    ''' first values come before the card (and fclsMain) is created, and refresh nothing.
     ''' </summary>
-    Private Sub numRouteStpt1_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt1.Click
-        FillFltPlan()
+    Private Sub numRouteStpt1_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt1.Click, numRouteStpt1.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt2_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt2.Click
-        FillFltPlan()
+    Private Sub numRouteStpt2_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt2.Click, numRouteStpt2.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt3_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt3.Click
-        FillFltPlan()
+    Private Sub numRouteStpt3_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt3.Click, numRouteStpt3.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt4_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt4.Click
-        FillFltPlan()
+    Private Sub numRouteStpt4_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt4.Click, numRouteStpt4.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt5_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt5.Click
-        FillFltPlan()
+    Private Sub numRouteStpt5_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt5.Click, numRouteStpt5.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt6_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt6.Click
-        FillFltPlan()
+    Private Sub numRouteStpt6_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt6.Click, numRouteStpt6.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt7_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt7.Click
-        FillFltPlan()
+    Private Sub numRouteStpt7_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt7.Click, numRouteStpt7.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt8_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt8.Click
-        FillFltPlan()
+    Private Sub numRouteStpt8_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt8.Click, numRouteStpt8.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numRouteStpt9_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt9.Click
-        FillFltPlan()
+    Private Sub numRouteStpt9_Click(sender As System.Object, e As System.EventArgs) Handles numRouteStpt9.Click, numRouteStpt9.ValueChanged
+        If Created Then FillFltPlan()
     End Sub
 
-    Private Sub numTaxi1_Click(sender As System.Object, e As System.EventArgs) Handles numTaxi1.Click
-        FillTaxi()
+    Private Sub numTaxi1_Click(sender As System.Object, e As System.EventArgs) Handles numTaxi1.Click, numTaxi1.ValueChanged
+        If Created Then FillTaxi()
     End Sub
 
-    Private Sub numTaxi2_Click(sender As System.Object, e As System.EventArgs) Handles numTaxi2.Click
-        FillTaxi()
+    Private Sub numTaxi2_Click(sender As System.Object, e As System.EventArgs) Handles numTaxi2.Click, numTaxi2.ValueChanged
+        If Created Then FillTaxi()
     End Sub
 
 #End Region
