@@ -280,6 +280,9 @@ Partial Public Class cntDataCard
         frm.MissionName = strMission
         frm.Package = fclsMain.SelPackageName   'from Load/Save frame title
         frm.ShowDialog()
+        ' A dialog shown with ShowDialog is not disposed when it closes: it is disposed here (its
+        ' results stay readable), on this thread, not later by Mono's finalizer thread.
+        frm.Dispose()
 
         ' Cancel leaves strMission, SelPackageName and the directories untouched; they are only
         ' updated after OK.

@@ -120,6 +120,7 @@ Partial Public Class cntDataCard
         frm.Package = fclsMain.SelPackageName
         frm.Callsign = lblCallsign1.Text
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     ''' <summary>

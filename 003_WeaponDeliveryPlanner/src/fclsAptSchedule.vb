@@ -85,6 +85,7 @@ Public Class fclsAptSchedule
         CustomDialog.MissionName = m_MissionName
         CustomDialog.Package = m_Package
         CustomDialog.ShowDialog()
+        CustomDialog.Dispose()
 
         '
         'If Cancel, do NOT go on...
