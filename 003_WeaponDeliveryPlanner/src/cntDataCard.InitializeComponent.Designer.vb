@@ -1653,7 +1653,7 @@ Partial Class cntDataCard
         Me.lblBrfCallsign.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfCallsign.Location = New System.Drawing.Point(379, 16)
         Me.lblBrfCallsign.Name = "lblBrfCallsign"
-        Me.lblBrfCallsign.Size = New System.Drawing.Size(70, 13)
+        Me.lblBrfCallsign.Size = New System.Drawing.Size(70, 15)
         Me.lblBrfCallsign.TabIndex = 36
         Me.lblBrfCallsign.Text = "Callsign"
         '
@@ -1663,7 +1663,7 @@ Partial Class cntDataCard
         Me.lblBrfPackage.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfPackage.Location = New System.Drawing.Point(261, 16)
         Me.lblBrfPackage.Name = "lblBrfPackage"
-        Me.lblBrfPackage.Size = New System.Drawing.Size(70, 13)
+        Me.lblBrfPackage.Size = New System.Drawing.Size(70, 15)
         Me.lblBrfPackage.TabIndex = 37
         Me.lblBrfPackage.Text = "Package"
         '
@@ -1673,7 +1673,7 @@ Partial Class cntDataCard
         Me.lblBrfMission.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfMission.Location = New System.Drawing.Point(72, 16)
         Me.lblBrfMission.Name = "lblBrfMission"
-        Me.lblBrfMission.Size = New System.Drawing.Size(139, 13)
+        Me.lblBrfMission.Size = New System.Drawing.Size(139, 15)
         Me.lblBrfMission.TabIndex = 38
         Me.lblBrfMission.Text = "Mission"
         '
@@ -1683,7 +1683,7 @@ Partial Class cntDataCard
         Me.lblBrfTot.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfTot.Location = New System.Drawing.Point(379, 63)
         Me.lblBrfTot.Name = "lblBrfTot"
-        Me.lblBrfTot.Size = New System.Drawing.Size(70, 13)
+        Me.lblBrfTot.Size = New System.Drawing.Size(70, 15)
         Me.lblBrfTot.TabIndex = 39
         Me.lblBrfTot.Text = "Tot"
         '
@@ -1693,7 +1693,7 @@ Partial Class cntDataCard
         Me.lblBrfAircraft.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfAircraft.Location = New System.Drawing.Point(261, 31)
         Me.lblBrfAircraft.Name = "lblBrfAircraft"
-        Me.lblBrfAircraft.Size = New System.Drawing.Size(70, 13)
+        Me.lblBrfAircraft.Size = New System.Drawing.Size(70, 15)
         Me.lblBrfAircraft.TabIndex = 40
         Me.lblBrfAircraft.Text = "Aircraft"
         '
@@ -1703,7 +1703,7 @@ Partial Class cntDataCard
         Me.lblBrfAirbase.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfAirbase.Location = New System.Drawing.Point(72, 31)
         Me.lblBrfAirbase.Name = "lblBrfAirbase"
-        Me.lblBrfAirbase.Size = New System.Drawing.Size(139, 13)
+        Me.lblBrfAirbase.Size = New System.Drawing.Size(139, 15)
         Me.lblBrfAirbase.TabIndex = 41
         Me.lblBrfAirbase.Text = "Airbase"
         '
@@ -1713,7 +1713,7 @@ Partial Class cntDataCard
         Me.lblBrfSquad.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfSquad.Location = New System.Drawing.Point(379, 31)
         Me.lblBrfSquad.Name = "lblBrfSquad"
-        Me.lblBrfSquad.Size = New System.Drawing.Size(70, 13)
+        Me.lblBrfSquad.Size = New System.Drawing.Size(70, 15)
         Me.lblBrfSquad.TabIndex = 42
         Me.lblBrfSquad.Text = "Squad"
         '
@@ -1753,7 +1753,7 @@ Partial Class cntDataCard
         Me.lblBrfTakeOff.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrfTakeOff.Location = New System.Drawing.Point(261, 63)
         Me.lblBrfTakeOff.Name = "lblBrfTakeOff"
-        Me.lblBrfTakeOff.Size = New System.Drawing.Size(70, 13)
+        Me.lblBrfTakeOff.Size = New System.Drawing.Size(70, 15)
         Me.lblBrfTakeOff.TabIndex = 46
         Me.lblBrfTakeOff.Text = "TakeOff"
         '
