@@ -18,6 +18,8 @@ Public Class StandInInstall
     ''' <summary>Callsign (user name) whose .ini the stand-in holds.</summary>
     Public Const CallsignName As String = "StandIn"
     Public Const TheaterName As String = "Stand-in"
+    ''' <summary>File version of the launcher: the DTC writes Open and Harpoon steerpoints above build 14300.</summary>
+    Public Const LauncherVersion As String = "1.0.14400.0"
 
     ' Folders below the installation, all lower case: the planner lower-cases the terrain path.
     Public Const TdfFile As String = "terrdata/theaterdefinition/standin.tdf"
@@ -39,6 +41,8 @@ Public Class StandInInstall
     Public ReadOnly TablePrefix As String
     Public ReadOnly ConfigFileName As String
     Public ReadOnly TeFileName As String
+    ''' <summary>The aircraft types the Performance page lists (cntPerformance.3.vb), each once.</summary>
+    Public ReadOnly AircraftTypes As String()
 
     ' Object database.
     Public ClassEntries() As Falcon4EntityClassType
@@ -82,10 +86,11 @@ Public Class StandInInstall
     Public Const CT_RUNWAY As Short = 3, CT_HANGAR As Short = 4, CT_BRIDGE As Short = 5, CT_SAM_FEATURE As Short = 6
     Public Const CT_FLIGHT As Short = 7, CT_PACKAGE As Short = 8, CT_SQUADRON As Short = 9, CT_SAM_BATTALION As Short = 10
     Public Const CT_FIGHTER As Short = 11, CT_SAM_LAUNCHER As Short = 12, CT_SAM_RADAR As Short = 13, CT_FIGHTER_B As Short = 14
-    Public Const CT_FIRST_TRUCK As Short = 15 ' 15 to 20: six trucks, so the vehicle table has 10 records
+    Public Const CT_FIRST_TRUCK As Short = 15 ' 15 to 20: six trucks, vehicle table rows 4 to 9
     ' The fighters are named as the Performance page's aircraft types (looked up by name from
     ' vehicle 1 on): F-16C-52 is the type its list selects by default, F-16C-50 CCIP the entry at
-    ' index 9 (Setup.ini [Performance] Type=9, the program's default) of the list it fills at start.
+    ' index 9 (Setup.ini [Performance] Type=9, the program's default) of its list below build 14127;
+    ' each other type its lists hold (AircraftTypes) follows the trucks with the fighter's data.
     Public Const FighterName As String = "F-16C-52", FighterBName As String = "F-16C-50 CCIP"
     ' Vehicle table rows (a class entry's dataType): the fighters from row 1 on.
     Public Const VCD_SAM_RADAR As Short = 0, VCD_FIGHTER As Short = 1, VCD_FIGHTER_B As Short = 2, VCD_SAM_LAUNCHER As Short = 3
@@ -96,6 +101,8 @@ Public Class StandInInstall
         TablePrefix = FindInSource(Path.Combine(src, "fclsMain.6.vb"), "objectdir & ""(\w+)\.ct""")
         ConfigFileName = FindInSource(Path.Combine(src, "fclsMain.4.vb"), "\\User\\Config\\([^""\\]+\.cfg)""")
         TeFileName = FindInSource(Path.Combine(src, "fclsMain.3.vb"), "campaigndir & ""([^""]+\.tac)""")
+        AircraftTypes = Regex.Matches(IO.File.ReadAllText(Path.Combine(src, "cntPerformance.3.vb")), "cboType\.Items\.Add\(""([^""]+)""\)") _
+            .Cast(Of Match)().Select(Function(m) m.Groups(1).Value).Distinct().ToArray()
         MakeDatabase()
         MakeCampaign()
     End Sub
@@ -183,6 +190,12 @@ Public Class StandInInstall
             Vehicles(f).MaxWt = 42300 : Vehicles(f).EmptyWt = 19000 : Vehicles(f).FuelWt = 7000 : Vehicles(f).NumberOfPilots = 1
         Next
         Vehicles(VCD_SAM_LAUNCHER).RadarType = 0 : Vehicles(VCD_SAM_RADAR).RadarType = 0
+        For Each t In AircraftTypes.Except({FighterName, FighterBName})
+            Dim v As VehicleClassDataType = Vehicles(VCD_FIGHTER)
+            v.Index = CShort(ClassEntries.Length) : v.Name = Chars(t, 15)
+            ClassEntries = ClassEntries.Concat({ClassEntry(Air, Vehicle, 1, 0, CShort(Vehicles.Length))}).ToArray()
+            Vehicles = Vehicles.Concat({v}).ToArray()
+        Next
 
         Weapons = {Wcd(CT_BOMB, "Bomb 500", 500, 0), Wcd(CT_AAM, "AAM Radar", 90, 30), Wcd(CT_FUEL_TANK, "Fuel Tank 370", 2800, 0), Wcd(CT_SAM_MISSILE, "SAM Missile", 200, 25)}
 
@@ -381,8 +394,8 @@ Public Class StandInInstall
             Dim target As UInteger = If(f = 0, 3UI, 4UI)
             Dim tx As Short = If(f = 0, 450S, 380S), ty As Short = If(f = 0, 440S, 520S)
             fl.numWaypoints = 5
-            fl.waypoints = {Wp(200, 200, 0, 8 * Hour, 1, 1), Wp(300, 300, -2000, 8 * Hour + 600000UI, 0, 0),
-                            Wp(tx, ty, -1500, 8 * Hour + 1500000UI, If(f = 0, CByte(19), CByte(17)), target),
+            fl.waypoints = {Wp(200, 200, 0, 8 * Hour, 1, 1), Wp(300, 300, 2000, 8 * Hour + 600000UI, 0, 0),
+                            Wp(tx, ty, 1500, 8 * Hour + 1500000UI, If(f = 0, CByte(19), CByte(17)), target),
                             Wp(200, 200, 0, 9 * Hour, 7, 1), Wp(600, 580, 0, 9 * Hour + 1800000UI, 7, 2)}
             fl.time_on_target = 8 * Hour + 1500000UI : fl.mission_over_time = 9 * Hour
             fl.mission = If(f = 0, CByte(19), CByte(17)) : fl.priority = 80 : fl.mission_target = CShort(target)
@@ -402,8 +415,8 @@ Public Class StandInInstall
         Place(pk, CT_PACKAGE, 102, 200, 200, 1)
         pk.elements = 2 : pk.element = {Vid(103), Vid(104)} : pk.flights = 2
         pk.takeoff = 8 * Hour : pk.tp_time = 8 * Hour + 1500000UI : pk.wait_for = 0
-        pk.num_ingress_waypoints = 1 : pk.ingress_waypoints = {Wp(300, 300, -2000, 8 * Hour + 600000UI, 0, 0)}
-        pk.num_egress_waypoints = 1 : pk.egress_waypoints = {Wp(250, 250, -2000, 8 * Hour + 2400000UI, 0, 0)}
+        pk.num_ingress_waypoints = 1 : pk.ingress_waypoints = {Wp(300, 300, 2000, 8 * Hour + 600000UI, 0, 0)}
+        pk.num_egress_waypoints = 1 : pk.egress_waypoints = {Wp(250, 250, 2000, 8 * Hour + 2400000UI, 0, 0)}
         Dim mr As New MissionRequest
         mr.requesterID = Vid(1) : mr.targetID = Vid(3) : mr.who = 1 : mr.vs = 2 : mr.tot = 8 * Hour + 1500000UI
         mr.tx = 450 : mr.ty = 440 : mr.mission = 19 : mr.priority = 80 : mr.slots = {0, 1, 0, 0}
@@ -414,8 +427,8 @@ Public Class StandInInstall
         Dim tk As New NewFlight
         Place(tk, CT_FLIGHT, 107, 200, 200, 1)
         tk.z = 0 : tk.name_id = 3 : tk.numWaypoints = 5
-        tk.waypoints = {Wp(200, 200, 0, 7 * Hour, 1, 1), Wp(300, 150, -2500, 7 * Hour + 900000UI, 24, 0),
-                        Wp(400, 150, -2500, 10 * Hour, 0, 0), Wp(200, 200, 0, 11 * Hour, 7, 1), Wp(600, 580, 0, 11 * Hour + 1800000UI, 7, 2)}
+        tk.waypoints = {Wp(200, 200, 0, 7 * Hour, 1, 1), Wp(300, 150, 2500, 7 * Hour + 900000UI, 24, 0),
+                        Wp(400, 150, 2500, 10 * Hour, 0, 0), Wp(200, 200, 0, 11 * Hour, 7, 1), Wp(600, 580, 0, 11 * Hour + 1800000UI, 7, 2)}
         tk.time_on_target = 7 * Hour + 900000UI : tk.mission_over_time = 10 * Hour
         tk.mission = 28 : tk.priority = 50 : tk.mission_target = 0
         Dim tlo As New LoadoutStruct
@@ -546,9 +559,11 @@ Public Class StandInInstall
                           put(rel, Encoding.ASCII.GetBytes(String.Join(vbCrLf, lines) & vbCrLf))
                       End Sub
 
-        ' Start: the launcher the planner looks for (a marker) and the notes.
-        putText("Launcher.exe", {"stand-in launcher (not a program): the planner only checks that it exists and reads no version from it"})
+        ' Start: the notes and the launcher the planner looks for, an empty assembly whose version resource gives the build.
         putText("README.txt", ReadMe())
+        Dim launcher = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("Launcher") With {.Version = New Version(LauncherVersion)},
+                                                                      Reflection.Emit.AssemblyBuilderAccess.Save, installDir)
+        launcher.DefineVersionInfoResource() : launcher.DefineDynamicModule("Launcher", "Launcher.exe") : launcher.Save("Launcher.exe") : written.Add("Launcher.exe")
 
         ' Theater list (at the root and where newer installations keep it) and the theater definition.
         Dim lst() As String = {"stand-in theater list: one theater definition file per line, relative to data/", TdfFile}
@@ -865,12 +880,12 @@ Public Class StandInInstall
             "It stands in for the simulator's installation, which cannot be had here: one theater (" & TheaterName & ", 1024 x 1024 km),",
             "two airbases with runways, a SAM site, a bridge, two teams and one package of two flights, in the layouts the",
             "planner's readers read. Files:",
-            "  Launcher.exe                      text marker: the planner checks that it exists (no version: 0.0.0)",
+            "  Launcher.exe                      empty program whose file version (" & LauncherVersion & ") the planner reads as the build",
             "  theater.lst, Data/Terrdata/theaterdefinition/theater.lst   the theater list",
             "  data/" & TdfFile & "   the theater definition (folders below data/)",
             "  data/art/resource/campmap.idx     text marker: the planner checks that the art folder holds it",
             "  data/" & ObjectDir & "/" & TablePrefix & ".*    the object database tables (Int16 count + fixed records), rack.dat",
-            "    aircraft: " & FighterName & " (the squadron's) and " & FighterBName & ", named as the Performance page's types",
+            "    aircraft: " & FighterName & " (the squadron's), " & FighterBName & " and each other type the Performance page lists",
             "  data/" & TerrainDir & "/theater.map, theater.L0-2, .O0-2   terrain (elevation from level 2)",
             "  data/" & CampaignDir & "/stations+ils.dat   navaids",
             "  data/" & CampaignDir & "/ppt.ini   pre-planned threat ranges (code, range nm, name)",
