@@ -436,7 +436,7 @@ Partial Public Class cntDTC
             ' Any answer other than Yes leaves callsign.ini untouched. The mission change is still
             ' marked unsaved below.
             If xx = DialogResult.Yes Then
-                Call CopySTPTMtoC()
+                Call CopyOpenMtoC()
             End If
         End If
 

@@ -489,7 +489,7 @@ Partial Public Class cntDTC
             ' The prompt is asked on every call, so each edit offers the copy again.
             dresultTest = MessageBox.Show("Do you want to copy the STPT to your callsign.ini?", "Question", MessageBoxButtons.YesNo)
             If dresultTest = DialogResult.Yes Then
-                Call CopySTPTMtoC()
+                Call CopyHpnMtoC()
             End If
         End If
 
