@@ -472,10 +472,11 @@ Partial Public Class cntHADB
 
         ' Get Upper left screen Coordinate of zoomed in Map
         Dim Origin_N As Integer = CInt(dblImageTop / fclsMain.FeetPerPixel)
-        ' The map bitmap's rows run southward from CampH, so the row is measured down from the
-        ' top. With CampH 3,000,000, a northern edge of 1,600,000 and 1,000 feet per pixel, the
-        ' crop starts at row 1,400.
-        Dim Origin_E As Integer = CInt((fclsMain.CampH - dblImageLeft) / fclsMain.FeetPerPixel)
+        ' The map bitmap's rows run southward from its northern edge, at the bitmap's height times
+        ' FeetPerPixel: CampH, or the default height the map's scale takes while no campaign is
+        ' read and CampH is 0. With a 3,000 pixel map at 1,000 feet per pixel and a northern edge
+        ' of the view at 1,600,000, the crop starts at row 1,400.
+        Dim Origin_E As Integer = CInt(fclsMain.bitThrMap.Height - dblImageLeft / fclsMain.FeetPerPixel)
         ' get coordinates for zoomed in Image
         Dim MyScreenPosX As Integer = Origin_N
         Dim MyScreenPosY As Integer = Origin_E
