@@ -225,7 +225,8 @@ Partial Public Class fclsMain
                 Call tsbDataCard.Select()
         End Select
         ' blnSelectingFlight is held True while the DTC, performance and bombing-profile controls
-        ' are initialised below, and cleared before the map and weapon profile are filled.
+        ' are initialised below, and cleared before the aircraft type is applied (so its figures
+        ' are computed) and the map and weapon profile are filled.
         blnLoaded = True
         cntDTC.blnLoaded = True
         blnSelectingFlight = True
@@ -239,12 +240,12 @@ Partial Public Class fclsMain
         Call cntDTC.Departure(intAirportID, 0)
         Call cntPerformance.Database(intAirportID, 0)
         Call cntPerformance.ProgramflowTurn()
-        Call cntPerformance.TypeChange()
         Call cntDataCard.FillAtisLabel()
         Call cntPopUp.ProgramFlow(True)
         Call cntHADB.ProgramFlow(True)
         Call cntTOSS.ProgramFlow(True)
         blnSelectingFlight = False
+        Call cntPerformance.TypeChange()
         Call cntDataCard.FillMap()
         Call cntDataCard.FillWeaponProfile()
         ' Set to a fixed final value rather than incremented like the first step.
