@@ -2,6 +2,8 @@ Public Class fclsChangeCOMM
 
 
     Private Sub fclsChangeCOMM_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Windows draws the masked box in WindowText; Mono gives it the form's White ForeColor.
+        mxtFreq.ForeColor = SystemColors.WindowText
         ' Numbers above 25 are VHF and shown minus 30, e.g. 31 shows Preset 1; exactly 25 matches
         ' neither branch.
         If fclsMain.cntDTC.intCommNr > 25 Then
