@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports GameInstall.Builder
 Imports WeaponDeliveryPlanner
 
 ''' <summary>
@@ -187,6 +188,40 @@ Public Class DtcTests
         Finally
             File.Delete(empty)
         End Try
+    End Sub
+
+    ' The program started on a new stand-in installation (as StartTests starts it), Setup.ini gone again once read.
+    Friend Shared Function StartedOnStandIn(ByVal install As String) As fclsMain
+        Call New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory)).Write(install)
+        Dim m As fclsMain = StartTests.NewMainForm()
+        Dim setupFile As String = Path.Combine(m.ProgramPath, "Setup.ini")
+        File.WriteAllLines(setupFile, {"[Main]", "Version=True", "Theater=1", "FalconDir=" & install, "UserName=StandIn", "[HADB]", "Bomb=True"})
+        Try
+            m.Show()
+            Application.DoEvents()
+        Finally
+            File.Delete(setupFile)
+        End Try
+        Return m
+    End Function
+
+    ' Save DTC with the installation's campaign opened (Open Mission's ClearTables and LoadTE): the Open and Harpoon
+    ' steerpoints (81, 90) reach the callsign file, as they do only for a launcher build above 14300.
+    <Fact>
+    Public Sub SaveDtc_WritesOpenAndHarpoonSteerpointsToTheCallsignFile()
+        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-dtc-" & Guid.NewGuid().ToString("N"))
+        Using m As fclsMain = StartedOnStandIn(install)
+            m.TeFile = m.strLastTeFile
+            m.ClearTables()
+            m.LoadTE()
+            m.tblCampOpen(0).FalconX = 913073.6 : m.tblCampHpn(0).FalconX = 1190034
+            m.SaveCallsign_DTC(False)
+
+            Dim ini As New clsIni
+            Assert.StartsWith("913073.600000, ", ini.INIRead(m.strCallsignFile, "STPT", "target_80"))
+            Assert.StartsWith("1190034.000000, ", ini.INIRead(m.strCallsignFile, "STPT", "target_90"))
+        End Using
+        Directory.Delete(install, True)
     End Sub
 
 End Class

@@ -138,4 +138,15 @@ Public Class PlannerTests
         End Using
     End Sub
 
+    ' The profile at the program's start on the stand-in installation, no campaign opened yet (CampH 0): the map around
+    ' the callsign file's target steerpoint.
+    <Fact>
+    Public Sub HADB_ProfileDrawsAtTheProgramsStart()
+        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-hadb-" & Guid.NewGuid().ToString("N"))
+        Using m As fclsMain = DtcTests.StartedOnStandIn(install)
+            Assert.NotNull(CType(m.Controls.Find("cntHADB", True)(0), cntHADB).Draw(True))
+        End Using
+        Directory.Delete(install, True)
+    End Sub
+
 End Class
