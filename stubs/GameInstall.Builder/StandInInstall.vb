@@ -855,8 +855,10 @@ Public Class StandInInstall
             .Point4_X = 1400000, .Point4_Y = 1600000, .Point5_X = 1400000, .Point5_Y = 1400000}}, 1, Path.Combine(dir, "Area.dat"))
         Call New FeatureInfo().WriteFeatureInfo({
             New DatabaseStructs.FedInfo With {.Ignore = 0, .Name = Chars("Runway", 30), .Shape = 2, .Size = 4, .Lenght = 9000, .Width = 150, .Color = Chars("Gray", 11)},
-            New DatabaseStructs.FedInfo With {.Ignore = 0, .Name = Chars("Hangar", 30), .Shape = 2, .Size = 2, .Lenght = 200, .Width = 150, .Color = Chars("Gray", 11)}},
-            2, Path.Combine(dir, "FedInfo.dat"))
+            New DatabaseStructs.FedInfo With {.Ignore = 0, .Name = Chars("Hangar", 30), .Shape = 2, .Size = 2, .Lenght = 200, .Width = 150, .Color = Chars("Gray", 11)},
+            New DatabaseStructs.FedInfo With {.Ignore = 0, .Name = Chars("Bridge span", 30), .Shape = 1, .Size = 2, .Lenght = 600, .Width = 60, .Color = Chars("Gray", 11)},
+            New DatabaseStructs.FedInfo With {.Ignore = 0, .Name = Chars("SAM revetment", 30), .Shape = 2, .Size = 1, .Lenght = 60, .Width = 60, .Color = Chars("Gray", 11)}},
+            4, Path.Combine(dir, "FedInfo.dat"))
     End Sub
 
     Private Function ReadMe() As String()

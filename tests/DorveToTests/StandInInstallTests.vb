@@ -107,6 +107,6 @@ Public Class StandInInstallTests
         Assert.Equal(standIn.Objectives(1).campId, airports(1).campId)
         Assert.Equal(2, New Database.Country().ReadCountry(Path.Combine(db, "Country.dat")).Length)
         Assert.Equal("Strike box", New String(New Database.Area().ReadArea(Path.Combine(db, "Area.dat"))(0).name).TrimEnd(Chr(0)))
-        Assert.Equal(2, New Database.FeatureInfo().ReadFeature(Path.Combine(db, "FedInfo.dat")).Length)
+        Assert.Equal(standIn.FeatureClasses.Length, New Database.FeatureInfo().ReadFeature(Path.Combine(db, "FedInfo.dat")).Length)
     End Sub
 End Class

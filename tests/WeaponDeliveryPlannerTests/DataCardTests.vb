@@ -110,25 +110,30 @@ Public Class DataCardTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub CardFromTheMission_ShowsTheFlightsSteerpointsCallsignsAndLoadout()
-        ' The stand-in installation (its TE holds one package of two flights), started on as the program does.
-        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-card-" & Guid.NewGuid().ToString("N"))
+    ' The stand-in installation (its TE holds one package of two flights), started on as the program does,
+    ' and its TE opened as File > Open Mission does.
+    Private Shared Function StartOnTheMission(ByVal install As String) As fclsMain
         Dim standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
         standIn.Write(install)
         Dim main As fclsMain = StartTests.NewMainForm()
-        Dim setupFile As String = Path.Combine(main.ProgramPath, "Setup.ini")
-        File.WriteAllText(setupFile, String.Join(vbCrLf, {
+        File.WriteAllText(Path.Combine(main.ProgramPath, "Setup.ini"), String.Join(vbCrLf, {
             "[Main]", "Version=True", "Screen=1280x960", "Theater=1", "FalconDir=" & install, "UserName=StandIn", "Airport=1", "Recent0=last.tac",
             "[HADB]", "Input=False", "Version=True", "Bomb=True", "Turn=Right",
             "[TOSS]", "Ref=False", "Delivery=False", "LAT=True", "Turn=Right",
             "[PopUp]", "Ref=False", "Profile=True", "Bomb=True", "Turn=True",
             "[Performance]", "Type=9", "Fuel=No Tank", "Drag =1.0"}))
+        AnsweringDialogs(main, Sub() main.Show())
+        AnsweringDialogs(main, Sub() Find(Of cntDataCard)(main, "cntDataCard").OpenFile(main.campaigndir & standIn.TeFileName))
+        Return main
+    End Function
+
+    <Fact>
+    Public Sub CardFromTheMission_ShowsTheFlightsSteerpointsCallsignsAndLoadout()
+        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-card-" & Guid.NewGuid().ToString("N"))
+        Dim main As fclsMain = StartOnTheMission(install)
         Try
-            AnsweringDialogs(main, Sub() main.Show())
             Dim card As cntDataCard = Find(Of cntDataCard)(main, "cntDataCard")
-            ' Open Mission on the TE, then the card's Select Flight button
-            AnsweringDialogs(main, Sub() card.OpenFile(main.campaigndir & standIn.TeFileName))
+            ' the card's Select Flight button
             AnsweringDialogs(main, Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
 
             ' The flight plan rows: actions and the strike's time over the steerpoint.
@@ -143,7 +148,28 @@ Public Class DataCardTests
             Assert.Equal("1x TANK", Find(Of Label)(card, "lblTanks").Text)
         Finally
             main.Dispose()
-            File.Delete(setupFile)
+            File.Delete(Path.Combine(main.ProgramPath, "Setup.ini"))
+            Directory.Delete(install, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FeatureView_LoadsForEachFeatureClassOfTheStandIn()
+        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-fed-" & Guid.NewGuid().ToString("N"))
+        Dim main As fclsMain = StartOnTheMission(install)
+        Try
+            ' Each objective (airbase: runway and hangar, SAM site, bridge) as the card's DMPI opens it.
+            For i = 0 To main.ObjectiveTable.Length - 1
+                Dim fed As New fclsFed With {.SelObjective = i, .TgtBld = 0,
+                    .SelObj = main.classTableEntries(main.ObjectiveTable(i).entityType - 100).dataType}
+                fed.Show()
+                Assert.Equal(main.ObjectDataEntries(fed.SelObj).Features, Find(Of DataGridView)(fed, "dgvFed").Rows.Count)
+                Assert.NotNull(Find(Of cntImageControl)(fed, "cntImageControl").BackgroundImage)
+                fed.Close()
+            Next
+        Finally
+            main.Dispose()
+            File.Delete(Path.Combine(main.ProgramPath, "Setup.ini"))
             Directory.Delete(install, True)
         End Try
     End Sub
