@@ -36,12 +36,13 @@ Partial Public Class cntDTC
         SetViewButtons(btnHpnCampaign, btnHpnTE, lblHpnCamp_TE, strView)
 
         ' GetCallsignCoords and GetMissionCoords end with FillLabelsSTPT, FillLabelsPPT,
-        ' FillLabelsLines, FillLines, FillTargets, FillLabelsOpen and FillLabelsHpn. A set that was
-        ' never loaded has no tables to show.
+        ' FillLabelsLines, FillLines, FillTargets, FillLabelsOpen and FillLabelsHpn. A callsign set
+        ' that was never loaded has no tables to show; the mission tables are edited (and seeded from
+        ' the flight) before a mission file is saved, so they are shown whether one was loaded or not.
         If blnCamp_TE Then
             If blnCallsignDtcLoaded Then GetCallsignCoords()
         Else
-            If blnMissionDtcLoaded Then GetMissionCoords()
+            GetMissionCoords()
         End If
 
         ' The cockpit tabs hold callsign data only, and exist only with the DTC version (SetVersion).

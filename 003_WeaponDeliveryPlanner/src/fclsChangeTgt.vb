@@ -16,9 +16,12 @@ Public Class fclsChangeTgt
 
     Private Sub fclsChangeTgt_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         lblTarget.Text = "Target: " & TargetNr
-        mxtSTPT_N.Text = UseNorth
-        mxtSTPT_E.Text = UseEast
+        ' An empty grid cell comes as Nothing, which Mono's MaskedTextBox refuses.
+        mxtSTPT_N.Text = UseNorth & ""
+        mxtSTPT_E.Text = UseEast & ""
         mxtSTPT_elv.Text = UseElv
+        ' Windows draws masked boxes in WindowText; Mono gives them the form's White ForeColor.
+        For Each box As MaskedTextBox In {mxtSTPT_N, mxtSTPT_E, mxtSTPT_elv} : box.ForeColor = SystemColors.WindowText : Next
     End Sub
 
     ''' <summary>
