@@ -59,7 +59,8 @@ Public Class fclsTargetSelection
 
     ''' <summary>
     ''' The objective's centre in feet, as fclsFed: north from y, east from x, each plus half a
-    ''' kilometre; a chosen building adds its offset (north Offset.y, east Offset.x).
+    ''' kilometre; a chosen building adds its offset (north Offset.y, east Offset.x). The elevation is
+    ''' the terrain's at that point.
     ''' </summary>
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
         Dim SelObj, c As Int32
@@ -71,7 +72,6 @@ Public Class fclsTargetSelection
         SelObjective = ObjRows(lstObjectives.SelectedIndex)
         UseFalconX = (fclsMain.ObjectiveTable(SelObjective).y + 0.5F) * clsPhyconst.KM_TO_FT
         UseFalconY = (fclsMain.ObjectiveTable(SelObjective).x + 0.5F) * clsPhyconst.KM_TO_FT
-        UseFalconZ = 0
         TgtBld = lstBuildings.SelectedIndex
         If TgtBld >= 0 Then
             SelObj = ObjDataRow(SelObjective)
@@ -82,6 +82,7 @@ Public Class fclsTargetSelection
         Else
             UseBuilding = "Random location"
         End If
+        UseFalconZ = fclsMain.GetTerrainHeight(UseFalconX, UseFalconY)
         strCoords = objC.FeetToCoords(CStr(CInt(UseFalconX)), CStr(CInt(UseFalconY)))
         UseNorth = objC.GetNorthDeg(strCoords)
         UseEast = objC.GetEastDeg(strCoords)
