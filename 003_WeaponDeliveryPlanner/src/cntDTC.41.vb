@@ -16,12 +16,12 @@ Partial Public Class cntDTC
         Dim intRow As Integer
         Dim strTemp As String
         ' This local hides the public intSelApt field, so the field is not changed here. The value
-        ' is a row index into AirportTable, not the selection stored in fclsMain.intSelApt.
+        ' is the AirportTable row of the airport shown (lblAPT_VAL), found as btnSelect_Click finds it.
         Dim intSelApt As Integer
         Dim myForm As fclsAptToStpt
         Dim myResult As DialogResult
 
-        intSelApt = fclsMain.GetAirportRow(fclsMain.intSelApt)
+        intSelApt = fclsMain.GetAirportRow(fclsMain.GetAirportID(lblAPT_VAL.Text, fclsMain.ThrDatabaseName))
         ' Y is passed before X here, and below FalconX takes the Y value and FalconY the X value.
         ' The conversion and the stored fields must keep the same pairing, or the N/E shown and
         ' the stored Falcon point will describe different places.
@@ -86,7 +86,7 @@ Partial Public Class cntDTC
         Dim myForm As fclsAptToStpt
         Dim myResult As DialogResult
 
-        intSelApt = fclsMain.GetAirportRow(fclsMain.intSelApt)
+        intSelApt = fclsMain.GetAirportRow(fclsMain.GetAirportID(lblAPT_VAL.Text, fclsMain.ThrDatabaseName))
         strTemp = objC.FeetToCoords(fclsMain.AirportTable(intSelApt).runway(0).centerY, fclsMain.AirportTable(intSelApt).runway(0).centerX)
 
         myForm = New fclsAptToStpt
@@ -138,7 +138,7 @@ Partial Public Class cntDTC
         Dim myForm As fclsAptToStpt
         Dim myResult As DialogResult
 
-        intSelApt = fclsMain.GetAirportRow(fclsMain.intSelApt)
+        intSelApt = fclsMain.GetAirportRow(fclsMain.GetAirportID(lblAPT_VAL.Text, fclsMain.ThrDatabaseName))
         strTemp = objC.FeetToCoords(fclsMain.AirportTable(intSelApt).runway(1).thressholdY, fclsMain.AirportTable(intSelApt).runway(1).thressholdX)
 
         myForm = New fclsAptToStpt
@@ -189,7 +189,7 @@ Partial Public Class cntDTC
         Dim myForm As fclsAptToStpt
         Dim myResult As DialogResult
 
-        intSelApt = fclsMain.GetAirportRow(fclsMain.intSelApt)
+        intSelApt = fclsMain.GetAirportRow(fclsMain.GetAirportID(lblAPT_VAL.Text, fclsMain.ThrDatabaseName))
         strTemp = objC.FeetToCoords(fclsMain.AirportTable(intSelApt).runway(2).thressholdY, fclsMain.AirportTable(intSelApt).runway(2).thressholdX)
 
         myForm = New fclsAptToStpt
@@ -241,7 +241,7 @@ Partial Public Class cntDTC
         Dim myForm As fclsAptToStpt
         Dim myResult As DialogResult
 
-        intSelApt = fclsMain.GetAirportRow(fclsMain.intSelApt)
+        intSelApt = fclsMain.GetAirportRow(fclsMain.GetAirportID(lblAPT_VAL.Text, fclsMain.ThrDatabaseName))
         strTemp = objC.FeetToCoords(fclsMain.AirportTable(intSelApt).runway(2).centerY, fclsMain.AirportTable(intSelApt).runway(2).centerX)
 
         myForm = New fclsAptToStpt
@@ -292,7 +292,7 @@ Partial Public Class cntDTC
         Dim myForm As fclsAptToStpt
         Dim myResult As DialogResult
 
-        intSelApt = fclsMain.GetAirportRow(fclsMain.intSelApt)
+        intSelApt = fclsMain.GetAirportRow(fclsMain.GetAirportID(lblAPT_VAL.Text, fclsMain.ThrDatabaseName))
         strTemp = objC.FeetToCoords(fclsMain.AirportTable(intSelApt).runway(3).thressholdY, fclsMain.AirportTable(intSelApt).runway(3).thressholdX)
 
         myForm = New fclsAptToStpt
