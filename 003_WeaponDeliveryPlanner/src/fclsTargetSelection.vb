@@ -60,7 +60,7 @@ Public Class fclsTargetSelection
     ''' <summary>
     ''' The objective's centre in feet, as fclsFed: north from y, east from x, each plus half a
     ''' kilometre; a chosen building adds its offset (north Offset.y, east Offset.x). The elevation is
-    ''' the terrain's at that point.
+    ''' the terrain's at that point, in whole feet.
     ''' </summary>
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
         Dim SelObj, c As Int32
@@ -82,7 +82,7 @@ Public Class fclsTargetSelection
         Else
             UseBuilding = "Random location"
         End If
-        UseFalconZ = fclsMain.GetTerrainHeight(UseFalconX, UseFalconY)
+        UseFalconZ = CSng(Math.Round(fclsMain.GetTerrainHeight(UseFalconX, UseFalconY), 0))
         strCoords = objC.FeetToCoords(CStr(CInt(UseFalconX)), CStr(CInt(UseFalconY)))
         UseNorth = objC.GetNorthDeg(strCoords)
         UseEast = objC.GetEastDeg(strCoords)
