@@ -139,6 +139,21 @@ Public Class DataCardTests
     End Sub
 
     <Fact>
+    Public Sub FeatureView_LoadsForEachFeatureClassOfTheStandIn()
+        OnTheMission(Sub(main, card)
+                         ' Each objective (airbase: runway and hangar, SAM site, bridge) as the card's DMPI opens it.
+                         For i = 0 To main.ObjectiveTable.Length - 1
+                             Dim fed As New fclsFed With {.SelObjective = i, .TgtBld = 0,
+                                 .SelObj = main.classTableEntries(main.ObjectiveTable(i).entityType - 100).dataType}
+                             fed.Show()
+                             Assert.Equal(main.ObjectDataEntries(fed.SelObj).Features, Find(Of DataGridView)(fed, "dgvFed").Rows.Count)
+                             Assert.NotNull(Find(Of cntImageControl)(fed, "cntImageControl").BackgroundImage)
+                             fed.Close()
+                         Next
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CardFromTheMission_ShowsTheFlightsSteerpointsCallsignsAndLoadout()
         OnTheMission(Sub(main, card)
                          ' The flight plan rows: actions and the strike's time over the steerpoint.
