@@ -5,7 +5,8 @@ Imports System.Text
 ''' Reads and writes INI files ("[Section]" lines, "Key=Value" lines, ";" comments) in managed
 ''' code. Sections and keys are compared without regard to case and to spaces around them, so
 ''' "Drag =1.0" is key "Drag"; values are returned trimmed. A missing file, section or key reads
-''' as "". Writing keeps every other line of the file as it was.
+''' as "". A value is written and read up to its first NUL, as the Windows profile API does. Writing
+''' keeps every other line of the file as it was.
 ''' </summary>
 Public Class clsIni
 
@@ -25,7 +26,7 @@ Public Class clsIni
             ElseIf blnInSection Then
                 Dim intEq As Integer = strLine.IndexOf("="c)
                 If intEq > 0 AndAlso Not IsComment(strLine) AndAlso SameName(strLine.Substring(0, intEq), Key) Then
-                    Return strLine.Substring(intEq + 1).Trim()
+                    Return Split(strLine.Substring(intEq + 1), vbNullChar)(0).Trim()
                 End If
             End If
         Next
@@ -39,7 +40,7 @@ Public Class clsIni
     Public Sub INIWrite(ByVal FileName As String, ByVal Section As String, ByVal Key As String, ByVal Value As String)
         Dim Lines As New List(Of String)
         If File.Exists(FileName) Then Lines.AddRange(File.ReadAllLines(FileName, IniEncoding))
-        Dim strNewLine As String = Key & "=" & Value
+        Dim strNewLine As String = Key & "=" & Split(Value, vbNullChar)(0)
         Dim intSectionEnd As Integer = -1
         Dim blnInSection As Boolean = False
         For i As Integer = 0 To Lines.Count - 1

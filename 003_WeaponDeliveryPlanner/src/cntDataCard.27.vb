@@ -374,7 +374,8 @@ Partial Public Class cntDataCard
         End If
 
 
-        cboDepRWY.SelectedItem = CStr(tblApt(0).RWY)
+        ' Windows keeps a combo's selection when the item is not in its list; Mono sets it to -1.
+        If cboDepRWY.Items.Contains(CStr(tblApt(0).RWY)) Then cboDepRWY.SelectedItem = CStr(tblApt(0).RWY)
         lblDepRWY.Text = tblApt(0).RWY
 
         lblArrRWY.Text = tblApt(1).RWY
@@ -469,12 +470,14 @@ Partial Public Class cntDataCard
             cboArrRWY.SelectedIndex = 0
         End If
 
-        ' A Rwy of "0" means no preference and keeps the first entry. Any other value must match a
-        ' listed runway number as text.
+        ' A Rwy of "0" means no preference and keeps the first entry. Any other value is matched
+        ' against the listed runway numbers in their FixName form (the items keep their NUL padding).
         If Rwy = "0" Then
             cboArrRWY.SelectedIndex = 0
         Else
-            cboArrRWY.SelectedItem = CStr(Rwy)
+            For i As Integer = 0 To cboArrRWY.Items.Count - 1
+                If Rwy = L.FixName(cboArrRWY.Items(i)) Then cboArrRWY.SelectedIndex = i
+            Next
         End If
     End Sub
     ''' <summary>
@@ -523,11 +526,13 @@ Partial Public Class cntDataCard
         End If
 
         ' A Rwy of "0" keeps the first entry selected. Any other value is matched against the
-        ' listed runway numbers.
+        ' listed runway numbers in their FixName form.
         If Rwy = "0" Then
             cboAltnRWY.SelectedIndex = 0
         Else
-            cboAltnRWY.SelectedItem = CStr(Rwy)
+            For i As Integer = 0 To cboAltnRWY.Items.Count - 1
+                If Rwy = L.FixName(cboAltnRWY.Items(i)) Then cboAltnRWY.SelectedIndex = i
+            Next
         End If
     End Sub
 End Class

@@ -188,4 +188,23 @@ Public Class DataCardTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SaveThenLoadDataCard_KeepsTheRunwaysAndILS()
+        OnTheMission(Sub(main, card)
+                         Dim labels As String() = {"lblDepRWY", "lblDepILS", "lblArrRWY", "lblArrILS", "lblAltnRWY", "lblAltnILS"}
+                         ' The flight's departure is runway 27 with its ILS, its alternate (another airbase) runway 09; the arrival is
+                         ' set to its second runway, 27 (the NULs that pad a runway name don't show).
+                         Find(Of ComboBox)(card, "cboArrRWY").SelectedIndex = 1
+                         Dim shown As String() = {"27", "108.30", "27", "108.30", "09", "109.50"}
+                         Dim fName As String = Path.Combine(Path.GetTempPath(), "card.bdc")
+                         ' Twice: a card saved from a loaded one keeps them too.
+                         For i As Integer = 1 To 2
+                             card.GetType().GetMethod("SaveDataCard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {fName})
+                             AnsweringDialogs(main, Sub() card.LoadDataCard(fName))
+                             Assert.Equal(shown, labels.Select(Function(l) Find(Of Label)(card, l).Text.TrimEnd(ChrW(0))).ToArray())
+                         Next
+                         File.Delete(fName)
+                     End Sub)
+    End Sub
+
 End Class
