@@ -47,7 +47,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_1.Text = strSTPT_Elv
                     End If
-                    lblAction1.Text = strSTPT_Act
+                    lblOpenAction1.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -104,7 +104,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_2.Text = strSTPT_Elv
                     End If
-                    lblAction2.Text = strSTPT_Act
+                    lblOpenAction2.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -143,7 +143,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_3.Text = strSTPT_Elv
                     End If
-                    lblAction3.Text = strSTPT_Act
+                    lblOpenAction3.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -183,7 +183,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_4.Text = strSTPT_Elv
                     End If
-                    lblAction4.Text = strSTPT_Act
+                    lblOpenAction4.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -223,7 +223,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_5.Text = strSTPT_Elv
                     End If
-                    lblAction5.Text = strSTPT_Act
+                    lblOpenAction5.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -263,7 +263,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_6.Text = strSTPT_Elv
                     End If
-                    lblAction6.Text = strSTPT_Act
+                    lblOpenAction6.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -303,7 +303,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_7.Text = strSTPT_Elv
                     End If
-                    lblAction7.Text = strSTPT_Act
+                    lblOpenAction7.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -343,7 +343,7 @@ Partial Public Class cntDTC
                     Else
                         lblOpen_Elv_8.Text = strSTPT_Elv
                     End If
-                    lblAction8.Text = strSTPT_Act
+                    lblOpenAction8.Text = strSTPT_Act
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
@@ -384,7 +384,7 @@ Partial Public Class cntDTC
                         lblOpen_Elv_9.Text = strSTPT_Elv
                     End If
 
-                    lblAction9.Text = strSTPT_Act
+                    lblOpenAction9.Text = strSTPT_Act
 
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)

@@ -50,7 +50,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_1.Text = strSTPT_Elv
                     End If
-                    lblAction1.Text = strSTPT_Act
+                    lblHpnAction1.Text = strSTPT_Act
 
                     ' The combined text follows the "N/E" shape of strCheck1, with north and east
                     ' joined by a single slash.
@@ -118,7 +118,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_2.Text = strSTPT_Elv
                     End If
-                    lblAction2.Text = strSTPT_Act
+                    lblHpnAction2.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -158,7 +158,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_3.Text = strSTPT_Elv
                     End If
-                    lblAction3.Text = strSTPT_Act
+                    lblHpnAction3.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -198,7 +198,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_4.Text = strSTPT_Elv
                     End If
-                    lblAction4.Text = strSTPT_Act
+                    lblHpnAction4.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -238,7 +238,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_5.Text = strSTPT_Elv
                     End If
-                    lblAction5.Text = strSTPT_Act
+                    lblHpnAction5.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -278,7 +278,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_6.Text = strSTPT_Elv
                     End If
-                    lblAction6.Text = strSTPT_Act
+                    lblHpnAction6.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -318,7 +318,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_7.Text = strSTPT_Elv
                     End If
-                    lblAction7.Text = strSTPT_Act
+                    lblHpnAction7.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -358,7 +358,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_8.Text = strSTPT_Elv
                     End If
-                    lblAction8.Text = strSTPT_Act
+                    lblHpnAction8.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -398,7 +398,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_9.Text = strSTPT_Elv
                     End If
-                    lblAction9.Text = strSTPT_Act
+                    lblHpnAction9.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
@@ -438,7 +438,7 @@ Partial Public Class cntDTC
                     Else
                         lblHpn_Elv_10.Text = strSTPT_Elv
                     End If
-                    lblAction10.Text = strSTPT_Act
+                    lblHpnAction10.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
                     If strF = strCheck1 Then
