@@ -335,12 +335,12 @@ Partial Public Class clsLoadDTC
 
     ''' <summary>
     ''' Mirror of SaveMission_HarpoonSTPT: target_89..target_98 into tblMissionHpn(0..9), one lower
-    ''' than the callsign file.
+    ''' than the callsign file; from target_First when given (a Harpoon backup file: 90).
     ''' </summary>
-    Public Sub GetMissionHarpoon(ByVal fName As String)
+    Public Sub GetMissionHarpoon(ByVal fName As String, Optional ByVal First As Integer = 89)
         If Not File.Exists(fName) Then Exit Sub
         InitMissionTables()
-        ReadMissionStpts(fName, fclsMain.tblMissionHpn, 89, 10)
+        ReadMissionStpts(fName, fclsMain.tblMissionHpn, First, 10)
     End Sub
 
     ' Reads Count steerpoints "X, Y, Z, action, target" from target_First on into a callsign table.

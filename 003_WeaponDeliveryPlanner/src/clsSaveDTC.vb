@@ -933,7 +933,7 @@ Public Class clsSaveDTC
 
     End Sub
     '+++ Harpoon STPT+++
-    Public Sub SaveMission_HarpoonSTPT(ByVal fName As String)
+    Public Sub SaveMission_HarpoonSTPT(ByVal fName As String, Optional ByVal First As Integer = 89)
         Dim i As Integer
         Dim vX As String
         Dim vY As String
@@ -943,10 +943,10 @@ Public Class clsSaveDTC
         Dim vSectionValue As String
         Dim vField As String
 
-        ' Keys here run target_89..target_98, one lower than in SaveCallsign_HarpoonSTPT.
+        ' Keys here run target_89..target_98, one lower than in SaveCallsign_HarpoonSTPT (SaveHpn's backup file: First = 90).
         For i = 0 To 9
             'create correct waypoint name
-            vField = "target_" & i + 89
+            vField = "target_" & i + First
             ''correct ini if value '0' is found
 
             vX = Format(fclsMain.tblMissionHpn(i).FalconX, "#0.000000")

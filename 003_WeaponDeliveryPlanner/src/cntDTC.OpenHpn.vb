@@ -267,7 +267,7 @@ Partial Public Class cntDTC
         If blnCamp_TE Then
             f.SaveCallsign_HarpoonSTPT(fName)
         Else
-            f.SaveMission_HarpoonSTPT(fName)
+            f.SaveMission_HarpoonSTPT(fName, 90)
         End If
     End Sub
 
@@ -277,7 +277,7 @@ Partial Public Class cntDTC
         If blnCamp_TE Then
             f.GetCallsignHarpoon(fName)
         Else
-            f.GetMissionHarpoon(fName)
+            f.GetMissionHarpoon(fName, 90)
         End If
         Camp_TE()
     End Sub
