@@ -580,7 +580,13 @@ NextStep:
         End If
         chbShowSamNoRadar.Visible = True
         chbShowSamOwnside.Visible = True
-        ' Package checkboxes start blank and disabled until setPackageSelection fills them.
+        Call ClearPackageSelection()
+    End Sub
+    ''' <summary>
+    ''' Package checkboxes start blank and disabled until setPackageSelection fills them, and are
+    ''' so again when a mission is opened again (ClearTables).
+    ''' </summary>
+    Private Sub ClearPackageSelection()
         chbElm1.Text = ""
         chbElm2.Text = ""
         chbElm3.Text = ""
@@ -818,7 +824,7 @@ NextStep:
         chbElm5.Checked = False
 
         ' There are always five package slots, indexes 0 to 4. A slot with AC_Nr 0 stays disabled
-        ' and keeps whatever text it already had. Only MapAtStartup blanks these texts.
+        ' and keeps whatever text it already had. Only ClearPackageSelection blanks these texts.
         If cntDataCard.Packages(0).AC_Nr <> 0 Then
             chbElm1.Text = cntDataCard.Packages(0).Callsign & " - " & cntDataCard.Packages(0).AC_Type & " - " & cntDataCard.Packages(0).Task
             ' The selected flight's own entry is listed but left disabled.

@@ -77,6 +77,7 @@ Partial Public Class fclsMain
         chbElm3.Checked = False
         chbElm4.Checked = False
         chbElm5.Checked = False
+        Call ClearPackageSelection()
         blnMissionLoaded = False
     End Sub
 
