@@ -2692,7 +2692,7 @@ Public Class CampLib
         Dim str3 As String
 
         str2 = Right(Number, 1)
-        str3 = Right(Number, 2)
+        str3 = Right("0" & Number, 2)
         str3 = Left(str3, 1)
 
         If str2 = "1" Then
