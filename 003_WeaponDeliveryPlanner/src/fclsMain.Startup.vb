@@ -101,7 +101,7 @@ Partial Public Class fclsMain
         Dim strValue As String
 
         ' No mission is loaded yet: the campaign tables, the theater's stations and the range
-        ' database (ppt.ini, read with a mission) start empty.
+        ' database (ppt.ini, read at start from the last mission folder and with a mission) start empty.
         Call ClearTables()
         ReDim arrStatIls(-1)
         ReDim PPT(-1)
