@@ -502,7 +502,7 @@ Public Class StandInInstall
         c.TE_number_aircraft = New Integer(7) {} : c.TE_number_f16s = New Integer(7) {} : c.TE_team_pts = New Integer(7) {}
         c.TheaterSizeX = CShort(PostsPerSide * FeetBetweenL0Posts / FeetPerKm) : c.TheaterSizeY = c.TheaterSizeX
         c.CurrentDay = 1 : c.ActiveTeam = 1 : c.BullseyeX = 400 : c.BullseyeY = 400
-        c.TheaterName = TheaterName : c.Scenario = "Stand-in strike" : c.SaveFile = "standin" : c.UIName = "Stand-in"
+        c.TheaterName = TheaterName : c.Scenario = "Stand-in strike" : c.SaveFile = Path.GetFileNameWithoutExtension(TeFileName) : c.UIName = "Stand-in"
         c.PlayerSquadronID = Vid(101)
         c.NumRecentEventEntries = 0 : c.RecentEventEntries = {} : c.NumPriorityEventEntries = 0 : c.PriorityEventEntries = {}
         c.CampMapSize = 0 : c.CampMap = {}
