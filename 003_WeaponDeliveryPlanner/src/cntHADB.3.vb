@@ -320,7 +320,7 @@ Partial Public Class cntHADB
             ' Saves the map as it was last drawn into picSatView, in JPEG format, whatever
             ' extension the user typed.
             Dim bmpTemp As Bitmap = Me.picSatView.Image
-            bmpTemp.Save(strFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+            fclsMain.cntDataCard.SaveImage(bmpTemp, strFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
         ofdSaveFile.Dispose()
     End Sub

@@ -355,7 +355,7 @@ Partial Public Class cntPopUp
             ' Saves the image currently shown in the picture box, with the drawn profile included,
             ' as JPEG.
             LoadFile2 = picSatView.Image
-            LoadFile2.Save(path2, System.Drawing.Imaging.ImageFormat.Jpeg)
+            fclsMain.cntDataCard.SaveImage(LoadFile2, path2, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
         SaveMap.Dispose()
     End Sub

@@ -275,7 +275,7 @@ Partial Public Class cntTOSS
         End With
         If SaveMap.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim bmpMap As Bitmap = picSatView.Image
-            bmpMap.Save(SaveMap.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+            fclsMain.cntDataCard.SaveImage(bmpMap, SaveMap.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
         SaveMap.Dispose()
     End Sub

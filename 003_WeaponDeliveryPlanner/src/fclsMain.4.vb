@@ -473,8 +473,11 @@ Partial Public Class fclsMain
         If blnVersion = True Then
             If strUserName = "" Then
                 ' Cancelling the user-name dialog leaves the four members unchanged.
-                fclsUserName.ShowDialog()
-                If fclsUserName.DialogResult = DialogResult.OK Then
+                Dim Result As DialogResult = fclsUserName.ShowDialog()
+                ' A dialog shown with ShowDialog is not disposed when it closes: it is disposed here, on
+                ' this thread, not later by Mono's finalizer thread.
+                fclsUserName.Dispose()
+                If Result = DialogResult.OK Then
                     cntDTC.lblPilotName.Text = strUserName
                 Else
                     Exit Sub

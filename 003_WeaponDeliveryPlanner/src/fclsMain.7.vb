@@ -581,8 +581,7 @@ Partial Public Class fclsMain
     End Sub
 
     Private Sub btnSavePng_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSavePng.Click
-        ' Every save overwrites the same Temp.png. The SavedMaps folder must already exist, or
-        ' Image.Save throws.
+        ' Every save overwrites the same Temp.png.
         Dim FileName As String = ProgramPath & "\SavedMaps\Temp.png"
         cntMap.Image.Save(FileName, System.Drawing.Imaging.ImageFormat.Png)
     End Sub
