@@ -766,25 +766,26 @@ skip10:
         End If
 
         ' An out-of-range flight number selects flight 1, matching the callsign fallback above.
+        ' Windows keeps a combo's selection when the item is not in its list; Mono sets it to -1.
         Select Case intAircraft
             Case 1
                 rbnCallsign1.Checked = True
-                fclsMain.cntPerformance.cboType.SelectedItem = strAC1
+                If fclsMain.cntPerformance.cboType.Items.Contains(strAC1) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC1
             Case 2
                 rbnCallsign2.Checked = True
-                fclsMain.cntPerformance.cboType.SelectedItem = strAC2
+                If fclsMain.cntPerformance.cboType.Items.Contains(strAC2) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC2
             Case 3
                 rbnCallsign3.Checked = True
-                fclsMain.cntPerformance.cboType.SelectedItem = strAC3
+                If fclsMain.cntPerformance.cboType.Items.Contains(strAC3) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC3
             Case 4
                 rbnCallsign4.Checked = True
-                fclsMain.cntPerformance.cboType.SelectedItem = strAC4
+                If fclsMain.cntPerformance.cboType.Items.Contains(strAC4) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC4
             Case 5
                 rbnCallsign5.Checked = True
-                fclsMain.cntPerformance.cboType.SelectedItem = strAC5
+                If fclsMain.cntPerformance.cboType.Items.Contains(strAC5) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC5
             Case Else
                 rbnCallsign1.Checked = True
-                fclsMain.cntPerformance.cboType.SelectedItem = strAC1
+                If fclsMain.cntPerformance.cboType.Items.Contains(strAC1) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC1
         End Select
 
 
@@ -1186,7 +1187,7 @@ skip10:
         If IsNumeric(strPitch) = True Then
             intAALPitch = CInt(strPitch)
             If strPitch >= 8 And strPitch <= 13 Then
-                fclsMain.cntPerformance.cboPitch.SelectedItem = intAALPitch
+                fclsMain.cntPerformance.cboPitch.SelectedItem = intAALPitch.ToString
             End If
         End If
 

@@ -234,8 +234,8 @@ Partial Public Class fclsMain
 
         Call SetTheater()
         ' The callsign file's PPTs are named from the PPT list, so the last mission folder's
-        ' ppt.ini is read first, as Open Mission does.
-        Call ReadPPT(LCase(strLastMissionDir) & "\ppt.ini", False)
+        ' ppt.ini is read first, as Open Mission does, when that folder holds one.
+        If File.Exists(LCase(strLastMissionDir) & "\ppt.ini") Then Call ReadPPT(LCase(strLastMissionDir) & "\ppt.ini", False)
         ' GetCampFile runs before Database and Departure, and all of these use the airport
         ' remembered in intAirportID.
         Call cntDTC.GetCampFile()

@@ -111,8 +111,8 @@ Public Class DataCardTests
     End Sub
 
     ' Runs check on the card of the program started on the stand-in installation (its TE holds one package of two
-    ' flights), after Open Mission on the TE and the card's Select Flight.
-    Private Shared Sub OnTheMission(ByVal check As Action(Of fclsMain, cntDataCard))
+    ' flights), after Open Mission on the TE and the card's Select Flight (unless openMission is False).
+    Private Shared Sub OnTheMission(ByVal check As Action(Of fclsMain, cntDataCard), Optional ByVal openMission As Boolean = True)
         Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-card-" & Guid.NewGuid().ToString("N"))
         Dim standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
         standIn.Write(install)
@@ -128,8 +128,8 @@ Public Class DataCardTests
             AnsweringDialogs(main, Sub() main.Show())
             Dim card As cntDataCard = Find(Of cntDataCard)(main, "cntDataCard")
             ' Open Mission on the TE, then the card's Select Flight button
-            AnsweringDialogs(main, Sub() card.OpenFile(main.campaigndir & standIn.TeFileName))
-            AnsweringDialogs(main, Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
+            If openMission Then AnsweringDialogs(main, Sub() card.OpenFile(main.campaigndir & standIn.TeFileName))
+            If openMission Then AnsweringDialogs(main, Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
             check(main, card)
         Finally
             main.Dispose()
@@ -189,9 +189,27 @@ Public Class DataCardTests
     End Sub
 
     <Fact>
-    Public Sub SaveThenLoadDataCard_KeepsTheRunwaysAndILS()
+    Public Sub LoadDataCardBeforeOpenMission_KeepsTheAircraftTypeAndOpensTheLoadout()
+        OnTheMission(Sub(main, card)
+                         ' The package labels hold no listed type yet: the Performance page keeps its type, and the
+                         ' loadout window (closed by AnsweringDialogs) opens on it.
+                         Dim type As ComboBox = Find(Of ComboBox)(main, "cboType")
+                         Dim shown As Object = type.SelectedItem
+                         Dim fName As String = Path.Combine(Path.GetTempPath(), "card.bdc")
+                         card.GetType().GetMethod("SaveDataCard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {fName})
+                         AnsweringDialogs(main, Sub() card.LoadDataCard(fName))
+                         Assert.Equal(shown, type.SelectedItem)
+                         File.Delete(fName)
+                     End Sub, False)
+    End Sub
+
+    <Fact>
+    Public Sub SaveThenLoadDataCard_KeepsTheRunwaysILSAndPitch()
         OnTheMission(Sub(main, card)
                          Dim labels As String() = {"lblDepRWY", "lblDepILS", "lblArrRWY", "lblArrILS", "lblAltnRWY", "lblAltnILS"}
+                         ' The Performance page's pitch: 12 on the saved card, 13 when the card is loaded.
+                         Dim pitch As ComboBox = Find(Of ComboBox)(main, "cboPitch")
+                         pitch.SelectedItem = "12"
                          ' The flight's departure is runway 27 with its ILS, its alternate (another airbase) runway 09; the arrival is
                          ' set to its second runway, 27 (the NULs that pad a runway name don't show).
                          Find(Of ComboBox)(card, "cboArrRWY").SelectedIndex = 1
@@ -200,8 +218,10 @@ Public Class DataCardTests
                          ' Twice: a card saved from a loaded one keeps them too.
                          For i As Integer = 1 To 2
                              card.GetType().GetMethod("SaveDataCard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {fName})
+                             pitch.SelectedItem = "13"
                              AnsweringDialogs(main, Sub() card.LoadDataCard(fName))
                              Assert.Equal(shown, labels.Select(Function(l) Find(Of Label)(card, l).Text.TrimEnd(ChrW(0))).ToArray())
+                             Assert.Equal("12", CStr(pitch.SelectedItem))
                          Next
                          File.Delete(fName)
                      End Sub)
