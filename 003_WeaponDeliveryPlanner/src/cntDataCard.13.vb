@@ -766,27 +766,29 @@ skip10:
         End If
 
         ' An out-of-range flight number selects flight 1, matching the callsign fallback above.
-        ' Windows keeps a combo's selection when the item is not in its list; Mono sets it to -1.
+        Dim strType As String = strAC1
         Select Case intAircraft
             Case 1
                 rbnCallsign1.Checked = True
-                If fclsMain.cntPerformance.cboType.Items.Contains(strAC1) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC1
+                strType = strAC1
             Case 2
                 rbnCallsign2.Checked = True
-                If fclsMain.cntPerformance.cboType.Items.Contains(strAC2) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC2
+                strType = strAC2
             Case 3
                 rbnCallsign3.Checked = True
-                If fclsMain.cntPerformance.cboType.Items.Contains(strAC3) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC3
+                strType = strAC3
             Case 4
                 rbnCallsign4.Checked = True
-                If fclsMain.cntPerformance.cboType.Items.Contains(strAC4) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC4
+                strType = strAC4
             Case 5
                 rbnCallsign5.Checked = True
-                If fclsMain.cntPerformance.cboType.Items.Contains(strAC5) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC5
+                strType = strAC5
             Case Else
                 rbnCallsign1.Checked = True
-                If fclsMain.cntPerformance.cboType.Items.Contains(strAC1) Then fclsMain.cntPerformance.cboType.SelectedItem = strAC1
+                strType = strAC1
         End Select
+        ' Windows keeps a combo's selection when the item is not in its list; Mono sets it to -1.
+        If fclsMain.cntPerformance.cboType.Items.Contains(strType) Then fclsMain.cntPerformance.cboType.SelectedItem = strType
 
 
         'now the times for the flights

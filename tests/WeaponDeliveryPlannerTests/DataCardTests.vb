@@ -128,8 +128,10 @@ Public Class DataCardTests
             AnsweringDialogs(main, Sub() main.Show())
             Dim card As cntDataCard = Find(Of cntDataCard)(main, "cntDataCard")
             ' Open Mission on the TE, then the card's Select Flight button
-            If openMission Then AnsweringDialogs(main, Sub() card.OpenFile(main.campaigndir & standIn.TeFileName))
-            If openMission Then AnsweringDialogs(main, Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
+            If openMission Then
+                AnsweringDialogs(main, Sub() card.OpenFile(main.campaigndir & standIn.TeFileName))
+                AnsweringDialogs(main, Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
+            End If
             check(main, card)
         Finally
             main.Dispose()
