@@ -157,22 +157,26 @@ Public Class VisualDataTable
                     Else
                         tmpValue = reader.Value
                     End If
-                    If tmpStr = "DetectionRange" AndAlso IsNumeric(tmpValue) = True Then
+                    ' Values are parsed with the invariant culture, matching the en-US decimals
+                    ' that WriteXmlVSD writes.
+                    Dim tmpNumber As Double
+                    Dim tmpIsNumber As Boolean = Double.TryParse(tmpValue, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, tmpNumber)
+                    If tmpStr = "DetectionRange" AndAlso tmpIsNumber Then
                         ' The stored range is nautical miles × 6076.211. For example,
                         ' DetectionRange 5 is stored as 30381.055.
-                        VSD(record - 1).nominalRange = CDbl(tmpValue) * RangeToNMconv
+                        VSD(record - 1).nominalRange = tmpNumber * RangeToNMconv
                     End If
-                    If tmpStr = "ScanAngleTop" AndAlso IsNumeric(tmpValue) = True Then
-                        VSD(record - 1).top = CDbl(tmpValue) * DegRad
+                    If tmpStr = "ScanAngleTop" AndAlso tmpIsNumber Then
+                        VSD(record - 1).top = tmpNumber * DegRad
                     End If
-                    If tmpStr = "ScanAngleBottom" AndAlso IsNumeric(tmpValue) = True Then
-                        VSD(record - 1).bottom = CDbl(tmpValue) * DegRad
+                    If tmpStr = "ScanAngleBottom" AndAlso tmpIsNumber Then
+                        VSD(record - 1).bottom = tmpNumber * DegRad
                     End If
-                    If tmpStr = "ScanAngleLeft" AndAlso IsNumeric(tmpValue) = True Then
-                        VSD(record - 1).left = CDbl(tmpValue) * DegRad
+                    If tmpStr = "ScanAngleLeft" AndAlso tmpIsNumber Then
+                        VSD(record - 1).left = tmpNumber * DegRad
                     End If
-                    If tmpStr = "ScanAngleRight" AndAlso IsNumeric(tmpValue) = True Then
-                        VSD(record - 1).right = CDbl(tmpValue) * DegRad
+                    If tmpStr = "ScanAngleRight" AndAlso tmpIsNumber Then
+                        VSD(record - 1).right = tmpNumber * DegRad
                     End If
                 End If
             End While
@@ -184,9 +188,9 @@ Public Class VisualDataTable
         ' Any existing file is removed first so the output never mixes with old content.
         If System.IO.File.Exists(fName) = True Then System.IO.File.Delete(fName)
         Dim RadDeg As Single = 180.0F / Math.PI
-        ' 0.0001646 is close to 1/6076.211. For example, 30381.055 × 0.0001646 = 5.0007, which
-        ' the rounding below writes as 5.0.
-        Dim RangeToNMconv As Single = 0.0001646F
+        ' The inverse of the 6076.211 feet per nautical mile used by ReadXmlVSD. For example,
+        ' 30381.055 / 6076.211 = 5.0.
+        Dim RangeToNMconv As Single = 1.0F / 6076.211F
         If System.IO.File.Exists(fName) = False Then
             Dim settings As XmlWriterSettings = New XmlWriterSettings() With {
                 .Indent = True,
@@ -299,7 +303,7 @@ Public Class WeaponListData
             ReDim Preserve WLDTmp.Name(15)
             ' All 16 bytes are kept, including any NUL padding. WriteXmlWLD turns those into
             ' spaces and trims them.
-            WLDTmp.Name = System.Text.Encoding.Default.GetString(buff, pos, 16)
+            WLDTmp.Name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(buff, pos, 16)
             pos += 16
             ' IDs come first for every slot, then all quantities, not interleaved per slot.
             ReDim Preserve WLDTmp.WeaponID(L.MAX_WEAPONS_IN_LIST - 1)
@@ -455,7 +459,7 @@ Public Class WeaponListData
                 .Indent = True,
                 .IndentChars = "    "
             }
-            Dim writer As XmlWriter = XmlWriter.Create(fName, settings)
+            Using writer As XmlWriter = XmlWriter.Create(fName, settings)
             Dim strTmp As String
             With writer
                 Dim iRecord As Integer, iWpn As Integer, y As Integer
@@ -488,6 +492,7 @@ Public Class WeaponListData
                 .WriteEndDocument()
                 .Close()
             End With
+            End Using
             Using W As StreamWriter = File.AppendText(fName)
                 W.WriteLine("")
             End Using
