@@ -76,7 +76,7 @@ Public Class CampLib
     Public VIS_RANGE As Single = 50000.0F
     Public BIGGEST_RANDOM_NUMBER As Single = 32767.0F
     Public BOLTZ As Single = 1.38E-23F
-    Public PI As Single = 3.1415727
+    Public PI As Single = 3.1415927
     Public HALF_PI As Single = 1.5707964F
     ''' <summary>
     ''' This is the cube of 4π (12.566³ ≈ 1984.4), not 4 × π³, which would be about 124.
@@ -424,7 +424,7 @@ Public Class CampLib
                     Case 25 : tmp = "Nav Beacon"
                     Case 26 : tmp = "Radar Site"
                     Case 27 : tmp = "Craters"
-                    Case 28 : tmp = "Radar Site"
+                    Case 28 : tmp = "Radars"
                     Case 29 : tmp = "Radio Tower"
                     Case 30 : tmp = "Taxiway"
                     Case 31 : tmp = "Rail Terminals"
@@ -435,7 +435,7 @@ Public Class CampLib
                     Case 36 : tmp = "Tree"
                     Case 37 : tmp = "Water Tower"
                     Case 38 : tmp = "Town Hall"
-                    Case 39 : tmp = "Terminal"
+                    Case 39 : tmp = "Air Terminal"
                     Case 40 : tmp = "Shrine"
                     Case 41 : tmp = "Park"
                     Case 42 : tmp = "Office Block"
@@ -1619,6 +1619,10 @@ Public Class CampLib
             Case "Tanker" : tmp = 24
             Case "Airdrop" : tmp = 25
             Case "JAM" : tmp = 26
+            Case "Land 2" : tmp = 27
+            Case "B5" : tmp = 28
+            Case "B6" : tmp = 29
+            Case "FAC" : tmp = 30
 
         End Select
 
