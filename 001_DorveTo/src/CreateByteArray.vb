@@ -1911,7 +1911,7 @@ Public Class CreateByteArray
         TempCount += 1
 
         If Version >= 83 Then
-            If Position > 0 Then
+            If thisBattalion.position > 0 Then
                 Array.Resize(BattalionTable, BattalionTable.Length + 1)
                 BattalionTable(TempCount) = thisBattalion.extraAF
                 TempCount += 1
