@@ -15,7 +15,7 @@ Public Class TheaterDotMapFileReader
 
             Dim FileLen As Integer = CInt(fi.Length)
             ' VB array bounds are inclusive, so the buffer holds FileLen + 1 bytes. The length
-            ' checks below count that extra byte.
+            ' checks below compare against FileLen, not the buffer's length.
             Dim buffer(FileLen) As Byte
 
             Using fs As New System.IO.FileStream(theaterDotMapFilePath, System.IO.FileMode.Open)
@@ -72,7 +72,7 @@ Public Class TheaterDotMapFileReader
 
             ' The LOD table starts after the 28-byte header and 1024-byte palette (28 + 256 * 4 =
             ' 1052), with 8 bytes per LOD. For example, 3 LODs need 1076 bytes.
-            If 1052L + (CLng(nfi.NumLODs) * 8L) > buffer.Length Then
+            If 1052L + (CLng(nfi.NumLODs) * 8L) > FileLen Then
                 Throw New System.IO.InvalidDataException("The number of LODs in the map file exceeds the file's length.")
             End If
 
@@ -90,15 +90,15 @@ Public Class TheaterDotMapFileReader
 
             ' The flags word sits right after the LOD table at 1052 + NumLODs * 8, and the base
             ' longitude and latitude follow at +4 and +8.
-            If buffer.Length >= (1056 + ((nfi.NumLODs - 1) * 8) + 8) Then
+            If FileLen >= (1056 + ((nfi.NumLODs - 1) * 8) + 8) Then
                 nfi.flags = BitConverter.ToUInt32(buffer, (1056 + ((nfi.NumLODs - 1) * 8) + 4))
             End If
 
-            If buffer.Length >= (1056 + ((nfi.NumLODs - 1) * 8) + 12) Then
+            If FileLen >= (1056 + ((nfi.NumLODs - 1) * 8) + 12) Then
                 nfi.baseLong = BitConverter.ToSingle(buffer, (1056 + ((nfi.NumLODs - 1) * 8) + 8))
             End If
 
-            If buffer.Length >= (1056 + ((nfi.NumLODs - 1) * 8) + 16) Then
+            If FileLen >= (1056 + ((nfi.NumLODs - 1) * 8) + 16) Then
                 nfi.baseLat = BitConverter.ToSingle(buffer, (1056 + ((nfi.NumLODs - 1) * 8) + 12))
             End If
 
