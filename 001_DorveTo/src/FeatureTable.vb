@@ -44,9 +44,9 @@ Public Class FeatureTable
             fcd.Priority = Buffer.GetByte(bytes, Offset) : Offset += 2
             fcd.Flags = BitConverter.ToUInt16(bytes, Offset) : Offset += 2
             Array.Resize(fcd.Name, 20)
-            ' The 20 name bytes are decoded with the system ANSI code page and keep any
+            ' The 20 name bytes are decoded one byte per char (Latin-1) and keep any
             ' trailing nulls.
-            fcd.Name = System.Text.Encoding.Default.GetString(bytes, Offset, 20) : Offset += 20
+            fcd.Name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytes, Offset, 20) : Offset += 20
             fcd.HitPoints = BitConverter.ToInt16(bytes, Offset) : Offset += 2
             fcd.Height = BitConverter.ToInt16(bytes, Offset) : Offset += 2
             fcd.Angle = BitConverter.ToSingle(bytes, Offset) : Offset += 4
@@ -234,7 +234,7 @@ Public Class FeatureTable
                     End If
                     If nodename = "HitPoints" AndAlso IsNumeric(nodevalue) Then aFeatureClassData(Fcdcount - 1).HitPoints = CShort(nodevalue)
                     If nodename = "RampHeight" AndAlso IsNumeric(nodevalue) Then aFeatureClassData(Fcdcount - 1).Height = CShort(nodevalue)
-                    If nodename = "RampAngle" AndAlso IsNumeric(nodevalue) Then aFeatureClassData(Fcdcount - 1).Angle = CSng(nodevalue)
+                    If nodename = "RampAngle" AndAlso IsNumeric(nodevalue) Then aFeatureClassData(Fcdcount - 1).Angle = Single.Parse(nodevalue, NumberStyles.Float, CultureInfo.InvariantCulture)
                     If nodename = "RadarIdx" AndAlso IsNumeric(nodevalue) Then aFeatureClassData(Fcdcount - 1).RadarType = CShort(nodevalue)
                     For idx = 0 To 7
                         If nodename = "Det_" & L.MoveTypeToString(idx) AndAlso IsNumeric(nodevalue) Then aFeatureClassData(Fcdcount - 1).Detection(idx) = CByte(nodevalue)
@@ -273,6 +273,7 @@ Public Class FeatureTable
             xmlsettings.IndentChars = ("    ")
             'Create xmlwriter vars
             Dim XmlFeature As XmlWriter = XmlWriter.Create(fName, xmlsettings)
+            Try
             With XmlFeature
                 .WriteStartDocument()
                 'Start with FCDRecords
@@ -329,6 +330,9 @@ Public Class FeatureTable
                 ' below.
                 .Close()
             End With
+            Finally
+                XmlFeature.Close()
+            End Try
             'Officially close this file
             XmlFeature = Nothing
             'Append popup killer CR
