@@ -240,32 +240,34 @@ Public Class IRSTTable
                     X.Read()
 
                     ' The node after an element is its text. Whitespace between child elements
-                    ' contains a newline, is treated as empty and so fails IsNumeric.
+                    ' contains a newline, is treated as empty and so fails to parse.
                     Dim ICDxmlvalue As String = If(String.IsNullOrEmpty(X.Value), "", If(X.Value.Contains(Environment.NewLine), "", X.Value))
-                    ' IsNumeric and CDbl parse with the current culture, while WriteXmlICD
-                    ' writes en-US decimals.
-                    If ICDxmlname = "DetectionRange" AndAlso IsNumeric(ICDxmlvalue) Then
+                    ' Values are parsed with the invariant culture, matching the en-US
+                    ' decimals that WriteXmlICD writes.
+                    Dim ICDxmlnumber As Double
+                    Dim ICDisNumber As Boolean = Double.TryParse(ICDxmlvalue, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, ICDxmlnumber)
+                    If ICDxmlname = "DetectionRange" AndAlso ICDisNumber Then
                         ' Nautical miles are converted to feet, so 5.5 becomes about 33419 ft.
-                        F4IRST_ICD(nICDs - 1).NominalRange = CDbl(ICDxmlvalue) * NM2FT
+                        F4IRST_ICD(nICDs - 1).NominalRange = ICDxmlnumber * NM2FT
                     End If
 
-                    If ICDxmlname = "FOV" AndAlso IsNumeric(ICDxmlvalue) Then
+                    If ICDxmlname = "FOV" AndAlso ICDisNumber Then
                         ' The XML holds the full angle in degrees and the table holds the half
                         ' angle in radians. For example, 120 becomes 60° or about 1.0472 rad.
-                        F4IRST_ICD(nICDs - 1).FOVHalfAngle = CDbl(ICDxmlvalue) / 2 * DEG2RAD
+                        F4IRST_ICD(nICDs - 1).FOVHalfAngle = ICDxmlnumber / 2 * DEG2RAD
                     End If
 
-                    If ICDxmlname = "GimbalLimit" AndAlso IsNumeric(ICDxmlvalue) Then
-                        F4IRST_ICD(nICDs - 1).GimbalLimitHalfAngle = CDbl(ICDxmlvalue) / 2 * DEG2RAD
+                    If ICDxmlname = "GimbalLimit" AndAlso ICDisNumber Then
+                        F4IRST_ICD(nICDs - 1).GimbalLimitHalfAngle = ICDxmlnumber / 2 * DEG2RAD
                     End If
 
-                    If ICDxmlname = "GroundFactor" AndAlso IsNumeric(ICDxmlvalue) Then
-                        F4IRST_ICD(nICDs - 1).GroundFactor = ICDxmlvalue
+                    If ICDxmlname = "GroundFactor" AndAlso ICDisNumber Then
+                        F4IRST_ICD(nICDs - 1).GroundFactor = ICDxmlnumber
                     End If
 
-                    If ICDxmlname = "FlareChance" AndAlso IsNumeric(ICDxmlvalue) Then
+                    If ICDxmlname = "FlareChance" AndAlso ICDisNumber Then
                         ' A percentage is stored as a fraction, so 30 becomes 0.3.
-                        F4IRST_ICD(nICDs - 1).FlareChance = CDbl(ICDxmlvalue) / 100
+                        F4IRST_ICD(nICDs - 1).FlareChance = ICDxmlnumber / 100
                     End If
                 End If
 
@@ -286,9 +288,9 @@ Public Class IRSTTable
         'RAD2DEG
 
         Dim RAD2DEG As Single = 180 / Math.PI
-        ' This is roughly 1/6076, the inverse of the feet-per-nautical-mile factor used when
-        ' reading. For example, 33419.2 ft gives 5.5008, which rounds to 5.5.
-        Dim FT2NM As Single = 0.0001646
+        ' The inverse of the 6076.211 feet per nautical mile used when reading. For example,
+        ' 33419.2 ft gives 5.5.
+        Dim FT2NM As Single = 1.0F / 6076.211F
 
         '=========================
         'ICD processing (rwr.xml)
