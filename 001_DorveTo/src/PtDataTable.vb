@@ -280,8 +280,9 @@ Public Class PtDataTable
                     ' Each field goes into the most recently opened PD. A field element that
                     ' appears before any PD would index -1. Missing or non-numeric fields keep
                     ' their default of zero.
-                    If cName = "OffsetX" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).xOffset = CSng(cValue)
-                    If cName = "OffsetY" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).yOffset = CSng(cValue)
+                    Dim sv As Single = 0
+                    If cName = "OffsetX" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).xOffset = sv
+                    If cName = "OffsetY" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).yOffset = sv
                     ' CByte throws OverflowException for values outside 0 to 255.
                     If cName = "Type" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).type = CByte(cValue)
                     If cName = "Flags" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).flags = CByte(cValue)
@@ -306,16 +307,16 @@ Public Class PtDataTable
                 .WriteStartElement("PDRecords")
 
                 For n As Integer = 0 To PtDataEntries.Length - 1
-                    ' Values below are written with ToString in the current culture. IsNumeric
-                    ' and CSng in ReadXmlPD parse with the current culture too, so a file
-                    ' reads back correctly under the same culture.
+                    ' Singles below are written in round-trip form with an invariant format.
+                    ' ReadXmlPD parses that form first and falls back to the current culture,
+                    ' so a file reads back correctly under any culture.
                     Dim nfi As Globalization.NumberFormatInfo = New System.Globalization.CultureInfo("en-US", False).NumberFormat
                     nfi.NumberDecimalDigits = 9
                     .WriteStartElement("PD")
                     ' Num is the zero-based array index.
                     .WriteAttributeString("Num", n)
-                    .WriteElementString("OffsetX", PtDataEntries(n).xOffset.ToString)
-                    .WriteElementString("OffsetY", PtDataEntries(n).yOffset.ToString)
+                    .WriteElementString("OffsetX", PtDataEntries(n).xOffset.ToString("R", nfi))
+                    .WriteElementString("OffsetY", PtDataEntries(n).yOffset.ToString("R", nfi))
                     .WriteElementString("Type", PtDataEntries(n).type.ToString)
                     .WriteElementString("Flags", PtDataEntries(n).flags.ToString)
                     .WriteEndElement()
@@ -366,12 +367,13 @@ Public Class PtDataTable
 
                     ' Fields go into the last PDX opened. Absent fields stay zero, and byte
                     ' fields outside 0 to 255 make CByte throw.
-                    If cName = "OffsetX" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).xOffset = CSng(cValue)
-                    If cName = "OffsetY" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).yOffset = CSng(cValue)
-                    If cName = "OffsetZ" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).zOffset = CSng(cValue)
-                    If cName = "Height" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).height = CSng(cValue)
-                    If cName = "Width" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).width = CSng(cValue)
-                    If cName = "Length" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).length = CSng(cValue)
+                    Dim sv As Single = 0
+                    If cName = "OffsetX" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).xOffset = sv
+                    If cName = "OffsetY" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).yOffset = sv
+                    If cName = "OffsetZ" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).zOffset = sv
+                    If cName = "Height" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).height = sv
+                    If cName = "Width" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).width = sv
+                    If cName = "Length" AndAlso TryParseSng(cValue, sv) Then PtDataRecords(n - 1).length = sv
                     If cName = "Type" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).type = CByte(cValue)
                     If cName = "Flags" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).flags = CByte(cValue)
                     If cName = "RootIdx" AndAlso IsNumeric(cValue) Then PtDataRecords(n - 1).rootIdx = CByte(cValue)
@@ -405,12 +407,12 @@ Public Class PtDataTable
                     .WriteAttributeString("Num", n)
                     ' Element names must match those tested in ReadXmlPDX, or the values are
                     ' silently dropped on reading.
-                    .WriteElementString("OffsetX", PtDataEntriesNew(n).xOffset.ToString)
-                    .WriteElementString("OffsetY", PtDataEntriesNew(n).yOffset.ToString)
-                    .WriteElementString("OffsetZ", PtDataEntriesNew(n).zOffset.ToString)
-                    .WriteElementString("Height", PtDataEntriesNew(n).height.ToString)
-                    .WriteElementString("Width", PtDataEntriesNew(n).width.ToString)
-                    .WriteElementString("Length", PtDataEntriesNew(n).length.ToString)
+                    .WriteElementString("OffsetX", PtDataEntriesNew(n).xOffset.ToString("R", nfi))
+                    .WriteElementString("OffsetY", PtDataEntriesNew(n).yOffset.ToString("R", nfi))
+                    .WriteElementString("OffsetZ", PtDataEntriesNew(n).zOffset.ToString("R", nfi))
+                    .WriteElementString("Height", PtDataEntriesNew(n).height.ToString("R", nfi))
+                    .WriteElementString("Width", PtDataEntriesNew(n).width.ToString("R", nfi))
+                    .WriteElementString("Length", PtDataEntriesNew(n).length.ToString("R", nfi))
                     .WriteElementString("Type", PtDataEntriesNew(n).type.ToString)
                     .WriteElementString("Flags", PtDataEntriesNew(n).flags.ToString)
                     .WriteElementString("RootIdx", PtDataEntriesNew(n).rootIdx.ToString)
@@ -430,6 +432,15 @@ Public Class PtDataTable
 
         End If
         Return True
+    End Function
+
+    Private Function TryParseSng(ByVal s As String, ByRef v As Single) As Boolean
+        If Single.TryParse(s, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, v) Then Return True
+        If IsNumeric(s) Then
+            v = CSng(s)
+            Return True
+        End If
+        Return False
     End Function
 
 End Class
