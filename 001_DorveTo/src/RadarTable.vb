@@ -263,9 +263,12 @@ Public Class RadarTable
                     Else
                         value = reader.Value
                     End If
+                    Dim parsed As Double
+                    If Double.TryParse(value, NumberStyles.Float, CultureInfo.InvariantCulture, parsed) Then value = parsed.ToString(CultureInfo.CurrentCulture)
 
-                    ' IsNumeric and CType parse with the current culture, while WriteXmlRCD writes
-                    ' en-US decimals with a point. A numeric value outside a field's range, such
+                    ' IsNumeric and CType parse with the current culture, so an invariant value,
+                    ' such as the en-US decimals WriteXmlRCD writes, is first rewritten in that
+                    ' culture. A numeric value outside a field's range, such
                     ' as 40000 for an Int16, passes IsNumeric and then throws on CType.
                     If field = "RwrSound" AndAlso IsNumeric(value) Then
                         _RadarDataTable(count - 1).RWRsound = CType(value, Integer)
@@ -361,9 +364,9 @@ Public Class RadarTable
 
         ' from units.h
         Dim RAD_TO_DEG As Single = 180 / Math.PI
-        ' About 0.02% larger than 1 / 6076.211, so ranges do not round-trip exactly. Example:
-        ' 121524.22 × 0.0001646 ≈ 20.0029, which is written as 20.0.
-        Dim ARBITRARY_INV As Single = 0.0001646F
+        ' The inverse of the 6076.211 feet per nautical mile used by ReadXmlRCD. Example:
+        ' 121524.22 / 6076.211 ≈ 20.0, which is written as 20.0.
+        Dim ARBITRARY_INV As Single = 1.0F / 6076.211F
         Dim FTPSEC_TO_KNOTS As Single = 0.592474F
 
         If Not File.Exists(fName) Then
