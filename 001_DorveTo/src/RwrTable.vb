@@ -117,6 +117,7 @@ Public Class RwrTable
         Dim propertyname As String = ""
         Dim elementName As String
         Dim elementValue As String
+        Dim parsedValue As Double
 
         Using reader As XmlReader = XmlReader.Create(RwrTableFilePath)
 
@@ -142,27 +143,27 @@ Public Class RwrTable
                         elementValue = reader.Value
                     End If
 
-                    If elementName = "DetectionRange" AndAlso IsNumeric(elementValue) Then
-                        RwrTableEntries(RwrEntryCount - 1).nominalRange = CSng(elementValue)
+                    If elementName = "DetectionRange" AndAlso TryParseInvariant(elementValue, parsedValue) Then
+                        RwrTableEntries(RwrEntryCount - 1).nominalRange = CSng(parsedValue)
                     End If
 
-                    If elementName = "ScanAngleTop" AndAlso IsNumeric(elementValue) Then
+                    If elementName = "ScanAngleTop" AndAlso TryParseInvariant(elementValue, parsedValue) Then
                         ' The string is converted at runtime, multiplied by the degree-to-radian
                         ' factor and narrowed to Single. For example, 60 gives 60 × 0.01745329 =
                         ' 1.0471974.
-                        RwrTableEntries(RwrEntryCount - 1).top = elementValue * deg2rad
+                        RwrTableEntries(RwrEntryCount - 1).top = parsedValue * deg2rad
                     End If
 
-                    If elementName = "ScanAngleBottom" AndAlso IsNumeric(elementValue) Then
-                        RwrTableEntries(RwrEntryCount - 1).bottom = elementValue * deg2rad
+                    If elementName = "ScanAngleBottom" AndAlso TryParseInvariant(elementValue, parsedValue) Then
+                        RwrTableEntries(RwrEntryCount - 1).bottom = parsedValue * deg2rad
                     End If
 
-                    If elementName = "ScanAngleLeft" AndAlso IsNumeric(elementValue) Then
-                        RwrTableEntries(RwrEntryCount - 1).left = elementValue * deg2rad
+                    If elementName = "ScanAngleLeft" AndAlso TryParseInvariant(elementValue, parsedValue) Then
+                        RwrTableEntries(RwrEntryCount - 1).left = parsedValue * deg2rad
                     End If
 
-                    If elementName = "ScanAngleRight" AndAlso IsNumeric(elementValue) Then
-                        RwrTableEntries(RwrEntryCount - 1).right = elementValue * deg2rad
+                    If elementName = "ScanAngleRight" AndAlso TryParseInvariant(elementValue, parsedValue) Then
+                        RwrTableEntries(RwrEntryCount - 1).right = parsedValue * deg2rad
                     End If
 
                     If elementName = "Flags" AndAlso IsNumeric(elementValue) Then
@@ -272,6 +273,10 @@ Public Class RwrTable
 
         Return True
 
+    End Function
+
+    Private Shared Function TryParseInvariant(ByVal text As String, ByRef value As Double) As Boolean
+        Return Double.TryParse(text, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.InvariantCulture, value)
     End Function
 
 End Class
