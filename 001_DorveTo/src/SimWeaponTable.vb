@@ -39,9 +39,10 @@ Public Class SimWeaponTable
             weapon.zEjection = BitConverter.ToSingle(buffer, offset) : offset += 4
 
             Array.Resize(weapon.mnemonic, 8)
-            ' Name bytes are decoded with the system ANSI code page. Unused trailing bytes come
-            ' through as Chr(0) characters, which WriteXmlSWD turns into spaces and trims.
-            weapon.mnemonic = Encoding.Default.GetString(buffer, offset, 8) : offset += 8
+            ' Name bytes are decoded one per char (ISO-8859-1), as WriteSWD writes them. Unused
+            ' trailing bytes come through as Chr(0) characters, which WriteXmlSWD turns into spaces
+            ' and trims.
+            weapon.mnemonic = Encoding.GetEncoding("iso-8859-1").GetString(buffer, offset, 8) : offset += 8
 
             weapon.weaponClass = BitConverter.ToInt32(buffer, offset) : offset += 4
             weapon.domain = BitConverter.ToInt32(buffer, offset) : offset += 4
@@ -210,27 +211,27 @@ Public Class SimWeaponTable
                     End If
 
                     If elementName = "Drag" AndAlso IsNumeric(elementValue) Then
-                        SimWeaponDataEntries(SimWpnCount - 1).cd = CSng(elementValue)
+                        SimWeaponDataEntries(SimWpnCount - 1).cd = Single.Parse(elementValue, CultureInfo.InvariantCulture)
                     End If
 
                     If elementName = "Weight" AndAlso IsNumeric(elementValue) Then
-                        SimWeaponDataEntries(SimWpnCount - 1).weight = CSng(elementValue)
+                        SimWeaponDataEntries(SimWpnCount - 1).weight = Single.Parse(elementValue, CultureInfo.InvariantCulture)
                     End If
 
                     If elementName = "Area" AndAlso IsNumeric(elementValue) Then
-                        SimWeaponDataEntries(SimWpnCount - 1).area = CSng(elementValue)
+                        SimWeaponDataEntries(SimWpnCount - 1).area = Single.Parse(elementValue, CultureInfo.InvariantCulture)
                     End If
 
                     If elementName = "EjectX" AndAlso IsNumeric(elementValue) Then
-                        SimWeaponDataEntries(SimWpnCount - 1).xEjection = CSng(elementValue)
+                        SimWeaponDataEntries(SimWpnCount - 1).xEjection = Single.Parse(elementValue, CultureInfo.InvariantCulture)
                     End If
 
                     If elementName = "EjectY" AndAlso IsNumeric(elementValue) Then
-                        SimWeaponDataEntries(SimWpnCount - 1).yEjection = CSng(elementValue)
+                        SimWeaponDataEntries(SimWpnCount - 1).yEjection = Single.Parse(elementValue, CultureInfo.InvariantCulture)
                     End If
 
                     If elementName = "EjectZ" AndAlso IsNumeric(elementValue) Then
-                        SimWeaponDataEntries(SimWpnCount - 1).zEjection = CSng(elementValue)
+                        SimWeaponDataEntries(SimWpnCount - 1).zEjection = Single.Parse(elementValue, CultureInfo.InvariantCulture)
                     End If
 
                     If elementName = "WpnName" Then
@@ -288,7 +289,7 @@ Public Class SimWeaponTable
             settings.Indent = True
             settings.IndentChars = New String(CChar(" "), 4)
 
-            Dim writer As XmlWriter = XmlWriter.Create(fName, settings)
+            Using writer As XmlWriter = XmlWriter.Create(fName, settings)
             ' Fixed en-US formatting keeps "." as the decimal point whatever the machine culture.
             ' The NumberFormat of a new CultureInfo is writable, so NumberDecimalDigits can be set
             ' per field.
@@ -373,6 +374,7 @@ Public Class SimWeaponTable
                 .WriteEndDocument()
                 .Close()
             End With
+            End Using
 
             ' The writer must already be closed so the file can be reopened. This appends a final
             ' line break after the closing tag.
