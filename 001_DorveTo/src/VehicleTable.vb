@@ -48,12 +48,12 @@ Public Class VehicleTable
             tmpVh.Flags = BitConverter.ToUInt32(arrayBuffer, file_pointer)
             file_pointer += 4
             Array.Resize(tmpVh.Name, 15)
-            ' Name keeps all 15 raw bytes, including any null padding; WriteXmlVCD later turns
-            ' nulls into spaces and trims them.
-            tmpVh.Name = System.Text.Encoding.Default.GetString(arrayBuffer, file_pointer, 15)
+            ' Name keeps all 15 raw bytes, one char per byte (ISO-8859-1) as WriteVCD writes them,
+            ' including any null padding; WriteXmlVCD later turns nulls into spaces and trims them.
+            tmpVh.Name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(arrayBuffer, file_pointer, 15)
             file_pointer += 15
             Array.Resize(tmpVh.NCTR, 5)
-            tmpVh.NCTR = System.Text.Encoding.Default.GetString(arrayBuffer, file_pointer, 5)
+            tmpVh.NCTR = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(arrayBuffer, file_pointer, 5)
             file_pointer += 5
             tmpVh.RCSfactor = BitConverter.ToSingle(arrayBuffer, file_pointer)
             file_pointer += 4
@@ -408,8 +408,9 @@ Public Class VehicleTable
                             arrErr(Iterator - 1).NCTR = Mid(txBStr, 1, 5)
                         End If
                     End If
-                    If Node = "RadarCs" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).RCSfactor = CSng(txB)
+                    Dim RadarCsValue As Single
+                    If Node = "RadarCs" AndAlso Single.TryParse(txB, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, RadarCsValue) Then
+                        arrErr(Iterator - 1).RCSfactor = RadarCsValue
                     End If
                     If Node = "MaxWeight" AndAlso IsNumeric(txB) Then
                         arrErr(Iterator - 1).MaxWt = CLng(txB)
@@ -532,7 +533,7 @@ Public Class VehicleTable
             settings.Indent = True
             settings.IndentChars = ("    ")
 
-            Dim VCDWriter As XmlWriter = XmlWriter.Create(fName, settings)
+            Using VCDWriter As XmlWriter = XmlWriter.Create(fName, settings)
             ' useUserOverride False keeps "." as the decimal separator whatever the user's
             ' regional settings are. A newly built CultureInfo is writable, which the
             ' NumberDecimalDigits assignment below needs.
@@ -634,6 +635,7 @@ Public Class VehicleTable
                 .WriteEndDocument()
                 .Close()
             End With
+            End Using
             Dim oWrite As StreamWriter = File.AppendText(fName)
             Using (oWrite)
                 oWrite.WriteLine("")
