@@ -62,9 +62,9 @@ Public Class WeaponTable
             WCDdata.Range = BitConverter.ToInt16(aryBytes, Idx) : Idx += 2
             WCDdata.Flags = BitConverter.ToUInt16(aryBytes, Idx) : Idx += 2
             Array.Resize(WCDdata.Name, 18)
-            ' Decoded with the system ANSI code page. Trailing NUL padding stays in the char
-            ' array; WriteXmlWCD strips it.
-            WCDdata.Name = System.Text.Encoding.Default.GetString(aryBytes, Idx, 18).ToCharArray() : Idx += 18
+            ' Decoded one byte per char (ISO-8859-1), as WriteWCD writes it. Trailing NUL padding
+            ' stays in the char array; WriteXmlWCD strips it.
+            WCDdata.Name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(aryBytes, Idx, 18).ToCharArray() : Idx += 18
             WCDdata.MinAlt = Buffer.GetByte(aryBytes, Idx) : Idx += 1
             WCDdata.BulletDispersion = Buffer.GetByte(aryBytes, Idx) : Idx += 1
 
@@ -464,7 +464,7 @@ Public Class WeaponTable
             Dim settings As New XmlWriterSettings()
             settings.Indent = True
             settings.IndentChars = ("    ")
-            Dim NewWriter As XmlWriter = XmlWriter.Create(fName, settings)
+            Using NewWriter As XmlWriter = XmlWriter.Create(fName, settings)
 
             With NewWriter
                 .WriteStartDocument()
@@ -520,6 +520,7 @@ Public Class WeaponTable
                 ' File.AppendText opens the same path.
                 .Close()
             End With
+            End Using
 
             'Add an extra line at end of file to make look better in notepad
             Using sw As StreamWriter = File.AppendText(fName)
