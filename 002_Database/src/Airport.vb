@@ -45,9 +45,9 @@ Public Class Airport
 
             'name As Char'
             Array.Resize(temp.name, 30)
-            ' Text is decoded with the system ANSI code page, and all 30 bytes are kept. A shorter
+            ' Text is decoded one byte per char (ISO-8859-1), and all 30 bytes are kept. A shorter
             ' name comes back with its fill characters still attached.
-            temp.name = System.Text.Encoding.Default.GetString(bytestring, index, 30)
+            temp.name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 30)
             index += 30
 
             'campId As Int16
@@ -88,7 +88,7 @@ Public Class Airport
 
             'tcnBand As Char
             Array.Resize(temp.tcnBand, 1)
-            temp.tcnBand = System.Text.Encoding.Default.GetString(bytestring, index, 1)
+            temp.tcnBand = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 1)
             index += 1
 
             'tcnCallsign As Int16
@@ -105,7 +105,7 @@ Public Class Airport
 
             'layout As Char
             Array.Resize(temp.layout, 40)
-            temp.layout = System.Text.Encoding.Default.GetString(bytestring, index, 40)
+            temp.layout = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 40)
             index += 40
 
             'runway() As Runway
@@ -117,7 +117,7 @@ Public Class Airport
             For arrayCnt As Integer = 0 To 3
                 'runway.nr As Char
                 Dim nrtemp(2) As Byte
-                temp.runway(arrayCnt).nr = System.Text.Encoding.Default.GetString(bytestring, index, 3)
+                temp.runway(arrayCnt).nr = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 3)
                 index += 3
                 'runway.thressholdX As Single
                 temp.runway(arrayCnt).thressholdX = BitConverter.ToSingle(bytestring, index)
@@ -154,13 +154,13 @@ Public Class Airport
 
             'Icao As Char
             Array.Resize(temp.Icao, 4)
-            temp.Icao = System.Text.Encoding.Default.GetString(bytestring, index, 4)
+            temp.Icao = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 4)
             index += 4
 
             'Iata As Char
             Array.Resize(temp.Iata, 3)
             Dim tempByte2(2) As Byte
-            temp.Iata = System.Text.Encoding.Default.GetString(bytestring, index, 3)
+            temp.Iata = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 3)
             index += 3
 
             databasetable(cnt) = temp
@@ -228,16 +228,16 @@ Public Class Airport
         Next
         'Calculate SingleStructsize
         Try
-            ' With 3 airports this gives 711 / 3 = 237. With numAirport zero the division result
-            ' cannot become a Long, so the method returns without creating or changing the file.
-            sizeSingleStruct = (bytestringSize / numAirport)
+            ' With 3 airports this gives 711 / 3 = 237. With numAirport zero the division is
+            ' skipped, so a file holding only the header is written.
+            If numAirport > 0 Then sizeSingleStruct = (bytestringSize / numAirport)
         Catch e As Exception
             Return
         End Try
         bytestringSize += 2
 
         'Initialize bytestring()
-        Dim bytestring(bytestringSize) As Byte
+        Dim bytestring(bytestringSize - 1) As Byte
         Dim index As Integer = 0
         Dim nr(2) As Byte
         ' The header is the record count as Int16, the first value ReadAirport reads.
@@ -272,7 +272,7 @@ Public Class Airport
             'Copy(name As Char)
             For arrayCnt As Integer = 0 To 29
                 ' AscW keeps the character code, and text is stored one byte per character.
-                ' ReadAirport decodes these bytes back through the ANSI code page.
+                ' ReadAirport decodes these bytes back one per character.
                 name(arrayCnt) = AscW(AirportTable(cnt).name(arrayCnt))
             Next
             Array.Copy(name, 0, bytestring, index, 30)
