@@ -43,9 +43,9 @@ Public Class Area
 
             'name As Char
             Array.Resize(temp.name, 20)
-            ' Names are decoded with the system ANSI code page, and all 20 bytes are kept,
+            ' Names are decoded one byte per char (ISO-8859-1), and all 20 bytes are kept,
             ' including any fill characters.
-            temp.name = System.Text.Encoding.Default.GetString(bytestring, index, 20)
+            temp.name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 20)
             index += 20
 
             'Point1_X As Single
@@ -122,7 +122,7 @@ Public Class Area
     Public Sub WriteArea(ByVal AreaTable() As DatabaseStructs.Area, ByVal numAreas As Int16, ByVal fileName As String)
         'Calculate ByteTable Size
         Dim bytestringSize As Integer = 0
-        For cnt As Integer = 0 To numAreas
+        For cnt As Integer = 0 To numAreas - 1
             'Size(Id As Int16)
             bytestringSize += 2
             'Size(TheaterId As Int16)
@@ -162,7 +162,7 @@ Public Class Area
         Next
 
         'Initialize bytestring()
-        Dim bytestring(bytestringSize) As Byte
+        Dim bytestring(bytestringSize + 1) As Byte
         Dim index As Integer = 0
         Dim nr(2) As Byte
         ' The header holds the count as Int16, the first value ReadArea reads.
@@ -188,7 +188,7 @@ Public Class Area
             'Copy(name As Char)
             For tempCnt As Integer = 0 To 19
                 ' AscW keeps the character code, and each character is stored as one byte.
-                ' ReadArea decodes these bytes back through the ANSI code page.
+                ' ReadArea decodes these bytes back one per character.
                 name(tempCnt) = AscW(AreaTable(cnt).name(tempCnt))
             Next
             Array.Copy(name, 0, bytestring, index, 20)
