@@ -30,9 +30,9 @@ Public Class Country
             pointer += 2
 
             Array.Resize(Country.name, 20)
-            ' The 20 bytes are decoded with the system ANSI code page, and any NUL padding stays
-            ' in the Char array.
-            Country.name = System.Text.Encoding.Default.GetString(CountryBytes, pointer, 20)
+            ' The 20 bytes are decoded one byte per char (ISO-8859-1), as WriteCountry writes
+            ' them, and any NUL padding stays in the Char array.
+            Country.name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(CountryBytes, pointer, 20)
             pointer += 20
 
             Country.theaterId = System.BitConverter.ToInt16(CountryBytes, pointer)
@@ -49,15 +49,15 @@ Public Class Country
     ''' name must hold at least 20 chars.
     ''' </summary>
     Public Sub WriteCountry(ByVal CountryTable() As DatabaseStructs.Country, ByVal numCountry As Int16, ByVal fileName As String)
-        Dim wholeByteLength As Integer = 0
+        Dim wholeByteLength As Integer = 2  'short       count;
 
-        For i = 0 To numCountry
+        For i = 0 To numCountry - 1
             wholeByteLength += 2            'short       countryId;
             wholeByteLength += 20           'char          name[20];
             wholeByteLength += 2            'short       theaterId;
         Next
 
-        Dim FedInfoByt(wholeByteLength) As Byte
+        Dim FedInfoByt(wholeByteLength - 1) As Byte
         Dim pointer As Integer = 0
 
         Dim bNumCount(2) As Byte
