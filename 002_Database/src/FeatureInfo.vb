@@ -28,9 +28,9 @@ Public Class FeatureInfo
             pointer += 1
 
             Array.Resize(FedInfoTmp.Name, 30)
-            ' Name (30 bytes) and Color (11 bytes) are decoded with the system ANSI code page,
+            ' Name (30 bytes) and Color (11 bytes) are decoded one byte per char (ISO-8859-1),
             ' padding included.
-            FedInfoTmp.Name = System.Text.Encoding.Default.GetString(FedInfoBytes, pointer, 30)
+            FedInfoTmp.Name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(FedInfoBytes, pointer, 30)
             pointer += 30
 
             FedInfoTmp.Shape = Buffer.GetByte(FedInfoBytes, pointer)
@@ -46,7 +46,7 @@ Public Class FeatureInfo
             pointer += 4
 
             Array.Resize(FedInfoTmp.Color, 11)
-            FedInfoTmp.Color = System.Text.Encoding.Default.GetString(FedInfoBytes, pointer, 11)
+            FedInfoTmp.Color = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(FedInfoBytes, pointer, 11)
             pointer += 11
 
             FedInfoRet(i) = FedInfoTmp
@@ -82,7 +82,7 @@ Public Class FeatureInfo
 
         ' The 2-byte count header is added only after the check above.
         wholeByteLength += 2
-        Dim FedInfoByt(wholeByteLength) As Byte
+        Dim FedInfoByt(wholeByteLength - 1) As Byte
         Dim pointer As Integer = 0
 
         Dim bNumFedInfos(2) As Byte
