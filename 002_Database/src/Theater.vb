@@ -51,21 +51,21 @@ Public Class Theater
             pointer += 2
 
             Array.Resize(Theater.name, 20)
-            ' Name, NameIdx, Map (20 bytes each) and location (60 bytes) are decoded with the
-            ' system ANSI code page, keeping any NUL padding.
-            Theater.name = System.Text.Encoding.Default.GetString(TheaterBytes, pointer, 20)
+            ' Name, NameIdx, Map (20 bytes each) and location (60 bytes) are decoded one byte
+            ' per char (ISO-8859-1), keeping any NUL padding.
+            Theater.name = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(TheaterBytes, pointer, 20)
             pointer += 20
 
             Array.Resize(Theater.NameIdx, 20)
-            Theater.NameIdx = System.Text.Encoding.Default.GetString(TheaterBytes, pointer, 20)
+            Theater.NameIdx = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(TheaterBytes, pointer, 20)
             pointer += 20
 
             Array.Resize(Theater.Map, 20)
-            Theater.Map = System.Text.Encoding.Default.GetString(TheaterBytes, pointer, 20)
+            Theater.Map = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(TheaterBytes, pointer, 20)
             pointer += 20
 
             Array.Resize(Theater.location, 60)
-            Theater.location = System.Text.Encoding.Default.GetString(TheaterBytes, pointer, 60)
+            Theater.location = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(TheaterBytes, pointer, 60)
             pointer += 60
 
             Theater.defLat = System.BitConverter.ToSingle(TheaterBytes, pointer)
@@ -112,7 +112,7 @@ Public Class Theater
     ''' </summary>
     Public Sub WriteTheater(ByVal TheaterTable() As DatabaseStructs.Theater, ByVal ThrVer As Int16, ByVal numTheater As Int16, ByVal fileName As String)
         Dim wholeByteLength As Integer = 0
-        For i = 0 To numTheater
+        For i = 0 To numTheater - 1
             wholeByteLength += 2        'short    id;
             wholeByteLength += 2        'short    base;						//base country
             wholeByteLength += 20       'char	 name[20];					//theater name
@@ -130,7 +130,7 @@ Public Class Theater
             wholeByteLength += 4        'float	  east;
         Next
 
-        Dim TheaterByt(wholeByteLength) As Byte
+        Dim TheaterByt(wholeByteLength + 4 - 1) As Byte
         Dim pointer As Integer = 0
 
         Dim bThrVers(2) As Byte
