@@ -28,7 +28,7 @@ Public Class Audio
     End Sub
     Public Sub AddSound(fName As String)
         ' The max argument allows up to five simultaneous playbacks of this sample.
-        dSounds.Add(1, BASS_SampleLoad(False, fName, 0, 0, 0, 5, 0))
+        dSounds.Add(dSounds.Count + 1, BASS_SampleLoad(False, fName, 0, 0, 0, 5, 0))
     End Sub
     Public Sub PlaySound(Key As Integer)
         BASS_ChannelPlay(BASS_SampleGetChannel(dSounds(Key), False), False)
@@ -36,6 +36,7 @@ Public Class Audio
     Public Sub PlayMusic()
         ' Cleared before the thread starts, so an earlier StopMusic does not end the new playback
         ' at once.
+        StopMusic()
         booAbortMusic = False
         t = New Threading.Thread(AddressOf MusicThread)
         t.Name = "BackgroundMusic"
@@ -46,8 +47,8 @@ Public Class Audio
     Public Sub StopMusic()
         booAbortMusic = True
         If t IsNot Nothing AndAlso t.IsAlive Then
-            ' Waits at most one second, matching the polling interval of the music thread.
-            t.Join(1000)
+            ' Waits until the music thread notices the stop request at its next poll and exits.
+            t.Join()
         End If
     End Sub
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -79,6 +80,9 @@ Public Class Audio
         Dim fd As Long
         Dim musicList As List(Of String)
         Dim str1 As String = String.Format("{0}\{1}\", Application.StartupPath, MUSICDIR)
+        If Not Directory.Exists(str1) Then
+            Exit Sub
+        End If
         Dim m As IntPtr
         musicList = New List(Of String)
         musicList.AddRange(Directory.GetFiles(str1, "*.mp3"))
@@ -89,6 +93,7 @@ Public Class Audio
             fd = BASS_ChannelGetLength(m, 0)
             'Get length of song and can poll for UI display
             If booAbortMusic Then
+                BASS_StreamFree(m)
                 Exit For
             End If
             If m <> IntPtr.Zero Then ' <<=== success
