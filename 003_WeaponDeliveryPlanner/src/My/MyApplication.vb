@@ -190,16 +190,15 @@ Namespace My
                 strSubdir = strBase & intVersion
                 While True
                     Try
-                        Dim RH As New clsRegistryHelper
+                        Using RH As New clsRegistryHelper
                         result = RH.GetValue(clsRegistryHelper.RegistryHive.LocalMachine, strKey, strSubKey, strSubdir, strValue)
 
                         If result = "" Then
                             If intTest >= 15 Then
-                                ' Running out of names jumps to the label at the end of the Try,
-                                ' so the MicroProse fallback in the Catch does not run and the
-                                ' install label text is left unchanged. The fallback only runs
-                                ' when a lookup or label update throws.
-                                GoTo noBMSInstall
+                                ' Running out of names throws, so the MicroProse fallback in the
+                                ' Catch runs and sets the install label text. The fallback also
+                                ' runs when a lookup or label update throws.
+                                Throw New Exception("No Benchmark Sims registry entry")
                             End If
                             intTest += 1
 
@@ -246,6 +245,7 @@ Namespace My
                             fclsStartPicture.lblFalconInstall.Text = "Local Falcon install: could not find Launcher.exe"
                             blrResults = False
                         End If
+                        End Using
 noBMSInstall:
                     Catch ex As Exception
                         'Try BMS++ setup
@@ -261,7 +261,8 @@ noBMSInstall:
                                     fclsStartPicture.lblFalconInstall.ForeColor = Drawing.Color.Blue
                                     fclsStartPicture.lblFalconInstall.Text = "Local Falcon install: " & result
                                 Else
-                                    fclsStartPicture.lblFalconInstall.Text = "Looking for Falcon install..."
+                                    fclsStartPicture.lblFalconInstall.ForeColor = Drawing.Color.Red
+                                    fclsStartPicture.lblFalconInstall.Text = "No local Falcon install found"
                                 End If
                             End Using
                         Catch ex2 As Exception
@@ -285,11 +286,16 @@ noBMSInstall:
                     Using RH As New clsRegistryHelper
                         result = RH.GetValue(clsRegistryHelper.RegistryHive.LocalMachine, strKey, strSubKey, strSubdir, strValue)
 
-                        ' Any value that is returned, even an empty one, gets the executable name
-                        ' appended and is shown in blue. Only an exception produces the red text.
-                        result &= "\FalconAF.exe"
-                        fclsStartPicture.lblFalconInstall.ForeColor = Drawing.Color.Blue
-                        fclsStartPicture.lblFalconInstall.Text = "Local Falcon install: " & result
+                        ' A non-empty value whose folder holds the executable is shown in blue.
+                        ' Otherwise, or on an exception, the red text is shown.
+                        If result <> "" AndAlso System.IO.File.Exists(result & "\FalconAF.exe") Then
+                            result &= "\FalconAF.exe"
+                            fclsStartPicture.lblFalconInstall.ForeColor = Drawing.Color.Blue
+                            fclsStartPicture.lblFalconInstall.Text = "Local Falcon install: " & result
+                        Else
+                            fclsStartPicture.lblFalconInstall.ForeColor = Drawing.Color.Red
+                            fclsStartPicture.lblFalconInstall.Text = "No local Falcon install found"
+                        End If
                         fclsStartPicture.Update()
                     End Using
                 Catch ex2 As Exception
