@@ -81,7 +81,7 @@ Public Class clsBallistics
             ' For example, Low gives 0.165 × 140 = 23.1 ft/s² horizontal deceleration while vx0 is
             ' well above zero.
             dblDrag = dblSv * dblMaxAvbw * dblVy
-            If dblDrag = -1 Then
+            If dblDrag > 0 Then
                 dblDeltaStep = Math.Abs(vx0) / dblDrag
                 If dblDeltaStep < dblStepsize Then
                     dblStepsize = dblDeltaStep
@@ -97,8 +97,8 @@ Public Class clsBallistics
                 vx0 = vx0 + dblDrag * dblStepsize
             End If
             Vy0 = Vy0 + dblMaxNetto * dblStepsize
-            dblDtva = vx0 * dblStepsize + 0.5 * dblDrag * dblStepsize * dblStepsize
-            dblDtua = Vy0 * dblStepsize + 0.5 * dblMaxNetto * dblStepsize * dblStepsize
+            dblDtva = vx0 * dblStepsize - 0.5 * dblDrag * dblStepsize * dblStepsize
+            dblDtua = Vy0 * dblStepsize - 0.5 * dblMaxNetto * dblStepsize * dblStepsize
             dblSHT = dblSHT + dblDtva
             dblSRD = dblSRD + dblDtua
             TOF += dblStepsize
@@ -106,10 +106,10 @@ Public Class clsBallistics
         dblOSH = dblSHT
         dblOSRD = dblSRD
         ' Both values are negative here, which gives a positive fraction. For example, −2 ft over
-        ' a −20 ft step adds 0.01 s and a tenth of the last horizontal step.
+        ' a −20 ft step takes off 0.01 s and a tenth of the last horizontal step.
         dblSTNetto = dblOSRD / dblDtua
-        TOF += dblSTNetto * dblStepsize
-        dblOSH = dblOSH + dblSTNetto * dblDtva
+        TOF -= dblSTNetto * If(intCount = 0, 1, dblStepsize)
+        dblOSH = dblOSH - dblSTNetto * dblDtva
         TOF = Math.Round(TOF, 1)
         Bombrange = Math.Round(dblOSH, 0)
     End Function
