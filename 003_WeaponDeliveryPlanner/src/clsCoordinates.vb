@@ -186,7 +186,7 @@ Public Class clsCoordinates
         End If
 
         chrCoord = Mid(strOldCoord1, 1, 1)
-        If IsNumeric(strOldCoord1) = False Then
+        If IsNumeric(chrCoord) = False Then
             strOldCoord1 = Mid(strOldCoord1, 2, jlenght)
             strOldCoord1 = Trim(strOldCoord1)
         End If
@@ -424,7 +424,7 @@ Public Class clsCoordinates
         End If
 
         chrCoord = Mid(strOldCoord1, 1, 1)
-        If IsNumeric(strOldCoord1) = False Then
+        If IsNumeric(chrCoord) = False Then
             strOldCoord1 = Mid(strOldCoord1, 2, jlenght)
             strOldCoord1 = Trim(strOldCoord1)
         End If
