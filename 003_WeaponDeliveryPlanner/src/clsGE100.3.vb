@@ -72,7 +72,7 @@ Partial Public Class clsGE100
         '  Initialize drag index 150 high intensity cruise ceiling
         '  Index	 	   20k lbs	24k lbs	   28k lbs    32k lbs    36k lbs    40k lbs    44k lbs    48k lbs
         Alt_3(0) = 44550
-        Alt_3(1) = 42700
+        Alt_3(1) = 42750
         Alt_3(2) = 39650
         Alt_3(3) = 36850
         Alt_3(4) = 34350
