@@ -48,7 +48,7 @@ Partial Public Class clsGE129
         f1(23) = 1050
         f1(24) = 1050
         f1(25) = 1050
-        f1(26) = 1300
+        f1(26) = 1050
 
         ' f1a is the drag index 50 column. It is read alone at 50, is the upper column of the 0–50
         ' blend and the lower column of the 50–100 blend. From entry 18 (fuel index 9.0) onward it
