@@ -1390,7 +1390,7 @@ Partial Public Class clsGE129
             ElseIf ClimbIndex = 12 Then
                 ClimbEquivDist = SL_D150_Climb(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Ratio = ClimbIndex - 12
+                Ratio = (ClimbIndex - 12) / 0.5
                 ClimbEquivDist = SL_D150_Climb(24) - (SL_D150_Climb(24) - SL_D150_Climb(25)) * Ratio
             ElseIf ClimbIndex = 12.5 Then
                 ClimbEquivDist = SL_D150_Climb(25)
