@@ -33,7 +33,7 @@ Partial Public Class clsLoadDTC
 
             fclsMain.CampRadio.UHFcomment(1) = "UHF Preset 1" : fclsMain.CampRadio.UHFcomment(2) = "UHF Preset 2"
             fclsMain.CampRadio.UHFcomment(3) = "UHF Preset 3" : fclsMain.CampRadio.UHFcomment(4) = "UHF Preset 4"
-            fclsMain.CampRadio.UHFcomment(1) = "UHF Preset 5" : fclsMain.CampRadio.UHFcomment(6) = "UHF Preset 6"
+            fclsMain.CampRadio.UHFcomment(5) = "UHF Preset 5" : fclsMain.CampRadio.UHFcomment(6) = "UHF Preset 6"
             fclsMain.CampRadio.UHFcomment(7) = "UHF Preset 7" : fclsMain.CampRadio.UHFcomment(8) = "UHF Preset 8"
             fclsMain.CampRadio.UHFcomment(9) = "UHF Preset 9" : fclsMain.CampRadio.UHFcomment(10) = "UHF Preset 10"
             fclsMain.CampRadio.UHFcomment(11) = "UHF Preset 11" : fclsMain.CampRadio.UHFcomment(12) = "UHF Preset 12"
@@ -42,16 +42,16 @@ Partial Public Class clsLoadDTC
             fclsMain.CampRadio.UHFcomment(17) = "UHF Preset 17" : fclsMain.CampRadio.UHFcomment(18) = "UHF Preset 18"
             fclsMain.CampRadio.UHFcomment(19) = "UHF Preset 19" : fclsMain.CampRadio.UHFcomment(20) = "UHF Preset 20"
 
-            fclsMain.CampRadio.VHFcomment(1) = "VHF_COMMENT_1=VHF Preset 1" : fclsMain.CampRadio.VHFcomment(2) = "VHF_COMMENT_2=VHF Preset 2"
-            fclsMain.CampRadio.VHFcomment(3) = "VHF_COMMENT_3=VHF Preset 3" : fclsMain.CampRadio.VHFcomment(4) = "VHF_COMMENT_4=VHF Preset 4"
-            fclsMain.CampRadio.VHFcomment(5) = "VHF_COMMENT_5=VHF Preset 5" : fclsMain.CampRadio.VHFcomment(6) = "VHF_COMMENT_6=VHF Preset 6"
-            fclsMain.CampRadio.VHFcomment(1) = "VHF_COMMENT_7=VHF Preset 7" : fclsMain.CampRadio.VHFcomment(8) = "VHF_COMMENT_8=VHF Preset 8"
-            fclsMain.CampRadio.VHFcomment(9) = "VHF_COMMENT_9=VHF Preset 9" : fclsMain.CampRadio.VHFcomment(10) = "VHF_COMMENT_10=VHF Preset 10"
-            fclsMain.CampRadio.VHFcomment(11) = "VHF_COMMENT_11=VHF Preset 11" : fclsMain.CampRadio.VHFcomment(12) = "VHF_COMMENT_12=VHF Preset 12"
-            fclsMain.CampRadio.VHFcomment(13) = "VHF_COMMENT_13=VHF Preset 13" : fclsMain.CampRadio.VHFcomment(14) = "VHF_COMMENT_14=VHF Preset 14"
-            fclsMain.CampRadio.VHFcomment(15) = "VHF_COMMENT_15=VHF Preset 15" : fclsMain.CampRadio.VHFcomment(16) = "VHF_COMMENT_16=VHF Preset 16"
-            fclsMain.CampRadio.VHFcomment(17) = "VHF_COMMENT_17=VHF Preset 17" : fclsMain.CampRadio.VHFcomment(18) = "VHF_COMMENT_18=VHF Preset 18"
-            fclsMain.CampRadio.VHFcomment(19) = "VHF_COMMENT_19=VHF Preset 19" : fclsMain.CampRadio.VHFcomment(20) = "VHF_COMMENT_20=VHF Preset 20"
+            fclsMain.CampRadio.VHFcomment(1) = "VHF Preset 1" : fclsMain.CampRadio.VHFcomment(2) = "VHF Preset 2"
+            fclsMain.CampRadio.VHFcomment(3) = "VHF Preset 3" : fclsMain.CampRadio.VHFcomment(4) = "VHF Preset 4"
+            fclsMain.CampRadio.VHFcomment(5) = "VHF Preset 5" : fclsMain.CampRadio.VHFcomment(6) = "VHF Preset 6"
+            fclsMain.CampRadio.VHFcomment(7) = "VHF Preset 7" : fclsMain.CampRadio.VHFcomment(8) = "VHF Preset 8"
+            fclsMain.CampRadio.VHFcomment(9) = "VHF Preset 9" : fclsMain.CampRadio.VHFcomment(10) = "VHF Preset 10"
+            fclsMain.CampRadio.VHFcomment(11) = "VHF Preset 11" : fclsMain.CampRadio.VHFcomment(12) = "VHF Preset 12"
+            fclsMain.CampRadio.VHFcomment(13) = "VHF Preset 13" : fclsMain.CampRadio.VHFcomment(14) = "VHF Preset 14"
+            fclsMain.CampRadio.VHFcomment(15) = "VHF Preset 15" : fclsMain.CampRadio.VHFcomment(16) = "VHF Preset 16"
+            fclsMain.CampRadio.VHFcomment(17) = "VHF Preset 17" : fclsMain.CampRadio.VHFcomment(18) = "VHF Preset 18"
+            fclsMain.CampRadio.VHFcomment(19) = "VHF Preset 19" : fclsMain.CampRadio.VHFcomment(20) = "VHF Preset 20"
 
             Dim strTemp As String, x As String
 
@@ -69,15 +69,17 @@ Partial Public Class clsLoadDTC
                 x = objIni.INIRead(fName, "Radio", strTemp)
                 If IsNumeric(x) = True Then fclsMain.CampRadio.VHF(i) = CInt(x)
             Next
-            ' Unlike the frequencies, labels take whatever INIRead returns with no check, so the
-            ' default labels set above do not survive this loop.
+            ' Unlike the frequencies, labels take any non-empty value INIRead returns, so a missing
+            ' key keeps the default label set above.
             For i As Integer = 1 To 20
                 strTemp = "UHF_COMMENT_" & i
-                fclsMain.CampRadio.UHFcomment(i) = objIni.INIRead(fName, "Radio", strTemp)
+                x = objIni.INIRead(fName, "Radio", strTemp)
+                If x <> "" Then fclsMain.CampRadio.UHFcomment(i) = x
             Next
             For i As Integer = 1 To 20
                 strTemp = "VHF_COMMENT_" & i
-                fclsMain.CampRadio.VHFcomment(i) = objIni.INIRead(fName, "Radio", strTemp)
+                x = objIni.INIRead(fName, "Radio", strTemp)
+                If x <> "" Then fclsMain.CampRadio.VHFcomment(i) = x
             Next
         End If
     End Sub
@@ -95,9 +97,9 @@ Partial Public Class clsLoadDTC
             'LOAD COMMS SETTINGS
             x = objIni.INIRead(fName, "COMMS", "Comm1")
             If IsNumeric(x) Then
-                ' The string is compared as a number, so only values strictly between 0 and 20 are
-                ' kept. For example, 19 is kept, while 0 or 20 becomes 1.
-                If x > 0 And x < 20 Then
+                ' The string is compared as a number, so only values from 1 to 20 are kept. For
+                ' example, 20 is kept, while 0 or 21 becomes 1.
+                If x > 0 And x <= 20 Then
                     fclsMain.CampComm.Comm1 = x
                 Else
                     fclsMain.CampComm.Comm1 = 1
@@ -108,7 +110,7 @@ Partial Public Class clsLoadDTC
 
             x = objIni.INIRead(fName, "COMMS", "Comm2")
             If IsNumeric(x) Then
-                If x > 0 And x < 20 Then
+                If x > 0 And x <= 20 Then
                     fclsMain.CampComm.Comm2 = x
                 Else
                     fclsMain.CampComm.Comm2 = 1
