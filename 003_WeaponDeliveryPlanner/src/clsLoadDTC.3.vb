@@ -318,25 +318,25 @@ Partial Public Class clsLoadDTC
         sa = fclsMain.CutFirstWordComma(sa)
         S_E = fclsMain.FirstWordComma(sa)
         If IsNumeric(S_N) = True Then
-            fclsMain.CampNavOffsets.OA1_2.Stpt = CInt(S_N)
+            fclsMain.CampNavOffsets.OA2_2.Stpt = CInt(S_N)
         Else
-            fclsMain.CampNavOffsets.OA1_2.Stpt = 0
+            fclsMain.CampNavOffsets.OA2_2.Stpt = 0
         End If
         If IsNumeric(S_R) = True Then
-            fclsMain.CampNavOffsets.OA1_2.Bearing = CSng(S_R)
+            fclsMain.CampNavOffsets.OA2_2.Bearing = CSng(S_R)
         Else
-            fclsMain.CampNavOffsets.OA1_2.Bearing = 0
+            fclsMain.CampNavOffsets.OA2_2.Bearing = 0
         End If
 
         If IsNumeric(R1) = True Then
-            fclsMain.CampNavOffsets.OA1_2.Range = CInt(R1)
+            fclsMain.CampNavOffsets.OA2_2.Range = CInt(R1)
         Else
-            fclsMain.CampNavOffsets.OA1_2.Range = 0
+            fclsMain.CampNavOffsets.OA2_2.Range = 0
         End If
         If IsNumeric(S_E) = True Then
-            fclsMain.CampNavOffsets.OA1_2.Elv = CInt(S_E)
+            fclsMain.CampNavOffsets.OA2_2.Elv = CInt(S_E)
         Else
-            fclsMain.CampNavOffsets.OA1_2.Elv = 0
+            fclsMain.CampNavOffsets.OA2_2.Elv = 0
         End If
 
     End Sub
