@@ -119,7 +119,7 @@ Partial Public Class clsLoadDTC
         fclsMain.CampRadio.UHFcomment(16) = "UHF Preset 16" : fclsMain.CampRadio.UHFcomment(17) = "UHF Preset 17" : fclsMain.CampRadio.UHFcomment(18) = "UHF Preset 18" : fclsMain.CampRadio.UHFcomment(19) = "UHF Preset 19" : fclsMain.CampRadio.UHFcomment(20) = "UHF Preset 20"
         fclsMain.CampRadio.VHFcomment(1) = "VHF Preset 1" : fclsMain.CampRadio.VHFcomment(2) = "VHF Preset 2" : fclsMain.CampRadio.VHFcomment(3) = "VHF Preset 3" : fclsMain.CampRadio.VHFcomment(4) = "VHF Preset 4" : fclsMain.CampRadio.VHFcomment(5) = "VHF Preset 5"
         fclsMain.CampRadio.VHFcomment(6) = "VHF Preset 6" : fclsMain.CampRadio.VHFcomment(7) = "VHF Preset 7" : fclsMain.CampRadio.VHFcomment(8) = "VHF Preset 8" : fclsMain.CampRadio.VHFcomment(9) = "VHF Preset 9" : fclsMain.CampRadio.VHFcomment(10) = "VHF Preset 10"
-        fclsMain.CampRadio.VHFcomment(11) = "VHF Preset 11" : fclsMain.CampRadio.VHFcomment(12) = "VVHF Preset 12" : fclsMain.CampRadio.VHFcomment(13) = "VHF Preset 13" : fclsMain.CampRadio.VHFcomment(14) = "VHF Preset 14" : fclsMain.CampRadio.VHFcomment(15) = "VHF Preset 15"
+        fclsMain.CampRadio.VHFcomment(11) = "VHF Preset 11" : fclsMain.CampRadio.VHFcomment(12) = "VHF Preset 12" : fclsMain.CampRadio.VHFcomment(13) = "VHF Preset 13" : fclsMain.CampRadio.VHFcomment(14) = "VHF Preset 14" : fclsMain.CampRadio.VHFcomment(15) = "VHF Preset 15"
         fclsMain.CampRadio.VHFcomment(16) = "VHF Preset 16" : fclsMain.CampRadio.VHFcomment(17) = "VHF Preset 17" : fclsMain.CampRadio.VHFcomment(18) = "VHF Preset 18" : fclsMain.CampRadio.VHFcomment(19) = "VHF Preset 19" : fclsMain.CampRadio.VHFcomment(20) = "VHF Preset 20"
 
         fclsMain.CampComm.Comm1 = 6
