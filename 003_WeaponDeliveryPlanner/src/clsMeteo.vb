@@ -59,9 +59,9 @@ Public Class clsMeteo
         'Rev. 2007.07.26
         Dim d As Integer
         If PressInch > 29.92 Then
-            d = CInt((PressInch - 29.92) * 100)
+            d = CInt((PressInch - 29.92) * 1000)
         Else
-            d = CInt((29.92 - PressInch) * 100)
+            d = CInt((PressInch - 29.92) * 1000)
         End If
         Dim Result As Integer = Alt - d
         Return Result
