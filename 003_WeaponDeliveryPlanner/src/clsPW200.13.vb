@@ -1303,9 +1303,9 @@ Partial Public Class clsPW200
                 temp = DragIndex150(26)
             ElseIf ClimbIndex > 13.0 And ClimbIndex < 13.5 Then
                 ditemp = (ClimbIndex - 13.0) / (0.5 - 0)
-                temp = CInt(DragIndex150(27) - ((DragIndex150(27) - DragIndex150(28)) * ditemp))
+                temp = CInt(DragIndex150(26) - ((DragIndex150(26) - DragIndex150(27)) * ditemp))
             ElseIf ClimbIndex = 13.5 Then
-                temp = DragIndex150(28)
+                temp = DragIndex150(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14.0 Then
                 ditemp = (ClimbIndex - 13.5) / (0.5 - 0)
                 temp = CInt(DragIndex150(27) - ((DragIndex150(27) - DragIndex150(28)) * ditemp))
