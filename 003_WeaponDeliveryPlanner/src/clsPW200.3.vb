@@ -519,7 +519,7 @@ Partial Public Class clsPW200
     ''' <summary>
     ''' Maps drag index to Mach piecewise. The breakpoints are 0 to 0.88, 100 to 0.85, 150 to 0.82,
     ''' 200 to 0.80, 250 to 0.75, 300 to 0.71 and 350 to 0.68. In every band, Delta is spread over
-    ''' 50 units of drag index. With Option Strict Off, a Double argument is converted to Integer on
+    ''' the band's width in drag index units. With Option Strict Off, a Double argument is converted to Integer on
     ''' the call with round-half-to-even, so 150.5 arrives as 150.
     ''' </summary>
     Public Function GetOptMach(ByVal DragIndex As Integer) As Double
@@ -531,7 +531,7 @@ Partial Public Class clsPW200
             X = 0.88
         ElseIf DragIndex > 0 And DragIndex < 100 Then
             Delta = 0.88 - 0.85
-            OptAirSpd = Delta / 50
+            OptAirSpd = Delta / 100
             X = 0.88 - (OptAirSpd * (DragIndex - 0))
         ElseIf DragIndex >= 100 And DragIndex < 150 Then
             Delta = 0.88 - 0.85
