@@ -531,9 +531,11 @@ Partial Public Class clsPW200
         ElseIf DragIndex > 350 And DragIndex <= 450 Then
             ' This band covers 351 to 450, the last band with its own schedule.
             ClimbScheduleMIL = "325/0.65"
+        ElseIf DragIndex > 450 Then
+            ' A drag index above 450 takes the schedule of the highest band.
+            ClimbScheduleMIL = "325/0.65"
         Else
-            ' A negative drag index, or one above 450, falls through to the same schedule as the
-            ' 51 to 150 band.
+            ' A negative drag index falls through to the same schedule as the 51 to 150 band.
             ClimbScheduleMIL = "400/0.85"
         End If
     End Function
@@ -553,9 +555,11 @@ Partial Public Class clsPW200
             ClimbScheduleAB = "500/0.85"
         ElseIf DragIndex > 350 And DragIndex <= 450 Then
             ClimbScheduleAB = "475/0.82"
+        ElseIf DragIndex > 450 Then
+            ' A drag index above 450 takes the schedule of the highest band.
+            ClimbScheduleAB = "475/0.82"
         Else
-            ' A negative drag index, or one above 450, falls through to the same schedule as the
-            ' 51 to 150 band.
+            ' A negative drag index falls through to the same schedule as the 51 to 150 band.
             ClimbScheduleAB = "550/0.90"
         End If
     End Function
