@@ -1750,10 +1750,10 @@ Partial Public Class clsPW200
 
 			ElseIf FuelIndex > 13 And FuelIndex < 13.5 Then
 				Interp = (FuelIndex - 13) / (0.5)
-				ConstFuel = fc20(27) - (fc20(27) - fc20(28)) * Interp
+				ConstFuel = fc20(26) - (fc20(26) - fc20(27)) * Interp
 
 			ElseIf FuelIndex = 13.5 Then
-				ConstFuel = fc20(28)
+				ConstFuel = fc20(27)
 
 			ElseIf FuelIndex > 13 And FuelIndex < 13.5 Then
 				Interp = (FuelIndex - 13) / (0.5)
