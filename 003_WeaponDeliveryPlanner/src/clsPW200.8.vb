@@ -2274,11 +2274,11 @@ Partial Public Class clsPW200
 
                 ' ie is less than 13.5
                 Dim DiffClimb3 As Double : DiffClimb3 = (ClimbIndex - 13) / 0.5
-                MilClimbDistance = CInt(Lookup150(27) - (Lookup150(27) - Lookup150(28)) * DiffClimb3)
+                MilClimbDistance = CInt(Lookup150(26) - (Lookup150(26) - Lookup150(27)) * DiffClimb3)
 
             ElseIf ClimbIndex = 13.5 Then
 
-                MilClimbDistance = Lookup150(28)
+                MilClimbDistance = Lookup150(27)
 
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
 
