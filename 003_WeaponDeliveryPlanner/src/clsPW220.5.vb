@@ -34,8 +34,8 @@ Partial Public Class clsPW220
         ElseIf DragIndex > 350 And DragIndex <= 400 Then
             CL = "360/0.85"
         Else
-            ' Unlike the MIL schedule, a drag index above 400 gets this fixed value.
-            CL = "450/0.87"
+            ' As in the MIL schedule, a drag index above 400 matches no band, so an empty string is returned.
+            CL = ""
         End If
         Return CL
     End Function
