@@ -4,45 +4,45 @@ Partial Public Class clsPW229
         ' Assigning to an Integer rounds the quotient to whole thousands, so 42600 becomes 43 and
         ' the curves below take weight in thousands.
         GrossWeight = GrossWeight / 1000
-        ' Held as an Integer, so each step here is rounded to a whole number.
-        Dim HOGE As Integer
+        ' Held as a Double, so each step keeps its fraction until the value is rounded on return.
+        Dim HOGE As Double
         If DragIndex = 0 Then
             HOGE = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241
         ElseIf DragIndex > 0 And DragIndex < 100 Then
             HOGE = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - (0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241)
             ' Spreads the gap between the two neighbouring drag curves over 100 drag units; the
-            ' Integer keeps only its rounded value.
+            ' Double keeps its fractional value.
             HOGE = HOGE / 100
-            HOGE = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 - HOGE * DragIndex
+            HOGE = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 + HOGE * DragIndex
         ElseIf DragIndex = 100 Then
             HOGE = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083
         ElseIf DragIndex > 100 And DragIndex < 200 Then
             HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083)
             HOGE = HOGE / 100
-            HOGE = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - HOGE * (DragIndex - 100)
+            HOGE = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 + HOGE * (DragIndex - 100)
         ElseIf DragIndex = 200 Then
             HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979
         ElseIf DragIndex > 200 And DragIndex < 300 Then
-            HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
+            HOGE = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
             HOGE = HOGE / 100
-            HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - HOGE * (DragIndex - 200)
+            HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 + HOGE * (DragIndex - 200)
         ElseIf DragIndex = 300 Then
             HOGE = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248
         ElseIf DragIndex > 300 And DragIndex < 400 Then
-            HOGE = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
+            HOGE = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152 - (0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248)
             HOGE = HOGE / 100
-            HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - HOGE * (DragIndex - 300)
+            HOGE = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 + HOGE * (DragIndex - 300)
         Else
             ' Negative drag indexes and those of 400 or more use this curve.
             HOGE = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152
         End If
         ' Scales back from thousands, so the result is always a multiple of 1000.
-        Return HOGE * 1000
+        Return CInt(HOGE) * 1000
     End Function
 
     ''' <summary>
     ''' Returns "speed/Mach" for the drag band; negative indexes fall in the first band and those
-    ''' above 450 reach the Else.
+    ''' above 450 reach the Else, which gives the schedule of the highest band.
     ''' </summary>
     Public Function ClimbScheduleMIL(ByVal DragIndex As Integer) As String
         If DragIndex <= 25 Then
@@ -60,7 +60,7 @@ Partial Public Class clsPW229
         ElseIf DragIndex > 35 And DragIndex <= 450 Then
             ClimbScheduleMIL = "320/0.68"
         Else
-            ClimbScheduleMIL = "350/0.78"
+            ClimbScheduleMIL = "320/0.68"
         End If
     End Function
 
@@ -83,7 +83,7 @@ Partial Public Class clsPW229
         ElseIf DragIndex > 35 And DragIndex <= 450 Then
             ClimbScheduleAB = "495/0.82"
         Else
-            ClimbScheduleAB = "545/0.88"
+            ClimbScheduleAB = "495/0.82"
         End If
     End Function
 
