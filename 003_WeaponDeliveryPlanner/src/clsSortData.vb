@@ -1443,11 +1443,11 @@ Public Class clsSortData
                 Line = Mid(Line, i, k)
                 Line = Trim(Line)
 
-                ' For "Clear", slot 4 ends up "" and slot 5 is not written.
+                ' For "Clear", slot 5 gets "Clear" and slot 4 ends up "".
                 If Line = "Clear" Then
 
                     sRet = Line
-                    fclsMain.cntDataCard.strWeather(4) = sRet
+                    fclsMain.cntDataCard.strWeather(5) = sRet
 
                     'important strWeather index is binding
                     fclsMain.cntDataCard.strWeather(4) = ""
