@@ -85,11 +85,12 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        ' CoordsToFeet returns a single string, and both GetNorthFeet and GetEastFeet
+                        ' below take that same string. All three calls must therefore stay in this
+                        ' order.
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    ' CoordsToFeet returns a single string, and both GetNorthFeet and GetEastFeet
-                    ' below take that same string. All three calls must therefore stay in this
-                    ' order.
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -153,8 +154,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -201,8 +203,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -249,8 +252,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -297,8 +301,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -345,8 +350,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -393,8 +399,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -441,8 +448,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -489,8 +497,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -537,8 +546,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -585,8 +595,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -633,8 +644,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -681,8 +693,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -729,8 +742,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -779,8 +793,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -827,8 +842,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -875,8 +891,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -923,8 +940,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -972,8 +990,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -1020,8 +1039,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -1068,8 +1088,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -1116,8 +1137,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -1164,8 +1186,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -1214,8 +1237,9 @@ Partial Public Class cntDTC
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
                         strNorth_F = strEmpty_Elv
+                    Else
+                        strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
-                    strNorth_F = objC.CoordsToFeet(strPOS)
 
                     strNorth = objC.GetNorthFeet(strNorth_F)
                     strEast = objC.GetEastFeet(strNorth_F)
@@ -1258,6 +1282,10 @@ Partial Public Class cntDTC
         fclsMain.cntHADB.Get_Coords()
         fclsMain.cntTOSS.Get_Coords()
 
+        If fclsChangeSTPT.DialogResult <> System.Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
+
         'only if user is working on mission
         If blnCamp_TE = False Then
             ' The copy is offered only for mission edits. For campaign edits the question is never
@@ -1271,8 +1299,8 @@ Partial Public Class cntDTC
         End If
 
         ' The campaign and mission targets each have their own saved flag. Only the flag for the
-        ' table this call could have written is cleared, and this happens after confirm and cancel
-        ' alike.
+        ' table this call could have written is cleared, and only after confirm; cancel leaves the
+        ' flags as they were.
         If blnCamp_TE = True Then
             blnCallsignSaved = False
         Else
