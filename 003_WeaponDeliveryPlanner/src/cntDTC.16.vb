@@ -130,9 +130,8 @@ Partial Public Class cntDTC
             Exit Function
         End If
 
-        ' The first area whose Point1 matches decides the result. If any later point of that area
-        ' misses, the result is "Random Line" and no further areas are tried, even if a later area
-        ' would match all five points.
+        ' Areas are tried in order. If any point of an area misses, the search goes on with the
+        ' next area, so a later area that matches all five points is still found.
         For x = 0 To fclsMain.numAreas - 1
             DeltaX = Abs(LineStart.X - fclsMain.AreaTable(x).Point1_X)
             DeltaY = Abs(LineStart.Y - fclsMain.AreaTable(x).Point1_Y)
@@ -154,34 +153,35 @@ Partial Public Class cntDTC
                             DeltaY = Abs(L1LineEnd.Y - fclsMain.AreaTable(CurrentArea).Point5_Y)
                             If DeltaX < 50 And DeltaY < 50 Then
                                 ' Even when all five points match, the area only counts if it
-                                ' belongs to the current theater. Otherwise the line is reported
-                                ' as "Random Line".
+                                ' belongs to the current theater. Otherwise the search goes on
+                                ' with the next area.
                                 If fclsMain.intTheaterID = fclsMain.AreaTable(CurrentArea).TheaterId Then
                                     FindArea = L.FixName(CStr(fclsMain.AreaTable(CurrentArea).name))
                                 Else
                                     FindArea = "Random Line"
+                                    Continue For
                                 End If
                                 Exit Function
                             Else
                                 FindArea = "Random Line"
-                                Exit Function
+                                Continue For
                             End If
                         Else
                             FindArea = "Random Line"
-                            Exit Function
+                            Continue For
                         End If
                     Else
                         FindArea = "Random Line"
-                        Exit Function
+                        Continue For
                     End If
                 Else
                     FindArea = "Random Line"
-                    Exit Function
+                    Continue For
                 End If
             End If
         Next x
-        ' This is reached when no area's first point is within tolerance, or when there are no
-        ' areas at all (numAreas = 0).
+        ' This is reached when no area of the current theater matches all five points, or when
+        ' there are no areas at all (numAreas = 0).
         FindArea = "Random Line"
     End Function
 
