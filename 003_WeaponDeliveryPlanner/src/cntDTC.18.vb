@@ -21,7 +21,7 @@ Partial Public Class cntDTC
 
     Private Sub LoadLine(ByVal fName As String)
         ' Runs before loading so the loaders read a file that starts with [STPT].
-        CheckLineHeader(fName)
+        If Not CheckLineHeader(fName) Then Exit Sub
         Dim f As New clsLoadDTC
         If (blnCamp_TE) Then
             f.GetCallsignLine(fName)
@@ -34,7 +34,7 @@ Partial Public Class cntDTC
     End Sub
 
     Private Function CheckLineHeader(ByVal fName As String) As Boolean
-        Dim blnRtn As Boolean
+        Dim blnRtn As Boolean = True
         Dim S As New IO.FileStream(fName, IO.FileMode.Open, IO.FileAccess.Read)
         Dim R As New IO.StreamReader(S)
         Dim t As String = ""
@@ -60,7 +60,7 @@ Partial Public Class cntDTC
         S.Flush()
         S.Close()
         If Not blnSTPT Then
-            Dim W As IO.StreamWriter
+            Dim W As IO.StreamWriter = Nothing
             Dim opt As String = "[STPT]"
             For i = 0 To sAry.Length - 1
                 opt &= vbNewLine & sAry(i)
@@ -69,8 +69,11 @@ Partial Public Class cntDTC
                 W = IO.File.CreateText(fName)
                 W.Write(opt)
                 W.Flush()
-                W.Dispose()
             Catch ex As Exception
+                blnRtn = False
+                MessageBox.Show(ex.Message)
+            Finally
+                If W IsNot Nothing Then W.Dispose()
             End Try
         End If
         Return blnRtn
