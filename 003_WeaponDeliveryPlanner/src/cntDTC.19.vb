@@ -122,11 +122,12 @@ Partial Public Class cntDTC
 			Dim strFeet As String
 			If strCoords = strstpt Then
 				strFeet = stpt2
+			Else
+				strFeet = objC.CoordsToFeet(strCoords)
 			End If
 			
 			' The feet values stay strings here and are turned into Single only when they are
 			' stored in a table row.
-			strFeet = objC.CoordsToFeet(strCoords)
 			NorthFeet = objC.GetNorthFeet(strFeet)
 			EastFeet = objC.GetEastFeet(strFeet)
 			
@@ -472,8 +473,8 @@ Partial Public Class cntDTC
 		End If
 		
 		' This uses the same flag that picked the table, so the saved flag that is cleared belongs
-		' to the table that was written. It runs whether or not the dialog was confirmed, so a
-		' cancelled edit still marks the configuration unsaved.
+		' to the table that was written. A cancelled edit leaves the flags as they were.
+		If objCLine.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
 		If blnCamp_TE = True Then
 			blnCallsignSaved = False
 		Else
