@@ -300,6 +300,7 @@ Partial Public Class cntDTC
                 My.Forms.fclsMain.tblCampTgt(i).Action = -1
                 My.Forms.fclsMain.tblCampTgt(i).Target = "Not set"
             Next i
+            blnCallsignSaved = False
         Else
             For i As Integer = 0 To My.Forms.fclsMain.tblMissionTgt.Length - 1
                 My.Forms.fclsMain.tblMissionTgt(i).FalconX = 0.0F
@@ -310,7 +311,9 @@ Partial Public Class cntDTC
                 My.Forms.fclsMain.tblMissionTgt(i).Action = -1
                 My.Forms.fclsMain.tblMissionTgt(i).Target = "Not set"
             Next i
+            blnMissionSaved = False
         End If
+        Check_Saved_Status()
         'refresh the data grid view
         FillTargets()
     End Sub
@@ -367,11 +370,11 @@ Partial Public Class cntDTC
     '
     Private Sub LoadTarget(ByVal fName As String)
         '
-        CheckTargetHeader(fName)
+        If Not CheckTargetHeader(fName) Then Exit Sub
         '
         Dim LoadCallsign_DTC As New clsLoadDTC
-        ' CheckTargetHeader has already run, so unless its rewrite failed, the loader sees a file
-        ' that contains a "[STPT]" line.
+        ' CheckTargetHeader has already run, and a failed rewrite left above, so the loader sees a
+        ' file that contains a "[STPT]" line.
         If blnCamp_TE = True Then
             LoadCallsign_DTC.GetCallsignWpnTarget(fName)
         Else
@@ -386,6 +389,7 @@ Partial Public Class cntDTC
         ' in front of the old contents.
         Dim txtCheckHeader As String()
         Dim CheckHeader As Boolean
+        CheckTargetHeader = True
         '
         Dim i As Integer
         Dim FileStreamTxt As New FileStream(fName, FileMode.Open, FileAccess.Read)
@@ -415,7 +419,7 @@ Partial Public Class cntDTC
         '
         If CheckHeader = False Then
             Dim thisString As String
-            Dim Sreader As System.IO.StreamWriter
+            Dim Sreader As System.IO.StreamWriter = Nothing
             '
             thisString = "[STPT]"
             For i = 0 To txtCheckHeader.Length - 1
@@ -429,8 +433,11 @@ Partial Public Class cntDTC
                 Sreader = System.IO.File.CreateText(fName)
                 Sreader.Write(thisString)
                 Sreader.Flush()
-                Sreader.Dispose()
             Catch ex As Exception
+                CheckTargetHeader = False
+                MessageBox.Show(ex.Message)
+            Finally
+                If Sreader IsNot Nothing Then Sreader.Dispose()
             End Try
 
         End If
@@ -521,6 +528,7 @@ Partial Public Class cntDTC
                 MessageBox.Show("An error has occurred with reading " & _
                                  "the Target file! Error: " & ex.Message, _
                                  "Open System", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                FileStreamTxt.Close()
                 Exit Sub
             End Try
             FileStreamTxt.Flush()
@@ -541,6 +549,7 @@ Partial Public Class cntDTC
                 Try
                     ' Fields are taken in the order X, Y, Z, action, target. Any exception puts
                     ' the whole line back to the defaults.
+                    fReader = fReader.Substring(fReader.IndexOf("=") + 1)
                     X = My.Forms.fclsMain.FirstWordComma(fReader)
                     fReader = My.Forms.fclsMain.CutFirstWordComma(fReader)
                     Y = My.Forms.fclsMain.FirstWordComma(fReader)
