@@ -148,6 +148,7 @@ Partial Public Class cntDTC
         ' The Graphics object is released before the bitmap is returned. The bitmap stays valid
         ' for the caller to save.
         grafik.Dispose()
+        font16.Dispose()
 
         GC.Collect()
 
@@ -181,6 +182,7 @@ Partial Public Class cntDTC
             blnDone = True
         End If
 
+        bmp.Dispose()
         Return blnDone
 
     End Function
@@ -207,6 +209,7 @@ Partial Public Class cntDTC
             blnDone = True
         End If
 
+        bmp.Dispose()
         Return blnDone
 
     End Function
