@@ -5,7 +5,7 @@ Partial Public Class cntDTC
     ''' Edits one of the ten special steerpoints numbered 90 to 99 through fclsChangeSTPT. On OK it
     ''' updates that steerpoint's labels and the matching row of the campaign or mission table. The
     ''' dependent controls are then refreshed, the user may copy the point to callsign.ini, and the
-    ''' data is marked unsaved. The steps after the Select run whether or not OK was pressed.
+    ''' data is marked unsaved. The refreshes run whether or not OK was pressed; the rest needs OK.
     ''' </summary>
     Private Sub ChangeHpnSTPT()
 
@@ -482,8 +482,11 @@ Partial Public Class cntDTC
         fclsMain.cntHADB.Get_Coords()
         fclsMain.cntTOSS.Get_Coords()
 
-        ' The copy prompt appears only in mission mode. It also appears after Cancel, so answering
-        ' Yes then copies whatever the mission data already holds.
+        If fclsChangeSTPT.DialogResult <> DialogResult.OK Then
+            Exit Sub
+        End If
+
+        ' The copy prompt appears only in mission mode, and only after OK.
         If blnCamp_TE = False Then
             Dim dresultTest As DialogResult
             ' The prompt is asked on every call, so each edit offers the copy again.
@@ -494,7 +497,7 @@ Partial Public Class cntDTC
         End If
 
         ' Only one flag is cleared, matching the table that was written. Cancelling the dialog
-        ' still marks that data unsaved.
+        ' leaves the flags as they were.
         If blnCamp_TE Then
             blnCallsignSaved = False
         Else
