@@ -67,8 +67,8 @@ Partial Public Class cntDTC
             mxtSI_F1.Text = Format((fclsMain.CampEWS.Program(0).FlareSI / 1000), "#0.000")
 
             txtComment1.Text = fclsMain.CampEWS.Program(0).Comment
-            ' This keeps cntDataCard's copy of the comment the same as the one shown here. It is
-            ' set only when the whole row has been read successfully.
+            ' This keeps cntDataCard's copy of the comment the same as the one shown here. If the
+            ' row cannot be read, both are cleared.
             fclsMain.cntDataCard.strEws1 = fclsMain.CampEWS.Program(0).Comment
 
         Catch ex As Exception
@@ -83,6 +83,7 @@ Partial Public Class cntDTC
             mxtSI_F1.Text = 0
 
             txtComment1.Text = ""
+            fclsMain.cntDataCard.strEws1 = ""
         End Try
 
         ' From this point on, indexes 1 to 5 are within bounds only because the first block
@@ -114,6 +115,7 @@ Partial Public Class cntDTC
             mxtSI_F2.Text = 0
 
             txtComment2.Text = ""
+            fclsMain.cntDataCard.strEws2 = ""
         End Try
 
         Try
@@ -143,6 +145,7 @@ Partial Public Class cntDTC
             mxtSI_F3.Text = 0
 
             txtComment3.Text = ""
+            fclsMain.cntDataCard.strEws3 = ""
         End Try
 
         Try
@@ -172,6 +175,7 @@ Partial Public Class cntDTC
             mxtSI_F4.Text = 0
 
             txtComment4.Text = ""
+            fclsMain.cntDataCard.strEws4 = ""
 
         End Try
 
@@ -202,6 +206,7 @@ Partial Public Class cntDTC
             mxtSI_F5.Text = 0
 
             txtComment5.Text = ""
+            fclsMain.cntDataCard.strEws5 = ""
         End Try
 
         Try
@@ -230,6 +235,7 @@ Partial Public Class cntDTC
             mxtSI_F6.Text = 0
 
             txtComment6.Text = ""
+            fclsMain.cntDataCard.strEws6 = ""
         End Try
 
 
