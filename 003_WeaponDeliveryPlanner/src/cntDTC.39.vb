@@ -120,6 +120,12 @@ Partial Public Class cntDTC
             fclsMain.cntDataCard.tblApt(1).Elv = fclsMain.AirportTable(intAptRow).z
             fclsMain.cntDataCard.tblApt(1).ElvByTerrain = False
         End If
+        ' A carrier has its elevation from the terrain at its position; the rest below is an
+        ' airport's.
+        If ID = -1 Then
+            fclsMain.cntDataCard.FillAptLabels()
+            Return
+        End If
 
         '--TCN
         x = fclsMain.AirportTable(intAptRow).tcnRange
@@ -155,6 +161,9 @@ Partial Public Class cntDTC
         ' Slots are checked from 3 down to 0, and each hit overwrites the previous one. The
         ' lowest-numbered slot with a frequency therefore ends up on the card.
         If Rwy = "0" Then 'if no rwy is selected, take the first one with an ils
+            fclsMain.cntDataCard.tblApt(1).RWY = ""
+            fclsMain.cntDataCard.tblApt(1).ILS = 0
+            fclsMain.cntDataCard.tblApt(1).ILS_Crs = ""
             If BackCourse = "" Then 'no bc ils here
             Else
                 fclsMain.cntDataCard.tblApt(1).RWY = CStr(fclsMain.AirportTable(intAptRow).runway(3).nr)
@@ -214,7 +223,7 @@ Partial Public Class cntDTC
             strNorth = Trim(strNorth)
         End If
         chr = CChar(Mid(strEast, 1, 1))
-        If Not IsNumeric(strEast) Then
+        If Not IsNumeric(chr) Then
             strEast = Mid(strEast, 2, intEastL)
             strEast = Trim(strEast)
         End If
