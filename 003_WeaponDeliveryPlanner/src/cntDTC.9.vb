@@ -37,7 +37,7 @@ Partial Public Class cntDTC
                     ' Only a takeoff steerpoint with FalconZ of zero or more gets the airbase
                     ' elevation.
                     If .tblCampSTPT(intStpt).FalconZ >= 0 Then
-                        For intAB = 0 To .AptInTheater
+                        For intAB = 0 To .AptInTheater - 1
                             X1 = Math.Abs(.tblABCoords(intAB).FalconX - .tblCampSTPT(intStpt).FalconX)
                             Y1 = Math.Abs(.tblABCoords(intAB).FalconY - .tblCampSTPT(intStpt).FalconY)
                             ' An airbase matches when both its X and Y are within 50 of the
@@ -75,10 +75,11 @@ Found:
                     strLineCoords = objC.FeetToCoords(CStr(.tblCampSTPT(intStpt).FalconX), CStr(.tblCampSTPT(intStpt).FalconY))
                     strNorth = objC.GetNorthDeg(strLineCoords)
                     strEast = objC.GetEastDeg(strLineCoords)
-                    ' Each waypoint, ingress or egress steerpoint writes the same field, so the
-                    ' last one in order is the one kept.
+                    ' The first waypoint, ingress or egress steerpoint fills the primary field and
+                    ' later ones the secondary, so the last one in order is the one kept there.
                     If blnPri = False Then
                         .cntDataCard.strPriLatLon = "N" & strNorth & " E" & strEast
+                        blnPri = True
                     Else
                         .cntDataCard.strSecLatLon = "N" & strNorth & " E" & strEast
                     End If
@@ -94,8 +95,9 @@ Found:
                         Next
                         GoTo NextLoop
 Found2:
-                        If IsNumeric(.AirportTable(intAirportTable).z) Then
-                            decZ = .AirportTable(intAirportTable).z * -1
+                        AptRow = .GetAirportRow(intAirportTable)
+                        If IsNumeric(.AirportTable(AptRow).z) Then
+                            decZ = .AirportTable(AptRow).z * -1
                         Else
                             decZ = 0
                         End If
@@ -236,10 +238,11 @@ Found:
                     strLineCoords = objC.FeetToCoords(CStr(.tblMissionSTPT(intStpt).FalconX), CStr(.tblMissionSTPT(intStpt).FalconY))
                     strNorth = objC.GetNorthDeg(strLineCoords)
                     strEast = objC.GetEastDeg(strLineCoords)
-                    ' With blnLineOnce never set to True here, later matching steerpoints
-                    ' overwrite earlier ones.
+                    ' The first matching steerpoint fills the primary field and later matching
+                    ' steerpoints overwrite the secondary.
                     If blnLineOnce = False Then
                         .cntDataCard.strPriLatLon = "N" & strNorth & " E" & strEast
+                        blnLineOnce = True
                     Else
                         .cntDataCard.strSecLatLon = "N" & strNorth & " E" & strEast
                     End If
