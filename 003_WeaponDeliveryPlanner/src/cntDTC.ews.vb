@@ -237,7 +237,7 @@ Partial Public Class cntDTC
     Private Sub LoadEWS(ByVal fName As String)
         ' The [EWS] line is added to the file before the loader reads it, so the file on disk is
         ' changed by loading alone.
-        CheckEwsHeader(fName)
+        If Not CheckEwsHeader(fName) Then Exit Sub
 
         Dim lofFile As New clsLoadDTC
         lofFile.GetCallsignEWS(fName)
@@ -256,7 +256,7 @@ Partial Public Class cntDTC
         Dim sr As IO.StreamReader = New System.IO.StreamReader(file)
         Dim Line As String = ""
         Dim ExistHeader As Boolean = False
-        Dim Ret As Boolean
+        Dim Ret As Boolean = True
 
         'Put text file contents into temp array
         Dim path(0) As String
@@ -290,15 +290,17 @@ Partial Public Class cntDTC
                 newLine = newLine & System.Environment.NewLine & path(cntr)
             Next
 
-            Dim w As IO.StreamWriter
+            Dim w As IO.StreamWriter = Nothing
             Try
                 ' CreateText truncates the existing file and writes UTF-8 text.
                 w = IO.File.CreateText(fName)
                 w.Write(newLine)
                 w.Flush()
-                w.Dispose()
             Catch ex As Exception
-
+                Ret = False
+                System.Windows.Forms.MessageBox.Show(ex.Message)
+            Finally
+                If w IsNot Nothing Then w.Dispose()
             End Try
         End If
 
