@@ -1123,42 +1123,41 @@ skip10:
         'this part has to do with the Loadout
 
         Try
-            ' Station n goes to LoadoutTable(n - 1). CInt throws on empty or non-numeric text,
-            ' which skips every later station and all counts. Those entries keep their previous
-            ' values.
-            fclsMain.LoadoutTable(0).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station1"))
-            fclsMain.LoadoutTable(1).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station2"))
-            fclsMain.LoadoutTable(2).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station3"))
-            fclsMain.LoadoutTable(3).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station4"))
-            fclsMain.LoadoutTable(4).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station5"))
-            fclsMain.LoadoutTable(5).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station6"))
-            fclsMain.LoadoutTable(6).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station7"))
-            fclsMain.LoadoutTable(7).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station8"))
-            fclsMain.LoadoutTable(8).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station9"))
-            fclsMain.LoadoutTable(9).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station10"))
-            fclsMain.LoadoutTable(10).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station11"))
-            fclsMain.LoadoutTable(11).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station12"))
-            fclsMain.LoadoutTable(12).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station13"))
-            fclsMain.LoadoutTable(13).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station14"))
-            fclsMain.LoadoutTable(14).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station15"))
-            fclsMain.LoadoutTable(15).WeaponID = CInt(ini.INIRead(fName, "Loadout", "Station16"))
+            ' Station n goes to LoadoutTable(n - 1). Val reads empty or non-numeric text as 0,
+            ' so such an entry becomes 0 and every later station and count is still read.
+            fclsMain.LoadoutTable(0).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station1")))
+            fclsMain.LoadoutTable(1).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station2")))
+            fclsMain.LoadoutTable(2).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station3")))
+            fclsMain.LoadoutTable(3).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station4")))
+            fclsMain.LoadoutTable(4).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station5")))
+            fclsMain.LoadoutTable(5).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station6")))
+            fclsMain.LoadoutTable(6).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station7")))
+            fclsMain.LoadoutTable(7).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station8")))
+            fclsMain.LoadoutTable(8).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station9")))
+            fclsMain.LoadoutTable(9).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station10")))
+            fclsMain.LoadoutTable(10).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station11")))
+            fclsMain.LoadoutTable(11).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station12")))
+            fclsMain.LoadoutTable(12).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station13")))
+            fclsMain.LoadoutTable(13).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station14")))
+            fclsMain.LoadoutTable(14).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station15")))
+            fclsMain.LoadoutTable(15).WeaponID = CInt(Val(ini.INIRead(fName, "Loadout", "Station16")))
 
-            fclsMain.LoadoutTable(0).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count1"))
-            fclsMain.LoadoutTable(1).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count2"))
-            fclsMain.LoadoutTable(2).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count3"))
-            fclsMain.LoadoutTable(3).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count4"))
-            fclsMain.LoadoutTable(4).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count5"))
-            fclsMain.LoadoutTable(5).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count6"))
-            fclsMain.LoadoutTable(6).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count7"))
-            fclsMain.LoadoutTable(7).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count8"))
-            fclsMain.LoadoutTable(8).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count9"))
-            fclsMain.LoadoutTable(9).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count10"))
-            fclsMain.LoadoutTable(10).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count11"))
-            fclsMain.LoadoutTable(11).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count12"))
-            fclsMain.LoadoutTable(12).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count13"))
-            fclsMain.LoadoutTable(13).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count14"))
-            fclsMain.LoadoutTable(14).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count15"))
-            fclsMain.LoadoutTable(15).WeaponCount = CInt(ini.INIRead(fName, "Loadout", "Count16"))
+            fclsMain.LoadoutTable(0).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count1")))
+            fclsMain.LoadoutTable(1).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count2")))
+            fclsMain.LoadoutTable(2).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count3")))
+            fclsMain.LoadoutTable(3).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count4")))
+            fclsMain.LoadoutTable(4).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count5")))
+            fclsMain.LoadoutTable(5).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count6")))
+            fclsMain.LoadoutTable(6).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count7")))
+            fclsMain.LoadoutTable(7).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count8")))
+            fclsMain.LoadoutTable(8).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count9")))
+            fclsMain.LoadoutTable(9).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count10")))
+            fclsMain.LoadoutTable(10).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count11")))
+            fclsMain.LoadoutTable(11).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count12")))
+            fclsMain.LoadoutTable(12).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count13")))
+            fclsMain.LoadoutTable(13).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count14")))
+            fclsMain.LoadoutTable(14).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count15")))
+            fclsMain.LoadoutTable(15).WeaponCount = CInt(Val(ini.INIRead(fName, "Loadout", "Count16")))
 
 
         Catch ex As Exception
@@ -1409,7 +1408,7 @@ skip10:
             strDivingAngle = ini.INIRead(fName, "Attack", "DA")
             'this has to be done as a DA can be as well 10/20 for Marv14 or 10 for other sources
             'this is of no use here so we cut the rest of the string away and read only the number (10,20 in this case)
-            cutDA = Mid(strDivingAngle, strDivingAngle.Length - 1, 2)
+            cutDA = Mid(strDivingAngle, Math.Max(strDivingAngle.Length - 1, 1), 2)
             If IsNumeric(cutDA) Then
                 intDivingAngle = CInt(cutDA)
                 fclsMain.cntPopUp.trbDiveAngle.Value = intDivingAngle
@@ -1455,8 +1454,8 @@ skip10:
             strG = ini.INIRead(fName, "Attack", "G")
             ' Only the last character is kept and multiplied by 10 for the trackbar, so "6" gives
             ' 60. A value that ends in a non-digit leaves the trackbar unchanged. An empty value
-            ' gives Mid a start of 0, and Mid throws on that.
-            strG = Mid(strG, strG.Length, 1)
+            ' gives Mid a start of 1, so it reads as empty and leaves the trackbar unchanged too.
+            strG = Mid(strG, Math.Max(strG.Length, 1), 1)
             If IsNumeric(strG) Then
                 fclsMain.cntPopUp.trbG.Value = CInt(strG * 10)
             End If
@@ -1470,11 +1469,11 @@ skip10:
             strTurn = ini.INIRead(fName, "Attack", "Turn")
             ' Turn is expected as "Direction / value": for "Right / 90" the slash is at index 6
             ' and Mid(1, 6) is "Right ". Only the exact text "Right" selects 1; anything else
-            ' selects 0. With no slash the index is -1, which gives Mid a negative length, and Mid
-            ' throws on that.
+            ' selects 0. With no slash the index is -1, and the length given to Mid is then 0, so
+            ' the direction is empty and selects 0.
             theTurn = strTurn.LastIndexOf("/")
 
-            strTurnDir = Mid(strTurn, 1, theTurn)
+            strTurnDir = Mid(strTurn, 1, Math.Max(theTurn, 0))
             strTurnDir = Trim(strTurnDir)
             If strTurnDir = "Right" Then
                 fclsMain.cntPopUp.trbTurn.Value = 1
