@@ -151,6 +151,7 @@ Partial Public Class cntDataCard
     Private Sub btnViewMilCodes_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnViewMilCodes.Click
         Dim frm As New fclsMilCodes
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTimer.Click
@@ -268,8 +269,8 @@ Partial Public Class cntDataCard
                 FillCommCard()
             End If
             FillMap()
-            dlg.Dispose()
         End If
+        dlg.Dispose()
     End Sub
 
     Private Sub btnSaveDataCard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveDataCard.Click
@@ -286,7 +287,10 @@ Partial Public Class cntDataCard
 
         ' Cancel leaves strMission, SelPackageName and the directories untouched; they are only
         ' updated after OK.
-        If frm.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If frm.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            dlg.Dispose()
+            Exit Sub
+        End If
         ' The dialog can rename the mission and package, so the paths below must be built after
         ' reading them back.
         strMission = frm.MissionName        'Needed for paths - directorys, can be updated in frmPackageNr
@@ -304,6 +308,9 @@ Partial Public Class cntDataCard
             Try
                 Directory.CreateDirectory(MissionDir)
             Catch ex As Exception
+                MessageBox.Show("Could not create directory: " & ex.Message, "Caution")
+                dlg.Dispose()
+                Exit Sub
             End Try
         End If
 
@@ -311,6 +318,9 @@ Partial Public Class cntDataCard
             Try
                 Directory.CreateDirectory(PackageDir)
             Catch ex As Exception
+                MessageBox.Show("Could not create directory: " & ex.Message, "Caution")
+                dlg.Dispose()
+                Exit Sub
             End Try
         End If
 
@@ -318,6 +328,9 @@ Partial Public Class cntDataCard
             Try
                 Directory.CreateDirectory(FlightDir)
             Catch ex As Exception
+                MessageBox.Show("Could not create directory: " & ex.Message, "Caution")
+                dlg.Dispose()
+                Exit Sub
             End Try
         End If
 
@@ -554,6 +567,8 @@ Partial Public Class cntDataCard
             End If
             OutMsg &= vbCrLf & vbCrLf & "Click on the ""Card Directory"" button to navigate to the saved files"
             MessageBox.Show(OutMsg, "Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            dlg.Dispose()
         End If
     End Sub
 
