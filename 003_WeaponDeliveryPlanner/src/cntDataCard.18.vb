@@ -54,6 +54,8 @@ Partial Public Class cntDataCard
                 FillAptLabels()
                 FillFlightplan()
                 FillMissionBriefing()
+            Else
+                frm.Dispose()
             End If
 
             'GET NEW WEATHER AND AREA FROM ACMI FILE
@@ -86,8 +88,10 @@ Partial Public Class cntDataCard
 
             ' Marks callsign and mission as saved right after loading, so Check_Saved_Status does
             ' not report the fresh data as unsaved changes.
-            fclsMain.cntDTC.blnCallsignSaved = True
-            fclsMain.cntDTC.blnMissionSaved = True
+            If rst = Windows.Forms.DialogResult.OK Then
+                fclsMain.cntDTC.blnCallsignSaved = True
+                fclsMain.cntDTC.blnMissionSaved = True
+            End If
             fclsMain.cntDTC.Check_Saved_Status()
 
         Else
