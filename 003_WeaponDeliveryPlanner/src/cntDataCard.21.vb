@@ -301,6 +301,7 @@ Partial Public Class cntDataCard
     ''' on each key release and again when focus leaves.
     ''' </summary>
     Private Sub txtFuel23_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFuel23.KeyUp
+        If fclsMain.blnMissionLoaded = False Then Exit Sub
         If txtFuel23.Text <> "" Then
             If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints = 23 Then
                 AltnFuel = txtFuel23.Text
