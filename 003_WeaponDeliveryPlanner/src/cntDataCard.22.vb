@@ -435,7 +435,6 @@ Partial Public Class cntDataCard
             fclsMain.cntDTC.mxtP1_Pulse.Text = txtWpn_Ripple1.Text
         Else
             intProgPulse = CInt(fclsMain.cntDTC.mxtP1_Pulse.Text)
-            intProgPulse = intProgPulse - 1
             If intProgPulse = -1 Then intProgPulse = 0
             txtWpn_Ripple1.Text = fclsMain.cntDTC.mxtP1_Pulse.Text
         End If
@@ -491,9 +490,11 @@ Partial Public Class cntDataCard
                 sngCode = CShort(txtLaserLST1.Text)
             Else
                 sngCode = 1688
+                txtLaserLST1.Text = CStr(sngCode)
             End If
         Else
             sngCode = 1688
+            txtLaserLST1.Text = CStr(sngCode)
         End If
 
         ' The default 1688 lies inside 1111 to 2888, so these warnings only show for typed values.
@@ -529,9 +530,11 @@ Partial Public Class cntDataCard
                 sngCode = CShort(txtLaserCode1.Text)
             Else
                 sngCode = 1688
+                txtLaserCode1.Text = CStr(sngCode)
             End If
         Else
             sngCode = 1688
+            txtLaserCode1.Text = CStr(sngCode)
         End If
 
         If sngCode < 1111 Then
@@ -724,7 +727,6 @@ Partial Public Class cntDataCard
             fclsMain.cntDTC.mxtP2_Pulse.Text = txtWpn_Ripple2.Text
         Else
             intProgPulse = CInt(fclsMain.cntDTC.mxtP2_Pulse.Text)
-            intProgPulse = intProgPulse - 1
             If intProgPulse = -1 Then intProgPulse = 0
             txtWpn_Ripple2.Text = fclsMain.cntDTC.mxtP2_Pulse.Text
         End If
