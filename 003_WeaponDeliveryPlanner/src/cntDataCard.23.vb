@@ -9,8 +9,8 @@ Partial Public Class cntDataCard
 
 	Private Sub txtLaserLST2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLaserLST2.Leave
 		' Any typed value outside 1..9999, or any non-numeric text, falls back to 1688. Since 1688
-		' lies between 1111 and 2888, neither clamp below fires and the text box keeps what was
-		' typed.
+		' lies between 1111 and 2888, neither clamp below fires, so the text box is rewritten with
+		' 1688 where the fallback is chosen.
 		Dim TempCode As Short
 
         If IsNumeric(txtLaserLST2.Text) Then
@@ -21,9 +21,11 @@ Partial Public Class cntDataCard
                 TempCode = CShort(txtLaserLST2.Text)
             Else
                 TempCode = 1688
+                txtLaserLST2.Text = CStr(TempCode)
             End If
         Else
             TempCode = 1688
+            txtLaserLST2.Text = CStr(TempCode)
         End If
 
 		'Set Minimum Code
@@ -55,9 +57,11 @@ Partial Public Class cntDataCard
                 TempCode = CShort(txtLaserCode2.Text)
             Else
                 TempCode = 1688
+                txtLaserCode2.Text = CStr(TempCode)
             End If
         Else
             TempCode = 1688
+            txtLaserCode2.Text = CStr(TempCode)
         End If
 
 		'Set Minimum Code
@@ -105,7 +109,9 @@ Partial Public Class cntDataCard
                 ObjID = fclsMain.GetObjNr(uid)
                 ObjNr = frmTgt.TgtBld
 				ok = False
+				frmTgt.Dispose()
 			Else
+				frmTgt.Dispose()
 				Exit Sub
 			End If
 		Else
@@ -222,7 +228,9 @@ Partial Public Class cntDataCard
                 ObjID = fclsMain.GetObjNr(uid)
                 ObjNr = frmTgt.TgtBld
 				ok = False
+				frmTgt.Dispose()
 			Else
+				frmTgt.Dispose()
 				Exit Sub
 			End If
 		Else
