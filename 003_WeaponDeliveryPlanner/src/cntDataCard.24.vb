@@ -72,9 +72,8 @@ Partial Public Class cntDataCard
         lblAtis1.Text = ""
         lblAtis2.Text = ""
 
-        ' Any exception in this block is swallowed. Atis1 and Atis2 are fields assigned only at
-        ' its end, so after a failure they keep the previous call's text while the steps after the
-        ' block still run.
+        ' On any exception in this block Atis1 and Atis2, fields assigned only at its end, are
+        ' cleared and the steps after the block are skipped.
         Try
             'Coordinates of the HLength-Waypoint
             CoordWpt.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX
@@ -221,10 +220,13 @@ Partial Public Class cntDataCard
                 Atis2 = Metar2 & Metar2art & " " & trendstring
             End If
         Catch
+            Atis1 = ""
+            Atis2 = ""
+            Exit Sub
         End Try
 
-        ' These run even when the block above failed, so the performance page can work on text
-        ' boxes still holding values from an earlier call.
+        ' These run only when the block above completed, so the performance page works on the
+        ' values just set.
         fclsMain.cntPerformance.QnhHpa()
         fclsMain.cntPerformance.ProgramFlow()
         FillAtisLabel()
@@ -386,6 +388,9 @@ Partial Public Class cntDataCard
                 Atis2 = Metar2 & Metar2art & " " & trendstring
             End If
         Catch
+            Atis1 = ""
+            Atis2 = ""
+            Exit Sub
         End Try
 
         fclsMain.cntPerformance.QnhHpa()
@@ -505,7 +510,7 @@ Partial Public Class cntDataCard
             DewPoint = GetDP(type, Temp)
 
             'variable fields
-            Metar2 = Temp & "/ " & DewPoint & " "
+            Metar2 = Temp & "/" & DewPoint & " "
 
             If blnVersion = True Then
                 weather = CreateCloud(type, CumulusHeight)
