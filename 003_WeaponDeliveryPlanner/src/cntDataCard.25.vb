@@ -487,7 +487,7 @@ Partial Public Class cntDataCard
 		If IsNumeric(DayPart) Then				' Is the first part a number
 			TimeHourNr = CInt(DayPart)				' If it is, get it
 		Else
-			DayPart = "01"						' if not, get the name and give the number
+			TimeHourNr = 1						' if not, get the name and give the number
 		End If
 		If TimeHourNr < 10 Then						' Rescale the number so it is displayed
 			DayPart = "0" & CStr(TimeHourNr)				' in that case with two digits
@@ -500,6 +500,11 @@ Partial Public Class cntDataCard
 			' Cut the minutes to the last possible time
 			TimeMinutesPart = "55"
 			TimeHourPart = CDbl(TimeHourPart) - 1
+			If CDbl(TimeHourPart) < 0 Then
+				TimeHourPart = "23"
+				TimeHourNr = TimeHourNr - 1
+				DayPart = TimeHourNr.ToString("00")
+			End If
 			If CDbl(TimeHourPart) < 10 Then
 				TimeHourPart = "0" & TimeHourPart
 			End If
@@ -527,7 +532,7 @@ Partial Public Class cntDataCard
 		If IsNumeric(DayPart) Then				' Is the first part a number
 			TimeHourNr = CInt(DayPart)				' If it is, get it
 		Else
-			DayPart = "01"						' if not, get the name and give the number 1
+			TimeHourNr = 1						' if not, get the name and give the number 1
 		End If
 		If TimeHourNr < 10 Then						' Rescale the number so it is displayed
 			DayPart = "0" & CStr(TimeHourNr)				' in that case with two digits
@@ -538,6 +543,11 @@ Partial Public Class cntDataCard
 			' Cut the minutes to the last possible time
 			TimeMinutesPart = "55"
 			TimeHourPart = CDbl(TimeHourPart) - 1
+			If CDbl(TimeHourPart) < 0 Then
+				TimeHourPart = "23"
+				TimeHourNr = TimeHourNr - 1
+				DayPart = TimeHourNr.ToString("00")
+			End If
 			If CDbl(TimeHourPart) < 10 Then
 				TimeHourPart = "0" & TimeHourPart
 			End If
@@ -570,10 +580,9 @@ Partial Public Class cntDataCard
 			ShTMainNext = "0" & CStr(DayPart)
 		End If
 
-		' Builds a six-hour-step validity window. Hours 1-6 give 00/12, 7-12 give 06/18, 13-18
-		' give 12/24, and 19-23 give 18 to 06 of the next day. Hour 0 matches no branch and
-		' returns an empty string.
-		If TimeHourPart > 0 And TimeHourPart < 7 Then
+		' Builds a six-hour-step validity window. Hours 0-6 give 00/12, 7-12 give 06/18, 13-18
+		' give 12/24, and 19-23 give 18 to 06 of the next day.
+		If TimeHourPart >= 0 And TimeHourPart < 7 Then
 			TafTime = ShTMainCurrent & "00/" & ShTMainCurrent & "12 "
 		ElseIf TimeHourPart > 6 And TimeHourPart < 13 Then
 			TafTime = ShTMainCurrent & "06/" & ShTMainCurrent & "18 "
