@@ -155,41 +155,41 @@ Partial Public Class cntDataCard
         TmpVis = tblWeather(Type).FogEnd - tblWeather(Type).FogStart + tblWeather(Type).FogStart
         TmpVisMeter = TmpVis / P.FEET_PER_METER
         ' The spread below temperature grows with visibility, from 0 up to 10 degrees; e.g. 2500 m
-        ' gives Temp - 1. Values exactly on a boundary such as 500, 1000 or 15000 match no branch
-        ' and return 0.
+        ' gives Temp - 1. Values exactly on a boundary such as 500, 1000 or 15000 fall into the
+        ' higher band.
         If TmpVisMeter < 500 Then
             GetDP = Temp + 0
-        ElseIf TmpVisMeter > 500 And TmpVisMeter < 1000 Then
+        ElseIf TmpVisMeter >= 500 And TmpVisMeter < 1000 Then
             GetDP = Temp - 0
-        ElseIf TmpVisMeter > 1000 And TmpVisMeter < 2000 Then
+        ElseIf TmpVisMeter >= 1000 And TmpVisMeter < 2000 Then
             GetDP = Temp - 1
-        ElseIf TmpVisMeter > 2000 And TmpVisMeter < 3000 Then
+        ElseIf TmpVisMeter >= 2000 And TmpVisMeter < 3000 Then
             GetDP = Temp - 1
-        ElseIf TmpVisMeter > 3000 And TmpVisMeter < 4000 Then
+        ElseIf TmpVisMeter >= 3000 And TmpVisMeter < 4000 Then
             GetDP = Temp - 2
-        ElseIf TmpVisMeter > 4000 And TmpVisMeter < 5000 Then
+        ElseIf TmpVisMeter >= 4000 And TmpVisMeter < 5000 Then
             GetDP = Temp - 2
-        ElseIf TmpVisMeter > 5000 And TmpVisMeter < 6000 Then
+        ElseIf TmpVisMeter >= 5000 And TmpVisMeter < 6000 Then
             GetDP = Temp - 3
-        ElseIf TmpVisMeter > 6000 And TmpVisMeter < 7000 Then
+        ElseIf TmpVisMeter >= 6000 And TmpVisMeter < 7000 Then
             GetDP = Temp - 3
-        ElseIf TmpVisMeter > 7000 And TmpVisMeter < 8000 Then
+        ElseIf TmpVisMeter >= 7000 And TmpVisMeter < 8000 Then
             GetDP = Temp - 4
-        ElseIf TmpVisMeter > 8000 And TmpVisMeter < 9000 Then
+        ElseIf TmpVisMeter >= 8000 And TmpVisMeter < 9000 Then
             GetDP = Temp - 4
-        ElseIf TmpVisMeter > 9000 And TmpVisMeter < 10000 Then
+        ElseIf TmpVisMeter >= 9000 And TmpVisMeter < 10000 Then
             GetDP = Temp - 5
-        ElseIf TmpVisMeter > 10000 And TmpVisMeter < 11000 Then
+        ElseIf TmpVisMeter >= 10000 And TmpVisMeter < 11000 Then
             GetDP = Temp - 5
-        ElseIf TmpVisMeter > 11000 And TmpVisMeter < 12000 Then
+        ElseIf TmpVisMeter >= 11000 And TmpVisMeter < 12000 Then
             GetDP = Temp - 6
-        ElseIf TmpVisMeter > 12000 And TmpVisMeter < 13000 Then
+        ElseIf TmpVisMeter >= 12000 And TmpVisMeter < 13000 Then
             GetDP = Temp - 7
-        ElseIf TmpVisMeter > 13000 And TmpVisMeter < 14000 Then
+        ElseIf TmpVisMeter >= 13000 And TmpVisMeter < 14000 Then
             GetDP = Temp - 8
-        ElseIf TmpVisMeter > 14000 And TmpVisMeter < 15000 Then
+        ElseIf TmpVisMeter >= 14000 And TmpVisMeter < 15000 Then
             GetDP = Temp - 9
-        ElseIf TmpVisMeter > 15000 Then
+        ElseIf TmpVisMeter >= 15000 Then
             GetDP = Temp - 10
         End If
     End Function
@@ -229,7 +229,7 @@ Partial Public Class cntDataCard
 
     Private Function CreateCloudAF(ByVal Vis As Single) As String
         Dim TmpCloud As String = "" : Dim TmpCloudHeight As Integer : Dim TmpCloudHeightString As String = ""
-        If fclsMain.FlightTable.Length < fclsMain.SelFlightNr Then fclsMain.SelFlightNr = 0
+        If fclsMain.FlightTable.Length <= fclsMain.SelFlightNr Then fclsMain.SelFlightNr = 0
         ' Grid coordinates 0–1024 are scaled to a 128 × 128 cell map; the cell index is row-major,
         ' Y * 128 + X.
         Dim X As Integer = CInt(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridX / 1024 * 128)
@@ -244,10 +244,10 @@ Partial Public Class cntDataCard
         Dim tmpCloudBase As Object = tblWeather(0).CloudBase
 
         ' Visibility comes in feet and is turned into metres rounded to 100 m, then capped at
-        ' 9999.
+        ' 10000.
         TmpCloudHeight = CInt(Round(CInt(Vis / P.FEET_PER_METER) / 100)) * 100
 
-        If TmpCloudHeight > 10000 Then TmpCloudHeight = 9999
+        If TmpCloudHeight > 10000 Then TmpCloudHeight = 10000
 
         If tblWeather(0).CloudType = 0 Then
             If TmpCloudHeight < 10000 Then
@@ -274,14 +274,14 @@ Partial Public Class cntDataCard
 
     Private Function CheckCavokAF() As Boolean
         Dim TmpCavok As Boolean = False
-        If fclsMain.FlightTable.Length < fclsMain.SelFlightNr Then fclsMain.SelFlightNr = 0
+        If fclsMain.FlightTable.Length <= fclsMain.SelFlightNr Then fclsMain.SelFlightNr = 0
         Dim X As Integer = CInt(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridX / 1024 * 128)
         Dim Y As Integer = CInt(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridY / 1024 * 128)
         Dim TmpCell As Integer = Y * 128 + X
 
         Dim Type As Integer = fclsMain.CellState(TmpCell).Type
         ' Single-line nested If: for any non-zero cell type TmpCavok stays False.
-        If Type = 0 Then If tblWeather(0).FogEnd < 10000 Then TmpCavok = True Else TmpCavok = False
+        If Type = 0 Then If tblWeather(0).FogEnd >= 10000 Then TmpCavok = True Else TmpCavok = False
         Return TmpCavok
     End Function
 
