@@ -42,7 +42,12 @@ Partial Public Class cntDataCard
 
         ' With no flight selected the method returns before the panel image is replaced, so the
         ' previous briefing stays visible.
-        If ((fclsMain.SelFlightNr > fclsMain.FlightTable.Length) Or (fclsMain.SelFlightNr = -1)) = True Then
+        If ((fclsMain.SelFlightNr >= fclsMain.FlightTable.Length) Or (fclsMain.SelFlightNr = -1)) = True Then
+            G.Dispose()
+            TextBMP.Dispose()
+            MyFont.Dispose()
+            BoldFont.Dispose()
+            txt.Dispose()
             Exit Sub
         End If
 
@@ -244,6 +249,8 @@ Partial Public Class cntDataCard
         For k = 0 To NewObjCount - 1
 
             d = AirportList(k, 0)
+            TargetLoc.X = CType(fclsMain.ObjectiveTable(d), CampaignBase).X
+            TargetLoc.Y = CType(fclsMain.ObjectiveTable(d), CampaignBase).Y
             tmpStr = WxAptName(d)
 
             G.DrawString(tmpStr, BoldFont, txt, StartX, StartY)
@@ -273,7 +280,13 @@ Partial Public Class cntDataCard
 
         Next
 
+        Dim OldBMP As Image = pnlWx.BackgroundImage
         pnlWx.BackgroundImage = TextBMP
+        If OldBMP IsNot Nothing Then OldBMP.Dispose()
+        G.Dispose()
+        MyFont.Dispose()
+        BoldFont.Dispose()
+        txt.Dispose()
 
     End Sub
 
