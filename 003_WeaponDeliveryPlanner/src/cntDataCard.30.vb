@@ -315,7 +315,7 @@ Partial Public Class cntDataCard
         ' and 12000 becomes " 12000".
         If fclsMain.cntPerformance.intTotalFuel < 1000 Then
             lblTOFuel.Text = "   " & fclsMain.cntPerformance.intTotalFuel
-        ElseIf fclsMain.cntPerformance.intTotalFuel > 999 And fclsMain.cntPerformance.intTotalFuel < 9999 Then
+        ElseIf fclsMain.cntPerformance.intTotalFuel > 999 And fclsMain.cntPerformance.intTotalFuel <= 9999 Then
             lblTOFuel.Text = "  " & fclsMain.cntPerformance.intTotalFuel
         ElseIf fclsMain.cntPerformance.intTotalFuel > 9999 And fclsMain.cntPerformance.intTotalFuel < 99999 Then
             lblTOFuel.Text = " " & fclsMain.cntPerformance.intTotalFuel
@@ -325,7 +325,7 @@ Partial Public Class cntDataCard
 
         If fclsMain.cntPerformance.intIntFuel < 1000 Then
             lblIntFuel.Text = "   " & fclsMain.cntPerformance.intIntFuel
-        ElseIf fclsMain.cntPerformance.intIntFuel > 999 And fclsMain.cntPerformance.intIntFuel < 9999 Then
+        ElseIf fclsMain.cntPerformance.intIntFuel > 999 And fclsMain.cntPerformance.intIntFuel <= 9999 Then
             lblIntFuel.Text = "  " & fclsMain.cntPerformance.intIntFuel
         ElseIf fclsMain.cntPerformance.intIntFuel > 9999 And fclsMain.cntPerformance.intIntFuel < 99999 Then
             lblIntFuel.Text = " " & fclsMain.cntPerformance.intIntFuel
