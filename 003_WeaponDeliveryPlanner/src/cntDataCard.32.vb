@@ -29,10 +29,17 @@ Partial Public Class cntDataCard
         Dim totalStart As UInt32 = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(0).Depart
         Dim totalEnd As UInt32 = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(fclsMain.SelFlightArrStpt).Arrive
 
+        Dim firstIdx As Integer = -1
+        Dim secondIdx As Integer = -1
         For i As Integer = 0 To fclsMain.TankerNR - 1
             ' Keeps only tracks whose window overlaps the flight. A track from 1000 to 2000
             ' matches a flight from 1500 to 3000 because 1000 <= 3000 and 2000 >= 1500.
             If (fclsMain.tblTankerTrack(i).Time1 <= totalEnd AndAlso fclsMain.tblTankerTrack(i).Time2 >= totalStart) Then
+                If firstIdx = -1 Then
+                    firstIdx = i
+                ElseIf secondIdx = -1 Then
+                    secondIdx = i
+                End If
                 cboTanker1.Items.Add(fclsMain.tblTankerTrack(i).Name)
                 cboTanker2.Items.Add(fclsMain.tblTankerTrack(i).Name)
             End If
@@ -41,7 +48,7 @@ Partial Public Class cntDataCard
         ' Entry 0 is always the "No Tanker" placeholder, so a count above 1 means at least one
         ' track matched. -1 marks that no tanker is shown.
         If cboTanker1.Items.Count > 1 Then
-            FirstTanker = 0
+            FirstTanker = firstIdx
         Else
             FirstTanker = -1
             Exit Sub
@@ -74,7 +81,7 @@ Partial Public Class cntDataCard
         End If
 
         txtTanker1.Text = fclsMain.tblTankerTrack(FirstTanker).Name & " - " &
-            fclsMain.tblTankerTrack(0).VehType
+            fclsMain.tblTankerTrack(FirstTanker).VehType
         Time1 = L.GetTime(fclsMain.tblTankerTrack(FirstTanker).Time1)
         ' Mid fails with a negative length, so GetTime must return at least three characters here.
         Time1 = Mid(Time1, 1, Time1.Length - 3)
@@ -86,7 +93,7 @@ Partial Public Class cntDataCard
 
         ' A count above 2 means at least two tracks matched the flight window.
         If cboTanker2.Items.Count > 2 Then
-            SecondTanker = 1
+            SecondTanker = secondIdx
         Else
             SecondTanker = -1
             Exit Sub
@@ -111,7 +118,7 @@ Partial Public Class cntDataCard
             End If
 
             txtTanker2.Text = fclsMain.tblTankerTrack(SecondTanker).Name & " - " &
-                fclsMain.tblTankerTrack(1).VehType
+                fclsMain.tblTankerTrack(SecondTanker).VehType
             Time1 = L.GetTime(fclsMain.tblTankerTrack(SecondTanker).Time1)
             Time1 = Mid(Time1, 1, Time1.Length - 3)
             Time2 = L.GetTime(fclsMain.tblTankerTrack(SecondTanker).Time2)
@@ -336,7 +343,7 @@ Partial Public Class cntDataCard
             End If
 
             strMission = Path.GetFileNameWithoutExtension(fclsMain.TeFile)
-            Extension = Path.GetExtension(fclsMain.TeFile)
+            Extension = LCase(Path.GetExtension(fclsMain.TeFile))
             If Extension = ".cam" Then
                 blnCampaign = True
                 fclsMain.cntDTC.blnCamp_TE = True
@@ -541,6 +548,7 @@ Partial Public Class cntDataCard
         iDIA.PilotSeat = SelPilotSeat
 
         iDIA.ShowDialog()
+        iDIA.Dispose()
 
         If IsF16(fclsMain.GetFlightVehId(fclsMain.SelFlightNr)) = False Then
             Dim vehicle As String = fclsMain.GetFlightVehName(fclsMain.GetFlightNr(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.CampaignBase).id))
