@@ -117,13 +117,13 @@ Partial Public Class cntDataCard
         ' **** Calculate 3d Party Aircrft Fuel ****
         If fclsMain.FlightTable.Length > 0 Then
             ' Only the first aircraft's loadout is summed. Each fuel-class entry adds its Strength
-            ' once, whatever its count.
+            ' times its count.
             For j = 0 To fclsMain.FlightTable(fclsMain.SelFlightNr).loadout(0).WeaponID.Length - 1
                 Dim LoadoutWepID As Integer = fclsMain.FlightTable(fclsMain.SelFlightNr).loadout(0).WeaponID(j)
                 Dim intCount As Integer = fclsMain.FlightTable(fclsMain.SelFlightNr).loadout(0).WeaponCount(j)
                 Dim idx As Integer = fclsMain.WeaponDataEntries(LoadoutWepID).Index
                 Dim intType As Integer = fclsMain.classTableEntries(idx).vuClassData.classInfo_(VU_CLASS.classInfoFields.Type)
-                If intType = CLSTYPE.CLASSTYPE_FUEL Then intExtFuel = intExtFuel + fclsMain.WeaponDataEntries(LoadoutWepID).Strength
+                If intType = CLSTYPE.CLASSTYPE_FUEL Then intExtFuel = intExtFuel + fclsMain.WeaponDataEntries(LoadoutWepID).Strength * intCount
             Next j
         End If
         ' For example, internal 7000 plus tanks of 2000 and 2000 gives a total of 13000.
