@@ -163,8 +163,8 @@ Partial Public Class cntDataCard
                     fclsMain.tblMissionSTPT(x).FalconY = fclsMain.tblCampSTPT(x).FalconY
                     fclsMain.tblMissionSTPT(x).FalconZ = fclsMain.tblCampSTPT(x).FalconZ
                     fclsMain.tblMissionSTPT(x).Action = CStr(fclsMain.tblCampSTPT(x).Action)
-                    fclsMain.tblCampSTPT(x).Distance = fclsMain.tblCampSTPT(x).Distance
-                    fclsMain.tblCampSTPT(x).Track = fclsMain.tblCampSTPT(x).Track
+                    fclsMain.tblMissionSTPT(x).Distance = fclsMain.tblCampSTPT(x).Distance
+                    fclsMain.tblMissionSTPT(x).Track = fclsMain.tblCampSTPT(x).Track
                 End If
                 ' With no mission file loaded, the mission table mirrors the campaign coordinates
                 ' and action on either branch above.
@@ -437,7 +437,7 @@ Partial Public Class cntDataCard
         Temp3 = tblWeather(WthRegion).WindDir
         Temp4 = tblWeather(WthRegion).WindMaxSpdDay
         dtemp0 = dtemp1 - Temp3
-        HW = Cos(dtemp0) * Temp4
+        HW = Cos(dtemp0 * PI / 180) * Temp4
         Return HW
     End Function
     Private Function TargetStpt() As Integer
@@ -525,6 +525,7 @@ Partial Public Class cntDataCard
             SaveDataA5Left = True
         End If
 
+        bmp.Dispose()
         B.Dispose()
         Return SaveDataA5Left
     End Function
@@ -564,6 +565,7 @@ Partial Public Class cntDataCard
             SaveImage(bmp, fName, Imaging.ImageFormat.Png)
             SaveDataA5Right = True
         End If
+        bmp.Dispose()
         B.Dispose()
         Return SaveDataA5Right
     End Function
