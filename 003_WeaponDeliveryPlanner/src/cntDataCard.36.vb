@@ -240,14 +240,14 @@ Partial Public Class cntDataCard
             If Rwy1 < 90 Then
                 DiffRwy1 = 360 - WindDir + Rwy1
             ElseIf Rwy1 > 270 Then
-                DiffRwy1 = 360 - Rwy1
+                DiffRwy1 = Abs(Rwy1 - WindDir)
             Else
                 DiffRwy1 = Abs(Rwy1 - WindDir)
             End If
             If Rwy2 < 90 Then
                 DiffRwy2 = 360 - WindDir + Rwy2
             ElseIf Rwy2 > 270 Then
-                DiffRwy1 = 360 - Rwy2
+                DiffRwy2 = Abs(Rwy2 - WindDir)
             Else
                 DiffRwy2 = Abs(Rwy2 - WindDir)
             End If
@@ -259,7 +259,7 @@ Partial Public Class cntDataCard
             ElseIf Rwy3 > 0 And Rwy3 < 90 Then
                 DiffRwy3 = 360 - WindDir + Rwy3
             ElseIf Rwy3 > 270 Then
-                DiffRwy3 = 360 - Rwy3
+                DiffRwy3 = Abs(Rwy3 - WindDir)
             Else
                 DiffRwy3 = Abs(Rwy3 - WindDir)
             End If
@@ -268,7 +268,7 @@ Partial Public Class cntDataCard
             ElseIf Rwy4 > 0 And Rwy4 < 90 Then
                 DiffRwy4 = 360 - WindDir + Rwy4
             ElseIf Rwy4 > 270 Then
-                DiffRwy4 = 360 - Rwy4
+                DiffRwy4 = Abs(Rwy4 - WindDir)
             Else
                 DiffRwy4 = Abs(Rwy4 - WindDir)
             End If
@@ -302,9 +302,9 @@ Partial Public Class cntDataCard
             If Rwy4 = 0 Then
                 DiffRwy4 = 180
             ElseIf Rwy4 > 0 And Rwy4 < 90 Then
-                DiffRwy4 = 360 - WindDir + Rwy4
+                DiffRwy4 = Abs(Rwy4 - WindDir)
             ElseIf Rwy4 > 270 Then
-                DiffRwy4 = 360 - Rwy4
+                DiffRwy4 = (360 - Rwy4) + WindDir
             Else
                 DiffRwy4 = Abs(Rwy4 - WindDir)
             End If
@@ -530,7 +530,10 @@ Partial Public Class cntDataCard
         ' Drawn one pixel wider and taller than the bitmap. The excess falls outside it and is
         ' clipped.
         gr.DrawImage(Picture, 0, 0, MapPicture.Width + 1, MapPicture.Height + 1)
+        gr.Dispose()
+        Dim OldMap As Image = picMap.Image
         picMap.Image = MapPicture
+        If OldMap IsNot Nothing Then OldMap.Dispose()
     End Sub
 
     Private Sub picMap_Click(sender As Object, e As EventArgs) Handles picMap.Click
