@@ -336,6 +336,8 @@ Partial Public Class cntDataCard
          ' The destination is one pixel wider and taller than the new bitmap, so the scaled
          ' picture runs past the right and bottom edges and that overrun is clipped.
          new_gr.DrawImage(bmpReformPlan, 0, 0, resized_bitmap.Width + 1, resized_bitmap.Height + 1)
+         new_gr.Dispose()
+         bmpReformPlan.Dispose()
 
          ' From here on the field holds the fitted copy, not the file's full-size picture, so
          ' later users of bmpReformPlan get the card-sized image.
@@ -371,6 +373,8 @@ Partial Public Class cntDataCard
          new_gr = Graphics.FromImage(resized_bitmap)
 
          new_gr.DrawImage(bmpHoldingPlan, 0, 0, resized_bitmap.Width + 1, resized_bitmap.Height + 1)
+         new_gr.Dispose()
+         bmpHoldingPlan.Dispose()
 
          bmpHoldingPlan = resized_bitmap
 
@@ -401,6 +405,8 @@ Partial Public Class cntDataCard
          new_gr = Graphics.FromImage(resized_bitmap)
 
          new_gr.DrawImage(bmpIngressPlan, 0, 0, resized_bitmap.Width + 1, resized_bitmap.Height + 1)
+         new_gr.Dispose()
+         bmpIngressPlan.Dispose()
 
          bmpIngressPlan = resized_bitmap
 
@@ -431,6 +437,8 @@ Partial Public Class cntDataCard
          new_gr = Graphics.FromImage(resized_bitmap)
 
          new_gr.DrawImage(bmpTargetPlan, 0, 0, resized_bitmap.Width + 1, resized_bitmap.Height + 1)
+         new_gr.Dispose()
+         bmpTargetPlan.Dispose()
 
          bmpTargetPlan = resized_bitmap
 
@@ -513,6 +521,7 @@ Partial Public Class cntDataCard
       End If
 
       Pic.Dispose()
+      Cnvs.Dispose()
    End Function
    ''' <summary>
    ''' Writes only the right half of the comm card page, with the same size rules as SaveCommA5Left.
@@ -557,6 +566,7 @@ Partial Public Class cntDataCard
       End If
 
       Pic.Dispose()
+      Cnvs.Dispose()
    End Function
 #End Region
 
