@@ -579,6 +579,10 @@ Partial Public Class cntDataCard
         ' Releases the Graphics so the bitmap can be used once returned. The bitmap itself is left
         ' open for the caller.
         g.Dispose()
+        drawFontLabelBold.Dispose()
+        drawBrushBlack.Dispose()
+        drawBrushRed.Dispose()
+        drawFormatRight.Dispose()
         System.GC.Collect()
 
         Return bmp
