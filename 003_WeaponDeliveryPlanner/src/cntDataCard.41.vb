@@ -51,13 +51,15 @@ Partial Public Class cntDataCard
             CurrentSeconds = DateAndTime.TimeOfDay.Second
             CurrentTotalSeconds = CurrentMinute * 60 + CurrentSeconds
             TotalSeconds = CurrentTotalSeconds - BeginTotalSeconds
-            ' A cycle ends after 60 seconds, or early when the minute of the hour wraps. Started
-            ' at 59:30, the reading at 00:10 gives 10 - 3570, a negative total.
+            If TotalSeconds < 0 Then TotalSeconds += 3600
+            ' A cycle ends after 60 seconds. When the minute of the hour wraps, a negative total is
+            ' moved up by an hour: started at 59:30, the reading at 00:10 gives 10 - 3570 + 3600.
             Do Until TotalSeconds >= 60 Or TotalSeconds < 0
                 CurrentMinute = DateAndTime.TimeOfDay.Minute
                 CurrentSeconds = DateAndTime.TimeOfDay.Second
                 CurrentTotalSeconds = CurrentMinute * 60 + CurrentSeconds
                 TotalSeconds = CurrentTotalSeconds - BeginTotalSeconds
+                If TotalSeconds < 0 Then TotalSeconds += 3600
                 If TotalSeconds >= 51 Then
                     ReportSec = "0" & 60 - TotalSeconds
                 Else
@@ -257,6 +259,7 @@ Partial Public Class cntDataCard
         lblBrfCallsign.Text = ""
         lblBrfAirbase.Text = ""
         lblBrfAircraft.Text = ""
+        lblBrfSquad.Text = ""
 
         txtBrfDescription.Text = ""
         txtBrfYourTask.Text = ""
