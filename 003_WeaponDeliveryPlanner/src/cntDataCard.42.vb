@@ -59,12 +59,12 @@ Partial Public Class cntDataCard
                 MissionYourDescp = "Protect package from enemy air defenses"
             Case 13, 14, 15, 16, 17, 18
                 'collect target information (all targets at the "best action" waypoint have to match)
-                For i = 0 To fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints.Length - 1
-                    Action = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(i).Action
+                For i = 0 To fclsMain.FlightTable(FltNr).waypoints.Length - 1
+                    Action = fclsMain.FlightTable(FltNr).waypoints(i).Action
                     If Action = 18 Or Action = 14 Or Action = 17 Then
-                        VuId.num_ = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(i).TargetID.num_
-                        VuId.creator_ = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(i).TargetID.creator_
-                        TgtBuilding = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(i).TargetBuilding
+                        VuId.num_ = fclsMain.FlightTable(FltNr).waypoints(i).TargetID.num_
+                        VuId.creator_ = fclsMain.FlightTable(FltNr).waypoints(i).TargetID.creator_
+                        TgtBuilding = fclsMain.FlightTable(FltNr).waypoints(i).TargetBuilding
                         Exit For
                     End If
                 Next i
@@ -645,6 +645,7 @@ Partial Public Class cntDataCard
         ' The bitmap is rendered before the extension check, so it is built and disposed even when
         ' no format matches.
         sbmp = CreateJpgBriefing()
+        Try
 
         ' Only .jpg, .bmp and .png are matched; any other extension, including .jpeg, saves
         ' nothing and returns False.
@@ -658,8 +659,10 @@ Partial Public Class cntDataCard
             SaveImage(sbmp, fName, System.Drawing.Imaging.ImageFormat.Png)
             SaveBriefing = True
         End If
+        Finally
         ' Disposed after the save, so the caller never receives the rendered bitmap.
         sbmp.Dispose()
+        End Try
     End Function
 
     ''' ------------------------------------------------------------------------
@@ -675,6 +678,7 @@ Partial Public Class cntDataCard
 
         'save wx map on request
         bgImage = New Bitmap(pnlWx.BackgroundImage)
+        Try
         ext = System.IO.Path.GetExtension(fName)
         ' Only .jpg, .bmp and .png are matched; any other extension saves nothing and returns
         ' False.
@@ -688,7 +692,9 @@ Partial Public Class cntDataCard
             SaveImage(bgImage, fName, System.Drawing.Imaging.ImageFormat.Png)
             SaveWx = True
         End If
+        Finally
         bgImage.Dispose()
+        End Try
     End Function
 
     ''' ------------------------------------------------------------------------
