@@ -246,6 +246,11 @@ Partial Public Class cntDataCard
 
         ' Empty text boxes simply leave their rows blank, because the y steps never depend on the
         ' content.
+        g.Dispose()
+        fntNormal.Dispose()
+        StrFmt.Dispose()
+        BlackBrush.Dispose()
+        RedBrush.Dispose()
         Return bmpResult
 
     End Function
