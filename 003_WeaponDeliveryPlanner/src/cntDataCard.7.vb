@@ -419,7 +419,7 @@ Partial Public Class cntDataCard
         lblAC2.Location = New System.Drawing.Point(145, 311)
         lblAC2.Font = New System.Drawing.Font(lblAC2.Font.FontFamily, 9.0!, System.Drawing.FontStyle.Regular)
         lblAC2.Width = 114
-        lblAC2.Height = 12
+        lblAC2.Height = 18
 
         txtC2_UHF.Location = New System.Drawing.Point(251, 310)
         txtC2_UHF.Font = New System.Drawing.Font(txtC2_UHF.Font.FontFamily, 12.0!, System.Drawing.FontStyle.Regular)
