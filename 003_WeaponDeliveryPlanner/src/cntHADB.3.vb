@@ -142,7 +142,7 @@ Partial Public Class cntHADB
                 System.Windows.Forms.MessageBox.Show("An error has occurred with reading HADB setup! Error: " & ex.Message, "Setup", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
                 ' If any key fails to read, every value below is replaced by the built-in
                 ' defaults, not just the key that failed.
-                blnBomb = CBool(clsINI.INIRead(strSetupFile, "HADB", "Bomb"))
+                blnBomb = True
                 strDiveAngle = "30"
                 strDefaultCAS = "500"
                 strDefaultReleaseHeight = "3000"
@@ -287,10 +287,12 @@ Partial Public Class cntHADB
             End If
 
             ' The waypoint must lie within the control's Minimum..Maximum range. If the
-            ' waypoint is not numeric, the current value is kept. A changed value raises
-            ' ValueChanged, which runs STPTChange and Get_Coords.
+            ' waypoint is not numeric or is out of range, the current value is kept. A changed
+            ' value raises ValueChanged, which runs STPTChange and Get_Coords.
             If IsNumeric(strDefaultWP) Then
-                numWaypoint.Value = strDefaultWP
+                If CDec(strDefaultWP) >= numWaypoint.Minimum And CDec(strDefaultWP) <= numWaypoint.Maximum Then
+                    numWaypoint.Value = strDefaultWP
+                End If
             End If
 
         End If
