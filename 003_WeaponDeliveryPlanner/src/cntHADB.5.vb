@@ -190,7 +190,7 @@ Partial Public Class cntHADB
             End If
         End If
 
-        ' Draw sets blnIP once it has boxed the first delivery point and never clears it.
+        ' Draw sets blnIP once it has boxed the first delivery point and clears it before each route pass.
         ' Resetting it here lets the next draw box that point again.
         blnIP = False
         blnTGT = False
@@ -488,14 +488,21 @@ Partial Public Class cntHADB
         iMyMapHeight = CInt(picSatView.Height / dblScaleFactor / fclsMain.FeetPerPixel)
         ' Convert Feet to zoomed screen pixel
         rectCleanMap = New Rectangle(MyScreenPosX, MyScreenPosY, iMyMapWidth, iMyMapHeight)
-        ' Clone throws OutOfMemoryException if the rectangle reaches past the map bitmap. This
-        ' happens when the target is within half the zoom span of the map's edge.
+        ' Clone throws OutOfMemoryException (ArgumentException under Mono) if the rectangle reaches
+        ' past the map bitmap, when the target is within half the zoom span of the map's edge: no
+        ' map is drawn then.
         bitFormat = fclsMain.bitThrMap.PixelFormat
 
         ' cut out the zoomed in area
-        bitCleanMap = fclsMain.bitThrMap.Clone(rectCleanMap, bitFormat) ' this gets the part of the map that is 'magnified'
+        Try
+            bitCleanMap = fclsMain.bitThrMap.Clone(rectCleanMap, bitFormat) ' this gets the part of the map that is 'magnified'
+        Catch ex As Exception When TypeOf ex Is OutOfMemoryException OrElse TypeOf ex Is ArgumentException
+            Me.Cursor = Cursors.Arrow
+            Return Nothing
+        End Try
         ' now zoom into image
         bmpMyMap = New Bitmap(bitCleanMap, picSatView.Width, picSatView.Height)
+        bitCleanMap.Dispose()
 
 
         ' set GFX handler
@@ -520,6 +527,7 @@ Partial Public Class cntHADB
                 penColor = Color.White 'white
         End Select
         Dim defaultPen As Pen = New Pen(penColor, 1)
+        blnIP = False
         ' Entry actpoint + 1 is read as well, so the tables need an index 24. Index 0 is never
         ' drawn, and labels show actpoint + 1 so each matches the waypoint number used in
         ' Get_Coords.
@@ -596,6 +604,7 @@ Partial Public Class cntHADB
                     graphic.DrawString(CStr(actpoint + 1), regularFont, Brushes.White, oldpoint.X + 5, oldpoint.Y + 5)
                 End If
             End If
+            regularFont.Dispose()
             ' Consecutive Action 7 points get no connecting line.
             If LastPoint.X <> 0 And LastPoint.Y <> 0 Then
                 ' if old point already is race track do not draw a new line
@@ -665,6 +674,7 @@ Partial Public Class cntHADB
                 End If
             End If
             graphic.DrawString(strPointName, pointNameFont, Brushes.Red, ptDot.X - textWidth, ptDot.Y + 5)
+            pointNameFont.Dispose()
 
         Next actpoint
         'VRP - PUP
@@ -690,8 +700,14 @@ Partial Public Class cntHADB
         ' degrees. Each bounding box is centred about 15 px above its point, so the wedge covers
         ' the point.
         graphic.DrawPie(Pens.Lime, myOA2Point.X - 22, myOA2Point.Y - 38, 45, 45, 67, 45)
+        Dim oldImage As Image = picSatView.Image
         picSatView.Image = bmpMyMap
+        If oldImage IsNot Nothing AndAlso oldImage IsNot bmpMyMap Then oldImage.Dispose()
         graphic.Dispose()
+        myLinePen.Dispose()
+        myFarLinePen.Dispose()
+        mySelfLinePen.Dispose()
+        defaultPen.Dispose()
         ' show map
         Me.Cursor = Cursors.Arrow
         ' The returned bitmap is the same object now shown in picSatView, so disposing it while
