@@ -184,9 +184,13 @@ Partial Public Class cntMunition
 
         End If
 
-        ' The label text is converted implicitly to Integer. A non-numeric BlastRadius value makes
-        ' this line throw, and then the targets text is not updated.
-        intBlastRadius = lblBlastRadiusVal.Text
+        ' The label text is converted implicitly to Integer. A non-numeric BlastRadius value uses
+        ' the same default of 293 that MRA uses.
+        If IsNumeric(lblBlastRadiusVal.Text) = True Then
+            intBlastRadius = lblBlastRadiusVal.Text
+        Else
+            intBlastRadius = 293
+        End If
 
         ' Must run after strTargets has been set from the selected row above.
         GetTargets()
