@@ -68,10 +68,10 @@ Partial Public Class cntPerformance
         ' applied. It turns True only at the end of Load.
         blnLoaded = False
         FillCombobox()
+        numTaxiFuel.Value = 200
         Setup()
         '--- Initialise the Aircraft -----------------------------------------------------------------------------------------
         intIntFuel = 7162
-        numTaxiFuel.Value = 200
         ' The three indexes must be set before the SelectedItem reads below, which depend on them.
         cboCAS.SelectedIndex = 3                                'Watch for trans-cased Mach
         cboAltitude.SelectedIndex = 21                          'Altitude
