@@ -177,7 +177,10 @@ Partial Public Class cntPerformance
     End Sub
     Private Sub cboActualTemp_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboActualTemp.SelectedIndexChanged
         intTemperature = CInt(Me.cboActualTemp.SelectedItem)
-        ProgramflowTurn()
+        If Me.blnLoaded = False Then Return
+        DensityAlt()
+        internMach()
+        TurnRad()
     End Sub
 
     Private Sub Temperature()
@@ -271,9 +274,8 @@ Partial Public Class cntPerformance
         ' 1.5 percent per 1000 ft, rounded half to even: 10000 ft gives 15, 3000 ft gives 4.5 and
         ' then 4.
         intTASadderPercent = Math.Round(intAltDiffTemp * 1.5, 0)
-        ' The percentage is taken of intCAS, the panel's selected CAS, and added to intIngressCAS;
-        ' 15 percent of 400 adds 60.
-        IntTasAdder = Math.Round((intTASadderPercent / 100) * intCAS, 0)
+        ' The percentage is taken of intIngressCAS and added to it; 15 percent of 400 adds 60.
+        IntTasAdder = Math.Round((intTASadderPercent / 100) * intIngressCAS, 0)
         TAScorr = intIngressCAS + IntTasAdder
     End Function
 
@@ -306,7 +308,7 @@ Partial Public Class cntPerformance
         Dim dblPalcIas As Single
 
         dblP_0calcIas = 29.92126
-        Dim TempIsa As Single = IsaTemp(Alt)
+        Dim TempIsa As Single = (IsaTemp(Alt) - 32) / 1.8
 
         soundcallas = 38.967854 * Math.Sqrt(TempIsa + 273.15)
         machcallas = TAS / soundcallas
@@ -495,7 +497,7 @@ Partial Public Class cntPerformance
             fclsMain.cntDataCard.cboDepRWY.SelectedIndex = 0
         Else
             Dim i As Integer
-            For i = 0 To 3
+            For i = 0 To cboRWY.Items.Count - 1
                 ' Steps the selection through the items until the text matches Rwy. Only this list
                 ' follows Rwy; cboDepRWY stays at index 0.
                 cboRWY.SelectedIndex = i
