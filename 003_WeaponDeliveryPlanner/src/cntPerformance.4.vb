@@ -124,7 +124,7 @@ Partial Public Class cntPerformance
 		Dim t As String = cboRWY.SelectedItem
 
 		fclsMain.cntDataCard.tblApt(0).RWY = t
-		lenTemp = t.Length
+		lenTemp = Len(t)
 
 		' The heading is the runway designator times ten, e.g. "27" or "27L" gives 270; a
 		' one-character or non-numeric designator gives 0.
