@@ -988,6 +988,10 @@ Partial Public Class cntPerformance
         intMinutes = CInt(dblABMilTime - dblFraction)
         ' CInt rounds to the nearest whole number, so 0.51 minutes becomes 31 seconds.
         intSeconds = CInt(dblFraction * 60)
+        If intSeconds = 60 Then
+            intMinutes = intMinutes + 1
+            intSeconds = 0
+        End If
         lblTimeMil_val.Text = CStr(intMinutes) & " min " & CStr(intSeconds) & " sec"
 
 
@@ -996,6 +1000,10 @@ Partial Public Class cntPerformance
         dblFraction = dblABMaxTime Mod 1
         intMinutes = CInt(dblABMaxTime - dblFraction)
         intSeconds = CInt(dblFraction * 60)
+        If intSeconds = 60 Then
+            intMinutes = intMinutes + 1
+            intSeconds = 0
+        End If
         lblTimeMax_val.Text = CStr(intMinutes) & " min " & CStr(intSeconds) & " sec"
         ' Math.Round uses banker's rounding by default, so a midpoint rounds to the even digit.
         ' For example, 1.2345 becomes 1.234 and 1.23456 becomes 1.235.
