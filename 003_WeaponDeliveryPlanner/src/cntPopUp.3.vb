@@ -255,7 +255,7 @@ Partial Public Class cntPopUp
         If IsNumeric(strPullingGs) Then
             ' The trackbar holds tenths of g, so "3.5" is stored as 35 and shown as 3.5 by
             ' ChangeG.
-            If CDbl(strPullingGs) * 10 >= trbG.Minimum And CDbl(strPullingGs) <= trbG.Maximum Then
+            If CDbl(strPullingGs) * 10 >= trbG.Minimum And CDbl(strPullingGs) * 10 <= trbG.Maximum Then
                 trbG.Value = CDbl(strPullingGs) * 10
             Else
                 trbG.Value = 30
