@@ -423,6 +423,11 @@ Partial Public Class cntPopUp
                 Brg2Angle = Brg2Angle - 360
             End If
         End If
+        If Brg2 < 0 Then
+            Brg2 = Brg2 + 360
+        ElseIf Brg2 >= 360 Then
+            Brg2 = Brg2 - 360
+        End If
 
 
         Dim DistVRPtoTgtToNM As Double
