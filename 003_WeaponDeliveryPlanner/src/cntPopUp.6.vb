@@ -254,11 +254,11 @@ Partial Public Class cntPopUp
         fName = ProgramPath & "\PopUp.txt"
         Dim FILE_NAME As String = fName
         Try
-            Dim objWriter As System.IO.StreamWriter
-            objWriter = System.IO.File.CreateText(FILE_NAME)
-            objWriter.Write(strDocument)
-            objWriter.Flush()
-            objWriter.Close()
+            Using objWriter As System.IO.StreamWriter = System.IO.File.CreateText(FILE_NAME)
+                objWriter.Write(strDocument)
+                objWriter.Flush()
+                objWriter.Close()
+            End Using
         Catch Ex As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
                    "Please verify that the fName is correct, and that you have write permissions for the desired directory." & vbCrLf & vbCrLf & _
