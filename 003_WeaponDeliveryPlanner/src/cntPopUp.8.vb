@@ -152,6 +152,7 @@ Partial Public Class cntPopUp
 
         ' Stretching the crop to the box size is what produces the zoom on screen.
         Dim bitDraw As New Bitmap(bitTmp, picSatView.Width, picSatView.Height)
+        bitTmp.Dispose()
 
         Dim g As Graphics = Graphics.FromImage(bitDraw)
 
@@ -249,6 +250,7 @@ Partial Public Class cntPopUp
                     g.DrawString(CStr(intT + 1), lblFontSTPT, Brushes.White, NextPoint.X + 5, NextPoint.Y + 5)
                 End If
             End If
+            lblFontSTPT.Dispose()
 
             ' A leg is drawn only when both coordinates of the previous scaled point are
             ' non-zero.
@@ -335,6 +337,7 @@ Partial Public Class cntPopUp
             End If
 
             g.DrawString(strPPT, fntPPTLbl, Brushes.Red, PPTPoint.X - intSTR, PPTPoint.Y + 5)
+            fntPPTLbl.Dispose()
 
 ' Skipped entries jump here so the index still advances; without this the loop would never end.
 next_stpt:
@@ -407,9 +410,15 @@ next_stpt:
 
         ' The same bitmap is shown and returned, so a caller that disposes it also disposes
         ' the displayed image.
+        Dim oldImage As Image = picSatView.Image
         picSatView.Image = bitDraw
+        If oldImage IsNot Nothing AndAlso oldImage IsNot bitDraw Then oldImage.Dispose()
 
         g.Dispose()
+        myPen.Dispose()
+        penThrRed.Dispose()
+        penVIPYellow.Dispose()
+        penTGT.Dispose()
         Cursor = Cursors.Arrow
 
         Return bitDraw
