@@ -73,9 +73,9 @@ Partial Public Class cntTOSS
             ' CInt rounding halves to even.
             dblVRPnm = CInt(CSng(intVrpToTgt / C.NM_TO_FT))
         End If
-        ' Equal north and east legs, including both zero, give 0 here; this also keeps 0/0, which
-        ' is NaN in Double division, out of Atan.
-        If intVRPoa1Nfeet = intVrpTOoa2TotalFeet Then
+        ' Both legs zero give 0 here; this keeps 0/0, which is NaN in Double division, out of
+        ' Atan.
+        If intVRPoa1Nfeet = 0 AndAlso intVrpTOoa2TotalFeet = 0 Then
             dblVrpToVipDeg = 0
         Else
             ' Atan returns radians despite the Deg name; the next line converts to degrees.
@@ -227,9 +227,8 @@ Partial Public Class cntTOSS
         If dblVipPUPBearingDeg < 0 Then
             dblVipPUPBearingDeg += 360
         End If
-        ' This bearing wraps above 359.9 rather than at 360, so 359.95 becomes -0.05 before
-        ' formatting.
-        If dblVipPUPBearingDeg > 359.9 Then
+        ' This bearing wraps at 360, like the others.
+        If dblVipPUPBearingDeg >= 360 Then
             dblVipPUPBearingDeg -= 360
         End If
         strIP_VIPPUPbrg = Format(dblVipPUPBearingDeg, "#0.0")
@@ -332,8 +331,8 @@ Partial Public Class cntTOSS
             lblOA1wp.Text = strIPpoint
             lblOA1rng.Text = strVIP_OA1rng
             lblOA1brg.Text = strVIP_OA1brg
-            ' In this branch both the OA1 and OA2 elevation labels show intOA2elv.
-            lblOA1elv.Text = CStr(intOA2elv)
+            ' In this branch the OA1 and OA2 elevation labels show intOA1elv and intOA2elv.
+            lblOA1elv.Text = CStr(intOA1elv)
             lblOA1nm.Text = Format(CDbl(strVIP_OA1rng) / C.NM_TO_FT, "#0.0")
             lblOA2wp.Text = strIPpoint
             lblOA2rng.Text = strVIP_OA2rng
@@ -385,7 +384,7 @@ Partial Public Class cntTOSS
             lblOA1wp.Text = strIPpoint
             lblOA1rng.Text = strVIP_OA1rng
             lblOA1brg.Text = strVIP_OA1brg
-            lblOA1elv.Text = CStr(intOA2elv)
+            lblOA1elv.Text = CStr(intOA1elv)
             lblOA1nm.Text = Format(CDbl(strVIP_OA1rng) / C.NM_TO_FT, "#0.0")
             lblOA2wp.Text = strIPpoint
             lblOA2rng.Text = strVIP_OA2rng
