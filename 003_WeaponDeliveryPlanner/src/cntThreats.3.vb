@@ -55,6 +55,7 @@ Partial Public Class cntThreats
             m_rowPosition = arrlist(ListPos)
         Catch ex As Exception
             MessageBox.Show("An error has occurred! (Threat OPFOR_AAA) Error: " & ex.Message, "Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         ' With nothing listed, the detail labels, picture and buttons keep what they showed
         ' before, and blnSelect is not set.
@@ -210,6 +211,7 @@ Partial Public Class cntThreats
             m_rowPosition = arrlist(ListPos)
         Catch ex As Exception
             MessageBox.Show("An error has occurred! (Threat OPFOR_SAM_SYS) Error: " & ex.Message, "Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         ' With nothing listed, the detail display keeps its earlier content and blnSelect is not
         ' set.
@@ -369,6 +371,7 @@ Partial Public Class cntThreats
             m_rowPosition = arrlist(ListPos)
         Catch ex As Exception
             MessageBox.Show("An error has occurred! (Threat OPFOR_SAM_MSL) Error: " & ex.Message, "Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         ' With nothing listed, the detail display keeps its earlier content and blnSelect is not
         ' set.
@@ -412,6 +415,7 @@ Partial Public Class cntThreats
 
         strRWR = m_dtOPFOR_SAM_MSL.Rows(m_rowPosition).Item("RWR Symbol").ToString
         strWavName = m_dtOPFOR_SAM_MSL.Rows(m_rowPosition).Item("File").ToString
+        strWavAcqName = ""
         If strWavName = "" Then
             Me.btnPlay.Visible = False
             Me.lblSearch.Visible = False
