@@ -78,10 +78,11 @@ Partial Public Class cntThreats
                         "Database", _
                         MessageBoxButtons.OK, _
                         MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
-        ' This check comes after the Try block, so it also applies when the loop stopped on an
-        ' error. With nothing listed, the list stays cleared, the labels keep their old text and
+        ' This check comes after the Try block; a caught error leaves the method from the Catch
+        ' instead. With nothing listed, the list stays cleared, the labels keep their old text and
         ' blnSelect is left unchanged.
         If lstName.Items.Count = 0 Then
             Exit Sub
@@ -259,7 +260,7 @@ Partial Public Class cntThreats
 
             ' Unlike the radar loader, this check is inside the Try, so with nothing listed the
             ' method returns before arrlist(ListPos) is read. If an error occurs earlier, the
-            ' Catch shows a message and execution then continues with the detail reads below.
+            ' Catch shows a message and the method returns.
             If lstName.Items.Count = 0 Then
                 Exit Sub
             End If
@@ -271,6 +272,7 @@ Partial Public Class cntThreats
                         "Database", _
                         MessageBoxButtons.OK, _
                         MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         lstName.SelectedIndex() = ListPos
@@ -433,10 +435,11 @@ Partial Public Class cntThreats
                         "Database", _
                         MessageBoxButtons.OK, _
                         MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
-        ' This check runs after the Try block, as in the radar loader, so it also applies after a
-        ' caught error.
+        ' This check runs after the Try block, as in the radar loader; a caught error returns
+        ' from the Catch instead.
         If lstName.Items.Count = 0 Then
             Exit Sub
         End If
