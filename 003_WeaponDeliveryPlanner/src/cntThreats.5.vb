@@ -71,6 +71,7 @@ Partial Public Class cntThreats
 
         Catch ex As Exception
             MessageBox.Show("An error has occurred! (Threat NATO_SAM_MSL) Error: " & ex.Message, "Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         ' With nothing listed, the labels, symbol and buttons keep the previous threat's values.
@@ -120,6 +121,7 @@ Partial Public Class cntThreats
 
         'music
         strWavName = m_dtNATO_SAM_MSL.Rows(m_rowPosition)("File").ToString
+        strWavAcqName = ""
         If strWavName = "" Then
             btnPlay.Visible = False
             lblSearch.Visible = False
@@ -245,6 +247,7 @@ Partial Public Class cntThreats
 
         Catch ex As Exception
             MessageBox.Show("An error has occurred! (Threat NATO_Radar) Error: " & ex.Message, "Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
 
@@ -393,10 +396,12 @@ Partial Public Class cntThreats
         Dim blnExists As Boolean
         intTWI = 0
         Do
-            ' This check covers only the search file, so the acquisition button also plays nothing
-            ' when no search file is set.
-            If strWavName = "" Then
+            ' Each button plays nothing when its own file name is not set.
+            If blnSearchAcq AndAlso strWavName = "" Then
                 strWavName = ""
+                Exit Sub
+            End If
+            If blnSearchAcq = False AndAlso strWavAcqName = "" Then
                 Exit Sub
             End If
             If blnSearchAcq Then
