@@ -195,10 +195,12 @@ Public Class fclsAptSchedule
             Picture = pnlSchedule.BackgroundImage
             'save picture in full size
             If IsNothing(Picture) = False Then
+                Picture = New Bitmap(Picture)
                 Picture.Save(JpgDialog.FileName, Imaging.ImageFormat.Jpeg)
                 Picture.Dispose()
             End If
         End If
+        JpgDialog.Dispose()
 
     End Sub
 
@@ -603,6 +605,12 @@ Public Class fclsAptSchedule
         'set in picture box
         '
         pnlSchedule.BackgroundImage = SchedulePic
+
+        gr.Dispose()
+        BrushToARGB.Dispose()
+        Font1.Dispose()
+        Font2.Dispose()
+        FontTitle.Dispose()
     End Sub
 
 
