@@ -110,6 +110,8 @@ Public Class fclsAtoTargetList
                     TgtID = fclsMain.FlightTable(I).waypoints(WpNrTgt).TargetID.num_
                     TOT = L.GetTimeDay(fclsMain.FlightTable(I).waypoints(WpNrTgt).Arrive)
                     UnitNr = fclsMain.GetUnitNrinUnitFile(fclsMain.FlightTable(I).waypoints(WpNrTgt).TargetID)
+                    Lat = ""
+                    Lng = ""
 
                     If UnitNr <> -1 Then
 
@@ -379,9 +381,9 @@ Public Class fclsAtoTargetList
             End If
         End If
 
-        ' Objective index 0 is not named through the objective table. It falls back to GetTgtName
-        ' followed by the raw id, for example "name (1234)".
-        If Not ObjNr = 0 Then
+        ' A target without a matching objective is not named through the objective table. It falls
+        ' back to GetTgtName followed by the raw id, for example "name (1234)".
+        If Not ObjNr = -1 Then
             If IsBattalion Then
                 GetTargetName = fclsMain.GetAirbaseName(fclsMain.ObjectiveTable(ObjNr).id)
             Else
