@@ -56,6 +56,7 @@ Public Class fclsBrowseTo
         If result = System.Windows.Forms.DialogResult.OK Then
             txtfName.Text = openFD.FileName
         End If
+        openFD.Dispose()
     End Sub
 
 
