@@ -115,6 +115,7 @@ nxtArea:
                 ReDim Preserve fclsMain.AreaTable(fclsMain.numAreas + fclsMain.TankerNR - 1)
 
                 fclsMain.AreaTable(fclsMain.numAreas).name = fclsMain.tblTankerTrack(i).Name
+                fclsMain.AreaTable(fclsMain.numAreas).TheaterId = fclsMain.intTheaterID
                 ' X fields take the FalconY values and Y fields take the FalconX values; keep this
                 ' crossing when editing.
                 fclsMain.AreaTable(fclsMain.numAreas).Point1_X = fclsMain.tblTankerTrack(i).FalconY_1
@@ -165,9 +166,9 @@ nxtArea:
         Else
             For i = 0 To fclsMain.numAreas - 1
                 ' Names go through FixName here just as they did when the lists were filled, so
-                ' the texts can match. Areas from every theatre are scanned, and the lowest
-                ' matching row wins.
-                If Area1 = L.FixName(fclsMain.AreaTable(i).name) Then
+                ' the texts can match. Only areas from the current theatre are matched, and the
+                ' lowest matching row wins.
+                If Area1 = L.FixName(fclsMain.AreaTable(i).name) AndAlso fclsMain.AreaTable(i).TheaterId = fclsMain.intTheaterID Then
                     fclsMain.intAreaRow1 = i
                     Exit For
                 End If
@@ -177,7 +178,7 @@ nxtArea:
             fclsMain.intAreaRow2 = -1
         Else
             For i = 0 To fclsMain.numAreas - 1
-                If Area2 = L.FixName(fclsMain.AreaTable(i).name) Then
+                If Area2 = L.FixName(fclsMain.AreaTable(i).name) AndAlso fclsMain.AreaTable(i).TheaterId = fclsMain.intTheaterID Then
                     fclsMain.intAreaRow2 = i
                     Exit For
                 End If
@@ -187,7 +188,7 @@ nxtArea:
             fclsMain.intAreaRow3 = -1
         Else
             For i = 0 To fclsMain.numAreas - 1
-                If Area3 = L.FixName(fclsMain.AreaTable(i).name) Then
+                If Area3 = L.FixName(fclsMain.AreaTable(i).name) AndAlso fclsMain.AreaTable(i).TheaterId = fclsMain.intTheaterID Then
                     fclsMain.intAreaRow3 = i
                     Exit For
                 End If
@@ -197,7 +198,7 @@ nxtArea:
             fclsMain.intAreaRow4 = -1
         Else
             For i = 0 To fclsMain.numAreas - 1
-                If Area4 = L.FixName(fclsMain.AreaTable(i).name) Then
+                If Area4 = L.FixName(fclsMain.AreaTable(i).name) AndAlso fclsMain.AreaTable(i).TheaterId = fclsMain.intTheaterID Then
                     fclsMain.intAreaRow4 = i
                     Exit For
                 End If
