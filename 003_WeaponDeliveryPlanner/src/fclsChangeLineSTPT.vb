@@ -86,7 +86,7 @@ Public Class fclsChangeLineSTPT
             If StrLat >= 60 Then
                 StrLat = StrLat - 60
                 StrLong = StrLong + 1
-                Slat = StrLong & "," & Format(StrLat, "#0.000")
+                Slat = Format(StrLong, "00") & "," & Format(StrLat, "00.000")
                 mxtSTPT_N.Text = Slat
                 dblLong2 = StrLong + StrLat / 60
             Else
@@ -107,7 +107,7 @@ Public Class fclsChangeLineSTPT
             If StrLat >= 60 Then
                 StrLat = StrLat - 60
                 StrLong = StrLong + 1
-                Slong = StrLong & "," & Format(StrLat, "#0.000")
+                Slong = Format(StrLong, "000") & "," & Format(StrLat, "00.000")
                 mxtSTPT_E.Text = Slong
                 dblLat2 = StrLong + StrLat / 60
             Else
