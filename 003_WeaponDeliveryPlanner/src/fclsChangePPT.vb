@@ -194,7 +194,7 @@ X:
             If mN >= 60 Then
                 mN = mN - 60
                 dN = dN + 1
-                strN = dN & "," & Format(mN, "#0.000")
+                strN = Format(dN, "00") & "," & Format(mN, "00.000")
                 mxtPPT_N.Text = strN
                 dblN = strN
             Else
@@ -212,7 +212,7 @@ X:
             If [mE] >= 60 Then
                 [mE] = [mE] - 60
                 dE = dE + 1
-                strE = dE & "," & Format([mE], "#0.000")
+                strE = Format(dE, "000") & "," & Format([mE], "00.000")
                 mxtPPT_E.Text = strE
                 dblE = strE
             Else
