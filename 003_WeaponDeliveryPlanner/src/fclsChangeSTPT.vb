@@ -118,7 +118,7 @@ Public Class fclsChangeSTPT
             If dblGrad >= 60 Then
                 dblGrad = dblGrad - 60
                 intDeg = intDeg + 1
-                N = intDeg & "," & Format(dblGrad, "#0.000")
+                N = Format(intDeg, "00") & "," & Format(dblGrad, "00.000")
                 mxtSTPT_N.Text = N
                 B = N
             Else
@@ -136,7 +136,7 @@ Public Class fclsChangeSTPT
             If dblGrad >= 60 Then
                 dblGrad = dblGrad - 60
                 intDeg = intDeg + 1
-                E = intDeg & "," & Format(dblGrad, "#0.000")
+                E = Format(intDeg, "000") & "," & Format(dblGrad, "00.000")
                 mxtSTPT_E.Text = E
                 A = E
             Else
