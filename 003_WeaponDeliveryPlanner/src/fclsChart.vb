@@ -19,6 +19,13 @@ Public Class fclsChart
         Call SetToolTip()
     End Sub
 
+    Private Sub fclsChart_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If picChart.BackgroundImage IsNot Nothing Then
+            picChart.BackgroundImage.Dispose()
+            picChart.BackgroundImage = Nothing
+        End If
+    End Sub
+
     ''' <summary>
     ''' Space or Enter closes the chart, just as the Close button does.
     ''' </summary>
