@@ -167,7 +167,7 @@ Public Class fclsFed
         Next k
 
         ' The sort runs after the target row is coloured, and the row style moves with the row.
-        ' SelRow and TgtBld index the sorted display order.
+        ' SelRow indexes the sorted display order.
         dgvFed.Sort(dgvFed.Columns(5), System.ComponentModel.ListSortDirection.Descending)
         If dgvFed.Rows.Count > SelRow Then
             dgvFed.Rows(SelRow).Selected = True
@@ -177,17 +177,16 @@ Public Class fclsFed
         If TgtBld > 0 And Not TgtBld = 255 Then
             ' Checking chbShowAll raises chbShowAll_CheckedChanged. That handler calls
             ' FillDataGrid again and redraws, so this method re-enters once with all rows listed.
-            If TgtBld > dgvFed.RowCount Then
+            Dim tRow As Int32 = -1
+            For Each r As DataGridViewRow In dgvFed.Rows
+                If CInt(r.Cells(0).Value) = fclsMain.ObjectDataEntries(SelObj).FirstFeature + TgtBld Then tRow = r.Index
+            Next r
+            If tRow = -1 Then
                 If chbShowAll.CheckState = CheckState.Unchecked Then
                     chbShowAll.CheckState = CheckState.Checked
-                Else
-                    dgvFed.FirstDisplayedScrollingRowIndex = TgtBld
                 End If
             Else
-
-                If TgtBld < dgvFed.RowCount Then
-                    dgvFed.FirstDisplayedScrollingRowIndex = TgtBld
-                End If
+                dgvFed.FirstDisplayedScrollingRowIndex = tRow
             End If
         End If
 
@@ -361,9 +360,19 @@ Public Class fclsFed
                     FedGrp.DrawString(FedName, Font1, HitMeBrush, TgtX + 4, TgtY - 6)
                 End If
             End If
+            Filler.Dispose()
         Next cFed
 
+        FedGrp.Dispose()
+        Font1.Dispose()
+        Font2.Dispose()
+        HitMeBrush.Dispose()
+        ReplBrush.Dispose()
+        HitPen.Dispose()
+        SelPen.Dispose()
+        Dim oldImage As Image = cntImageControl.BackgroundImage
         cntImageControl.BackgroundImage = biFed
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         cntImageControl.ZoomFactor = fclsMain.MapZoom
         cntImageControl.DrawingBoard1.Origin = fclsMain.MapPoint
 
@@ -519,10 +528,10 @@ Public Class fclsFed
         ' Repaired (1) and destroyed (3) spread to the neighbouring features F-1 and F+1 when this
         ' feature has flag bit 2 set. Damaged (2) and no damage (0) affect only this feature.
         If N = 3 Or N = 1 Then
-            If fclsMain.FeatureEntryDataTable(fclsMain.ObjectDataEntries(SelObj).FirstFeature + F).Flags And 2 Then
+            If F > 0 AndAlso (fclsMain.FeatureEntryDataTable(fclsMain.ObjectDataEntries(SelObj).FirstFeature + F).Flags And 2) <> 0 Then
                 ObjectiveClass_SetFeatureStatus(F - 1, N, F)
             End If
-            If fclsMain.FeatureEntryDataTable(fclsMain.ObjectDataEntries(SelObj).FirstFeature + F).Flags And 2 Then
+            If F + 1 < fclsMain.ObjectDataEntries(SelObj).Features AndAlso (fclsMain.FeatureEntryDataTable(fclsMain.ObjectDataEntries(SelObj).FirstFeature + F).Flags And 2) <> 0 Then
                 ObjectiveClass_SetFeatureStatus(F + 1, N, F)
             End If
         End If
@@ -547,13 +556,13 @@ Public Class fclsFed
         End If
 
         If N = 3 Or N = 1 Then
-            If from <> F - 1 Then
+            If from <> F - 1 And F > 0 Then
                 If fclsMain.FeatureEntryDataTable(fclsMain.ObjectDataEntries(SelObj).FirstFeature + F).Flags And 2 Then
                     ObjectiveClass_SetFeatureStatus(F - 1, N, F)
                 End If
             End If
 
-            If from <> F + 1 Then
+            If from <> F + 1 And F + 1 < fclsMain.ObjectDataEntries(SelObj).Features Then
                 If fclsMain.FeatureEntryDataTable(fclsMain.ObjectDataEntries(SelObj).FirstFeature + F).Flags And 2 Then
                     ObjectiveClass_SetFeatureStatus(F + 1, N, F)
                 End If
@@ -663,6 +672,7 @@ Public Class fclsFed
             End If
         Next i
 
+        If SelBuilding = "" Then Exit Sub
         FStart = fclsMain.ObjectDataEntries(SelObj).FirstFeature
         ' SelBuilding comes from grid column 0, which holds the absolute index. Subtracting
         ' FirstFeature gives the index used by the status bits.
