@@ -185,6 +185,7 @@ Partial Public Class fclsLines
         chbDel_P4.CheckState = CheckState.Unchecked
         chbDel_P5.CheckState = CheckState.Unchecked
         btnOK.Width = 157
+        btnInsert.Visible = False
         ' Green, set in Load, marks a point that already exists. Choosing it moves the point, and
         ' choosing an empty one adds it. Changing these colours changes the label.
         If chbAdd_P1.ForeColor = Color.Green Then
@@ -284,9 +285,10 @@ Partial Public Class fclsLines
         chbDel_P3.CheckState = CheckState.Unchecked
         chbDel_P4.CheckState = CheckState.Unchecked
         chbDel_P5.CheckState = CheckState.Unchecked
-        ' P5 has no later point to insert before, so OK goes back to full width. Insert visibility
-        ' is left as it was.
+        ' P5 has no later point to insert before, so OK goes back to full width. Insert is
+        ' hidden.
         btnOK.Width = 157
+        btnInsert.Visible = False
         If chbAdd_P5.ForeColor = Color.Green Then
             btnOK.Text = "MOVE"
         Else
