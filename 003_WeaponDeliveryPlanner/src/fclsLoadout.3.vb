@@ -57,7 +57,7 @@ Partial Public Class fclsLoadout
     Private Sub fclsLoadout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Fills With All Weapons For That Plane
-        If cboType.Items.Count >= 4 Then
+        If cboType.Items.Count > 4 Then
             cboType.SelectedIndex = 4
         Else
             cboType.SelectedIndex = 1
