@@ -181,7 +181,7 @@ Partial Public Class fclsLoadout
                 'Col 1 = Tot Cnt
                 'Last 2 columns = Tot Wt, Wt to 9900ET
                 'Last column, 12, is the mission index.
-                strTestValue = dgvLoadOut.CurrentCell.Value
+                strTestValue = dgvLoadOut.Rows(J).Cells(I).Value
                 If strTestValue = "X" Then
                     dgvLoadOut.Rows(J).Cells(I).Style = BlueStyle
                 ElseIf IsNumeric(strTestValue) Then
@@ -196,7 +196,7 @@ Partial Public Class fclsLoadout
         If ActiveCell.Y = 0 Then ActiveCell.Y = 1
         If dgvLoadOut.Rows.Count >= 1 Then
             Try
-                dgvLoadOut.CurrentCell = dgvLoadOut.Item(SelColumn, SelRow)
+                dgvLoadOut.CurrentCell = dgvLoadOut.Item(SelColumn + 1, SelRow)
                 'The line above shows the current cell top of display stuff
                 strTestValue = dgvLoadOut.CurrentCell.Value
                 ' Selected cells paint with SelectionBackColor, so the selection color is matched
