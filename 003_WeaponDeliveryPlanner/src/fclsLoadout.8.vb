@@ -321,10 +321,10 @@ Partial Public Class fclsLoadout
                 'Get Default
                 If WpnID = 312 Then
                     SelID = 464
-                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(PylonID_Def).Name)
+                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(SelID).Name)
                 ElseIf WpnID = 322 Then
                     SelID = 465
-                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(PylonID_Def).Name)
+                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(SelID).Name)
                 ElseIf SelID = 477 Then
                     SelID = 0
                     PylonID_Def = 469
@@ -347,10 +347,10 @@ Partial Public Class fclsLoadout
                 'Get Default
                 If WpnID = 29 Then
                     SelID = 573
-                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(PylonID_Def).Name)
+                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(SelID).Name)
                 ElseIf WpnID = 200 Then
                     SelID = 637
-                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(PylonID_Def).Name)
+                    DefaultWeaponName = L.FixName(fclsMain.WeaponDataEntries(SelID).Name)
                 ElseIf SelID = 146 Then
                     SelID = 0
                     PylonID_Def = 196
