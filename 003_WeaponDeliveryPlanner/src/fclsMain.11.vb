@@ -884,7 +884,7 @@ samCheck:
 						End If
 					End If
 
-					If chbPatriot.Checked = True And vehicleName = "Patriot" Then
+					If chbPatriot.Checked = True And vehicleName = "Patriot ADS" Then
 						'Patriot ADS 
 						If FoundSam = True Then
 							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
