@@ -584,7 +584,7 @@ Partial Public Class fclsMain
                              * P.KM_TO_FT
                     Cen2.Y = FlightTable(ArrDepFly).waypoints(WayPtNr + 1).GridY _
                              * P.KM_TO_FT
-                    Trk2 = P.Track(Cen1, Cen2)
+                    Trk2 = CSng(P.Track(Cen1, Cen2)) * P.DTR
 
                     '1.9.3. write the tanker info to the Array
                     Array.Resize(
@@ -743,7 +743,7 @@ Partial Public Class fclsMain
                              * P.KM_TO_FT
                     Cen2.Y = FlightTable(ArrDepFly).waypoints(WayPtNr + 1).GridY _
                              * P.KM_TO_FT
-                    Trk2 = P.Track(Cen1, Cen2)
+                    Trk2 = CSng(P.Track(Cen1, Cen2)) * P.DTR
 
                     '1.9.3. write the tanker info to the Array
                     Array.Resize(tempTankerTrack, TankerCount + 1)
