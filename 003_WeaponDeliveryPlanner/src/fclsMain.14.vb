@@ -1293,6 +1293,8 @@ Partial Public Class fclsMain
             ' drawn after the icon so it sits on top, and it is white for every team colour.
             W.DrawString(TName, NameFont, Brushes.White, CSng(px), CSng(py))
         End If
+        NameFont.Dispose()
+        W.Dispose()
 
 
         ' The returned Bitmap is the same object that was passed in, now with the icon and the
