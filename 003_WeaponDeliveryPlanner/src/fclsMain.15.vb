@@ -119,8 +119,10 @@ Partial Public Class fclsMain
             ' The text's top-left corner sits on the objective point, so it starts at the symbol's
             ' centre and covers its lower-right part.
             g.DrawString(Text, fontTitle, Brushes.White, X, Y)
+            fontTitle.Dispose()
         End If
 
+        g.Dispose()
         Return Map
 
     End Function
@@ -214,8 +216,10 @@ Partial Public Class fclsMain
             Dim FontSize As Integer = 10
             Dim fontTitle As New Font(FF, FontSize, FontStyle.Regular)
             g.DrawString(Text, fontTitle, Brushes.White, X, Y)
+            fontTitle.Dispose()
         End If
 
+        g.Dispose()
         Return Map
 
     End Function
@@ -308,8 +312,10 @@ Partial Public Class fclsMain
             Dim FontSize As Integer = 10
             Dim fontTitle As New Font(FF, FontSize, FontStyle.Regular)
             g.DrawString(Text, fontTitle, Brushes.White, X, Y)
+            fontTitle.Dispose()
         End If
 
+        g.Dispose()
         Return Map
 
     End Function
@@ -401,8 +407,10 @@ Partial Public Class fclsMain
             Dim FontSize As Integer = 10
             Dim fontTitle As New Font(FF, FontSize, FontStyle.Regular)
             g.DrawString(Text, fontTitle, Brushes.White, X, Y)
+            fontTitle.Dispose()
         End If
 
+        g.Dispose()
         Return Map
 
     End Function
@@ -494,8 +502,10 @@ Partial Public Class fclsMain
             Dim FontSize As Integer = 10
             Dim fontTitle As New Font(FF, FontSize, FontStyle.Regular)
             g.DrawString(Text, fontTitle, Brushes.White, X, Y)
+            fontTitle.Dispose()
         End If
 
+        g.Dispose()
         Return Map
 
     End Function
