@@ -49,7 +49,7 @@ Partial Public Class fclsMain
         BeaconPosY = CInt(Map.Height - (tblNavaids(tcnNr).TcnGridY * f))
 
         ' Beacon Color
-        If tblNavaids(tcnNr).TcnOwner <= TeamTable.Length Then
+        If tblNavaids(tcnNr).TcnOwner < TeamTable.Length Then
             ' An owner slot that holds Nothing falls back to colour 0, the white symbol.
             If Not IsNothing(TeamTable(tblNavaids(tcnNr).TcnOwner)) Then
                 TeamColor = TeamTable(tblNavaids(tcnNr).TcnOwner).teamColor
@@ -182,10 +182,12 @@ Partial Public Class fclsMain
             Else
                 g.DrawString(tstr, fmyFont, Brushes.White, CSng(BeaconPosX), CSng(BeaconPosY))
             End If
+            fmyFont.Dispose()
         End If
 
         ' The bitmap passed in is drawn on in place and returned, so the argument and the result
         ' are the same object.
+        g.Dispose()
         Return Map
 
     End Function
@@ -340,9 +342,11 @@ Partial Public Class fclsMain
             ' The text's top left corner sits on the unit point, over the lower right part of the
             ' icon. It is white whatever chbWhiteMap says.
             g.DrawString(tstr, fmyFont, Brushes.White, CSng(UnitPosX), CSng(UnitPosY))
+            fmyFont.Dispose()
         End If
 
         ' The same bitmap that was passed in is returned after drawing.
+        g.Dispose()
         Return Map
 
     End Function
@@ -488,9 +492,11 @@ Partial Public Class fclsMain
             Dim fmyFont As New Font(FF, tsize, FontStyle.Regular)
             ' The label is always drawn in white, with its top left corner on the unit point.
             g.DrawString(tstr, fmyFont, Brushes.White, CSng(UnitPosX), CSng(UnitPosY))
+            fmyFont.Dispose()
         End If
 
         ' The bitmap is modified in place and handed back.
+        g.Dispose()
         Return Map
 
     End Function
@@ -634,9 +640,11 @@ Partial Public Class fclsMain
             Dim fmyFont As New Font(FF, tsize, FontStyle.Regular)
             ' White text is drawn whatever the map background.
             g.DrawString(tstr, fmyFont, Brushes.White, CSng(UnitPosX), CSng(UnitPosY))
+            fmyFont.Dispose()
         End If
 
         ' The caller receives the same bitmap object it passed in.
+        g.Dispose()
         Return Map
 
     End Function
@@ -781,9 +789,11 @@ Partial Public Class fclsMain
             Dim fmyFont As New Font(FF, tsize, FontStyle.Regular)
             ' The text starts at the unit point in white and overlaps the icon's lower right part.
             g.DrawString(tstr, fmyFont, Brushes.White, CSng(UnitPosX), CSng(UnitPosY))
+            fmyFont.Dispose()
         End If
 
         ' The bitmap is drawn on in place and returned unchanged as an object.
+        g.Dispose()
         Return Map
 
     End Function
