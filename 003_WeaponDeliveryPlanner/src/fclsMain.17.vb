@@ -111,8 +111,10 @@ Partial Public Class fclsMain
             ' The text's top-left corner is the unit position, so the label hangs below and to the
             ' right of the icon centre.
             g.DrawString(Name, f_Times_New_Roman_10, Brushes.White, x, y)
+            f_Times_New_Roman_10.Dispose()
         End If
 
+        g.Dispose()
 
         Return Map
 
@@ -344,6 +346,13 @@ Partial Public Class fclsMain
             Next
 
         Next
+
+        f_TimesNewRoman_8B.Dispose()
+        f_TimesNewRoman_8.Dispose()
+        FontBrush.Dispose()
+        GridPen2.Dispose()
+        GridPen1.Dispose()
+        g.Dispose()
 
         Return Map
 
