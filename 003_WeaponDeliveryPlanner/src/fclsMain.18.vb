@@ -237,7 +237,7 @@ Partial Public Class fclsMain
             gp.DrawEllipse(ThirdPen, pC.X, pC.Y, (RB200NM * 2), (RB200NM * 2))
             pC.X = XCenter - RB300NM
             pC.Y = YCenter - RB300NM
-            gp.DrawEllipse(ThirdPen, pC.X, pC.Y, (RB300NM * 2), (RB30NM * 20))
+            gp.DrawEllipse(ThirdPen, pC.X, pC.Y, (RB300NM * 2), (RB300NM * 2))
             pC.X = XCenter - RB350NM
             pC.Y = YCenter - RB350NM
             gp.DrawEllipse(ThirdPen, pC.X, pC.Y, (RB350NM * 2), (RB350NM * 2))
@@ -491,6 +491,12 @@ Partial Public Class fclsMain
         gp.DrawString("90nm", FF1, BrushGreen, XCenter - RB250NM, YCenter)
         gp.DrawString("120nm", FF1, BrushGreen, XCenter - RB400NM, YCenter)
         gp.DrawString("150nm", FF1, BrushGreen, XCenter - RB550NM, YCenter)
+        BF.Dispose()
+        FF1.Dispose()
+        ThirdPen.Dispose()
+        SecondPen.Dispose()
+        BrushGreen.Dispose()
+        gp.Dispose()
         Return Map
     End Function
 #End Region
@@ -622,6 +628,12 @@ Partial Public Class fclsMain
                     End If
             End Select
         Next
+        BF.Dispose()
+        FF1.Dispose()
+        FF.Dispose()
+        BrushGreen.Dispose()
+        Background.Dispose()
+        gp.Dispose()
         If blnThrFound = True Then
             Dim elemCntr0 As Int32
             Dim RunwayCnt As Int32
