@@ -58,6 +58,18 @@ Public Class DatabaseFileTests
     End Sub
 
     <Fact>
+    Public Sub CountryNameWithAnAccentWritesBackUnchanged()
+        Dim file = Path.Combine(dir, "Country.dat"), again = Path.Combine(dir, "Country2.dat")
+        Dim io As New Country()
+        io.WriteCountry({New DatabaseStructs.Country With {.id = 1, .name = Chars("Curaçao", 20), .theaterId = 3}}, 1, file)
+
+        Dim back = io.ReadCountry(file)
+        Assert.Equal("Curaçao", Text(back(0).name))
+        io.WriteCountry(back, 1, again)
+        Assert.Equal(System.IO.File.ReadAllBytes(file), System.IO.File.ReadAllBytes(again))
+    End Sub
+
+    <Fact>
     Public Sub AirportRoundTripsWithItsRunways()
         Dim runways(3) As DatabaseStructs.Runway
         For i = 0 To 3
