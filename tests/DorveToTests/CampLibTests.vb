@@ -12,4 +12,14 @@ Public Class CampLibTests
 
         Assert.Equal({"1st", "2nd", "3rd", "11th", "12th", "21st", "112th"}, numbers.Select(Function(n) n & L.GetNumExt(n)).ToArray())
     End Sub
+
+    ''' <summary>
+    ''' The DTC shows a steerpoint's action as ActionString's text and stores ActionInteger of that
+    ''' text: a FAC steerpoint keeps its action.
+    ''' </summary>
+    <Fact>
+    Public Sub ActionInteger_ReadsBackTheTextActionStringShows()
+        Dim L As New CampLib
+        Assert.Equal(30, L.ActionInteger(L.ActionString(30)))
+    End Sub
 End Class
