@@ -229,4 +229,23 @@ Public Class DataCardTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub LoadDataCard_PopUpTurnWithoutSlash_ReadsTheRestOfTheCard()
+        OnTheMission(Sub(main, card)
+                         ' A PopUp card whose turn holds no slash; the support section is read after the attack block.
+                         Dim fName As String = Path.Combine(Path.GetTempPath(), "card.bdc")
+                         card.GetType().GetMethod("SaveDataCard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {fName})
+                         Dim ini As New clsIni
+                         ini.INIWrite(fName, "Weapon", "Attack", "PopUp / VRP")
+                         ini.INIWrite(fName, "Attack", "IngAlt", "300")
+                         ini.INIWrite(fName, "Attack", "DA", "20")
+                         ini.INIWrite(fName, "Attack", "G", "4")
+                         ini.INIWrite(fName, "Attack", "Turn", "Right")
+                         ini.INIWrite(fName, "Support", "Tanker1", "Shell 1")
+                         AnsweringDialogs(main, Sub() card.LoadDataCard(fName))
+                         Assert.Equal("Shell 1", Find(Of TextBox)(card, "txtTanker1").Text)
+                         File.Delete(fName)
+                     End Sub)
+    End Sub
+
 End Class
