@@ -248,4 +248,23 @@ Public Class DataCardTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SelectFlightCancelled_KeepsTheDtcUnsaved()
+        OnTheMission(Sub(main, card)
+                         Dim dtc As cntDTC = Find(Of cntDTC)(main, "cntDTC")
+                         dtc.blnCallsignSaved = False
+                         ' Every window Select Flight opens is closed, the flight list too: its selection is cancelled.
+                         Using t As New Timer With {.Interval = 200}
+                             AddHandler t.Tick, Sub()
+                                                    For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                        If frm.Modal Then frm.Close()
+                                                    Next
+                                                End Sub
+                             t.Start()
+                             Find(Of Button)(card, "btnSelDiffFlight").PerformClick()
+                         End Using
+                         Assert.False(dtc.blnCallsignSaved)
+                     End Sub)
+    End Sub
+
 End Class
