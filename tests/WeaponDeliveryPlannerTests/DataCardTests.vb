@@ -267,4 +267,15 @@ Public Class DataCardTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RippleBoxLeftWithText_KeepsTheDtcCount()
+        Dim main As fclsMain = MainForm()
+        Dim card As cntDataCard = Find(Of cntDataCard)(main, "cntDataCard")
+        Find(Of MaskedTextBox)(main, "mxtP1_Pulse").Text = "4"
+        Find(Of TextBox)(card, "txtWpn_Ripple1").Text = "x"
+        card.GetType().GetMethod("txtWpn_Ripple1_Leave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {card, EventArgs.Empty})
+        Assert.Equal("4", Find(Of TextBox)(card, "txtWpn_Ripple1").Text)
+        Assert.Equal(4, main.CampAGB.Profile1.Release_Pulse)
+    End Sub
+
 End Class
