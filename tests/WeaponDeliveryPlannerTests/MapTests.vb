@@ -42,16 +42,7 @@ Public Class MapTests
         Dim standIn As New GameInstall.Builder.StandInInstall(GameInstall.Builder.StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
         standIn.Write(install)
         Try
-            Using f As fclsMain = StartTests.NewMainForm()
-                f.strFalconDir = install
-                f.blnFalconFound = True
-                f.blnVersion = True
-                f.ReadTdf(install & "\Data\Terrdata\theaterdefinition\theater.lst")
-                f.objectdir = f.arrTheaters(0).objectdir
-                f.GetType().GetMethod("LoadFalconDatabase", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {})
-                f.TeFile = f.arrTheaters(0).campaigndir & standIn.TeFileName
-                f.ClearTables()
-                f.LoadTE()
+            Using f As fclsMain = MainFormWithTheTE(install, standIn)
                 ' Flight 1 strikes the SAM site; its callsign is the first.
                 Assert.Equal("Hill SAM Site", f.GetObjTName(f.FlightTable(0).waypoints(2).TargetID))
                 Assert.Equal("Cobra", f.CallsignTable(f.FlightTable(0).callsign_id).Name)
@@ -126,6 +117,32 @@ Public Class MapTests
         Finally
             IO.File.Delete(twx)
             IO.File.Delete(fmap)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub JSTAR_PutsTheTrackCornersBesideTheLeg()
+        Dim install = IO.Path.Combine(IO.Path.GetTempPath(), "wdp-jstar-" & Guid.NewGuid().ToString("N"))
+        Dim standIn As New GameInstall.Builder.StandInInstall(GameInstall.Builder.StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
+        standIn.Write(install)
+        Try
+            Using f As fclsMain = MainFormWithTheTE(install, standIn)
+                ' Flight 1 flown as a JSTAR (mission 326 - 299) with its CP (action 20) at steerpoint 1.
+                f.FlightTable(0).mission = 27
+                f.FlightTable(0).waypoints(1).Action = 20
+                f.SelFlightNr = 0
+                f.JSTAR()
+
+                Dim cp = f.FlightTable(0).waypoints(1), nxt = f.FlightTable(0).waypoints(2)
+                Dim dx As Double = (nxt.GridX - cp.GridX) * clsPhyconst.KM_TO_FT, dy As Double = (nxt.GridY - cp.GridY) * clsPhyconst.KM_TO_FT
+                Dim ox As Double = f.tblJSTARTrack(0).FalconX_1 - cp.GridX * clsPhyconst.KM_TO_FT
+                Dim oy As Double = f.tblJSTARTrack(0).FalconY_1 - cp.GridY * clsPhyconst.KM_TO_FT
+                ' Corner 1 lies 30000 ft from the CP, square to the leg CP -> next steerpoint.
+                Assert.Equal(30000, Math.Sqrt(ox * ox + oy * oy), 0)
+                Assert.Equal(0, (ox * dx + oy * dy) / (30000 * Math.Sqrt(dx * dx + dy * dy)), 2)
+            End Using
+        Finally
+            IO.Directory.Delete(install, True)
         End Try
     End Sub
 
@@ -253,8 +270,23 @@ Public Class MapTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(btn, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A main form with the stand-in installation's database and TE loaded.</summary>
+    Private Shared Function MainFormWithTheTE(ByVal install As String, ByVal standIn As GameInstall.Builder.StandInInstall) As fclsMain
+        Dim f As fclsMain = StartTests.NewMainForm()
+        f.strFalconDir = install
+        f.blnFalconFound = True
+        f.blnVersion = True
+        f.ReadTdf(install & "\Data\Terrdata\theaterdefinition\theater.lst")
+        f.objectdir = f.arrTheaters(0).objectdir
+        f.GetType().GetMethod("LoadFalconDatabase", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {})
+        f.TeFile = f.arrTheaters(0).campaigndir & standIn.TeFileName
+        f.ClearTables()
+        f.LoadTE()
+        Return f
+    End Function
+
     ''' <summary>Runs action and closes the modal message boxes it opens.</summary>
-    Private Shared Sub ClosingDialogs(ByVal action As Action)
+    Friend Shared Sub ClosingDialogs(ByVal action As Action)
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
