@@ -79,7 +79,7 @@ Public Class fclsChangeTgt
             If Min >= 60 Then
                 Min -= 60
                 tmpMin += 1
-                tmpLAT = tmpMin & "," & Format(Min, "#0.000")
+                tmpLAT = Format(tmpMin, "00") & "," & Format(Min, "00.000")
                 mxtSTPT_N.Text = tmpLAT
                 UseX = CDbl(tmpLAT)
             Else
@@ -97,7 +97,7 @@ Public Class fclsChangeTgt
             If Min >= 60 Then
                 Min -= 60
                 tmpMin += 1
-                tmpLONG = tmpMin & "," & Format(Min, "#0.000")
+                tmpLONG = Format(tmpMin, "000") & "," & Format(Min, "00.000")
                 mxtSTPT_E.Text = tmpLONG
                 UseY = CDbl(tmpLONG)
             Else
