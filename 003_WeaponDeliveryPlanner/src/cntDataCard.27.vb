@@ -387,8 +387,9 @@ Partial Public Class cntDataCard
         End If
 
 
-        ' Windows keeps a combo's selection when the item is not in its list; Mono sets it to -1.
-        If cboDepRWY.Items.Contains(CStr(tblApt(0).RWY)) Then cboDepRWY.SelectedItem = CStr(tblApt(0).RWY)
+        ' Windows keeps a combo's selection when the item is not in its list (Nothing clears it);
+        ' Mono sets it to -1, and its Contains throws on Nothing.
+        If tblApt(0).RWY Is Nothing OrElse cboDepRWY.Items.Contains(CStr(tblApt(0).RWY)) Then cboDepRWY.SelectedItem = CStr(tblApt(0).RWY)
         lblDepRWY.Text = tblApt(0).RWY
 
         lblArrRWY.Text = tblApt(1).RWY

@@ -137,7 +137,7 @@ Partial Public Class fclsMain
     ''' Fills tblABCoords, the airbases (objType 1) and airstrips (objType 2) the map draws, from
     ''' the theater's rows of the airport database: position in feet (x north, y east), name,
     ''' ICAO/IATA, TACAN ("75X", empty when the airport has none or a Y band, as the DTC shows it)
-    ''' and UHF/VHF in MHz ("0.000" when absent).
+    ''' and UHF/VHF in MHz ("0.000" when absent); AptInTheater holds their count.
     ''' </summary>
     Private Sub FillABCoords()
         ReDim tblABCoords(-1)
@@ -169,6 +169,7 @@ Partial Public Class fclsMain
                 End If
             End With
         Next i
+        AptInTheater = tblABCoords.Length
     End Sub
 
     ''' <summary>
