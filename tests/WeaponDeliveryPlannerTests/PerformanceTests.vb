@@ -70,6 +70,15 @@ Public Class PerformanceTests
         End Using
     End Sub
 
+    ' The pressure altitude cntPerformance hands to TakeoffFactor: an altimeter setting below standard raises it, about
+    ' 1000 ft per inHg (29.42 inHg at a 1000 ft field is 1500 ft).
+    <Fact>
+    Public Sub PressureAltitude_FollowsTheAltimeterSetting()
+        Dim Meteo As New clsMeteo
+        Assert.Equal(1500, Meteo(1000, 29.42))
+        Assert.Equal(500, Meteo(1000, 30.42))
+    End Sub
+
     Private Function NewEngine(ByVal engine As Integer) As Object
         Select Case engine
             Case 100 : Return New clsGE100
