@@ -224,4 +224,27 @@ Public Class DtcTests
         Directory.Delete(install, True)
     End Sub
 
+    ' The second offset aimpoint pair (OA1-4 and OA2-4 after OA1-3 and OA2-3) is read back, each into its own entry.
+    <Fact>
+    Public Sub CallsignFile_SecondOffsetAimpointsRoundTrip()
+        Dim m As fclsMain = MainForm()
+        Dim f As String = Path.GetTempFileName()
+        Try
+            m.CampNavOffsets.OA1_1.Stpt = 3 : m.CampNavOffsets.OA2_1.Stpt = 3 : m.CampNavOffsets.OA1_2.Stpt = 4 : m.CampNavOffsets.OA2_2.Stpt = 4
+            m.CampNavOffsets.OA1_2.Bearing = 90 : m.CampNavOffsets.OA1_2.Range = 1200 : m.CampNavOffsets.OA1_2.Elv = 50
+            m.CampNavOffsets.OA2_2.Bearing = 180 : m.CampNavOffsets.OA2_2.Range = 2400 : m.CampNavOffsets.OA2_2.Elv = 75
+            Dim s As New clsSaveDTC
+            s.SaveCallsign_NavOffsets(f)
+            m.CampNavOffsets.OA2_2 = Nothing
+            Call New clsLoadDTC().GetCallsignNavOffsets(f)
+
+            Assert.Equal({4, 1200, 50}, {m.CampNavOffsets.OA1_2.Stpt, m.CampNavOffsets.OA1_2.Range, m.CampNavOffsets.OA1_2.Elv})
+            Assert.Equal(90.0!, m.CampNavOffsets.OA1_2.Bearing)
+            Assert.Equal({4, 2400, 75}, {m.CampNavOffsets.OA2_2.Stpt, m.CampNavOffsets.OA2_2.Range, m.CampNavOffsets.OA2_2.Elv})
+            Assert.Equal(180.0!, m.CampNavOffsets.OA2_2.Bearing)
+        Finally
+            File.Delete(f)
+        End Try
+    End Sub
+
 End Class
