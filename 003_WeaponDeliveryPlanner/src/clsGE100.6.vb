@@ -20,8 +20,7 @@ Partial Public Class clsGE100
 
 
         ' This row is used for DragIndex 0 and as the lower edge of the 1 to 49 band. Each step of
-        ' 0.5 in FuelIndex adds 50 up to entry 20. Entries 21 to 25 all hold 1050, and entry 26
-        ' holds 1300.
+        ' 0.5 in FuelIndex adds 50 up to entry 20. Entries 21 to 26 all hold 1050.
         fu(0) = 0
         fu(1) = 50
         fu(2) = 100
@@ -48,7 +47,7 @@ Partial Public Class clsGE100
         fu(23) = 1050
         fu(24) = 1050
         fu(25) = 1050
-        fu(26) = 1300
+        fu(26) = 1050
 
         ' This row is used for DragIndex 50 exactly, and as an edge of the 1 to 49 and 51 to 99
         ' bands. From entry 18 (FuelIndex 9) onward every value is 1225, so any FuelIndex of 9 or
@@ -354,8 +353,7 @@ Partial Public Class clsGE100
             ElseIf FuelIndex = 12.5 Then : FuelUsed = fu(25)
             ElseIf FuelIndex > 12.5 And FuelIndex < 13 Then
                 MyPercent = (FuelIndex - 12.5) / 0.5
-                ' This interval runs from 1050 to 1300. FuelIndex 12.75 gives 1050 + 250 * 0.5 =
-                ' 1175.
+                ' This interval is flat at 1050, so FuelIndex 12.75 gives 1050.
                 FuelUsed = CInt(fu(25) - ((fu(25) - fu(26)) * MyPercent))
             ElseIf FuelIndex = 13 Then : FuelUsed = fu(26)
             End If
@@ -507,8 +505,8 @@ Partial Public Class clsGE100
                 FuelUsed = CInt(Me.Interpolate(12.5, 0.5, FuelIndex, fu(25), B750(25), _
                         fu(26), B750(26), MyPercent))
             ElseIf FuelIndex = 13 Then
-                ' At FuelIndex 13 the low-drag value (1300) is above the high-drag value (1225),
-                ' so the result falls as drag rises. DragIndex 40 gives 1300 - 75 * 0.8 = 1240.
+                ' At FuelIndex 13 the low-drag value (1050) is below the high-drag value (1225),
+                ' so the result rises with drag. DragIndex 40 gives 1050 + 175 * 0.8 = 1190.
                 FuelUsed = CInt(fu(26) + (((B750(26) - fu(26))) * MyPercent))
             End If
         ElseIf DragIndex = 50 Then
