@@ -67,7 +67,7 @@ Partial Public Class clsGE129
         Chart3(7) = 34000  '100 DI
 
         Chart4(0) = 44550  '150 DI
-        Chart4(1) = 42700  '150 DI
+        Chart4(1) = 42750  '150 DI
         Chart4(2) = 39650  '150 DI
         Chart4(3) = 36850  '150 DI
         Chart4(4) = 34350  '150 DI
@@ -498,7 +498,7 @@ Partial Public Class clsGE129
                 Interpolate = (Weight - 20) / 4
                 CruiseCeiling = ChartMain - ((ChartMain - ChartNext) * Interpolate)
             ElseIf Weight = 24 Then
-                ' For DragIndex 175 at Weight 24: 42700 - (42700 - 41000) × 0.5 = 41850.
+                ' For DragIndex 175 at Weight 24: 42750 - (42750 - 41000) × 0.5 = 41875.
                 CruiseCeiling = Chart4(1) - ((Chart4(1) - Chart5(1)) * ChartNext)
             ElseIf Weight > 24 And Weight < 28 Then
                 ChartMain = Chart4(1) - ((Chart4(1) - Chart5(1)) * ChartNext)
