@@ -1418,7 +1418,7 @@ Partial Public Class clsGE100
             ElseIf (ClimbIndex = 12) Then
                 ClimbDist = ClimbGrad150(24)
             ElseIf (ClimbIndex > 12 And ClimbIndex < 12.5) Then
-                Inter = ClimbIndex - 12
+                Inter = (ClimbIndex - 12) / 0.5
                 ClimbDist = ClimbGrad150(24) - (ClimbGrad150(24) - ClimbGrad150(25)) * Inter
             ElseIf (ClimbIndex = 12.5) Then
                 ClimbDist = ClimbGrad150(25)
