@@ -259,158 +259,158 @@ Partial Public Class clsPW200
                 ' gets the exact branch.
                 MilClimbOutput = MinutesArray(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                ' Diff is the distance of ClimbIndex above the lower grid point of its 0.5 cell.
-                Diff = ClimbIndex - 0
+                ' Diff is the fraction of its 0.5 cell that ClimbIndex lies above the lower grid point.
+                Diff = (ClimbIndex - 0) / 0.5
                 ' A - (A - B) * Diff is the same as A + (B - A) * Diff: it moves from the lower
-                ' point toward the upper one. For ClimbIndex 0.3: 0 - (0 - 0.42) * 0.3 = 0.126.
+                ' point toward the upper one. For ClimbIndex 0.3: 0 - (0 - 0.42) * 0.6 = 0.252.
                 MilClimbOutput = MinutesArray(0) - ((MinutesArray(0) - MinutesArray(1)) * Diff)
             ElseIf ClimbIndex = 0.5 Then
                 ' On a grid point the table value is returned unchanged, with no interpolation.
                 MilClimbOutput = MinutesArray(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Diff = ClimbIndex - 0.5
-                ' For ClimbIndex 0.8: Diff = 0.3, so 0.42 - (0.42 - 0.84) * 0.3 = 0.546.
+                Diff = (ClimbIndex - 0.5) / 0.5
+                ' For ClimbIndex 0.8: Diff = 0.6, so 0.42 - (0.42 - 0.84) * 0.6 = 0.672.
                 MilClimbOutput = MinutesArray(1) - ((MinutesArray(1) - MinutesArray(2)) * Diff)
             ElseIf ClimbIndex = 1 Then
                 MilClimbOutput = MinutesArray(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Diff = ClimbIndex - 1
+                Diff = (ClimbIndex - 1) / 0.5
                 MilClimbOutput = MinutesArray(2) - ((MinutesArray(2) - MinutesArray(3)) * Diff)
             ElseIf ClimbIndex = 1.5 Then
                 MilClimbOutput = MinutesArray(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Diff = ClimbIndex - 1.5
+                Diff = (ClimbIndex - 1.5) / 0.5
                 MilClimbOutput = MinutesArray(3) - ((MinutesArray(3) - MinutesArray(4)) * Diff)
             ElseIf ClimbIndex = 2 Then
                 MilClimbOutput = MinutesArray(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Diff = ClimbIndex - 2
+                Diff = (ClimbIndex - 2) / 0.5
                 MilClimbOutput = MinutesArray(4) - ((MinutesArray(4) - MinutesArray(5)) * Diff)
             ElseIf ClimbIndex = 2.5 Then
                 MilClimbOutput = MinutesArray(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Diff = ClimbIndex - 2.5
+                Diff = (ClimbIndex - 2.5) / 0.5
                 MilClimbOutput = MinutesArray(5) - ((MinutesArray(5) - MinutesArray(6)) * Diff)
             ElseIf ClimbIndex = 3 Then
                 MilClimbOutput = MinutesArray(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Diff = ClimbIndex - 3
+                Diff = (ClimbIndex - 3) / 0.5
                 MilClimbOutput = MinutesArray(6) - ((MinutesArray(6) - MinutesArray(7)) * Diff)
             ElseIf ClimbIndex = 3.5 Then
                 MilClimbOutput = MinutesArray(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Diff = ClimbIndex - 3.5
+                Diff = (ClimbIndex - 3.5) / 0.5
                 MilClimbOutput = MinutesArray(7) - ((MinutesArray(7) - MinutesArray(8)) * Diff)
             ElseIf ClimbIndex = 4 Then
                 MilClimbOutput = MinutesArray(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Diff = ClimbIndex - 4
+                Diff = (ClimbIndex - 4) / 0.5
                 MilClimbOutput = MinutesArray(8) - ((MinutesArray(8) - MinutesArray(9)) * Diff)
             ElseIf ClimbIndex = 4.5 Then
                 MilClimbOutput = MinutesArray(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Diff = ClimbIndex - 4.5
+                Diff = (ClimbIndex - 4.5) / 0.5
                 MilClimbOutput = MinutesArray(9) - ((MinutesArray(9) - MinutesArray(10)) * Diff)
             ElseIf ClimbIndex = 5 Then
                 MilClimbOutput = MinutesArray(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Diff = ClimbIndex - 5
+                Diff = (ClimbIndex - 5) / 0.5
                 MilClimbOutput = MinutesArray(10) - ((MinutesArray(10) - MinutesArray(11)) * Diff)
             ElseIf ClimbIndex = 5.5 Then
                 MilClimbOutput = MinutesArray(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Diff = ClimbIndex - 5.5
+                Diff = (ClimbIndex - 5.5) / 0.5
                 MilClimbOutput = MinutesArray(11) - ((MinutesArray(11) - MinutesArray(12)) * Diff)
             ElseIf ClimbIndex = 6 Then
                 MilClimbOutput = MinutesArray(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Diff = ClimbIndex - 6
+                Diff = (ClimbIndex - 6) / 0.5
                 MilClimbOutput = MinutesArray(12) - ((MinutesArray(12) - MinutesArray(13)) * Diff)
             ElseIf ClimbIndex = 6.5 Then
                 MilClimbOutput = MinutesArray(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Diff = ClimbIndex - 6.5
+                Diff = (ClimbIndex - 6.5) / 0.5
                 MilClimbOutput = MinutesArray(13) - ((MinutesArray(13) - MinutesArray(14)) * Diff)
             ElseIf ClimbIndex = 7 Then
                 MilClimbOutput = MinutesArray(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Diff = ClimbIndex - 7
-                ' For ClimbIndex 7.2: Diff = 0.2, so 5.88 + (6.29 - 5.88) * 0.2 = 5.962.
+                Diff = (ClimbIndex - 7) / 0.5
+                ' For ClimbIndex 7.2: Diff = 0.4, so 5.88 + (6.29 - 5.88) * 0.4 = 6.044.
                 MilClimbOutput = MinutesArray(14) - ((MinutesArray(14) - MinutesArray(15)) * Diff)
             ElseIf ClimbIndex = 7.5 Then
                 MilClimbOutput = MinutesArray(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Diff = ClimbIndex - 7.5
+                Diff = (ClimbIndex - 7.5) / 0.5
                 MilClimbOutput = MinutesArray(15) - ((MinutesArray(15) - MinutesArray(16)) * Diff)
             ElseIf ClimbIndex = 8 Then
                 MilClimbOutput = MinutesArray(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Diff = ClimbIndex - 8
+                Diff = (ClimbIndex - 8) / 0.5
                 MilClimbOutput = MinutesArray(16) - ((MinutesArray(16) - MinutesArray(17)) * Diff)
             ElseIf ClimbIndex = 8.5 Then
                 MilClimbOutput = MinutesArray(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Diff = ClimbIndex - 8.5
+                Diff = (ClimbIndex - 8.5) / 0.5
                 MilClimbOutput = MinutesArray(17) - ((MinutesArray(17) - MinutesArray(18)) * Diff)
             ElseIf ClimbIndex = 9 Then
                 MilClimbOutput = MinutesArray(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Diff = ClimbIndex - 9
+                Diff = (ClimbIndex - 9) / 0.5
                 MilClimbOutput = MinutesArray(18) - ((MinutesArray(18) - MinutesArray(19)) * Diff)
             ElseIf ClimbIndex = 9.5 Then
                 MilClimbOutput = MinutesArray(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Diff = ClimbIndex - 9.5
+                Diff = (ClimbIndex - 9.5) / 0.5
                 MilClimbOutput = MinutesArray(19) - ((MinutesArray(19) - MinutesArray(20)) * Diff)
             ElseIf ClimbIndex = 10 Then
                 MilClimbOutput = MinutesArray(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Diff = ClimbIndex - 10
+                Diff = (ClimbIndex - 10) / 0.5
                 MilClimbOutput = MinutesArray(20) - ((MinutesArray(20) - MinutesArray(21)) * Diff)
             ElseIf ClimbIndex = 10.5 Then
                 MilClimbOutput = MinutesArray(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Diff = ClimbIndex - 10.5
+                Diff = (ClimbIndex - 10.5) / 0.5
                 MilClimbOutput = MinutesArray(21) - ((MinutesArray(21) - MinutesArray(22)) * Diff)
             ElseIf ClimbIndex = 11 Then
                 MilClimbOutput = MinutesArray(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Diff = ClimbIndex - 11
+                Diff = (ClimbIndex - 11) / 0.5
                 MilClimbOutput = MinutesArray(22) - ((MinutesArray(22) - MinutesArray(23)) * Diff)
             ElseIf ClimbIndex = 11.5 Then
                 MilClimbOutput = MinutesArray(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Diff = ClimbIndex - 11.5
+                Diff = (ClimbIndex - 11.5) / 0.5
                 MilClimbOutput = MinutesArray(23) - ((MinutesArray(23) - MinutesArray(24)) * Diff)
             ElseIf ClimbIndex = 12 Then
                 MilClimbOutput = MinutesArray(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Diff = ClimbIndex - 12
+                Diff = (ClimbIndex - 12) / 0.5
                 MilClimbOutput = MinutesArray(24) - ((MinutesArray(24) - MinutesArray(25)) * Diff)
             ElseIf ClimbIndex = 12.5 Then
                 MilClimbOutput = MinutesArray(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Diff = ClimbIndex - 12.5
+                Diff = (ClimbIndex - 12.5) / 0.5
                 MilClimbOutput = MinutesArray(25) - ((MinutesArray(25) - MinutesArray(26)) * Diff)
             ElseIf ClimbIndex = 13 Then
                 MilClimbOutput = MinutesArray(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Diff = ClimbIndex - 13
+                Diff = (ClimbIndex - 13) / 0.5
                 MilClimbOutput = MinutesArray(26) - ((MinutesArray(26) - MinutesArray(27)) * Diff)
             ElseIf ClimbIndex = 13.5 Then
                 MilClimbOutput = MinutesArray(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Diff = ClimbIndex - 13.5
+                Diff = (ClimbIndex - 13.5) / 0.5
                 MilClimbOutput = MinutesArray(27) - ((MinutesArray(27) - MinutesArray(28)) * Diff)
             ElseIf ClimbIndex = 14 Then
                 MilClimbOutput = MinutesArray(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Diff = ClimbIndex - 14
+                Diff = (ClimbIndex - 14) / 0.5
                 MilClimbOutput = MinutesArray(28) - ((MinutesArray(28) - MinutesArray(29)) * Diff)
             ElseIf ClimbIndex = 14.5 Then
                 MilClimbOutput = MinutesArray(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Diff = ClimbIndex - 14.5
+                Diff = (ClimbIndex - 14.5) / 0.5
                 ' Both ends of this cell are 11.75, so every ClimbIndex between 14.5 and 15
                 ' returns 11.75.
                 MilClimbOutput = MinutesArray(29) - ((MinutesArray(29) - MinutesArray(30)) * Diff)
@@ -552,155 +552,155 @@ Partial Public Class clsPW200
             If ClimbIndex = 0 Then
                 MilClimbOutput = Mil0Array(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Diff = ClimbIndex - 0
-                ' For ClimbIndex 0.4: 0 - (0 - 0.48) * 0.4 = 0.192.
+                Diff = (ClimbIndex - 0) / 0.5
+                ' For ClimbIndex 0.4: 0 - (0 - 0.48) * 0.8 = 0.384.
                 MilClimbOutput = Mil0Array(0) - ((Mil0Array(0) - Mil0Array(1)) * Diff)
             ElseIf ClimbIndex = 0.5 Then
                 MilClimbOutput = Mil0Array(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Diff = ClimbIndex - 0.5
+                Diff = (ClimbIndex - 0.5) / 0.5
                 MilClimbOutput = Mil0Array(1) - ((Mil0Array(1) - Mil0Array(2)) * Diff)
             ElseIf ClimbIndex = 1 Then
                 MilClimbOutput = Mil0Array(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Diff = ClimbIndex - 1
+                Diff = (ClimbIndex - 1) / 0.5
                 MilClimbOutput = Mil0Array(2) - ((Mil0Array(2) - Mil0Array(3)) * Diff)
             ElseIf ClimbIndex = 1.5 Then
                 MilClimbOutput = Mil0Array(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Diff = ClimbIndex - 1.5
-                ' For ClimbIndex 1.8: Diff = 0.3, so 1.53 + (2.09 - 1.53) * 0.3 = 1.698.
+                Diff = (ClimbIndex - 1.5) / 0.5
+                ' For ClimbIndex 1.8: Diff = 0.6, so 1.53 + (2.09 - 1.53) * 0.6 = 1.866.
                 MilClimbOutput = Mil0Array(3) - ((Mil0Array(3) - Mil0Array(4)) * Diff)
             ElseIf ClimbIndex = 2 Then
                 MilClimbOutput = Mil0Array(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Diff = ClimbIndex - 2
+                Diff = (ClimbIndex - 2) / 0.5
                 MilClimbOutput = Mil0Array(4) - ((Mil0Array(4) - Mil0Array(5)) * Diff)
             ElseIf ClimbIndex = 2.5 Then
                 MilClimbOutput = Mil0Array(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Diff = ClimbIndex - 2.5
+                Diff = (ClimbIndex - 2.5) / 0.5
                 MilClimbOutput = Mil0Array(5) - ((Mil0Array(5) - Mil0Array(6)) * Diff)
             ElseIf ClimbIndex = 3 Then
                 MilClimbOutput = Mil0Array(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Diff = ClimbIndex - 3
+                Diff = (ClimbIndex - 3) / 0.5
                 MilClimbOutput = Mil0Array(6) - ((Mil0Array(6) - Mil0Array(7)) * Diff)
             ElseIf ClimbIndex = 3.5 Then
                 MilClimbOutput = Mil0Array(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Diff = ClimbIndex - 3.5
+                Diff = (ClimbIndex - 3.5) / 0.5
                 MilClimbOutput = Mil0Array(7) - ((Mil0Array(7) - Mil0Array(8)) * Diff)
             ElseIf ClimbIndex = 4 Then
                 MilClimbOutput = Mil0Array(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Diff = ClimbIndex - 4
+                Diff = (ClimbIndex - 4) / 0.5
                 MilClimbOutput = Mil0Array(8) - ((Mil0Array(8) - Mil0Array(9)) * Diff)
             ElseIf ClimbIndex = 4.5 Then
                 MilClimbOutput = Mil0Array(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Diff = ClimbIndex - 4.5
+                Diff = (ClimbIndex - 4.5) / 0.5
                 MilClimbOutput = Mil0Array(9) - ((Mil0Array(9) - Mil0Array(10)) * Diff)
             ElseIf ClimbIndex = 5 Then
                 MilClimbOutput = Mil0Array(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Diff = ClimbIndex - 5
+                Diff = (ClimbIndex - 5) / 0.5
                 MilClimbOutput = Mil0Array(10) - ((Mil0Array(10) - Mil0Array(11)) * Diff)
             ElseIf ClimbIndex = 5.5 Then
                 MilClimbOutput = Mil0Array(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Diff = ClimbIndex - 5.5
+                Diff = (ClimbIndex - 5.5) / 0.5
                 MilClimbOutput = Mil0Array(11) - ((Mil0Array(11) - Mil0Array(12)) * Diff)
             ElseIf ClimbIndex = 6 Then
                 MilClimbOutput = Mil0Array(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Diff = ClimbIndex - 6
+                Diff = (ClimbIndex - 6) / 0.5
                 MilClimbOutput = Mil0Array(12) - ((Mil0Array(12) - Mil0Array(13)) * Diff)
             ElseIf ClimbIndex = 6.5 Then
                 MilClimbOutput = Mil0Array(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Diff = ClimbIndex - 6.5
+                Diff = (ClimbIndex - 6.5) / 0.5
                 MilClimbOutput = Mil0Array(13) - ((Mil0Array(13) - Mil0Array(14)) * Diff)
             ElseIf ClimbIndex = 7 Then
                 MilClimbOutput = Mil0Array(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Diff = ClimbIndex - 7
-                ' For ClimbIndex 7.25: Diff = 0.25, so 8.94 + (10.15 - 8.94) * 0.25 = 9.2425.
+                Diff = (ClimbIndex - 7) / 0.5
+                ' For ClimbIndex 7.25: Diff = 0.5, so 8.94 + (10.15 - 8.94) * 0.5 = 9.545.
                 MilClimbOutput = Mil0Array(14) - ((Mil0Array(14) - Mil0Array(15)) * Diff)
             ElseIf ClimbIndex = 7.5 Then
                 MilClimbOutput = Mil0Array(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Diff = ClimbIndex - 7.5
+                Diff = (ClimbIndex - 7.5) / 0.5
                 MilClimbOutput = Mil0Array(15) - ((Mil0Array(15) - Mil0Array(16)) * Diff)
             ElseIf ClimbIndex = 8 Then
                 MilClimbOutput = Mil0Array(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Diff = ClimbIndex - 8
+                Diff = (ClimbIndex - 8) / 0.5
                 MilClimbOutput = Mil0Array(16) - ((Mil0Array(16) - Mil0Array(17)) * Diff)
             ElseIf ClimbIndex = 8.5 Then
                 MilClimbOutput = Mil0Array(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Diff = ClimbIndex - 8.5
+                Diff = (ClimbIndex - 8.5) / 0.5
                 MilClimbOutput = Mil0Array(17) - ((Mil0Array(17) - Mil0Array(18)) * Diff)
             ElseIf ClimbIndex = 9 Then
                 MilClimbOutput = Mil0Array(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Diff = ClimbIndex - 9
+                Diff = (ClimbIndex - 9) / 0.5
                 MilClimbOutput = Mil0Array(18) - ((Mil0Array(18) - Mil0Array(19)) * Diff)
             ElseIf ClimbIndex = 9.5 Then
                 MilClimbOutput = Mil0Array(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Diff = ClimbIndex - 9.5
+                Diff = (ClimbIndex - 9.5) / 0.5
                 MilClimbOutput = Mil0Array(19) - ((Mil0Array(19) - Mil0Array(20)) * Diff)
             ElseIf ClimbIndex = 10 Then
                 MilClimbOutput = Mil0Array(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Diff = ClimbIndex - 10
+                Diff = (ClimbIndex - 10) / 0.5
                 MilClimbOutput = Mil0Array(20) - ((Mil0Array(20) - Mil0Array(21)) * Diff)
             ElseIf ClimbIndex = 10.5 Then
                 MilClimbOutput = Mil0Array(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Diff = ClimbIndex - 10.5
+                Diff = (ClimbIndex - 10.5) / 0.5
                 MilClimbOutput = Mil0Array(21) - ((Mil0Array(21) - Mil0Array(22)) * Diff)
             ElseIf ClimbIndex = 11 Then
                 MilClimbOutput = Mil0Array(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Diff = ClimbIndex - 11
+                Diff = (ClimbIndex - 11) / 0.5
                 MilClimbOutput = Mil0Array(22) - ((Mil0Array(22) - Mil0Array(23)) * Diff)
             ElseIf ClimbIndex = 11.5 Then
                 MilClimbOutput = Mil0Array(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Diff = ClimbIndex - 11.5
+                Diff = (ClimbIndex - 11.5) / 0.5
                 MilClimbOutput = Mil0Array(23) - ((Mil0Array(23) - Mil0Array(24)) * Diff)
             ElseIf ClimbIndex = 12 Then
                 MilClimbOutput = Mil0Array(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Diff = ClimbIndex - 12
+                Diff = (ClimbIndex - 12) / 0.5
                 MilClimbOutput = Mil0Array(24) - ((Mil0Array(24) - Mil0Array(25)) * Diff)
             ElseIf ClimbIndex = 12.5 Then
                 MilClimbOutput = Mil0Array(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Diff = ClimbIndex - 12.5
+                Diff = (ClimbIndex - 12.5) / 0.5
                 MilClimbOutput = Mil0Array(25) - ((Mil0Array(25) - Mil0Array(26)) * Diff)
             ElseIf ClimbIndex = 13 Then
                 MilClimbOutput = Mil0Array(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Diff = ClimbIndex - 13
+                Diff = (ClimbIndex - 13) / 0.5
                 MilClimbOutput = Mil0Array(26) - ((Mil0Array(26) - Mil0Array(27)) * Diff)
             ElseIf ClimbIndex = 13.5 Then
                 MilClimbOutput = Mil0Array(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Diff = ClimbIndex - 13.5
+                Diff = (ClimbIndex - 13.5) / 0.5
                 MilClimbOutput = Mil0Array(27) - ((Mil0Array(27) - Mil0Array(28)) * Diff)
             ElseIf ClimbIndex = 14 Then
                 MilClimbOutput = Mil0Array(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Diff = ClimbIndex - 14
+                Diff = (ClimbIndex - 14) / 0.5
                 MilClimbOutput = Mil0Array(28) - ((Mil0Array(28) - Mil0Array(29)) * Diff)
             ElseIf ClimbIndex = 14.5 Then
                 MilClimbOutput = Mil0Array(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Diff = ClimbIndex - 14.5
+                Diff = (ClimbIndex - 14.5) / 0.5
                 MilClimbOutput = Mil0Array(29) - ((Mil0Array(29) - Mil0Array(30)) * Diff)
             ElseIf ClimbIndex = 15 Then
                 MilClimbOutput = Mil0Array(30)
@@ -824,156 +824,156 @@ Partial Public Class clsPW200
                 ' Exactly on the DragIndex 100 column, Mil50Array is read alone.
                 MilClimbOutput = Mil50Array(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Diff = ClimbIndex - 0
+                Diff = (ClimbIndex - 0) / 0.5
                 MilClimbOutput = Mil50Array(0) - ((Mil50Array(0) - Mil50Array(1)) * Diff)
             ElseIf ClimbIndex = 0.5 Then
                 MilClimbOutput = Mil50Array(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Diff = ClimbIndex - 0.5
+                Diff = (ClimbIndex - 0.5) / 0.5
                 MilClimbOutput = Mil50Array(1) - ((Mil50Array(1) - Mil50Array(2)) * Diff)
             ElseIf ClimbIndex = 1 Then
                 MilClimbOutput = Mil50Array(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Diff = ClimbIndex - 1
+                Diff = (ClimbIndex - 1) / 0.5
                 MilClimbOutput = Mil50Array(2) - ((Mil50Array(2) - Mil50Array(3)) * Diff)
             ElseIf ClimbIndex = 1.5 Then
                 MilClimbOutput = Mil50Array(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Diff = ClimbIndex - 1.5
-                ' For ClimbIndex 1.9: Diff = 0.4, so 1.8 + (2.5 - 1.8) * 0.4 = 2.08.
+                Diff = (ClimbIndex - 1.5) / 0.5
+                ' For ClimbIndex 1.9: Diff = 0.8, so 1.8 + (2.5 - 1.8) * 0.8 = 2.36.
                 MilClimbOutput = Mil50Array(3) - ((Mil50Array(3) - Mil50Array(4)) * Diff)
             ElseIf ClimbIndex = 2 Then
                 MilClimbOutput = Mil50Array(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Diff = ClimbIndex - 2
+                Diff = (ClimbIndex - 2) / 0.5
                 MilClimbOutput = Mil50Array(4) - ((Mil50Array(4) - Mil50Array(5)) * Diff)
             ElseIf ClimbIndex = 2.5 Then
                 MilClimbOutput = Mil50Array(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Diff = ClimbIndex - 2.5
+                Diff = (ClimbIndex - 2.5) / 0.5
                 MilClimbOutput = Mil50Array(5) - ((Mil50Array(5) - Mil50Array(6)) * Diff)
             ElseIf ClimbIndex = 3 Then
                 MilClimbOutput = Mil50Array(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Diff = ClimbIndex - 3
+                Diff = (ClimbIndex - 3) / 0.5
                 MilClimbOutput = Mil50Array(6) - ((Mil50Array(6) - Mil50Array(7)) * Diff)
             ElseIf ClimbIndex = 3.5 Then
                 MilClimbOutput = Mil50Array(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Diff = ClimbIndex - 3.5
+                Diff = (ClimbIndex - 3.5) / 0.5
                 MilClimbOutput = Mil50Array(7) - ((Mil50Array(7) - Mil50Array(8)) * Diff)
             ElseIf ClimbIndex = 4 Then
                 MilClimbOutput = Mil50Array(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Diff = ClimbIndex - 4
+                Diff = (ClimbIndex - 4) / 0.5
                 MilClimbOutput = Mil50Array(8) - ((Mil50Array(8) - Mil50Array(9)) * Diff)
             ElseIf ClimbIndex = 4.5 Then
                 MilClimbOutput = Mil50Array(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Diff = ClimbIndex - 4.5
+                Diff = (ClimbIndex - 4.5) / 0.5
                 MilClimbOutput = Mil50Array(9) - ((Mil50Array(9) - Mil50Array(10)) * Diff)
             ElseIf ClimbIndex = 5 Then
                 MilClimbOutput = Mil50Array(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Diff = ClimbIndex - 5
+                Diff = (ClimbIndex - 5) / 0.5
                 MilClimbOutput = Mil50Array(10) - ((Mil50Array(10) - Mil50Array(11)) * Diff)
             ElseIf ClimbIndex = 5.5 Then
                 MilClimbOutput = Mil50Array(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Diff = ClimbIndex - 5.5
+                Diff = (ClimbIndex - 5.5) / 0.5
                 MilClimbOutput = Mil50Array(11) - ((Mil50Array(11) - Mil50Array(12)) * Diff)
             ElseIf ClimbIndex = 6 Then
                 MilClimbOutput = Mil50Array(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Diff = ClimbIndex - 6
+                Diff = (ClimbIndex - 6) / 0.5
                 MilClimbOutput = Mil50Array(12) - ((Mil50Array(12) - Mil50Array(13)) * Diff)
             ElseIf ClimbIndex = 6.5 Then
                 MilClimbOutput = Mil50Array(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Diff = ClimbIndex - 6.5
+                Diff = (ClimbIndex - 6.5) / 0.5
                 MilClimbOutput = Mil50Array(13) - ((Mil50Array(13) - Mil50Array(14)) * Diff)
             ElseIf ClimbIndex = 7 Then
                 MilClimbOutput = Mil50Array(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Diff = ClimbIndex - 7
+                Diff = (ClimbIndex - 7) / 0.5
                 MilClimbOutput = Mil50Array(14) - ((Mil50Array(14) - Mil50Array(15)) * Diff)
             ElseIf ClimbIndex = 7.5 Then
                 MilClimbOutput = Mil50Array(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Diff = ClimbIndex - 7.5
-                ' For ClimbIndex 7.6: Diff = 0.1, so 14 + (16 - 14) * 0.1 = 14.2.
+                Diff = (ClimbIndex - 7.5) / 0.5
+                ' For ClimbIndex 7.6: Diff = 0.2, so 14 + (16 - 14) * 0.2 = 14.4.
                 MilClimbOutput = Mil50Array(15) - ((Mil50Array(15) - Mil50Array(16)) * Diff)
             ElseIf ClimbIndex = 8 Then
                 MilClimbOutput = Mil50Array(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Diff = ClimbIndex - 8
+                Diff = (ClimbIndex - 8) / 0.5
                 MilClimbOutput = Mil50Array(16) - ((Mil50Array(16) - Mil50Array(17)) * Diff)
             ElseIf ClimbIndex = 8.5 Then
                 MilClimbOutput = Mil50Array(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Diff = ClimbIndex - 8.5
+                Diff = (ClimbIndex - 8.5) / 0.5
                 ' Both ends of this cell are 19, so ClimbIndex 8.5 to 9 returns 19 at DragIndex
                 ' 100.
                 MilClimbOutput = Mil50Array(17) - ((Mil50Array(17) - Mil50Array(18)) * Diff)
             ElseIf ClimbIndex = 9 Then
                 MilClimbOutput = Mil50Array(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Diff = ClimbIndex - 9
+                Diff = (ClimbIndex - 9) / 0.5
                 MilClimbOutput = Mil50Array(18) - ((Mil50Array(18) - Mil50Array(19)) * Diff)
             ElseIf ClimbIndex = 9.5 Then
                 MilClimbOutput = Mil50Array(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Diff = ClimbIndex - 9.5
+                Diff = (ClimbIndex - 9.5) / 0.5
                 MilClimbOutput = Mil50Array(19) - ((Mil50Array(19) - Mil50Array(20)) * Diff)
             ElseIf ClimbIndex = 10 Then
                 MilClimbOutput = Mil50Array(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Diff = ClimbIndex - 10
+                Diff = (ClimbIndex - 10) / 0.5
                 MilClimbOutput = Mil50Array(20) - ((Mil50Array(20) - Mil50Array(21)) * Diff)
             ElseIf ClimbIndex = 10.5 Then
                 MilClimbOutput = Mil50Array(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Diff = ClimbIndex - 10.5
+                Diff = (ClimbIndex - 10.5) / 0.5
                 MilClimbOutput = Mil50Array(21) - ((Mil50Array(21) - Mil50Array(22)) * Diff)
             ElseIf ClimbIndex = 11 Then
                 MilClimbOutput = Mil50Array(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Diff = ClimbIndex - 11
+                Diff = (ClimbIndex - 11) / 0.5
                 MilClimbOutput = Mil50Array(22) - ((Mil50Array(22) - Mil50Array(23)) * Diff)
             ElseIf ClimbIndex = 11.5 Then
                 MilClimbOutput = Mil50Array(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Diff = ClimbIndex - 11.5
+                Diff = (ClimbIndex - 11.5) / 0.5
                 MilClimbOutput = Mil50Array(23) - ((Mil50Array(23) - Mil50Array(24)) * Diff)
             ElseIf ClimbIndex = 12 Then
                 MilClimbOutput = Mil50Array(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Diff = ClimbIndex - 12
+                Diff = (ClimbIndex - 12) / 0.5
                 MilClimbOutput = Mil50Array(24) - ((Mil50Array(24) - Mil50Array(25)) * Diff)
             ElseIf ClimbIndex = 12.5 Then
                 MilClimbOutput = Mil50Array(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Diff = ClimbIndex - 12.5
+                Diff = (ClimbIndex - 12.5) / 0.5
                 MilClimbOutput = Mil50Array(25) - ((Mil50Array(25) - Mil50Array(26)) * Diff)
             ElseIf ClimbIndex = 13 Then
                 MilClimbOutput = Mil50Array(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Diff = ClimbIndex - 13
+                Diff = (ClimbIndex - 13) / 0.5
                 MilClimbOutput = Mil50Array(26) - ((Mil50Array(26) - Mil50Array(27)) * Diff)
             ElseIf ClimbIndex = 13.5 Then
                 MilClimbOutput = Mil50Array(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Diff = ClimbIndex - 13.5
+                Diff = (ClimbIndex - 13.5) / 0.5
                 MilClimbOutput = Mil50Array(27) - ((Mil50Array(27) - Mil50Array(28)) * Diff)
             ElseIf ClimbIndex = 14 Then
                 MilClimbOutput = Mil50Array(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Diff = ClimbIndex - 14
+                Diff = (ClimbIndex - 14) / 0.5
                 MilClimbOutput = Mil50Array(28) - ((Mil50Array(28) - Mil50Array(29)) * Diff)
             ElseIf ClimbIndex = 14.5 Then
                 MilClimbOutput = Mil50Array(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Diff = ClimbIndex - 14.5
+                Diff = (ClimbIndex - 14.5) / 0.5
                 MilClimbOutput = Mil50Array(29) - ((Mil50Array(29) - Mil50Array(30)) * Diff)
             ElseIf ClimbIndex = 15 Then
                 MilClimbOutput = Mil50Array(30)
@@ -1097,154 +1097,154 @@ Partial Public Class clsPW200
                 ' Exactly on the DragIndex 150 column, Mil100Array is read alone.
                 MilClimbOutput = Mil100Array(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Diff = ClimbIndex - 0
+                Diff = (ClimbIndex - 0) / 0.5
                 MilClimbOutput = Mil100Array(0) - ((Mil100Array(0) - Mil100Array(1)) * Diff)
             ElseIf ClimbIndex = 0.5 Then
                 MilClimbOutput = Mil100Array(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Diff = ClimbIndex - 0.5
+                Diff = (ClimbIndex - 0.5) / 0.5
                 MilClimbOutput = Mil100Array(1) - ((Mil100Array(1) - Mil100Array(2)) * Diff)
             ElseIf ClimbIndex = 1 Then
                 MilClimbOutput = Mil100Array(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Diff = ClimbIndex - 1
+                Diff = (ClimbIndex - 1) / 0.5
                 MilClimbOutput = Mil100Array(2) - ((Mil100Array(2) - Mil100Array(3)) * Diff)
             ElseIf ClimbIndex = 1.5 Then
                 MilClimbOutput = Mil100Array(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Diff = ClimbIndex - 1.5
+                Diff = (ClimbIndex - 1.5) / 0.5
                 MilClimbOutput = Mil100Array(3) - ((Mil100Array(3) - Mil100Array(4)) * Diff)
             ElseIf ClimbIndex = 2 Then
                 MilClimbOutput = Mil100Array(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Diff = ClimbIndex - 2
-                ' For ClimbIndex 2.2: Diff = 0.2, so 2.75 + (3.58 - 2.75) * 0.2 = 2.916.
+                Diff = (ClimbIndex - 2) / 0.5
+                ' For ClimbIndex 2.2: Diff = 0.4, so 2.75 + (3.58 - 2.75) * 0.4 = 3.082.
                 MilClimbOutput = Mil100Array(4) - ((Mil100Array(4) - Mil100Array(5)) * Diff)
             ElseIf ClimbIndex = 2.5 Then
                 MilClimbOutput = Mil100Array(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Diff = ClimbIndex - 2.5
+                Diff = (ClimbIndex - 2.5) / 0.5
                 MilClimbOutput = Mil100Array(5) - ((Mil100Array(5) - Mil100Array(6)) * Diff)
             ElseIf ClimbIndex = 3 Then
                 MilClimbOutput = Mil100Array(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Diff = ClimbIndex - 3
+                Diff = (ClimbIndex - 3) / 0.5
                 MilClimbOutput = Mil100Array(6) - ((Mil100Array(6) - Mil100Array(7)) * Diff)
             ElseIf ClimbIndex = 3.5 Then
                 MilClimbOutput = Mil100Array(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Diff = ClimbIndex - 3.5
+                Diff = (ClimbIndex - 3.5) / 0.5
                 MilClimbOutput = Mil100Array(7) - ((Mil100Array(7) - Mil100Array(8)) * Diff)
             ElseIf ClimbIndex = 4 Then
                 MilClimbOutput = Mil100Array(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Diff = ClimbIndex - 4
+                Diff = (ClimbIndex - 4) / 0.5
                 MilClimbOutput = Mil100Array(8) - ((Mil100Array(8) - Mil100Array(9)) * Diff)
             ElseIf ClimbIndex = 4.5 Then
                 MilClimbOutput = Mil100Array(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Diff = ClimbIndex - 4.5
+                Diff = (ClimbIndex - 4.5) / 0.5
                 MilClimbOutput = Mil100Array(9) - ((Mil100Array(9) - Mil100Array(10)) * Diff)
             ElseIf ClimbIndex = 5 Then
                 MilClimbOutput = Mil100Array(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Diff = ClimbIndex - 5
+                Diff = (ClimbIndex - 5) / 0.5
                 MilClimbOutput = Mil100Array(10) - ((Mil100Array(10) - Mil100Array(11)) * Diff)
             ElseIf ClimbIndex = 5.5 Then
                 MilClimbOutput = Mil100Array(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Diff = ClimbIndex - 5.5
+                Diff = (ClimbIndex - 5.5) / 0.5
                 MilClimbOutput = Mil100Array(11) - ((Mil100Array(11) - Mil100Array(12)) * Diff)
             ElseIf ClimbIndex = 6 Then
                 MilClimbOutput = Mil100Array(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Diff = ClimbIndex - 6
+                Diff = (ClimbIndex - 6) / 0.5
                 MilClimbOutput = Mil100Array(12) - ((Mil100Array(12) - Mil100Array(13)) * Diff)
             ElseIf ClimbIndex = 6.5 Then
                 MilClimbOutput = Mil100Array(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Diff = ClimbIndex - 6.5
-                ' For ClimbIndex 6.8: Diff = 0.3, so 15.98 + (18.2 - 15.98) * 0.3 = 16.646.
+                Diff = (ClimbIndex - 6.5) / 0.5
+                ' For ClimbIndex 6.8: Diff = 0.6, so 15.98 + (18.2 - 15.98) * 0.6 = 17.312.
                 MilClimbOutput = Mil100Array(13) - ((Mil100Array(13) - Mil100Array(14)) * Diff)
             ElseIf ClimbIndex = 7 Then
                 MilClimbOutput = Mil100Array(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Diff = ClimbIndex - 7
+                Diff = (ClimbIndex - 7) / 0.5
                 MilClimbOutput = Mil100Array(14) - ((Mil100Array(14) - Mil100Array(15)) * Diff)
             ElseIf ClimbIndex = 7.5 Then
                 MilClimbOutput = Mil100Array(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Diff = ClimbIndex - 7.5
+                Diff = (ClimbIndex - 7.5) / 0.5
                 MilClimbOutput = Mil100Array(15) - ((Mil100Array(15) - Mil100Array(16)) * Diff)
             ElseIf ClimbIndex = 8 Then
                 MilClimbOutput = Mil100Array(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Diff = ClimbIndex - 8
+                Diff = (ClimbIndex - 8) / 0.5
                 MilClimbOutput = Mil100Array(16) - ((Mil100Array(16) - Mil100Array(17)) * Diff)
             ElseIf ClimbIndex = 8.5 Then
                 MilClimbOutput = Mil100Array(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Diff = ClimbIndex - 8.5
+                Diff = (ClimbIndex - 8.5) / 0.5
                 MilClimbOutput = Mil100Array(17) - ((Mil100Array(17) - Mil100Array(18)) * Diff)
             ElseIf ClimbIndex = 9 Then
                 MilClimbOutput = Mil100Array(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Diff = ClimbIndex - 9
+                Diff = (ClimbIndex - 9) / 0.5
                 MilClimbOutput = Mil100Array(18) - ((Mil100Array(18) - Mil100Array(19)) * Diff)
             ElseIf ClimbIndex = 9.5 Then
                 MilClimbOutput = Mil100Array(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Diff = ClimbIndex - 9.5
+                Diff = (ClimbIndex - 9.5) / 0.5
                 MilClimbOutput = Mil100Array(19) - ((Mil100Array(19) - Mil100Array(20)) * Diff)
             ElseIf ClimbIndex = 10 Then
                 MilClimbOutput = Mil100Array(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Diff = ClimbIndex - 10
+                Diff = (ClimbIndex - 10) / 0.5
                 MilClimbOutput = Mil100Array(20) - ((Mil100Array(20) - Mil100Array(21)) * Diff)
             ElseIf ClimbIndex = 10.5 Then
                 MilClimbOutput = Mil100Array(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Diff = ClimbIndex - 10.5
+                Diff = (ClimbIndex - 10.5) / 0.5
                 MilClimbOutput = Mil100Array(21) - ((Mil100Array(21) - Mil100Array(22)) * Diff)
             ElseIf ClimbIndex = 11 Then
                 MilClimbOutput = Mil100Array(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Diff = ClimbIndex - 11
+                Diff = (ClimbIndex - 11) / 0.5
                 MilClimbOutput = Mil100Array(22) - ((Mil100Array(22) - Mil100Array(23)) * Diff)
             ElseIf ClimbIndex = 11.5 Then
                 MilClimbOutput = Mil100Array(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Diff = ClimbIndex - 11.5
+                Diff = (ClimbIndex - 11.5) / 0.5
                 MilClimbOutput = Mil100Array(23) - ((Mil100Array(23) - Mil100Array(24)) * Diff)
             ElseIf ClimbIndex = 12 Then
                 MilClimbOutput = Mil100Array(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Diff = ClimbIndex - 12
+                Diff = (ClimbIndex - 12) / 0.5
                 MilClimbOutput = Mil100Array(24) - ((Mil100Array(24) - Mil100Array(25)) * Diff)
             ElseIf ClimbIndex = 12.5 Then
                 MilClimbOutput = Mil100Array(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Diff = ClimbIndex - 12.5
+                Diff = (ClimbIndex - 12.5) / 0.5
                 MilClimbOutput = Mil100Array(25) - ((Mil100Array(25) - Mil100Array(26)) * Diff)
             ElseIf ClimbIndex = 13 Then
                 MilClimbOutput = Mil100Array(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Diff = ClimbIndex - 13
+                Diff = (ClimbIndex - 13) / 0.5
                 MilClimbOutput = Mil100Array(26) - ((Mil100Array(26) - Mil100Array(27)) * Diff)
             ElseIf ClimbIndex = 13.5 Then
                 MilClimbOutput = Mil100Array(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Diff = ClimbIndex - 13.5
+                Diff = (ClimbIndex - 13.5) / 0.5
                 MilClimbOutput = Mil100Array(27) - ((Mil100Array(27) - Mil100Array(28)) * Diff)
             ElseIf ClimbIndex = 14 Then
                 MilClimbOutput = Mil100Array(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Diff = ClimbIndex - 14
+                Diff = (ClimbIndex - 14) / 0.5
                 MilClimbOutput = Mil100Array(28) - ((Mil100Array(28) - Mil100Array(29)) * Diff)
             ElseIf ClimbIndex = 14.5 Then
                 MilClimbOutput = Mil100Array(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Diff = ClimbIndex - 14.5
+                Diff = (ClimbIndex - 14.5) / 0.5
                 MilClimbOutput = Mil100Array(29) - ((Mil100Array(29) - Mil100Array(30)) * Diff)
             ElseIf ClimbIndex = 15 Then
                 MilClimbOutput = Mil100Array(30)
@@ -1367,154 +1367,154 @@ Partial Public Class clsPW200
                 ' Exactly on the DragIndex 200 column, Mil150Array is read alone.
                 MilClimbOutput = Mil150Array(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Diff = ClimbIndex - 0
+                Diff = (ClimbIndex - 0) / 0.5
                 MilClimbOutput = Mil150Array(0) - ((Mil150Array(0) - Mil150Array(1)) * Diff)
             ElseIf ClimbIndex = 0.5 Then
                 MilClimbOutput = Mil150Array(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Diff = ClimbIndex - 0.5
+                Diff = (ClimbIndex - 0.5) / 0.5
                 MilClimbOutput = Mil150Array(1) - ((Mil150Array(1) - Mil150Array(2)) * Diff)
             ElseIf ClimbIndex = 1 Then
                 MilClimbOutput = Mil150Array(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Diff = ClimbIndex - 1
+                Diff = (ClimbIndex - 1) / 0.5
                 MilClimbOutput = Mil150Array(2) - ((Mil150Array(2) - Mil150Array(3)) * Diff)
             ElseIf ClimbIndex = 1.5 Then
                 MilClimbOutput = Mil150Array(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Diff = ClimbIndex - 1.5
+                Diff = (ClimbIndex - 1.5) / 0.5
                 MilClimbOutput = Mil150Array(3) - ((Mil150Array(3) - Mil150Array(4)) * Diff)
             ElseIf ClimbIndex = 2 Then
                 MilClimbOutput = Mil150Array(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Diff = ClimbIndex - 2
-                ' For ClimbIndex 2.4: Diff = 0.4, so 3 + (4 - 3) * 0.4 = 3.4.
+                Diff = (ClimbIndex - 2) / 0.5
+                ' For ClimbIndex 2.4: Diff = 0.8, so 3 + (4 - 3) * 0.8 = 3.8.
                 MilClimbOutput = Mil150Array(4) - ((Mil150Array(4) - Mil150Array(5)) * Diff)
             ElseIf ClimbIndex = 2.5 Then
                 MilClimbOutput = Mil150Array(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Diff = ClimbIndex - 2.5
+                Diff = (ClimbIndex - 2.5) / 0.5
                 MilClimbOutput = Mil150Array(5) - ((Mil150Array(5) - Mil150Array(6)) * Diff)
             ElseIf ClimbIndex = 3 Then
                 MilClimbOutput = Mil150Array(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Diff = ClimbIndex - 3
+                Diff = (ClimbIndex - 3) / 0.5
                 MilClimbOutput = Mil150Array(6) - ((Mil150Array(6) - Mil150Array(7)) * Diff)
             ElseIf ClimbIndex = 3.5 Then
                 MilClimbOutput = Mil150Array(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Diff = ClimbIndex - 3.5
+                Diff = (ClimbIndex - 3.5) / 0.5
                 MilClimbOutput = Mil150Array(7) - ((Mil150Array(7) - Mil150Array(8)) * Diff)
             ElseIf ClimbIndex = 4 Then
                 MilClimbOutput = Mil150Array(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Diff = ClimbIndex - 4
+                Diff = (ClimbIndex - 4) / 0.5
                 MilClimbOutput = Mil150Array(8) - ((Mil150Array(8) - Mil150Array(9)) * Diff)
             ElseIf ClimbIndex = 4.5 Then
                 MilClimbOutput = Mil150Array(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Diff = ClimbIndex - 4.5
+                Diff = (ClimbIndex - 4.5) / 0.5
                 MilClimbOutput = Mil150Array(9) - ((Mil150Array(9) - Mil150Array(10)) * Diff)
             ElseIf ClimbIndex = 5 Then
                 MilClimbOutput = Mil150Array(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Diff = ClimbIndex - 5
-                ' For ClimbIndex 5.1: Diff = 0.1, so 11.6 + (14.5 - 11.6) * 0.1 = 11.89.
+                Diff = (ClimbIndex - 5) / 0.5
+                ' For ClimbIndex 5.1: Diff = 0.2, so 11.6 + (14.5 - 11.6) * 0.2 = 12.18.
                 MilClimbOutput = Mil150Array(10) - ((Mil150Array(10) - Mil150Array(11)) * Diff)
             ElseIf ClimbIndex = 5.5 Then
                 MilClimbOutput = Mil150Array(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Diff = ClimbIndex - 5.5
+                Diff = (ClimbIndex - 5.5) / 0.5
                 MilClimbOutput = Mil150Array(11) - ((Mil150Array(11) - Mil150Array(12)) * Diff)
             ElseIf ClimbIndex = 6 Then
                 MilClimbOutput = Mil150Array(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Diff = ClimbIndex - 6
+                Diff = (ClimbIndex - 6) / 0.5
                 MilClimbOutput = Mil150Array(12) - ((Mil150Array(12) - Mil150Array(13)) * Diff)
             ElseIf ClimbIndex = 6.5 Then
                 MilClimbOutput = Mil150Array(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Diff = ClimbIndex - 6.5
+                Diff = (ClimbIndex - 6.5) / 0.5
                 MilClimbOutput = Mil150Array(13) - ((Mil150Array(13) - Mil150Array(14)) * Diff)
             ElseIf ClimbIndex = 7 Then
                 MilClimbOutput = Mil150Array(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Diff = ClimbIndex - 7
+                Diff = (ClimbIndex - 7) / 0.5
                 MilClimbOutput = Mil150Array(14) - ((Mil150Array(14) - Mil150Array(15)) * Diff)
             ElseIf ClimbIndex = 7.5 Then
                 MilClimbOutput = Mil150Array(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Diff = ClimbIndex - 7.5
+                Diff = (ClimbIndex - 7.5) / 0.5
                 MilClimbOutput = Mil150Array(15) - ((Mil150Array(15) - Mil150Array(16)) * Diff)
             ElseIf ClimbIndex = 8 Then
                 MilClimbOutput = Mil150Array(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Diff = ClimbIndex - 8
+                Diff = (ClimbIndex - 8) / 0.5
                 MilClimbOutput = Mil150Array(16) - ((Mil150Array(16) - Mil150Array(17)) * Diff)
             ElseIf ClimbIndex = 8.5 Then
                 MilClimbOutput = Mil150Array(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Diff = ClimbIndex - 8.5
+                Diff = (ClimbIndex - 8.5) / 0.5
                 MilClimbOutput = Mil150Array(17) - ((Mil150Array(17) - Mil150Array(18)) * Diff)
             ElseIf ClimbIndex = 9 Then
                 MilClimbOutput = Mil150Array(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Diff = ClimbIndex - 9
+                Diff = (ClimbIndex - 9) / 0.5
                 MilClimbOutput = Mil150Array(18) - ((Mil150Array(18) - Mil150Array(19)) * Diff)
             ElseIf ClimbIndex = 9.5 Then
                 MilClimbOutput = Mil150Array(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Diff = ClimbIndex - 9.5
+                Diff = (ClimbIndex - 9.5) / 0.5
                 MilClimbOutput = Mil150Array(19) - ((Mil150Array(19) - Mil150Array(20)) * Diff)
             ElseIf ClimbIndex = 10 Then
                 MilClimbOutput = Mil150Array(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Diff = ClimbIndex - 10
+                Diff = (ClimbIndex - 10) / 0.5
                 MilClimbOutput = Mil150Array(20) - ((Mil150Array(20) - Mil150Array(21)) * Diff)
             ElseIf ClimbIndex = 10.5 Then
                 MilClimbOutput = Mil150Array(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Diff = ClimbIndex - 10.5
+                Diff = (ClimbIndex - 10.5) / 0.5
                 MilClimbOutput = Mil150Array(21) - ((Mil150Array(21) - Mil150Array(22)) * Diff)
             ElseIf ClimbIndex = 11 Then
                 MilClimbOutput = Mil150Array(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Diff = ClimbIndex - 11
+                Diff = (ClimbIndex - 11) / 0.5
                 MilClimbOutput = Mil150Array(22) - ((Mil150Array(22) - Mil150Array(23)) * Diff)
             ElseIf ClimbIndex = 11.5 Then
                 MilClimbOutput = Mil150Array(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Diff = ClimbIndex - 11.5
+                Diff = (ClimbIndex - 11.5) / 0.5
                 MilClimbOutput = Mil150Array(23) - ((Mil150Array(23) - Mil150Array(24)) * Diff)
             ElseIf ClimbIndex = 12 Then
                 MilClimbOutput = Mil150Array(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Diff = ClimbIndex - 12
+                Diff = (ClimbIndex - 12) / 0.5
                 MilClimbOutput = Mil150Array(24) - ((Mil150Array(24) - Mil150Array(25)) * Diff)
             ElseIf ClimbIndex = 12.5 Then
                 MilClimbOutput = Mil150Array(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Diff = ClimbIndex - 12.5
+                Diff = (ClimbIndex - 12.5) / 0.5
                 MilClimbOutput = Mil150Array(25) - ((Mil150Array(25) - Mil150Array(26)) * Diff)
             ElseIf ClimbIndex = 13 Then
                 MilClimbOutput = Mil150Array(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Diff = ClimbIndex - 13
+                Diff = (ClimbIndex - 13) / 0.5
                 MilClimbOutput = Mil150Array(26) - ((Mil150Array(26) - Mil150Array(27)) * Diff)
             ElseIf ClimbIndex = 13.5 Then
                 MilClimbOutput = Mil150Array(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Diff = ClimbIndex - 13.5
+                Diff = (ClimbIndex - 13.5) / 0.5
                 MilClimbOutput = Mil150Array(27) - ((Mil150Array(27) - Mil150Array(28)) * Diff)
             ElseIf ClimbIndex = 14 Then
                 MilClimbOutput = Mil150Array(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Diff = ClimbIndex - 14
+                Diff = (ClimbIndex - 14) / 0.5
                 MilClimbOutput = Mil150Array(28) - ((Mil150Array(28) - Mil150Array(29)) * Diff)
             ElseIf ClimbIndex = 14.5 Then
                 MilClimbOutput = Mil150Array(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Diff = ClimbIndex - 14.5
+                Diff = (ClimbIndex - 14.5) / 0.5
                 MilClimbOutput = Mil150Array(29) - ((Mil150Array(29) - Mil150Array(30)) * Diff)
             ElseIf ClimbIndex = 15 Then
                 MilClimbOutput = Mil150Array(30)
@@ -1638,154 +1638,154 @@ Partial Public Class clsPW200
                 ' Exactly on the DragIndex 300 column, Mil200Array is read alone.
                 MilClimbOutput = Mil200Array(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Diff = ClimbIndex - 0
+                Diff = (ClimbIndex - 0) / 0.5
                 MilClimbOutput = Mil200Array(0) - ((Mil200Array(0) - Mil200Array(1)) * Diff)
             ElseIf ClimbIndex = 0.5 Then
                 MilClimbOutput = Mil200Array(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Diff = ClimbIndex - 0.5
+                Diff = (ClimbIndex - 0.5) / 0.5
                 MilClimbOutput = Mil200Array(1) - ((Mil200Array(1) - Mil200Array(2)) * Diff)
             ElseIf ClimbIndex = 1 Then
                 MilClimbOutput = Mil200Array(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Diff = ClimbIndex - 1
+                Diff = (ClimbIndex - 1) / 0.5
                 MilClimbOutput = Mil200Array(2) - ((Mil200Array(2) - Mil200Array(3)) * Diff)
             ElseIf ClimbIndex = 1.5 Then
                 MilClimbOutput = Mil200Array(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Diff = ClimbIndex - 1.5
-                ' For ClimbIndex 1.6: Diff = 0.1, so 2.4 + (3.1 - 2.4) * 0.1 = 2.47.
+                Diff = (ClimbIndex - 1.5) / 0.5
+                ' For ClimbIndex 1.6: Diff = 0.2, so 2.4 + (3.1 - 2.4) * 0.2 = 2.54.
                 MilClimbOutput = Mil200Array(3) - ((Mil200Array(3) - Mil200Array(4)) * Diff)
             ElseIf ClimbIndex = 2 Then
                 MilClimbOutput = Mil200Array(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Diff = ClimbIndex - 2
+                Diff = (ClimbIndex - 2) / 0.5
                 MilClimbOutput = Mil200Array(4) - ((Mil200Array(4) - Mil200Array(5)) * Diff)
             ElseIf ClimbIndex = 2.5 Then
                 MilClimbOutput = Mil200Array(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Diff = ClimbIndex - 2.5
+                Diff = (ClimbIndex - 2.5) / 0.5
                 MilClimbOutput = Mil200Array(5) - ((Mil200Array(5) - Mil200Array(6)) * Diff)
             ElseIf ClimbIndex = 3 Then
                 MilClimbOutput = Mil200Array(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Diff = ClimbIndex - 3
-                ' For ClimbIndex 3.2: Diff = 0.2, so 5.5 + (7.55 - 5.5) * 0.2 = 5.91.
+                Diff = (ClimbIndex - 3) / 0.5
+                ' For ClimbIndex 3.2: Diff = 0.4, so 5.5 + (7.55 - 5.5) * 0.4 = 6.32.
                 MilClimbOutput = Mil200Array(6) - ((Mil200Array(6) - Mil200Array(7)) * Diff)
             ElseIf ClimbIndex = 3.5 Then
                 MilClimbOutput = Mil200Array(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Diff = ClimbIndex - 3.5
+                Diff = (ClimbIndex - 3.5) / 0.5
                 MilClimbOutput = Mil200Array(7) - ((Mil200Array(7) - Mil200Array(8)) * Diff)
             ElseIf ClimbIndex = 4 Then
                 MilClimbOutput = Mil200Array(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Diff = ClimbIndex - 4
+                Diff = (ClimbIndex - 4) / 0.5
                 MilClimbOutput = Mil200Array(8) - ((Mil200Array(8) - Mil200Array(9)) * Diff)
             ElseIf ClimbIndex = 4.5 Then
                 MilClimbOutput = Mil200Array(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Diff = ClimbIndex - 4.5
+                Diff = (ClimbIndex - 4.5) / 0.5
                 MilClimbOutput = Mil200Array(9) - ((Mil200Array(9) - Mil200Array(10)) * Diff)
             ElseIf ClimbIndex = 5 Then
                 MilClimbOutput = Mil200Array(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Diff = ClimbIndex - 5
+                Diff = (ClimbIndex - 5) / 0.5
                 MilClimbOutput = Mil200Array(10) - ((Mil200Array(10) - Mil200Array(11)) * Diff)
             ElseIf ClimbIndex = 5.5 Then
                 MilClimbOutput = Mil200Array(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Diff = ClimbIndex - 5.5
+                Diff = (ClimbIndex - 5.5) / 0.5
                 MilClimbOutput = Mil200Array(11) - ((Mil200Array(11) - Mil200Array(12)) * Diff)
             ElseIf ClimbIndex = 6 Then
                 MilClimbOutput = Mil200Array(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Diff = ClimbIndex - 6
+                Diff = (ClimbIndex - 6) / 0.5
                 MilClimbOutput = Mil200Array(12) - ((Mil200Array(12) - Mil200Array(13)) * Diff)
             ElseIf ClimbIndex = 6.5 Then
                 MilClimbOutput = Mil200Array(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Diff = ClimbIndex - 6.5
+                Diff = (ClimbIndex - 6.5) / 0.5
                 MilClimbOutput = Mil200Array(13) - ((Mil200Array(13) - Mil200Array(14)) * Diff)
             ElseIf ClimbIndex = 7 Then
                 MilClimbOutput = Mil200Array(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Diff = ClimbIndex - 7
+                Diff = (ClimbIndex - 7) / 0.5
                 MilClimbOutput = Mil200Array(14) - ((Mil200Array(14) - Mil200Array(15)) * Diff)
             ElseIf ClimbIndex = 7.5 Then
                 MilClimbOutput = Mil200Array(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Diff = ClimbIndex - 7.5
+                Diff = (ClimbIndex - 7.5) / 0.5
                 MilClimbOutput = Mil200Array(15) - ((Mil200Array(15) - Mil200Array(16)) * Diff)
             ElseIf ClimbIndex = 8 Then
                 MilClimbOutput = Mil200Array(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Diff = ClimbIndex - 8
+                Diff = (ClimbIndex - 8) / 0.5
                 MilClimbOutput = Mil200Array(16) - ((Mil200Array(16) - Mil200Array(17)) * Diff)
             ElseIf ClimbIndex = 8.5 Then
                 MilClimbOutput = Mil200Array(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Diff = ClimbIndex - 8.5
+                Diff = (ClimbIndex - 8.5) / 0.5
                 MilClimbOutput = Mil200Array(17) - ((Mil200Array(17) - Mil200Array(18)) * Diff)
             ElseIf ClimbIndex = 9 Then
                 MilClimbOutput = Mil200Array(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Diff = ClimbIndex - 9
+                Diff = (ClimbIndex - 9) / 0.5
                 MilClimbOutput = Mil200Array(18) - ((Mil200Array(18) - Mil200Array(19)) * Diff)
             ElseIf ClimbIndex = 9.5 Then
                 MilClimbOutput = Mil200Array(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Diff = ClimbIndex - 9.5
+                Diff = (ClimbIndex - 9.5) / 0.5
                 MilClimbOutput = Mil200Array(19) - ((Mil200Array(19) - Mil200Array(20)) * Diff)
             ElseIf ClimbIndex = 10 Then
                 MilClimbOutput = Mil200Array(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Diff = ClimbIndex - 10
+                Diff = (ClimbIndex - 10) / 0.5
                 MilClimbOutput = Mil200Array(20) - ((Mil200Array(20) - Mil200Array(21)) * Diff)
             ElseIf ClimbIndex = 10.5 Then
                 MilClimbOutput = Mil200Array(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Diff = ClimbIndex - 10.5
+                Diff = (ClimbIndex - 10.5) / 0.5
                 MilClimbOutput = Mil200Array(21) - ((Mil200Array(21) - Mil200Array(22)) * Diff)
             ElseIf ClimbIndex = 11 Then
                 MilClimbOutput = Mil200Array(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Diff = ClimbIndex - 11
+                Diff = (ClimbIndex - 11) / 0.5
                 MilClimbOutput = Mil200Array(22) - ((Mil200Array(22) - Mil200Array(23)) * Diff)
             ElseIf ClimbIndex = 11.5 Then
                 MilClimbOutput = Mil200Array(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Diff = ClimbIndex - 11.5
+                Diff = (ClimbIndex - 11.5) / 0.5
                 MilClimbOutput = Mil200Array(23) - ((Mil200Array(23) - Mil200Array(24)) * Diff)
             ElseIf ClimbIndex = 12 Then
                 MilClimbOutput = Mil200Array(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Diff = ClimbIndex - 12
+                Diff = (ClimbIndex - 12) / 0.5
                 MilClimbOutput = Mil200Array(24) - ((Mil200Array(24) - Mil200Array(25)) * Diff)
             ElseIf ClimbIndex = 12.5 Then
                 MilClimbOutput = Mil200Array(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Diff = ClimbIndex - 12.5
+                Diff = (ClimbIndex - 12.5) / 0.5
                 MilClimbOutput = Mil200Array(25) - ((Mil200Array(25) - Mil200Array(26)) * Diff)
             ElseIf ClimbIndex = 13 Then
                 MilClimbOutput = Mil200Array(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Diff = ClimbIndex - 13
+                Diff = (ClimbIndex - 13) / 0.5
                 MilClimbOutput = Mil200Array(26) - ((Mil200Array(26) - Mil200Array(27)) * Diff)
             ElseIf ClimbIndex = 13.5 Then
                 MilClimbOutput = Mil200Array(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Diff = ClimbIndex - 13.5
+                Diff = (ClimbIndex - 13.5) / 0.5
                 MilClimbOutput = Mil200Array(27) - ((Mil200Array(27) - Mil200Array(28)) * Diff)
             ElseIf ClimbIndex = 14 Then
                 MilClimbOutput = Mil200Array(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Diff = ClimbIndex - 14
+                Diff = (ClimbIndex - 14) / 0.5
                 MilClimbOutput = Mil200Array(28) - ((Mil200Array(28) - Mil200Array(29)) * Diff)
             ElseIf ClimbIndex = 14.5 Then
                 MilClimbOutput = Mil200Array(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Diff = ClimbIndex - 14.5
+                Diff = (ClimbIndex - 14.5) / 0.5
                 MilClimbOutput = Mil200Array(29) - ((Mil200Array(29) - Mil200Array(30)) * Diff)
             ElseIf ClimbIndex = 15 Then
                 MilClimbOutput = Mil200Array(30)
@@ -1909,154 +1909,154 @@ Partial Public Class clsPW200
                 ' a DragIndex above 400, so such input returns 0.
                 MilClimbOutput = Mil300Array(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Diff = ClimbIndex - 0
+                Diff = (ClimbIndex - 0) / 0.5
                 MilClimbOutput = Mil300Array(0) - ((Mil300Array(0) - Mil300Array(1)) * Diff)
             ElseIf ClimbIndex = 0.5 Then
                 MilClimbOutput = Mil300Array(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Diff = ClimbIndex - 0.5
+                Diff = (ClimbIndex - 0.5) / 0.5
                 MilClimbOutput = Mil300Array(1) - ((Mil300Array(1) - Mil300Array(2)) * Diff)
             ElseIf ClimbIndex = 1 Then
                 MilClimbOutput = Mil300Array(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Diff = ClimbIndex - 1
+                Diff = (ClimbIndex - 1) / 0.5
                 MilClimbOutput = Mil300Array(2) - ((Mil300Array(2) - Mil300Array(3)) * Diff)
             ElseIf ClimbIndex = 1.5 Then
                 MilClimbOutput = Mil300Array(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Diff = ClimbIndex - 1.5
-                ' For ClimbIndex 1.7: Diff = 0.2, so 2.85 + (3.8 - 2.85) * 0.2 = 3.04.
+                Diff = (ClimbIndex - 1.5) / 0.5
+                ' For ClimbIndex 1.7: Diff = 0.4, so 2.85 + (3.8 - 2.85) * 0.4 = 3.23.
                 MilClimbOutput = Mil300Array(3) - ((Mil300Array(3) - Mil300Array(4)) * Diff)
             ElseIf ClimbIndex = 2 Then
                 MilClimbOutput = Mil300Array(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Diff = ClimbIndex - 2
+                Diff = (ClimbIndex - 2) / 0.5
                 MilClimbOutput = Mil300Array(4) - ((Mil300Array(4) - Mil300Array(5)) * Diff)
             ElseIf ClimbIndex = 2.5 Then
                 MilClimbOutput = Mil300Array(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Diff = ClimbIndex - 2.5
+                Diff = (ClimbIndex - 2.5) / 0.5
                 MilClimbOutput = Mil300Array(5) - ((Mil300Array(5) - Mil300Array(6)) * Diff)
             ElseIf ClimbIndex = 3 Then
                 MilClimbOutput = Mil300Array(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Diff = ClimbIndex - 3
+                Diff = (ClimbIndex - 3) / 0.5
                 MilClimbOutput = Mil300Array(6) - ((Mil300Array(6) - Mil300Array(7)) * Diff)
             ElseIf ClimbIndex = 3.5 Then
                 MilClimbOutput = Mil300Array(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Diff = ClimbIndex - 3.5
-                ' For ClimbIndex 3.9: Diff = 0.4, so 10 + (17 - 10) * 0.4 = 12.8.
+                Diff = (ClimbIndex - 3.5) / 0.5
+                ' For ClimbIndex 3.9: Diff = 0.8, so 10 + (17 - 10) * 0.8 = 15.6.
                 MilClimbOutput = Mil300Array(7) - ((Mil300Array(7) - Mil300Array(8)) * Diff)
             ElseIf ClimbIndex = 4 Then
                 MilClimbOutput = Mil300Array(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Diff = ClimbIndex - 4
+                Diff = (ClimbIndex - 4) / 0.5
                 MilClimbOutput = Mil300Array(8) - ((Mil300Array(8) - Mil300Array(9)) * Diff)
             ElseIf ClimbIndex = 4.5 Then
                 MilClimbOutput = Mil300Array(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Diff = ClimbIndex - 4.5
+                Diff = (ClimbIndex - 4.5) / 0.5
                 MilClimbOutput = Mil300Array(9) - ((Mil300Array(9) - Mil300Array(10)) * Diff)
             ElseIf ClimbIndex = 5 Then
                 MilClimbOutput = Mil300Array(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Diff = ClimbIndex - 5
+                Diff = (ClimbIndex - 5) / 0.5
                 MilClimbOutput = Mil300Array(10) - ((Mil300Array(10) - Mil300Array(11)) * Diff)
             ElseIf ClimbIndex = 5.5 Then
                 MilClimbOutput = Mil300Array(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Diff = ClimbIndex - 5.5
+                Diff = (ClimbIndex - 5.5) / 0.5
                 MilClimbOutput = Mil300Array(11) - ((Mil300Array(11) - Mil300Array(12)) * Diff)
             ElseIf ClimbIndex = 6 Then
                 MilClimbOutput = Mil300Array(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Diff = ClimbIndex - 6
+                Diff = (ClimbIndex - 6) / 0.5
                 MilClimbOutput = Mil300Array(12) - ((Mil300Array(12) - Mil300Array(13)) * Diff)
             ElseIf ClimbIndex = 6.5 Then
                 MilClimbOutput = Mil300Array(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Diff = ClimbIndex - 6.5
+                Diff = (ClimbIndex - 6.5) / 0.5
                 MilClimbOutput = Mil300Array(13) - ((Mil300Array(13) - Mil300Array(14)) * Diff)
             ElseIf ClimbIndex = 7 Then
                 MilClimbOutput = Mil300Array(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Diff = ClimbIndex - 7
+                Diff = (ClimbIndex - 7) / 0.5
                 MilClimbOutput = Mil300Array(14) - ((Mil300Array(14) - Mil300Array(15)) * Diff)
             ElseIf ClimbIndex = 7.5 Then
                 MilClimbOutput = Mil300Array(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Diff = ClimbIndex - 7.5
+                Diff = (ClimbIndex - 7.5) / 0.5
                 MilClimbOutput = Mil300Array(15) - ((Mil300Array(15) - Mil300Array(16)) * Diff)
             ElseIf ClimbIndex = 8 Then
                 MilClimbOutput = Mil300Array(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Diff = ClimbIndex - 8
+                Diff = (ClimbIndex - 8) / 0.5
                 MilClimbOutput = Mil300Array(16) - ((Mil300Array(16) - Mil300Array(17)) * Diff)
             ElseIf ClimbIndex = 8.5 Then
                 MilClimbOutput = Mil300Array(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Diff = ClimbIndex - 8.5
+                Diff = (ClimbIndex - 8.5) / 0.5
                 MilClimbOutput = Mil300Array(17) - ((Mil300Array(17) - Mil300Array(18)) * Diff)
             ElseIf ClimbIndex = 9 Then
                 MilClimbOutput = Mil300Array(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Diff = ClimbIndex - 9
+                Diff = (ClimbIndex - 9) / 0.5
                 MilClimbOutput = Mil300Array(18) - ((Mil300Array(18) - Mil300Array(19)) * Diff)
             ElseIf ClimbIndex = 9.5 Then
                 MilClimbOutput = Mil300Array(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Diff = ClimbIndex - 9.5
+                Diff = (ClimbIndex - 9.5) / 0.5
                 MilClimbOutput = Mil300Array(19) - ((Mil300Array(19) - Mil300Array(20)) * Diff)
             ElseIf ClimbIndex = 10 Then
                 MilClimbOutput = Mil300Array(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Diff = ClimbIndex - 10
+                Diff = (ClimbIndex - 10) / 0.5
                 MilClimbOutput = Mil300Array(20) - ((Mil300Array(20) - Mil300Array(21)) * Diff)
             ElseIf ClimbIndex = 10.5 Then
                 MilClimbOutput = Mil300Array(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Diff = ClimbIndex - 10.5
+                Diff = (ClimbIndex - 10.5) / 0.5
                 MilClimbOutput = Mil300Array(21) - ((Mil300Array(21) - Mil300Array(22)) * Diff)
             ElseIf ClimbIndex = 11 Then
                 MilClimbOutput = Mil300Array(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Diff = ClimbIndex - 11
+                Diff = (ClimbIndex - 11) / 0.5
                 MilClimbOutput = Mil300Array(22) - ((Mil300Array(22) - Mil300Array(23)) * Diff)
             ElseIf ClimbIndex = 11.5 Then
                 MilClimbOutput = Mil300Array(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Diff = ClimbIndex - 11.5
+                Diff = (ClimbIndex - 11.5) / 0.5
                 MilClimbOutput = Mil300Array(23) - ((Mil300Array(23) - Mil300Array(24)) * Diff)
             ElseIf ClimbIndex = 12 Then
                 MilClimbOutput = Mil300Array(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Diff = ClimbIndex - 12
+                Diff = (ClimbIndex - 12) / 0.5
                 MilClimbOutput = Mil300Array(24) - ((Mil300Array(24) - Mil300Array(25)) * Diff)
             ElseIf ClimbIndex = 12.5 Then
                 MilClimbOutput = Mil300Array(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Diff = ClimbIndex - 12.5
+                Diff = (ClimbIndex - 12.5) / 0.5
                 MilClimbOutput = Mil300Array(25) - ((Mil300Array(25) - Mil300Array(26)) * Diff)
             ElseIf ClimbIndex = 13 Then
                 MilClimbOutput = Mil300Array(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Diff = ClimbIndex - 13
+                Diff = (ClimbIndex - 13) / 0.5
                 MilClimbOutput = Mil300Array(26) - ((Mil300Array(26) - Mil300Array(27)) * Diff)
             ElseIf ClimbIndex = 13.5 Then
                 MilClimbOutput = Mil300Array(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Diff = ClimbIndex - 13.5
+                Diff = (ClimbIndex - 13.5) / 0.5
                 MilClimbOutput = Mil300Array(27) - ((Mil300Array(27) - Mil300Array(28)) * Diff)
             ElseIf ClimbIndex = 14 Then
                 MilClimbOutput = Mil300Array(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Diff = ClimbIndex - 14
+                Diff = (ClimbIndex - 14) / 0.5
                 MilClimbOutput = Mil300Array(28) - ((Mil300Array(28) - Mil300Array(29)) * Diff)
             ElseIf ClimbIndex = 14.5 Then
                 MilClimbOutput = Mil300Array(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Diff = ClimbIndex - 14.5
+                Diff = (ClimbIndex - 14.5) / 0.5
                 MilClimbOutput = Mil300Array(29) - ((Mil300Array(29) - Mil300Array(30)) * Diff)
             ElseIf ClimbIndex = 15 Then
                 MilClimbOutput = Mil300Array(30)
