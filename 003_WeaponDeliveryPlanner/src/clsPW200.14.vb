@@ -14,11 +14,11 @@ Partial Public Class clsPW200
         ' One table per charted drag index; the suffix is that drag index. Element k of each table
         ' holds the chart value for climb index k / 2, so element 9 belongs to climb index 4.5.
         Dim WeightD0(), WeightD50(), WeightD100(), WeightD150(), WeightD200(), WeightD300(), WeightD400() As Double
-        ' Term holds the distance above the lower climb breakpoint, but only in the branches where
+        ' Term holds the share of the 0.5 step above the lower climb breakpoint, but only where
         ' the drag index falls exactly on a table (50 through 400). It stays unused elsewhere.
         Dim Term As Double
-        ' Interp has two meanings. In the drag-index-0 branch it is the distance above the lower
-        ' climb breakpoint. In every branch where the drag index falls between two tables, it is
+        ' Interp has two meanings. In the drag-index-0 branch it is the share of the 0.5 climb step
+        ' passed. In every branch where the drag index falls between two tables, it is
         ' the fraction of the way from the lighter-drag table to the heavier one. Each branch sets
         ' it before reading it.
         Dim Interp As Double
@@ -250,13 +250,13 @@ Partial Public Class clsPW200
             If ClimbIndex = 0 Then
                 Result = WeightD0(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                ' Interp is the distance above the lower climb breakpoint. Inside this test it
-                ' lies strictly between 0 and 0.5.
-                Interp = ClimbIndex - 0
+                ' Interp is the share of the 0.5 step above the lower climb breakpoint. Inside this
+                ' test it lies strictly between 0 and 1.
+                Interp = (ClimbIndex - 0) / 0.5
                 ' This is the same arithmetic as WeightD0(0) + (WeightD0(1) - WeightD0(0)) *
-                ' Interp. With ClimbIndex = 0.25 it gives 0 - (0 - 0.3) * 0.25 = 0.075. With
+                ' Interp. With ClimbIndex = 0.25 it gives 0 - (0 - 0.3) * 0.5 = 0.15. With
                 ' ClimbIndex = 2.25 on the WeightD0(4)/WeightD0(5) pair it gives 1.3 - (1.3 -
-                ' 1.55) * 0.25 = 1.3625.
+                ' 1.55) * 0.5 = 1.425.
                 Result = WeightD0(0) - (WeightD0(0) - WeightD0(1)) * Interp
             ElseIf ClimbIndex = 0.5 Then
                 ' The exact-breakpoint tests use = on a Double. Half steps such as 0.5 and 2.5 are
@@ -264,147 +264,147 @@ Partial Public Class clsPW200
                 ' hair off a breakpoint goes to the neighbouring open-interval test instead.
                 Result = WeightD0(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Interp = ClimbIndex - 0.5
+                Interp = (ClimbIndex - 0.5) / 0.5
                 Result = WeightD0(1) - (WeightD0(1) - WeightD0(2)) * Interp
             ElseIf ClimbIndex = 1 Then
                 Result = WeightD0(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Interp = ClimbIndex - 1
+                Interp = (ClimbIndex - 1) / 0.5
                 Result = WeightD0(2) - (WeightD0(2) - WeightD0(3)) * Interp
             ElseIf ClimbIndex = 1.5 Then
                 Result = WeightD0(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Interp = ClimbIndex - 1.5
+                Interp = (ClimbIndex - 1.5) / 0.5
                 Result = WeightD0(3) - (WeightD0(3) - WeightD0(4)) * Interp
             ElseIf ClimbIndex = 2 Then
                 Result = WeightD0(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Interp = ClimbIndex - 2
+                Interp = (ClimbIndex - 2) / 0.5
                 Result = WeightD0(4) - (WeightD0(4) - WeightD0(5)) * Interp
             ElseIf ClimbIndex = 2.5 Then
                 Result = WeightD0(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Interp = ClimbIndex - 2.5
+                Interp = (ClimbIndex - 2.5) / 0.5
                 Result = WeightD0(5) - (WeightD0(5) - WeightD0(6)) * Interp
             ElseIf ClimbIndex = 3 Then
                 Result = WeightD0(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Interp = ClimbIndex - 3
+                Interp = (ClimbIndex - 3) / 0.5
                 Result = WeightD0(6) - (WeightD0(6) - WeightD0(7)) * Interp
             ElseIf ClimbIndex = 3.5 Then
                 Result = WeightD0(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Interp = ClimbIndex - 3.5
+                Interp = (ClimbIndex - 3.5) / 0.5
                 Result = WeightD0(7) - (WeightD0(7) - WeightD0(8)) * Interp
             ElseIf ClimbIndex = 4 Then
                 Result = WeightD0(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Interp = ClimbIndex - 4
+                Interp = (ClimbIndex - 4) / 0.5
                 Result = WeightD0(8) - (WeightD0(8) - WeightD0(9)) * Interp
             ElseIf ClimbIndex = 4.5 Then
                 Result = WeightD0(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Interp = ClimbIndex - 4.5
+                Interp = (ClimbIndex - 4.5) / 0.5
                 Result = WeightD0(9) - (WeightD0(9) - WeightD0(10)) * Interp
             ElseIf ClimbIndex = 5 Then
                 Result = WeightD0(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Interp = ClimbIndex - 5
+                Interp = (ClimbIndex - 5) / 0.5
                 Result = WeightD0(10) - (WeightD0(10) - WeightD0(11)) * Interp
             ElseIf ClimbIndex = 5.5 Then
                 Result = WeightD0(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Interp = ClimbIndex - 5.5
+                Interp = (ClimbIndex - 5.5) / 0.5
                 Result = WeightD0(11) - (WeightD0(11) - WeightD0(12)) * Interp
             ElseIf ClimbIndex = 6 Then
                 Result = WeightD0(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Interp = ClimbIndex - 6
+                Interp = (ClimbIndex - 6) / 0.5
                 Result = WeightD0(12) - (WeightD0(12) - WeightD0(13)) * Interp
             ElseIf ClimbIndex = 6.5 Then
                 Result = WeightD0(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Interp = ClimbIndex - 6.5
+                Interp = (ClimbIndex - 6.5) / 0.5
                 Result = WeightD0(13) - (WeightD0(13) - WeightD0(14)) * Interp
             ElseIf ClimbIndex = 7 Then
                 Result = WeightD0(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Interp = ClimbIndex - 7
+                Interp = (ClimbIndex - 7) / 0.5
                 Result = WeightD0(14) - (WeightD0(14) - WeightD0(15)) * Interp
             ElseIf ClimbIndex = 7.5 Then
                 Result = WeightD0(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Interp = ClimbIndex - 7.5
+                Interp = (ClimbIndex - 7.5) / 0.5
                 Result = WeightD0(15) - (WeightD0(15) - WeightD0(16)) * Interp
             ElseIf ClimbIndex = 8 Then
                 Result = WeightD0(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Interp = ClimbIndex - 8
+                Interp = (ClimbIndex - 8) / 0.5
                 Result = WeightD0(16) - (WeightD0(16) - WeightD0(17)) * Interp
             ElseIf ClimbIndex = 8.5 Then
                 Result = WeightD0(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Interp = ClimbIndex - 8.5
+                Interp = (ClimbIndex - 8.5) / 0.5
                 Result = WeightD0(17) - (WeightD0(17) - WeightD0(18)) * Interp
             ElseIf ClimbIndex = 9 Then
                 Result = WeightD0(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Interp = ClimbIndex - 9
+                Interp = (ClimbIndex - 9) / 0.5
                 Result = WeightD0(18) - (WeightD0(18) - WeightD0(19)) * Interp
             ElseIf ClimbIndex = 9.5 Then
                 Result = WeightD0(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Interp = ClimbIndex - 9.5
+                Interp = (ClimbIndex - 9.5) / 0.5
                 Result = WeightD0(19) - (WeightD0(19) - WeightD0(20)) * Interp
             ElseIf ClimbIndex = 10 Then
                 Result = WeightD0(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Interp = ClimbIndex - 10
+                Interp = (ClimbIndex - 10) / 0.5
                 Result = WeightD0(20) - (WeightD0(20) - WeightD0(21)) * Interp
             ElseIf ClimbIndex = 10.5 Then
                 Result = WeightD0(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Interp = ClimbIndex - 10.5
+                Interp = (ClimbIndex - 10.5) / 0.5
                 Result = WeightD0(21) - (WeightD0(21) - WeightD0(22)) * Interp
             ElseIf ClimbIndex = 11 Then
                 Result = WeightD0(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Interp = ClimbIndex - 11
+                Interp = (ClimbIndex - 11) / 0.5
                 Result = WeightD0(22) - (WeightD0(22) - WeightD0(23)) * Interp
             ElseIf ClimbIndex = 11.5 Then
                 Result = WeightD0(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Interp = ClimbIndex - 11.5
+                Interp = (ClimbIndex - 11.5) / 0.5
                 Result = WeightD0(23) - (WeightD0(23) - WeightD0(24)) * Interp
             ElseIf ClimbIndex = 12 Then
                 Result = WeightD0(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Interp = ClimbIndex - 12
+                Interp = (ClimbIndex - 12) / 0.5
                 Result = WeightD0(24) - (WeightD0(24) - WeightD0(25)) * Interp
             ElseIf ClimbIndex = 12.5 Then
                 Result = WeightD0(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Interp = ClimbIndex - 12.5
+                Interp = (ClimbIndex - 12.5) / 0.5
                 Result = WeightD0(25) - (WeightD0(25) - WeightD0(26)) * Interp
             ElseIf ClimbIndex = 13 Then
                 Result = WeightD0(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Interp = ClimbIndex - 13
+                Interp = (ClimbIndex - 13) / 0.5
                 Result = WeightD0(26) - (WeightD0(26) - WeightD0(27)) * Interp
             ElseIf ClimbIndex = 13.5 Then
                 Result = WeightD0(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Interp = ClimbIndex - 13.5
+                Interp = (ClimbIndex - 13.5) / 0.5
                 Result = WeightD0(27) - (WeightD0(27) - WeightD0(28)) * Interp
             ElseIf ClimbIndex = 14 Then
                 Result = WeightD0(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Interp = ClimbIndex - 14
+                Interp = (ClimbIndex - 14) / 0.5
                 Result = WeightD0(28) - (WeightD0(28) - WeightD0(29)) * Interp
             ElseIf ClimbIndex = 14.5 Then
                 Result = WeightD0(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Interp = ClimbIndex - 14.5
+                Interp = (ClimbIndex - 14.5) / 0.5
                 Result = WeightD0(29) - (WeightD0(29) - WeightD0(30)) * Interp
             ElseIf ClimbIndex = 15 Then
                 Result = WeightD0(30)
@@ -532,159 +532,159 @@ Partial Public Class clsPW200
                 Result = WeightD0(26) + (WeightD50(26) - WeightD0(26)) * Interp
             End If
         ElseIf DragIndex = 50 Then
-            ' At exactly drag 50 only WeightD50 is read. Term carries the climb distance, and
+            ' At exactly drag 50 only WeightD50 is read. Term carries the climb fraction, and
             ' Interp is left unassigned in this branch.
             If ClimbIndex = 0 Then
                 Result = WeightD50(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Term = ClimbIndex - 0
-                ' With ClimbIndex = 3.25, Term = 0.25 and Result = 1.9 - (1.9 - 2.21) * 0.25 =
-                ' 1.9775.
+                Term = (ClimbIndex - 0) / 0.5
+                ' With ClimbIndex = 3.25, Term = 0.5 and Result = 1.9 - (1.9 - 2.21) * 0.5 =
+                ' 2.055.
                 Result = WeightD50(0) - (WeightD50(0) - WeightD50(1)) * Term
             ElseIf ClimbIndex = 0.5 Then
                 Result = WeightD50(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Term = ClimbIndex - 0.5
+                Term = (ClimbIndex - 0.5) / 0.5
                 Result = WeightD50(1) - (WeightD50(1) - WeightD50(2)) * Term
             ElseIf ClimbIndex = 1 Then
                 Result = WeightD50(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Term = ClimbIndex - 1
+                Term = (ClimbIndex - 1) / 0.5
                 Result = WeightD50(2) - (WeightD50(2) - WeightD50(3)) * Term
             ElseIf ClimbIndex = 1.5 Then
                 Result = WeightD50(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Term = ClimbIndex - 1.5
+                Term = (ClimbIndex - 1.5) / 0.5
                 Result = WeightD50(3) - (WeightD50(3) - WeightD50(4)) * Term
             ElseIf ClimbIndex = 2 Then
                 Result = WeightD50(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Term = ClimbIndex - 2
+                Term = (ClimbIndex - 2) / 0.5
                 Result = WeightD50(4) - (WeightD50(4) - WeightD50(5)) * Term
             ElseIf ClimbIndex = 2.5 Then
                 Result = WeightD50(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Term = ClimbIndex - 2.5
+                Term = (ClimbIndex - 2.5) / 0.5
                 Result = WeightD50(5) - (WeightD50(5) - WeightD50(6)) * Term
             ElseIf ClimbIndex = 3 Then
                 Result = WeightD50(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Term = ClimbIndex - 3
+                Term = (ClimbIndex - 3) / 0.5
                 Result = WeightD50(6) - (WeightD50(6) - WeightD50(7)) * Term
             ElseIf ClimbIndex = 3.5 Then
                 Result = WeightD50(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Term = ClimbIndex - 3.5
+                Term = (ClimbIndex - 3.5) / 0.5
                 Result = WeightD50(7) - (WeightD50(7) - WeightD50(8)) * Term
             ElseIf ClimbIndex = 4 Then
                 Result = WeightD50(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Term = ClimbIndex - 4
+                Term = (ClimbIndex - 4) / 0.5
                 Result = WeightD50(8) - (WeightD50(8) - WeightD50(9)) * Term
             ElseIf ClimbIndex = 4.5 Then
                 Result = WeightD50(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Term = ClimbIndex - 4.5
+                Term = (ClimbIndex - 4.5) / 0.5
                 Result = WeightD50(9) - (WeightD50(9) - WeightD50(10)) * Term
             ElseIf ClimbIndex = 5 Then
                 Result = WeightD50(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Term = ClimbIndex - 5
+                Term = (ClimbIndex - 5) / 0.5
                 Result = WeightD50(10) - (WeightD50(10) - WeightD50(11)) * Term
             ElseIf ClimbIndex = 5.5 Then
                 Result = WeightD50(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Term = ClimbIndex - 5.5
+                Term = (ClimbIndex - 5.5) / 0.5
                 Result = WeightD50(11) - (WeightD50(11) - WeightD50(12)) * Term
             ElseIf ClimbIndex = 6 Then
                 Result = WeightD50(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Term = ClimbIndex - 6
+                Term = (ClimbIndex - 6) / 0.5
                 Result = WeightD50(12) - (WeightD50(12) - WeightD50(13)) * Term
             ElseIf ClimbIndex = 6.5 Then
                 Result = WeightD50(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Term = ClimbIndex - 6.5
+                Term = (ClimbIndex - 6.5) / 0.5
                 Result = WeightD50(13) - (WeightD50(13) - WeightD50(14)) * Term
             ElseIf ClimbIndex = 7 Then
                 Result = WeightD50(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Term = ClimbIndex - 7
+                Term = (ClimbIndex - 7) / 0.5
                 Result = WeightD50(14) - (WeightD50(14) - WeightD50(15)) * Term
             ElseIf ClimbIndex = 7.5 Then
                 Result = WeightD50(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Term = ClimbIndex - 7.5
+                Term = (ClimbIndex - 7.5) / 0.5
                 Result = WeightD50(15) - (WeightD50(15) - WeightD50(16)) * Term
             ElseIf ClimbIndex = 8 Then
                 Result = WeightD50(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Term = ClimbIndex - 8
+                Term = (ClimbIndex - 8) / 0.5
                 Result = WeightD50(16) - (WeightD50(16) - WeightD50(17)) * Term
             ElseIf ClimbIndex = 8.5 Then
                 Result = WeightD50(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Term = ClimbIndex - 8.5
+                Term = (ClimbIndex - 8.5) / 0.5
                 Result = WeightD50(17) - (WeightD50(17) - WeightD50(18)) * Term
             ElseIf ClimbIndex = 9 Then
                 Result = WeightD50(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Term = ClimbIndex - 9
+                Term = (ClimbIndex - 9) / 0.5
                 Result = WeightD50(18) - (WeightD50(18) - WeightD50(19)) * Term
             ElseIf ClimbIndex = 9.5 Then
                 Result = WeightD50(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Term = ClimbIndex - 9.5
+                Term = (ClimbIndex - 9.5) / 0.5
                 Result = WeightD50(19) - (WeightD50(19) - WeightD50(20)) * Term
             ElseIf ClimbIndex = 10 Then
                 Result = WeightD50(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Term = ClimbIndex - 10
+                Term = (ClimbIndex - 10) / 0.5
                 Result = WeightD50(20) - (WeightD50(20) - WeightD50(21)) * Term
             ElseIf ClimbIndex = 10.5 Then
                 Result = WeightD50(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Term = ClimbIndex - 10.5
+                Term = (ClimbIndex - 10.5) / 0.5
                 Result = WeightD50(21) - (WeightD50(21) - WeightD50(22)) * Term
             ElseIf ClimbIndex = 11 Then
                 Result = WeightD50(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Term = ClimbIndex - 11
+                Term = (ClimbIndex - 11) / 0.5
                 Result = WeightD50(22) - (WeightD50(22) - WeightD50(23)) * Term
             ElseIf ClimbIndex = 11.5 Then
                 Result = WeightD50(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Term = ClimbIndex - 11.5
+                Term = (ClimbIndex - 11.5) / 0.5
                 Result = WeightD50(23) - (WeightD50(23) - WeightD50(24)) * Term
             ElseIf ClimbIndex = 12 Then
                 Result = WeightD50(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Term = ClimbIndex - 12
+                Term = (ClimbIndex - 12) / 0.5
                 Result = WeightD50(24) - (WeightD50(24) - WeightD50(25)) * Term
             ElseIf ClimbIndex = 12.5 Then
                 Result = WeightD50(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Term = ClimbIndex - 12.5
+                Term = (ClimbIndex - 12.5) / 0.5
                 Result = WeightD50(25) - (WeightD50(25) - WeightD50(26)) * Term
             ElseIf ClimbIndex = 13 Then
                 Result = WeightD50(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Term = ClimbIndex - 13
+                Term = (ClimbIndex - 13) / 0.5
                 Result = WeightD50(26) - (WeightD50(26) - WeightD50(27)) * Term
             ElseIf ClimbIndex = 13.5 Then
                 Result = WeightD50(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Term = ClimbIndex - 13.5
+                Term = (ClimbIndex - 13.5) / 0.5
                 Result = WeightD50(27) - (WeightD50(27) - WeightD50(28)) * Term
             ElseIf ClimbIndex = 14 Then
                 Result = WeightD50(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Term = ClimbIndex - 14
+                Term = (ClimbIndex - 14) / 0.5
                 Result = WeightD50(28) - (WeightD50(28) - WeightD50(29)) * Term
             ElseIf ClimbIndex = 14.5 Then
                 Result = WeightD50(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Term = ClimbIndex - 14.5
+                Term = (ClimbIndex - 14.5) / 0.5
                 Result = WeightD50(29) - (WeightD50(29) - WeightD50(30)) * Term
             ElseIf ClimbIndex = 15 Then
                 Result = WeightD50(30)
@@ -802,156 +802,156 @@ Partial Public Class clsPW200
                 Result = WeightD50(26) + (WeightD100(26) - WeightD50(26)) * Interp
             End If
         ElseIf DragIndex = 100 Then
-            ' At exactly drag 100 only WeightD100 is read. The climb distance goes into Term.
+            ' At exactly drag 100 only WeightD100 is read. The climb fraction goes into Term.
             If ClimbIndex = 0 Then
                 Result = WeightD100(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Term = ClimbIndex - 0
+                Term = (ClimbIndex - 0) / 0.5
                 Result = WeightD100(0) - (WeightD100(0) - WeightD100(1)) * Term
             ElseIf ClimbIndex = 0.5 Then
                 Result = WeightD100(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Term = ClimbIndex - 0.5
+                Term = (ClimbIndex - 0.5) / 0.5
                 Result = WeightD100(1) - (WeightD100(1) - WeightD100(2)) * Term
             ElseIf ClimbIndex = 1 Then
                 Result = WeightD100(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Term = ClimbIndex - 1
+                Term = (ClimbIndex - 1) / 0.5
                 Result = WeightD100(2) - (WeightD100(2) - WeightD100(3)) * Term
             ElseIf ClimbIndex = 1.5 Then
                 Result = WeightD100(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Term = ClimbIndex - 1.5
+                Term = (ClimbIndex - 1.5) / 0.5
                 Result = WeightD100(3) - (WeightD100(3) - WeightD100(4)) * Term
             ElseIf ClimbIndex = 2 Then
                 Result = WeightD100(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Term = ClimbIndex - 2
+                Term = (ClimbIndex - 2) / 0.5
                 Result = WeightD100(4) - (WeightD100(4) - WeightD100(5)) * Term
             ElseIf ClimbIndex = 2.5 Then
                 Result = WeightD100(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Term = ClimbIndex - 2.5
+                Term = (ClimbIndex - 2.5) / 0.5
                 Result = WeightD100(5) - (WeightD100(5) - WeightD100(6)) * Term
             ElseIf ClimbIndex = 3 Then
                 Result = WeightD100(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Term = ClimbIndex - 3
+                Term = (ClimbIndex - 3) / 0.5
                 Result = WeightD100(6) - (WeightD100(6) - WeightD100(7)) * Term
             ElseIf ClimbIndex = 3.5 Then
                 Result = WeightD100(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Term = ClimbIndex - 3.5
+                Term = (ClimbIndex - 3.5) / 0.5
                 Result = WeightD100(7) - (WeightD100(7) - WeightD100(8)) * Term
             ElseIf ClimbIndex = 4 Then
                 Result = WeightD100(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Term = ClimbIndex - 4
+                Term = (ClimbIndex - 4) / 0.5
                 Result = WeightD100(8) - (WeightD100(8) - WeightD100(9)) * Term
             ElseIf ClimbIndex = 4.5 Then
                 Result = WeightD100(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Term = ClimbIndex - 4.5
+                Term = (ClimbIndex - 4.5) / 0.5
                 Result = WeightD100(9) - (WeightD100(9) - WeightD100(10)) * Term
             ElseIf ClimbIndex = 5 Then
                 Result = WeightD100(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Term = ClimbIndex - 5
+                Term = (ClimbIndex - 5) / 0.5
                 Result = WeightD100(10) - (WeightD100(10) - WeightD100(11)) * Term
             ElseIf ClimbIndex = 5.5 Then
                 Result = WeightD100(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Term = ClimbIndex - 5.5
+                Term = (ClimbIndex - 5.5) / 0.5
                 Result = WeightD100(11) - (WeightD100(11) - WeightD100(12)) * Term
             ElseIf ClimbIndex = 6 Then
                 Result = WeightD100(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Term = ClimbIndex - 6
+                Term = (ClimbIndex - 6) / 0.5
                 Result = WeightD100(12) - (WeightD100(12) - WeightD100(13)) * Term
             ElseIf ClimbIndex = 6.5 Then
                 Result = WeightD100(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Term = ClimbIndex - 6.5
+                Term = (ClimbIndex - 6.5) / 0.5
                 Result = WeightD100(13) - (WeightD100(13) - WeightD100(14)) * Term
             ElseIf ClimbIndex = 7 Then
                 Result = WeightD100(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Term = ClimbIndex - 7
+                Term = (ClimbIndex - 7) / 0.5
                 Result = WeightD100(14) - (WeightD100(14) - WeightD100(15)) * Term
             ElseIf ClimbIndex = 7.5 Then
                 Result = WeightD100(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Term = ClimbIndex - 7.5
+                Term = (ClimbIndex - 7.5) / 0.5
                 Result = WeightD100(15) - (WeightD100(15) - WeightD100(16)) * Term
             ElseIf ClimbIndex = 8 Then
                 Result = WeightD100(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Term = ClimbIndex - 8
+                Term = (ClimbIndex - 8) / 0.5
                 Result = WeightD100(16) - (WeightD100(16) - WeightD100(17)) * Term
             ElseIf ClimbIndex = 8.5 Then
                 Result = WeightD100(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Term = ClimbIndex - 8.5
+                Term = (ClimbIndex - 8.5) / 0.5
                 Result = WeightD100(17) - (WeightD100(17) - WeightD100(18)) * Term
             ElseIf ClimbIndex = 9 Then
                 Result = WeightD100(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Term = ClimbIndex - 9
+                Term = (ClimbIndex - 9) / 0.5
                 Result = WeightD100(18) - (WeightD100(18) - WeightD100(19)) * Term
             ElseIf ClimbIndex = 9.5 Then
                 Result = WeightD100(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Term = ClimbIndex - 9.5
+                Term = (ClimbIndex - 9.5) / 0.5
                 Result = WeightD100(19) - (WeightD100(19) - WeightD100(20)) * Term
             ElseIf ClimbIndex = 10 Then
                 Result = WeightD100(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Term = ClimbIndex - 10
+                Term = (ClimbIndex - 10) / 0.5
                 Result = WeightD100(20) - (WeightD100(20) - WeightD100(21)) * Term
             ElseIf ClimbIndex = 10.5 Then
                 Result = WeightD100(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Term = ClimbIndex - 10.5
+                Term = (ClimbIndex - 10.5) / 0.5
                 Result = WeightD100(21) - (WeightD100(21) - WeightD100(22)) * Term
             ElseIf ClimbIndex = 11 Then
                 Result = WeightD100(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Term = ClimbIndex - 11
+                Term = (ClimbIndex - 11) / 0.5
                 Result = WeightD100(22) - (WeightD100(22) - WeightD100(23)) * Term
             ElseIf ClimbIndex = 11.5 Then
                 Result = WeightD100(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Term = ClimbIndex - 11.5
+                Term = (ClimbIndex - 11.5) / 0.5
                 Result = WeightD100(23) - (WeightD100(23) - WeightD100(24)) * Term
             ElseIf ClimbIndex = 12 Then
                 Result = WeightD100(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Term = ClimbIndex - 12
+                Term = (ClimbIndex - 12) / 0.5
                 Result = WeightD100(24) - (WeightD100(24) - WeightD100(25)) * Term
             ElseIf ClimbIndex = 12.5 Then
                 Result = WeightD100(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Term = ClimbIndex - 12.5
+                Term = (ClimbIndex - 12.5) / 0.5
                 Result = WeightD100(25) - (WeightD100(25) - WeightD100(26)) * Term
             ElseIf ClimbIndex = 13 Then
                 Result = WeightD100(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Term = ClimbIndex - 13
+                Term = (ClimbIndex - 13) / 0.5
                 Result = WeightD100(26) - (WeightD100(26) - WeightD100(27)) * Term
             ElseIf ClimbIndex = 13.5 Then
                 Result = WeightD100(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Term = ClimbIndex - 13.5
+                Term = (ClimbIndex - 13.5) / 0.5
                 Result = WeightD100(27) - (WeightD100(27) - WeightD100(28)) * Term
             ElseIf ClimbIndex = 14 Then
                 Result = WeightD100(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Term = ClimbIndex - 14
+                Term = (ClimbIndex - 14) / 0.5
                 Result = WeightD100(28) - (WeightD100(28) - WeightD100(29)) * Term
             ElseIf ClimbIndex = 14.5 Then
                 Result = WeightD100(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Term = ClimbIndex - 14.5
+                Term = (ClimbIndex - 14.5) / 0.5
                 Result = WeightD100(29) - (WeightD100(29) - WeightD100(30)) * Term
             ElseIf ClimbIndex = 15 Then
                 Result = WeightD100(30)
@@ -1074,152 +1074,152 @@ Partial Public Class clsPW200
             If ClimbIndex = 0 Then
                 Result = WeightD150(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Term = ClimbIndex - 0
+                Term = (ClimbIndex - 0) / 0.5
                 Result = WeightD150(0) - (WeightD150(0) - WeightD150(1)) * Term
             ElseIf ClimbIndex = 0.5 Then
                 Result = WeightD150(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Term = ClimbIndex - 0.5
+                Term = (ClimbIndex - 0.5) / 0.5
                 Result = WeightD150(1) - (WeightD150(1) - WeightD150(2)) * Term
             ElseIf ClimbIndex = 1 Then
                 Result = WeightD150(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Term = ClimbIndex - 1
+                Term = (ClimbIndex - 1) / 0.5
                 Result = WeightD150(2) - (WeightD150(2) - WeightD150(3)) * Term
             ElseIf ClimbIndex = 1.5 Then
                 Result = WeightD150(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Term = ClimbIndex - 1.5
+                Term = (ClimbIndex - 1.5) / 0.5
                 Result = WeightD150(3) - (WeightD150(3) - WeightD150(4)) * Term
             ElseIf ClimbIndex = 2 Then
                 Result = WeightD150(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Term = ClimbIndex - 2
+                Term = (ClimbIndex - 2) / 0.5
                 Result = WeightD150(4) - (WeightD150(4) - WeightD150(5)) * Term
             ElseIf ClimbIndex = 2.5 Then
                 Result = WeightD150(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Term = ClimbIndex - 2.5
+                Term = (ClimbIndex - 2.5) / 0.5
                 Result = WeightD150(5) - (WeightD150(5) - WeightD150(6)) * Term
             ElseIf ClimbIndex = 3 Then
                 Result = WeightD150(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Term = ClimbIndex - 3
+                Term = (ClimbIndex - 3) / 0.5
                 Result = WeightD150(6) - (WeightD150(6) - WeightD150(7)) * Term
             ElseIf ClimbIndex = 3.5 Then
                 Result = WeightD150(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Term = ClimbIndex - 3.5
+                Term = (ClimbIndex - 3.5) / 0.5
                 Result = WeightD150(7) - (WeightD150(7) - WeightD150(8)) * Term
             ElseIf ClimbIndex = 4 Then
                 Result = WeightD150(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Term = ClimbIndex - 4
+                Term = (ClimbIndex - 4) / 0.5
                 Result = WeightD150(8) - (WeightD150(8) - WeightD150(9)) * Term
             ElseIf ClimbIndex = 4.5 Then
                 Result = WeightD150(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Term = ClimbIndex - 4.5
+                Term = (ClimbIndex - 4.5) / 0.5
                 Result = WeightD150(9) - (WeightD150(9) - WeightD150(10)) * Term
             ElseIf ClimbIndex = 5 Then
                 Result = WeightD150(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Term = ClimbIndex - 5
+                Term = (ClimbIndex - 5) / 0.5
                 Result = WeightD150(10) - (WeightD150(10) - WeightD150(11)) * Term
             ElseIf ClimbIndex = 5.5 Then
                 Result = WeightD150(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Term = ClimbIndex - 5.5
+                Term = (ClimbIndex - 5.5) / 0.5
                 Result = WeightD150(11) - (WeightD150(11) - WeightD150(12)) * Term
             ElseIf ClimbIndex = 6 Then
                 Result = WeightD150(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Term = ClimbIndex - 6
+                Term = (ClimbIndex - 6) / 0.5
                 Result = WeightD150(12) - (WeightD150(12) - WeightD150(13)) * Term
             ElseIf ClimbIndex = 6.5 Then
                 Result = WeightD150(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Term = ClimbIndex - 6.5
+                Term = (ClimbIndex - 6.5) / 0.5
                 Result = WeightD150(13) - (WeightD150(13) - WeightD150(14)) * Term
             ElseIf ClimbIndex = 7 Then
                 Result = WeightD150(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Term = ClimbIndex - 7
+                Term = (ClimbIndex - 7) / 0.5
                 Result = WeightD150(14) - (WeightD150(14) - WeightD150(15)) * Term
             ElseIf ClimbIndex = 7.5 Then
                 Result = WeightD150(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Term = ClimbIndex - 7.5
+                Term = (ClimbIndex - 7.5) / 0.5
                 Result = WeightD150(15) - (WeightD150(15) - WeightD150(16)) * Term
             ElseIf ClimbIndex = 8 Then
                 Result = WeightD150(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Term = ClimbIndex - 8
+                Term = (ClimbIndex - 8) / 0.5
                 Result = WeightD150(16) - (WeightD150(16) - WeightD150(17)) * Term
             ElseIf ClimbIndex = 8.5 Then
                 Result = WeightD150(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Term = ClimbIndex - 8.5
+                Term = (ClimbIndex - 8.5) / 0.5
                 Result = WeightD150(17) - (WeightD150(17) - WeightD150(18)) * Term
             ElseIf ClimbIndex = 9 Then
                 Result = WeightD150(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Term = ClimbIndex - 9
+                Term = (ClimbIndex - 9) / 0.5
                 Result = WeightD150(18) - (WeightD150(18) - WeightD150(19)) * Term
             ElseIf ClimbIndex = 9.5 Then
                 Result = WeightD150(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Term = ClimbIndex - 9.5
+                Term = (ClimbIndex - 9.5) / 0.5
                 Result = WeightD150(19) - (WeightD150(19) - WeightD150(20)) * Term
             ElseIf ClimbIndex = 10 Then
                 Result = WeightD150(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Term = ClimbIndex - 10
+                Term = (ClimbIndex - 10) / 0.5
                 Result = WeightD150(20) - (WeightD150(20) - WeightD150(21)) * Term
             ElseIf ClimbIndex = 10.5 Then
                 Result = WeightD150(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Term = ClimbIndex - 10.5
+                Term = (ClimbIndex - 10.5) / 0.5
                 Result = WeightD150(21) - (WeightD150(21) - WeightD150(22)) * Term
             ElseIf ClimbIndex = 11 Then
                 Result = WeightD150(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Term = ClimbIndex - 11
+                Term = (ClimbIndex - 11) / 0.5
                 Result = WeightD150(22) - (WeightD150(22) - WeightD150(23)) * Term
             ElseIf ClimbIndex = 11.5 Then
                 Result = WeightD150(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Term = ClimbIndex - 11.5
+                Term = (ClimbIndex - 11.5) / 0.5
                 Result = WeightD150(23) - (WeightD150(23) - WeightD150(24)) * Term
             ElseIf ClimbIndex = 12 Then
                 Result = WeightD150(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Term = ClimbIndex - 12
+                Term = (ClimbIndex - 12) / 0.5
                 Result = WeightD150(24) - (WeightD150(24) - WeightD150(25)) * Term
             ElseIf ClimbIndex = 12.5 Then
                 Result = WeightD150(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Term = ClimbIndex - 12.5
+                Term = (ClimbIndex - 12.5) / 0.5
                 Result = WeightD150(25) - (WeightD150(25) - WeightD150(26)) * Term
             ElseIf ClimbIndex = 13 Then
                 Result = WeightD150(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Term = ClimbIndex - 13
+                Term = (ClimbIndex - 13) / 0.5
                 Result = WeightD150(26) - (WeightD150(26) - WeightD150(27)) * Term
             ElseIf ClimbIndex = 13.5 Then
                 Result = WeightD150(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Term = ClimbIndex - 13.5
+                Term = (ClimbIndex - 13.5) / 0.5
                 Result = WeightD150(27) - (WeightD150(27) - WeightD150(28)) * Term
             ElseIf ClimbIndex = 14 Then
                 Result = WeightD150(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Term = ClimbIndex - 14
+                Term = (ClimbIndex - 14) / 0.5
                 Result = WeightD150(28) - (WeightD150(28) - WeightD150(29)) * Term
             ElseIf ClimbIndex = 14.5 Then
                 Result = WeightD150(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Term = ClimbIndex - 14.5
+                Term = (ClimbIndex - 14.5) / 0.5
                 Result = WeightD150(29) - (WeightD150(29) - WeightD150(30)) * Term
             ElseIf ClimbIndex = 15 Then
                 Result = WeightD150(30)
@@ -1340,152 +1340,152 @@ Partial Public Class clsPW200
             If ClimbIndex = 0 Then
                 Result = WeightD200(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Term = ClimbIndex - 0
+                Term = (ClimbIndex - 0) / 0.5
                 Result = WeightD200(0) - (WeightD200(0) - WeightD200(1)) * Term
             ElseIf ClimbIndex = 0.5 Then
                 Result = WeightD200(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Term = ClimbIndex - 0.5
+                Term = (ClimbIndex - 0.5) / 0.5
                 Result = WeightD200(1) - (WeightD200(1) - WeightD200(2)) * Term
             ElseIf ClimbIndex = 1 Then
                 Result = WeightD200(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Term = ClimbIndex - 1
+                Term = (ClimbIndex - 1) / 0.5
                 Result = WeightD200(2) - (WeightD200(2) - WeightD200(3)) * Term
             ElseIf ClimbIndex = 1.5 Then
                 Result = WeightD200(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Term = ClimbIndex - 1.5
+                Term = (ClimbIndex - 1.5) / 0.5
                 Result = WeightD200(3) - (WeightD200(3) - WeightD200(4)) * Term
             ElseIf ClimbIndex = 2 Then
                 Result = WeightD200(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Term = ClimbIndex - 2
+                Term = (ClimbIndex - 2) / 0.5
                 Result = WeightD200(4) - (WeightD200(4) - WeightD200(5)) * Term
             ElseIf ClimbIndex = 2.5 Then
                 Result = WeightD200(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Term = ClimbIndex - 2.5
+                Term = (ClimbIndex - 2.5) / 0.5
                 Result = WeightD200(5) - (WeightD200(5) - WeightD200(6)) * Term
             ElseIf ClimbIndex = 3 Then
                 Result = WeightD200(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Term = ClimbIndex - 3
+                Term = (ClimbIndex - 3) / 0.5
                 Result = WeightD200(6) - (WeightD200(6) - WeightD200(7)) * Term
             ElseIf ClimbIndex = 3.5 Then
                 Result = WeightD200(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Term = ClimbIndex - 3.5
+                Term = (ClimbIndex - 3.5) / 0.5
                 Result = WeightD200(7) - (WeightD200(7) - WeightD200(8)) * Term
             ElseIf ClimbIndex = 4 Then
                 Result = WeightD200(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Term = ClimbIndex - 4
+                Term = (ClimbIndex - 4) / 0.5
                 Result = WeightD200(8) - (WeightD200(8) - WeightD200(9)) * Term
             ElseIf ClimbIndex = 4.5 Then
                 Result = WeightD200(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Term = ClimbIndex - 4.5
+                Term = (ClimbIndex - 4.5) / 0.5
                 Result = WeightD200(9) - (WeightD200(9) - WeightD200(10)) * Term
             ElseIf ClimbIndex = 5 Then
                 Result = WeightD200(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Term = ClimbIndex - 5
+                Term = (ClimbIndex - 5) / 0.5
                 Result = WeightD200(10) - (WeightD200(10) - WeightD200(11)) * Term
             ElseIf ClimbIndex = 5.5 Then
                 Result = WeightD200(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Term = ClimbIndex - 5.5
+                Term = (ClimbIndex - 5.5) / 0.5
                 Result = WeightD200(11) - (WeightD200(11) - WeightD200(12)) * Term
             ElseIf ClimbIndex = 6 Then
                 Result = WeightD200(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Term = ClimbIndex - 6
+                Term = (ClimbIndex - 6) / 0.5
                 Result = WeightD200(12) - (WeightD200(12) - WeightD200(13)) * Term
             ElseIf ClimbIndex = 6.5 Then
                 Result = WeightD200(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Term = ClimbIndex - 6.5
+                Term = (ClimbIndex - 6.5) / 0.5
                 Result = WeightD200(13) - (WeightD200(13) - WeightD200(14)) * Term
             ElseIf ClimbIndex = 7 Then
                 Result = WeightD200(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Term = ClimbIndex - 7
+                Term = (ClimbIndex - 7) / 0.5
                 Result = WeightD200(14) - (WeightD200(14) - WeightD200(15)) * Term
             ElseIf ClimbIndex = 7.5 Then
                 Result = WeightD200(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Term = ClimbIndex - 7.5
+                Term = (ClimbIndex - 7.5) / 0.5
                 Result = WeightD200(15) - (WeightD200(15) - WeightD200(16)) * Term
             ElseIf ClimbIndex = 8 Then
                 Result = WeightD200(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Term = ClimbIndex - 8
+                Term = (ClimbIndex - 8) / 0.5
                 Result = WeightD200(16) - (WeightD200(16) - WeightD200(17)) * Term
             ElseIf ClimbIndex = 8.5 Then
                 Result = WeightD200(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Term = ClimbIndex - 8.5
+                Term = (ClimbIndex - 8.5) / 0.5
                 Result = WeightD200(17) - (WeightD200(17) - WeightD200(18)) * Term
             ElseIf ClimbIndex = 9 Then
                 Result = WeightD200(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Term = ClimbIndex - 9
+                Term = (ClimbIndex - 9) / 0.5
                 Result = WeightD200(18) - (WeightD200(18) - WeightD200(19)) * Term
             ElseIf ClimbIndex = 9.5 Then
                 Result = WeightD200(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Term = ClimbIndex - 9.5
+                Term = (ClimbIndex - 9.5) / 0.5
                 Result = WeightD200(19) - (WeightD200(19) - WeightD200(20)) * Term
             ElseIf ClimbIndex = 10 Then
                 Result = WeightD200(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Term = ClimbIndex - 10
+                Term = (ClimbIndex - 10) / 0.5
                 Result = WeightD200(20) - (WeightD200(20) - WeightD200(21)) * Term
             ElseIf ClimbIndex = 10.5 Then
                 Result = WeightD200(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Term = ClimbIndex - 10.5
+                Term = (ClimbIndex - 10.5) / 0.5
                 Result = WeightD200(21) - (WeightD200(21) - WeightD200(22)) * Term
             ElseIf ClimbIndex = 11 Then
                 Result = WeightD200(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Term = ClimbIndex - 11
+                Term = (ClimbIndex - 11) / 0.5
                 Result = WeightD200(22) - (WeightD200(22) - WeightD200(23)) * Term
             ElseIf ClimbIndex = 11.5 Then
                 Result = WeightD200(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Term = ClimbIndex - 11.5
+                Term = (ClimbIndex - 11.5) / 0.5
                 Result = WeightD200(23) - (WeightD200(23) - WeightD200(24)) * Term
             ElseIf ClimbIndex = 12 Then
                 Result = WeightD200(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Term = ClimbIndex - 12
+                Term = (ClimbIndex - 12) / 0.5
                 Result = WeightD200(24) - (WeightD200(24) - WeightD200(25)) * Term
             ElseIf ClimbIndex = 12.5 Then
                 Result = WeightD200(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Term = ClimbIndex - 12.5
+                Term = (ClimbIndex - 12.5) / 0.5
                 Result = WeightD200(25) - (WeightD200(25) - WeightD200(26)) * Term
             ElseIf ClimbIndex = 13 Then
                 Result = WeightD200(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Term = ClimbIndex - 13
+                Term = (ClimbIndex - 13) / 0.5
                 Result = WeightD200(26) - (WeightD200(26) - WeightD200(27)) * Term
             ElseIf ClimbIndex = 13.5 Then
                 Result = WeightD200(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Term = ClimbIndex - 13.5
+                Term = (ClimbIndex - 13.5) / 0.5
                 Result = WeightD200(27) - (WeightD200(27) - WeightD200(28)) * Term
             ElseIf ClimbIndex = 14 Then
                 Result = WeightD200(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Term = ClimbIndex - 14
+                Term = (ClimbIndex - 14) / 0.5
                 Result = WeightD200(28) - (WeightD200(28) - WeightD200(29)) * Term
             ElseIf ClimbIndex = 14.5 Then
                 Result = WeightD200(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Term = ClimbIndex - 14.5
+                Term = (ClimbIndex - 14.5) / 0.5
                 Result = WeightD200(29) - (WeightD200(29) - WeightD200(30)) * Term
             ElseIf ClimbIndex = 15 Then
                 Result = WeightD200(30)
@@ -1608,152 +1608,152 @@ Partial Public Class clsPW200
             If ClimbIndex = 0 Then
                 Result = WeightD300(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Term = ClimbIndex - 0
+                Term = (ClimbIndex - 0) / 0.5
                 Result = WeightD300(0) - (WeightD300(0) - WeightD300(1)) * Term
             ElseIf ClimbIndex = 0.5 Then
                 Result = WeightD300(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Term = ClimbIndex - 0.5
+                Term = (ClimbIndex - 0.5) / 0.5
                 Result = WeightD300(1) - (WeightD300(1) - WeightD300(2)) * Term
             ElseIf ClimbIndex = 1 Then
                 Result = WeightD300(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Term = ClimbIndex - 1
+                Term = (ClimbIndex - 1) / 0.5
                 Result = WeightD300(2) - (WeightD300(2) - WeightD300(3)) * Term
             ElseIf ClimbIndex = 1.5 Then
                 Result = WeightD300(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Term = ClimbIndex - 1.5
+                Term = (ClimbIndex - 1.5) / 0.5
                 Result = WeightD300(3) - (WeightD300(3) - WeightD300(4)) * Term
             ElseIf ClimbIndex = 2 Then
                 Result = WeightD300(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Term = ClimbIndex - 2
+                Term = (ClimbIndex - 2) / 0.5
                 Result = WeightD300(4) - (WeightD300(4) - WeightD300(5)) * Term
             ElseIf ClimbIndex = 2.5 Then
                 Result = WeightD300(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Term = ClimbIndex - 2.5
+                Term = (ClimbIndex - 2.5) / 0.5
                 Result = WeightD300(5) - (WeightD300(5) - WeightD300(6)) * Term
             ElseIf ClimbIndex = 3 Then
                 Result = WeightD300(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Term = ClimbIndex - 3
+                Term = (ClimbIndex - 3) / 0.5
                 Result = WeightD300(6) - (WeightD300(6) - WeightD300(7)) * Term
             ElseIf ClimbIndex = 3.5 Then
                 Result = WeightD300(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Term = ClimbIndex - 3.5
+                Term = (ClimbIndex - 3.5) / 0.5
                 Result = WeightD300(7) - (WeightD300(7) - WeightD300(8)) * Term
             ElseIf ClimbIndex = 4 Then
                 Result = WeightD300(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Term = ClimbIndex - 4
+                Term = (ClimbIndex - 4) / 0.5
                 Result = WeightD300(8) - (WeightD300(8) - WeightD300(9)) * Term
             ElseIf ClimbIndex = 4.5 Then
                 Result = WeightD300(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Term = ClimbIndex - 4.5
+                Term = (ClimbIndex - 4.5) / 0.5
                 Result = WeightD300(9) - (WeightD300(9) - WeightD300(10)) * Term
             ElseIf ClimbIndex = 5 Then
                 Result = WeightD300(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Term = ClimbIndex - 5
+                Term = (ClimbIndex - 5) / 0.5
                 Result = WeightD300(10) - (WeightD300(10) - WeightD300(11)) * Term
             ElseIf ClimbIndex = 5.5 Then
                 Result = WeightD300(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Term = ClimbIndex - 5.5
+                Term = (ClimbIndex - 5.5) / 0.5
                 Result = WeightD300(11) - (WeightD300(11) - WeightD300(12)) * Term
             ElseIf ClimbIndex = 6 Then
                 Result = WeightD300(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Term = ClimbIndex - 6
+                Term = (ClimbIndex - 6) / 0.5
                 Result = WeightD300(12) - (WeightD300(12) - WeightD300(13)) * Term
             ElseIf ClimbIndex = 6.5 Then
                 Result = WeightD300(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Term = ClimbIndex - 6.5
+                Term = (ClimbIndex - 6.5) / 0.5
                 Result = WeightD300(13) - (WeightD300(13) - WeightD300(14)) * Term
             ElseIf ClimbIndex = 7 Then
                 Result = WeightD300(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Term = ClimbIndex - 7
+                Term = (ClimbIndex - 7) / 0.5
                 Result = WeightD300(14) - (WeightD300(14) - WeightD300(15)) * Term
             ElseIf ClimbIndex = 7.5 Then
                 Result = WeightD300(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Term = ClimbIndex - 7.5
+                Term = (ClimbIndex - 7.5) / 0.5
                 Result = WeightD300(15) - (WeightD300(15) - WeightD300(16)) * Term
             ElseIf ClimbIndex = 8 Then
                 Result = WeightD300(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Term = ClimbIndex - 8
+                Term = (ClimbIndex - 8) / 0.5
                 Result = WeightD300(16) - (WeightD300(16) - WeightD300(17)) * Term
             ElseIf ClimbIndex = 8.5 Then
                 Result = WeightD300(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Term = ClimbIndex - 8.5
+                Term = (ClimbIndex - 8.5) / 0.5
                 Result = WeightD300(17) - (WeightD300(17) - WeightD300(18)) * Term
             ElseIf ClimbIndex = 9 Then
                 Result = WeightD300(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Term = ClimbIndex - 9
+                Term = (ClimbIndex - 9) / 0.5
                 Result = WeightD300(18) - (WeightD300(18) - WeightD300(19)) * Term
             ElseIf ClimbIndex = 9.5 Then
                 Result = WeightD300(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Term = ClimbIndex - 9.5
+                Term = (ClimbIndex - 9.5) / 0.5
                 Result = WeightD300(19) - (WeightD300(19) - WeightD300(20)) * Term
             ElseIf ClimbIndex = 10 Then
                 Result = WeightD300(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Term = ClimbIndex - 10
+                Term = (ClimbIndex - 10) / 0.5
                 Result = WeightD300(20) - (WeightD300(20) - WeightD300(21)) * Term
             ElseIf ClimbIndex = 10.5 Then
                 Result = WeightD300(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Term = ClimbIndex - 10.5
+                Term = (ClimbIndex - 10.5) / 0.5
                 Result = WeightD300(21) - (WeightD300(21) - WeightD300(22)) * Term
             ElseIf ClimbIndex = 11 Then
                 Result = WeightD300(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Term = ClimbIndex - 11
+                Term = (ClimbIndex - 11) / 0.5
                 Result = WeightD300(22) - (WeightD300(22) - WeightD300(23)) * Term
             ElseIf ClimbIndex = 11.5 Then
                 Result = WeightD300(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Term = ClimbIndex - 11.5
+                Term = (ClimbIndex - 11.5) / 0.5
                 Result = WeightD300(23) - (WeightD300(23) - WeightD300(24)) * Term
             ElseIf ClimbIndex = 12 Then
                 Result = WeightD300(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Term = ClimbIndex - 12
+                Term = (ClimbIndex - 12) / 0.5
                 Result = WeightD300(24) - (WeightD300(24) - WeightD300(25)) * Term
             ElseIf ClimbIndex = 12.5 Then
                 Result = WeightD300(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Term = ClimbIndex - 12.5
+                Term = (ClimbIndex - 12.5) / 0.5
                 Result = WeightD300(25) - (WeightD300(25) - WeightD300(26)) * Term
             ElseIf ClimbIndex = 13 Then
                 Result = WeightD300(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Term = ClimbIndex - 13
+                Term = (ClimbIndex - 13) / 0.5
                 Result = WeightD300(26) - (WeightD300(26) - WeightD300(27)) * Term
             ElseIf ClimbIndex = 13.5 Then
                 Result = WeightD300(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Term = ClimbIndex - 13.5
+                Term = (ClimbIndex - 13.5) / 0.5
                 Result = WeightD300(27) - (WeightD300(27) - WeightD300(28)) * Term
             ElseIf ClimbIndex = 14 Then
                 Result = WeightD300(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Term = ClimbIndex - 14
+                Term = (ClimbIndex - 14) / 0.5
                 Result = WeightD300(28) - (WeightD300(28) - WeightD300(29)) * Term
             ElseIf ClimbIndex = 14.5 Then
                 Result = WeightD300(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Term = ClimbIndex - 14.5
+                Term = (ClimbIndex - 14.5) / 0.5
                 Result = WeightD300(29) - (WeightD300(29) - WeightD300(30)) * Term
             ElseIf ClimbIndex = 15 Then
                 Result = WeightD300(30)
@@ -1875,152 +1875,152 @@ Partial Public Class clsPW200
             If ClimbIndex = 0 Then
                 Result = WeightD400(0)
             ElseIf ClimbIndex > 0 And ClimbIndex < 0.5 Then
-                Term = ClimbIndex - 0
+                Term = (ClimbIndex - 0) / 0.5
                 Result = WeightD400(0) - (WeightD400(0) - WeightD400(1)) * Term
             ElseIf ClimbIndex = 0.5 Then
                 Result = WeightD400(1)
             ElseIf ClimbIndex > 0.5 And ClimbIndex < 1 Then
-                Term = ClimbIndex - 0.5
+                Term = (ClimbIndex - 0.5) / 0.5
                 Result = WeightD400(1) - (WeightD400(1) - WeightD400(2)) * Term
             ElseIf ClimbIndex = 1 Then
                 Result = WeightD400(2)
             ElseIf ClimbIndex > 1 And ClimbIndex < 1.5 Then
-                Term = ClimbIndex - 1
+                Term = (ClimbIndex - 1) / 0.5
                 Result = WeightD400(2) - (WeightD400(2) - WeightD400(3)) * Term
             ElseIf ClimbIndex = 1.5 Then
                 Result = WeightD400(3)
             ElseIf ClimbIndex > 1.5 And ClimbIndex < 2 Then
-                Term = ClimbIndex - 1.5
+                Term = (ClimbIndex - 1.5) / 0.5
                 Result = WeightD400(3) - (WeightD400(3) - WeightD400(4)) * Term
             ElseIf ClimbIndex = 2 Then
                 Result = WeightD400(4)
             ElseIf ClimbIndex > 2 And ClimbIndex < 2.5 Then
-                Term = ClimbIndex - 2
+                Term = (ClimbIndex - 2) / 0.5
                 Result = WeightD400(4) - (WeightD400(4) - WeightD400(5)) * Term
             ElseIf ClimbIndex = 2.5 Then
                 Result = WeightD400(5)
             ElseIf ClimbIndex > 2.5 And ClimbIndex < 3 Then
-                Term = ClimbIndex - 2.5
+                Term = (ClimbIndex - 2.5) / 0.5
                 Result = WeightD400(5) - (WeightD400(5) - WeightD400(6)) * Term
             ElseIf ClimbIndex = 3 Then
                 Result = WeightD400(6)
             ElseIf ClimbIndex > 3 And ClimbIndex < 3.5 Then
-                Term = ClimbIndex - 3
+                Term = (ClimbIndex - 3) / 0.5
                 Result = WeightD400(6) - (WeightD400(6) - WeightD400(7)) * Term
             ElseIf ClimbIndex = 3.5 Then
                 Result = WeightD400(7)
             ElseIf ClimbIndex > 3.5 And ClimbIndex < 4 Then
-                Term = ClimbIndex - 3.5
+                Term = (ClimbIndex - 3.5) / 0.5
                 Result = WeightD400(7) - (WeightD400(7) - WeightD400(8)) * Term
             ElseIf ClimbIndex = 4 Then
                 Result = WeightD400(8)
             ElseIf ClimbIndex > 4 And ClimbIndex < 4.5 Then
-                Term = ClimbIndex - 4
+                Term = (ClimbIndex - 4) / 0.5
                 Result = WeightD400(8) - (WeightD400(8) - WeightD400(9)) * Term
             ElseIf ClimbIndex = 4.5 Then
                 Result = WeightD400(9)
             ElseIf ClimbIndex > 4.5 And ClimbIndex < 5 Then
-                Term = ClimbIndex - 4.5
+                Term = (ClimbIndex - 4.5) / 0.5
                 Result = WeightD400(9) - (WeightD400(9) - WeightD400(10)) * Term
             ElseIf ClimbIndex = 5 Then
                 Result = WeightD400(10)
             ElseIf ClimbIndex > 5 And ClimbIndex < 5.5 Then
-                Term = ClimbIndex - 5
+                Term = (ClimbIndex - 5) / 0.5
                 Result = WeightD400(10) - (WeightD400(10) - WeightD400(11)) * Term
             ElseIf ClimbIndex = 5.5 Then
                 Result = WeightD400(11)
             ElseIf ClimbIndex > 5.5 And ClimbIndex < 6 Then
-                Term = ClimbIndex - 5.5
+                Term = (ClimbIndex - 5.5) / 0.5
                 Result = WeightD400(11) - (WeightD400(11) - WeightD400(12)) * Term
             ElseIf ClimbIndex = 6 Then
                 Result = WeightD400(12)
             ElseIf ClimbIndex > 6 And ClimbIndex < 6.5 Then
-                Term = ClimbIndex - 6
+                Term = (ClimbIndex - 6) / 0.5
                 Result = WeightD400(12) - (WeightD400(12) - WeightD400(13)) * Term
             ElseIf ClimbIndex = 6.5 Then
                 Result = WeightD400(13)
             ElseIf ClimbIndex > 6.5 And ClimbIndex < 7 Then
-                Term = ClimbIndex - 6.5
+                Term = (ClimbIndex - 6.5) / 0.5
                 Result = WeightD400(13) - (WeightD400(13) - WeightD400(14)) * Term
             ElseIf ClimbIndex = 7 Then
                 Result = WeightD400(14)
             ElseIf ClimbIndex > 7 And ClimbIndex < 7.5 Then
-                Term = ClimbIndex - 7
+                Term = (ClimbIndex - 7) / 0.5
                 Result = WeightD400(14) - (WeightD400(14) - WeightD400(15)) * Term
             ElseIf ClimbIndex = 7.5 Then
                 Result = WeightD400(15)
             ElseIf ClimbIndex > 7.5 And ClimbIndex < 8 Then
-                Term = ClimbIndex - 7.5
+                Term = (ClimbIndex - 7.5) / 0.5
                 Result = WeightD400(15) - (WeightD400(15) - WeightD400(16)) * Term
             ElseIf ClimbIndex = 8 Then
                 Result = WeightD400(16)
             ElseIf ClimbIndex > 8 And ClimbIndex < 8.5 Then
-                Term = ClimbIndex - 8
+                Term = (ClimbIndex - 8) / 0.5
                 Result = WeightD400(16) - (WeightD400(16) - WeightD400(17)) * Term
             ElseIf ClimbIndex = 8.5 Then
                 Result = WeightD400(17)
             ElseIf ClimbIndex > 8.5 And ClimbIndex < 9 Then
-                Term = ClimbIndex - 8.5
+                Term = (ClimbIndex - 8.5) / 0.5
                 Result = WeightD400(17) - (WeightD400(17) - WeightD400(18)) * Term
             ElseIf ClimbIndex = 9 Then
                 Result = WeightD400(18)
             ElseIf ClimbIndex > 9 And ClimbIndex < 9.5 Then
-                Term = ClimbIndex - 9
+                Term = (ClimbIndex - 9) / 0.5
                 Result = WeightD400(18) - (WeightD400(18) - WeightD400(19)) * Term
             ElseIf ClimbIndex = 9.5 Then
                 Result = WeightD400(19)
             ElseIf ClimbIndex > 9.5 And ClimbIndex < 10 Then
-                Term = ClimbIndex - 9.5
+                Term = (ClimbIndex - 9.5) / 0.5
                 Result = WeightD400(19) - (WeightD400(19) - WeightD400(20)) * Term
             ElseIf ClimbIndex = 10 Then
                 Result = WeightD400(20)
             ElseIf ClimbIndex > 10 And ClimbIndex < 10.5 Then
-                Term = ClimbIndex - 10
+                Term = (ClimbIndex - 10) / 0.5
                 Result = WeightD400(20) - (WeightD400(20) - WeightD400(21)) * Term
             ElseIf ClimbIndex = 10.5 Then
                 Result = WeightD400(21)
             ElseIf ClimbIndex > 10.5 And ClimbIndex < 11 Then
-                Term = ClimbIndex - 10.5
+                Term = (ClimbIndex - 10.5) / 0.5
                 Result = WeightD400(21) - (WeightD400(21) - WeightD400(22)) * Term
             ElseIf ClimbIndex = 11 Then
                 Result = WeightD400(22)
             ElseIf ClimbIndex > 11 And ClimbIndex < 11.5 Then
-                Term = ClimbIndex - 11
+                Term = (ClimbIndex - 11) / 0.5
                 Result = WeightD400(22) - (WeightD400(22) - WeightD400(23)) * Term
             ElseIf ClimbIndex = 11.5 Then
                 Result = WeightD400(23)
             ElseIf ClimbIndex > 11.5 And ClimbIndex < 12 Then
-                Term = ClimbIndex - 11.5
+                Term = (ClimbIndex - 11.5) / 0.5
                 Result = WeightD400(23) - (WeightD400(23) - WeightD400(24)) * Term
             ElseIf ClimbIndex = 12 Then
                 Result = WeightD400(24)
             ElseIf ClimbIndex > 12 And ClimbIndex < 12.5 Then
-                Term = ClimbIndex - 12
+                Term = (ClimbIndex - 12) / 0.5
                 Result = WeightD400(24) - (WeightD400(24) - WeightD400(25)) * Term
             ElseIf ClimbIndex = 12.5 Then
                 Result = WeightD400(25)
             ElseIf ClimbIndex > 12.5 And ClimbIndex < 13 Then
-                Term = ClimbIndex - 12.5
+                Term = (ClimbIndex - 12.5) / 0.5
                 Result = WeightD400(25) - (WeightD400(25) - WeightD400(26)) * Term
             ElseIf ClimbIndex = 13 Then
                 Result = WeightD400(26)
             ElseIf ClimbIndex > 13 And ClimbIndex < 13.5 Then
-                Term = ClimbIndex - 13
+                Term = (ClimbIndex - 13) / 0.5
                 Result = WeightD400(26) - (WeightD400(26) - WeightD400(27)) * Term
             ElseIf ClimbIndex = 13.5 Then
                 Result = WeightD400(27)
             ElseIf ClimbIndex > 13.5 And ClimbIndex < 14 Then
-                Term = ClimbIndex - 13.5
+                Term = (ClimbIndex - 13.5) / 0.5
                 Result = WeightD400(27) - (WeightD400(27) - WeightD400(28)) * Term
             ElseIf ClimbIndex = 14 Then
                 Result = WeightD400(28)
             ElseIf ClimbIndex > 14 And ClimbIndex < 14.5 Then
-                Term = ClimbIndex - 14
+                Term = (ClimbIndex - 14) / 0.5
                 Result = WeightD400(28) - (WeightD400(28) - WeightD400(29)) * Term
             ElseIf ClimbIndex = 14.5 Then
                 Result = WeightD400(29)
             ElseIf ClimbIndex > 14.5 And ClimbIndex < 15 Then
-                Term = ClimbIndex - 14.5
+                Term = (ClimbIndex - 14.5) / 0.5
                 Result = WeightD400(29) - (WeightD400(29) - WeightD400(30)) * Term
             ElseIf ClimbIndex = 15 Then
                 Result = WeightD400(30)
