@@ -1266,9 +1266,9 @@ Partial Public Class clsPW200
                 ABFuelUsed = Kg_150(26)
             ElseIf FuelIndex > 13 And FuelIndex < 13.5 Then
                 InterVal = (FuelIndex - 13) / 0.5
-                ABFuelUsed = Kg_150(27) - (Kg_150(27) - Kg_150(28)) * InterVal
+                ABFuelUsed = Kg_150(26) - (Kg_150(26) - Kg_150(27)) * InterVal
             ElseIf FuelIndex = 13.5 Then
-                ABFuelUsed = Kg_150(28)
+                ABFuelUsed = Kg_150(27)
             ElseIf FuelIndex > 13.5 And FuelIndex < 14 Then
                 InterVal = (FuelIndex - 13.5) / 0.5
                 ABFuelUsed = Kg_150(27) - (Kg_150(27) - Kg_150(28)) * InterVal
