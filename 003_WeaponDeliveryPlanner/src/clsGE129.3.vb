@@ -6,9 +6,9 @@ Partial Public Class clsGE129
 
     'Returns combat ceiling
     Function CombatCeiling(ByVal GrossWeight As Integer, ByVal DragIndex As Integer) As Double
-        ' Integer, so every value stored here, including the per-unit slope after the division by
-        ' 100, is rounded to a whole number.
-        Dim CombatCeilingFeet As Integer
+        ' Double, so each step, including the per-unit slope after the division by 100, keeps its
+        ' fraction until the value is rounded on return.
+        Dim CombatCeilingFeet As Double
 
         ' Integer division result goes back into an Integer, so weight is rounded to whole
         ' thousands (25500 becomes 26, 24500 becomes 24 under VB banker's rounding) before any
@@ -23,35 +23,35 @@ Partial Public Class clsGE129
         ElseIf (DragIndex > 0) And (DragIndex < 100) Then
             CombatCeilingFeet = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - (0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241)
             CombatCeilingFeet /= 100
-            CombatCeilingFeet = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 - (CombatCeilingFeet * DragIndex)
+            CombatCeilingFeet = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 + (CombatCeilingFeet * DragIndex)
         ElseIf DragIndex = 100 Then
             CombatCeilingFeet = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083
         ElseIf (DragIndex > 100) And (DragIndex < 200) Then
             CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083)
             CombatCeilingFeet /= 100
-            CombatCeilingFeet = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - (CombatCeilingFeet * (DragIndex - 100))
+            CombatCeilingFeet = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 + (CombatCeilingFeet * (DragIndex - 100))
         ElseIf DragIndex = 200 Then
             CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979
         ElseIf (DragIndex > 200) And (DragIndex < 300) Then
-            CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.0074 * GrossWeight ^ 2 - 1.1316 * _
-                                GrossWeight + 62.979)
-            CombatCeilingFeet /= 100
-            CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (CombatCeilingFeet * (DragIndex - 200))
-        ElseIf DragIndex = 300 Then
-            CombatCeilingFeet = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248
-        ElseIf (DragIndex > 300) And (DragIndex < 400) Then
             CombatCeilingFeet = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 - (0.0074 * GrossWeight ^ 2 - 1.1316 * _
                                 GrossWeight + 62.979)
             CombatCeilingFeet /= 100
-            CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (CombatCeilingFeet * (DragIndex - 300))
+            CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 + (CombatCeilingFeet * (DragIndex - 200))
+        ElseIf DragIndex = 300 Then
+            CombatCeilingFeet = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248
+        ElseIf (DragIndex > 300) And (DragIndex < 400) Then
+            CombatCeilingFeet = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152 - (0.0072 * GrossWeight ^ 2 - 1.1424 * _
+                                GrossWeight + 60.248)
+            CombatCeilingFeet /= 100
+            CombatCeilingFeet = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 + (CombatCeilingFeet * (DragIndex - 300))
         Else
             ' Drag index 400 and above, and any negative value, land here and use the 400 line
             ' unchanged.
             CombatCeilingFeet = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152
         End If
-        ' Converts thousands of feet to feet; since the value is an Integer, the result is always
-        ' a whole multiple of 1000.
-        Return CombatCeilingFeet * 1000
+        ' Converts thousands of feet to feet; since the value is rounded to an Integer first, the
+        ' result is always a whole multiple of 1000.
+        Return CInt(CombatCeilingFeet) * 1000
 
     End Function
 
