@@ -4,40 +4,39 @@ Partial Public Class clsGE100
         ' Integer assignment rounds to the nearest whole thousand pounds, with halves going to the
         ' even number: 32500 becomes 32 and 33500 becomes 34.
         GrossWeight = GrossWeight / 1000
-        ' Integer storage rounds every step to whole thousands of feet, so the result is always a
-        ' multiple of 1000. For example, 30000 lb at drag index 0 gives 43.2, stored as 43,
-        ' returned as 43000.
-        Dim Ceiling As Integer
+        ' Double storage keeps each step's fraction; the value is rounded to whole thousands of
+        ' feet on return, so the result is always a multiple of 1000. For example, 30000 lb at
+        ' drag index 0 gives 43.2, rounded to 43, returned as 43000.
+        Dim Ceiling As Double
         If DragIndex = 0 Then
             Ceiling = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241
         ElseIf DragIndex > 0 And DragIndex < 100 Then
             Ceiling = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - (0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241)
-            ' The curve difference was already rounded and is rounded again here, so any
-            ' difference under 50 gives a step of zero.
+            ' Spreads the gap between the two neighbouring drag curves over 100 drag units.
             Ceiling = Ceiling / 100
-            Ceiling = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 - Ceiling * DragIndex
+            Ceiling = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 + Ceiling * DragIndex
         ElseIf DragIndex = 100 Then
             Ceiling = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083
         ElseIf DragIndex > 100 And DragIndex < 200 Then
             Ceiling = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083)
             Ceiling = Ceiling / 100
-            Ceiling = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - Ceiling * (DragIndex - 100)
+            Ceiling = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 + Ceiling * (DragIndex - 100)
         ElseIf DragIndex = 200 Then
             Ceiling = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979
         ElseIf DragIndex > 200 And DragIndex < 300 Then
-            Ceiling = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
+            Ceiling = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
             Ceiling = Ceiling / 100
-            Ceiling = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - Ceiling * (DragIndex - 200)
+            Ceiling = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 + Ceiling * (DragIndex - 200)
         ElseIf DragIndex = 300 Then
             Ceiling = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248
         ElseIf DragIndex > 300 And DragIndex < 400 Then
-            Ceiling = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
+            Ceiling = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152 - (0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248)
             Ceiling = Ceiling / 100
-            Ceiling = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - Ceiling * (DragIndex - 300)
+            Ceiling = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 + Ceiling * (DragIndex - 300)
         Else
             Ceiling = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152
         End If
-        CombatCeiling = Ceiling * 1000
+        CombatCeiling = CInt(Ceiling) * 1000
     End Function
     ''' <summary>
     ''' Returns "speed / Mach". Zero is its own band, and each other band includes its upper limit.
