@@ -89,4 +89,13 @@ Public Class PerformanceTests
         End Select
     End Function
 
+    ' A clean F-16A (F100-PW-200, drag 0) half way between two climb index rows (1.0 and 1.5) climbs in the mean
+    ' time of the two chart entries, Mil (0.84, 1.26) and AB (0.6, 0.95).
+    <Fact>
+    Public Sub ClimbTime_HalfWayBetweenRows_PW200()
+        Dim obj As New clsPW200
+        Assert.Equal((0.84 + 1.26) / 2, obj.MilClimbTime(1.25, 0, 0), 6)
+        Assert.Equal((0.6 + 0.95) / 2, obj.ABClimbTime(1.25, 0, 0), 6)
+    End Sub
+
 End Class
