@@ -149,4 +149,20 @@ Public Class PlannerTests
         Directory.Delete(install, True)
     End Sub
 
+    ' The target steerpoint near the map's east edge, within half the zoom span: no map is drawn, and no crash.
+    <Fact>
+    Public Sub HADB_TargetNearTheMapEdge_DoesNotCrash()
+        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-hadb-" & Guid.NewGuid().ToString("N"))
+        Using m As fclsMain = DtcTests.StartedOnStandIn(install)
+            Dim page As cntHADB = CType(m.Controls.Find("cntHADB", True)(0), cntHADB)
+            Dim n As Integer = CInt(CType(page.Controls.Find("numWaypoint", True)(0), NumericUpDown).Value) - 1
+            m.tblCampSTPT(n).FalconX = m.FeetPerPixel * m.bitThrMap.Height / 2
+            m.tblCampSTPT(n).FalconY = m.FeetPerPixel * m.bitThrMap.Width - 5000
+            page.strDTC = "Camp"
+            page.CampTE()
+            Assert.Null(page.Draw(True))
+        End Using
+        Directory.Delete(install, True)
+    End Sub
+
 End Class
