@@ -45,20 +45,8 @@ Public Class PerformanceTests
     ' the field (elevation 0, 35 C: ISA +20), not the standard day.
     <Fact>
     Public Sub Climb_IsCorrectedForTheFieldIsaDeviation()
-        Dim myProject As Type = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject")
-        Dim forms As Object = myProject.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        Dim main As fclsMain = CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
-        Dim setupFile As String = IO.Path.Combine(main.ProgramPath, "Setup.ini")
-        IO.File.WriteAllText(setupFile, "[Main]" & vbCrLf & "Version=False" & vbCrLf & "[Performance]" & vbCrLf & "Temp=15")
-        Dim page As New cntPerformance
-        Using frm As New Windows.Forms.Form
-            frm.Controls.Add(page)
-            Try
-                frm.Show()
-                Windows.Forms.Application.DoEvents()
-            Finally
-                IO.File.Delete(setupFile)
-            End Try
+        Dim page As cntPerformance = ShownWithSetup("[Performance]" & vbCrLf & "Temp=15")
+        Using frm As Windows.Forms.Form = page.FindForm()
             GetType(cntPerformance).GetField("CurrentEngine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(page, 229)
             page.intEmpty = 20000 : page.intTotalFuel = 6000
             page.Controls.Find("txtTemp", True)(0).Text = "35"
@@ -97,5 +85,43 @@ Public Class PerformanceTests
         Assert.Equal((0.84 + 1.26) / 2, obj.MilClimbTime(1.25, 0, 0), 6)
         Assert.Equal((0.6 + 0.95) / 2, obj.ABClimbTime(1.25, 0, 0), 6)
     End Sub
+
+    ' The page loaded with a Setup.ini whose taxi fuel was saved at 500: the taxi fuel box keeps it.
+    <Fact>
+    Public Sub SavedTaxiFuel_IsKeptAtLoad()
+        Dim page As cntPerformance = ShownWithSetup("[Performance]" & vbCrLf & "TaxiFuel=500")
+        Assert.Equal(500D, CType(page.Controls.Find("numTaxiFuel", True)(0), Windows.Forms.NumericUpDown).Value)
+        page.FindForm().Dispose()
+    End Sub
+
+    ' The turn panel at 15000 ft (ISA -15): a picked temperature of -5 is ISA +10, 1200 ft of density altitude.
+    <Fact>
+    Public Sub Turn_PickedTemperature_GivesItsIsaDeviation()
+        Dim page As cntPerformance = ShownWithSetup("[Performance]" & vbCrLf & "Temp=15")
+        page.ProgramflowTurn()
+        Assert.Equal("-15", page.Controls.Find("lblTempStandard", True)(0).Text)
+        CType(page.Controls.Find("cboActualTemp", True)(0), Windows.Forms.ComboBox).SelectedItem = "-5"
+        Assert.Equal("10", page.Controls.Find("lblISAdevVal", True)(0).Text)
+        Assert.Equal("16200", page.Controls.Find("lblDensityAlt", True)(0).Text)
+        page.FindForm().Dispose()
+    End Sub
+
+    Private Function ShownWithSetup(ByVal setup As String) As cntPerformance
+        Dim myProject As Type = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject")
+        Dim forms As Object = myProject.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim main As fclsMain = CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
+        Dim setupFile As String = IO.Path.Combine(main.ProgramPath, "Setup.ini")
+        IO.File.WriteAllText(setupFile, "[Main]" & vbCrLf & "Version=False" & vbCrLf & setup)
+        Dim page As New cntPerformance
+        Dim frm As New Windows.Forms.Form
+        frm.Controls.Add(page)
+        Try
+            frm.Show()
+            Windows.Forms.Application.DoEvents()
+        Finally
+            IO.File.Delete(setupFile)
+        End Try
+        Return page
+    End Function
 
 End Class
