@@ -493,15 +493,15 @@ Partial Public Class cntHADB
     End Sub
 
     Private Sub WriteTextFile()
-        Dim writer As System.IO.StreamWriter
         Dim fname As String = ProgramPath & "\HADB.txt"
 
         Try
             ' CreateText replaces an existing HADB.txt.
-            writer = System.IO.File.CreateText(fname)
-            writer.Write(strDocument)
-            writer.Flush()
-            writer.Close()
+            Using writer As System.IO.StreamWriter = System.IO.File.CreateText(fname)
+                writer.Write(strDocument)
+                writer.Flush()
+                writer.Close()
+            End Using
         Catch ex As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the fName is correct, and that you have write permissions for the desired directory." & _
