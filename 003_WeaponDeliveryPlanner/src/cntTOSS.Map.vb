@@ -342,6 +342,7 @@ Partial Public Class cntTOSS
         Dim drwRect As New Rectangle(tmpOriginN, tmpOriginE, tmpMMDW, tmpMMDH)
         Dim bitTmp As Bitmap = fclsMain.bitThrMap.Clone(drwRect, fclsMain.bitThrMap.PixelFormat)
         Dim bitDraw As New Bitmap(bitTmp, picSatView.Width, picSatView.Height)
+        bitTmp.Dispose()
         Dim g As Graphics = Graphics.FromImage(bitDraw)
 
         Dim WPCol As Color
@@ -395,6 +396,7 @@ Partial Public Class cntTOSS
             Else
                 g.DrawString(CStr(intT + 1), lblFontSTPT, lblBrush, NextPoint.X + 5, NextPoint.Y + 5)
             End If
+            lblFontSTPT.Dispose()
 
             ' Two consecutive steerpoints with action 7 are not joined.
             If Not PrevPoint.X = 0 And Not PrevPoint.Y = 0 Then
@@ -438,7 +440,9 @@ Partial Public Class cntTOSS
             Else
                 intSTR = CInt(Math.Round(strPPT.Length / 2 * intLblSize, 0))
             End If
-            g.DrawString(strPPT, New Font("Arial", intLblSize, FontStyle.Regular), Brushes.Red, PPTPoint.X - intSTR, PPTPoint.Y + 5)
+            Dim fntPPTLbl As New Font("Arial", intLblSize, FontStyle.Regular)
+            g.DrawString(strPPT, fntPPTLbl, Brushes.Red, PPTPoint.X - intSTR, PPTPoint.Y + 5)
+            fntPPTLbl.Dispose()
         Next
 
         'TOSS: VRP (or IP) - OA2 - PUP/OA1 - TGT
@@ -462,8 +466,11 @@ Partial Public Class cntTOSS
         g.DrawPie(Pens.Lime, ScaledOA2.X - 22, ScaledOA2.Y - 38, 45, 45, 67, 45)
 
         ' The same bitmap is shown and returned.
+        Dim oldImage As Image = picSatView.Image
         picSatView.Image = bitDraw
+        If oldImage IsNot Nothing AndAlso oldImage IsNot bitDraw Then oldImage.Dispose()
         g.Dispose()
+        myPen.Dispose()
         Cursor = Cursors.Arrow
 
         Return bitDraw
