@@ -247,4 +247,21 @@ Public Class DtcTests
         End Try
     End Sub
 
+    ' Two waypoints of the callsign flight plan: the first gives the card's primary position, the second its secondary.
+    <Fact>
+    Public Sub CallsignCoords_TwoWaypoints_FillPrimaryAndSecondary()
+        Dim m As fclsMain = MainForm()
+        Dim f As String = EmptyDtc()
+        Try
+            m.tblCampSTPT(2).FalconX = 100000 : m.tblCampSTPT(2).FalconY = 200000 : m.tblCampSTPT(2).Action = 14
+            m.tblCampSTPT(3).FalconX = 300000 : m.tblCampSTPT(3).FalconY = 400000 : m.tblCampSTPT(3).Action = 14
+            Dim card As cntDataCard = Find(Of cntDataCard)(m, "cntDataCard")
+            Find(Of cntDTC)(m, "cntDTC").GetCallsignCoords()
+            Assert.Equal("N" & m.tblCampSTPT(2).North & " E" & m.tblCampSTPT(2).East, card.strPriLatLon)
+            Assert.Equal("N" & m.tblCampSTPT(3).North & " E" & m.tblCampSTPT(3).East, card.strSecLatLon)
+        Finally
+            File.Delete(f)
+        End Try
+    End Sub
+
 End Class
