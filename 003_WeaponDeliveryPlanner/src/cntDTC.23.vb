@@ -5,8 +5,8 @@ Partial Public Class cntDTC
     ''' <summary>
     ''' Lets the user edit one of the nine open steerpoints in fclsChangeSTPT. On OK it updates that
     ''' steerpoint's labels and writes feet, negated elevation and action into row 0-8 of the
-    ''' campaign or mission open table. The refresh, copy prompt and unsaved marking at the end run
-    ''' whether or not the dialog returned OK.
+    ''' campaign or mission open table. The refresh at the end runs whether or not the dialog
+    ''' returned OK; the copy prompt and unsaved marking need OK.
     ''' </summary>
     Private Sub ChangeOpenSTPT()
         Dim strCoord As String
@@ -427,6 +427,10 @@ Partial Public Class cntDTC
         fclsMain.cntHADB.Get_Coords()
         fclsMain.cntTOSS.Get_Coords()
 
+        If fclsChangeSTPT.DialogResult <> System.Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
+
         ' The copy to callsign.ini is offered only in mission mode. In campaign mode the data is
         ' already in the campaign table.
         If blnCamp_TE = False Then
@@ -440,8 +444,8 @@ Partial Public Class cntDTC
             End If
         End If
 
-        ' The unsaved flag is cleared for whichever data set the edit targeted, even if the dialog
-        ' was cancelled.
+        ' The unsaved flag is cleared for whichever data set the edit targeted; a cancelled dialog
+        ' leaves the flags as they were.
         If blnCamp_TE Then
             blnCallsignSaved = False
         Else
