@@ -57,6 +57,10 @@ Partial Public Class cntDTC
             FillLabelsPPT()
         End If
 
+        If fclsChangePPT.DialogResult <> System.Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
+
         If blnCamp_TE = False Then
             Dim answer As DialogResult = MessageBox.Show("Do you want to copy the PPT to your callsign.ini?", "Question", MessageBoxButtons.YesNo)
             If answer = System.Windows.Forms.DialogResult.Yes Then
