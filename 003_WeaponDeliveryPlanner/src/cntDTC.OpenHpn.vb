@@ -252,7 +252,7 @@ Partial Public Class cntDTC
 
     Private Sub LoadOpen(ByVal fName As String)
         ' Same [STPT] header check as the line files.
-        CheckLineHeader(fName)
+        If Not CheckLineHeader(fName) Then Exit Sub
         Dim f As New clsLoadDTC
         If blnCamp_TE Then
             f.GetCallsignOpen(fName)
@@ -272,7 +272,7 @@ Partial Public Class cntDTC
     End Sub
 
     Private Sub LoadHpn(ByVal fName As String)
-        CheckLineHeader(fName)
+        If Not CheckLineHeader(fName) Then Exit Sub
         Dim f As New clsLoadDTC
         If blnCamp_TE Then
             f.GetCallsignHarpoon(fName)
