@@ -305,7 +305,7 @@ Partial Public Class cntDTC
     Private Sub LoadPTH(ByVal fName As String)
         'When the radio button is clicked we want to load a mission
 
-        CheckPPTHeader(fName)
+        If Not CheckPPTHeader(fName) Then Exit Sub
 
         ' The header check above runs first so the file already has its "[STPT]" line when the
         ' loader reads it.
@@ -324,11 +324,12 @@ Partial Public Class cntDTC
     ''' <summary>
     ''' Makes sure a point file starts with an "[STPT]" line, and rewrites the file in place with
     ''' that line put first when no line matches exactly. Matching is on the whole line and is case
-    ''' sensitive, so "[stpt]" or "[STPT] " gets a second header added above it. The return value is
-    ''' never set, so it is always False.
+    ''' sensitive, so "[stpt]" or "[STPT] " gets a second header added above it. Returns False when
+    ''' the rewrite fails.
     ''' </summary>
     Private Function CheckPPTHeader(ByVal fName As String) As Boolean
         'Checks for old header from wpn selection that was wrongly set to [OBJECTIVE GROUP]
+        CheckPPTHeader = True
 
         'Open falcon .PTH file
         Dim fsPT As New FileStream(fName, FileMode.Open, FileAccess.Read)
@@ -370,7 +371,7 @@ Partial Public Class cntDTC
         ' If there is an old header, wriite the updated one back
         If Not fBlnHeader Then
 
-            Dim srPTw As StreamWriter
+            Dim srPTw As StreamWriter = Nothing
 
             'File
             Dim sFs As String = "[STPT]"
@@ -385,13 +386,15 @@ Partial Public Class cntDTC
             Next
 
             Try
-                ' CreateText truncates the file and writes UTF-8. Any error here is swallowed, so
-                ' the caller gets no sign of whether the header was added.
+                ' CreateText truncates the file and writes UTF-8.
                 srPTw = File.CreateText(fName)
                 srPTw.Write(sFs)
                 srPTw.Flush()
-                srPTw.Dispose()
             Catch ex As Exception
+                CheckPPTHeader = False
+                MessageBox.Show(ex.Message)
+            Finally
+                If srPTw IsNot Nothing Then srPTw.Dispose()
             End Try
 
         End If
