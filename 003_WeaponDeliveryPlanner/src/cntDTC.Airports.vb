@@ -127,6 +127,11 @@ Partial Public Class cntDTC
             fclsMain.cntDataCard.tblApt(Row).Elv = fclsMain.AirportTable(intAptRow).z
             fclsMain.cntDataCard.tblApt(Row).ElvByTerrain = False
         End If
+        ' A carrier has its elevation from the terrain at its position; the rest below is an
+        ' airport's.
+        If ID = -1 Then
+            Return
+        End If
 
         '--TCN
         x = fclsMain.AirportTable(intAptRow).tcnRange
