@@ -254,15 +254,7 @@ Public Class DataCardTests
                          Dim dtc As cntDTC = Find(Of cntDTC)(main, "cntDTC")
                          dtc.blnCallsignSaved = False
                          ' Every window Select Flight opens is closed, the flight list too: its selection is cancelled.
-                         Using t As New Timer With {.Interval = 200}
-                             AddHandler t.Tick, Sub()
-                                                    For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                        If frm.Modal Then frm.Close()
-                                                    Next
-                                                End Sub
-                             t.Start()
-                             Find(Of Button)(card, "btnSelDiffFlight").PerformClick()
-                         End Using
+                         MapTests.ClosingDialogs(Sub() Find(Of Button)(card, "btnSelDiffFlight").PerformClick())
                          Assert.False(dtc.blnCallsignSaved)
                      End Sub)
     End Sub
