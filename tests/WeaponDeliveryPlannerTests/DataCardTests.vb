@@ -270,4 +270,21 @@ Public Class DataCardTests
         Assert.Equal(4, main.CampAGB.Profile1.Release_Pulse)
     End Sub
 
+    ' Right after the start: a take-off steerpoint of the callsign plan on the theater's last airbase gives the card
+    ' that airbase as departure, since every airbase of the theater is searched.
+    <Fact>
+    Public Sub CallsignTakeoffOnTheLastAirbase_GivesTheCardsDeparture()
+        OnTheMission(Sub(main, card)
+                         Dim last = main.tblABCoords(main.tblABCoords.Length - 1)
+                         For i = 0 To main.tblCampSTPT.Length - 1
+                             main.tblCampSTPT(i).Action = 0
+                         Next
+                         With main.tblCampSTPT(1)
+                             .FalconX = last.FalconX : .FalconY = last.FalconY : .FalconZ = 0 : .Action = 1
+                         End With
+                         Find(Of cntDTC)(main, "cntDTC").GetCallsignCoords()
+                         Assert.Equal(last.Name, card.tblApt(0).Name)
+                     End Sub, False)
+    End Sub
+
 End Class
