@@ -215,9 +215,8 @@ Namespace My
                                 strSubdir = strBase & intVersion
                             End If
 
-                            ' Every pass builds a new helper, so the one from a failed lookup is
-                            ' disposed before the next try.
-                            RH.Dispose()
+                            ' Every pass builds a new helper; Using disposes the one from a failed
+                            ' lookup before the next try.
                             Continue While
                         End If
 
@@ -246,7 +245,6 @@ Namespace My
                             blrResults = False
                         End If
                         End Using
-noBMSInstall:
                     Catch ex As Exception
                         'Try BMS++ setup
                         strKey = "MicroProse"
