@@ -11,7 +11,7 @@ Imports WeaponDeliveryPlanner
 Public Class DtcTests
 
     ' fclsMain's default instance, the one the program's own code reaches as fclsMain.
-    Private Shared Function MainForm() As fclsMain
+    Friend Shared Function MainForm() As fclsMain
         Dim myProject As Type = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject")
         Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         Return CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)

@@ -107,10 +107,7 @@ Public Class PerformanceTests
     End Sub
 
     Private Function ShownWithSetup(ByVal setup As String) As cntPerformance
-        Dim myProject As Type = GetType(fclsMain).Assembly.GetType("WeaponDeliveryPlanner.My.MyProject")
-        Dim forms As Object = myProject.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        Dim main As fclsMain = CType(forms.GetType().GetProperty("fclsMain").GetValue(forms), fclsMain)
-        Dim setupFile As String = IO.Path.Combine(main.ProgramPath, "Setup.ini")
+        Dim setupFile As String = IO.Path.Combine(DtcTests.MainForm().ProgramPath, "Setup.ini")
         IO.File.WriteAllText(setupFile, "[Main]" & vbCrLf & "Version=False" & vbCrLf & setup)
         Dim page As New cntPerformance
         Dim frm As New Windows.Forms.Form
