@@ -156,6 +156,7 @@ Partial Public Class fclsMain
                 End If
             Next
         End If
+        DisposeDrawingObjects(objgraphics, SmallFont, WypFont, NamebFont, LineBrush, AirstripBrush)
         Return Map
     End Function
 
@@ -276,6 +277,7 @@ Partial Public Class fclsMain
                 End If
             End If
         Next
+        DisposeDrawingObjects(objgraphics, teken, LineBrush)
         Return Map
 
     End Function
@@ -358,7 +360,10 @@ Partial Public Class fclsMain
         'Determine how many elements are in the package
         Dim PckNr As Integer = GetPackageNr(FlightTable(SelFlightNr).package)
         ' Returns the map unchanged when the selected flight's package isn't found.
-        If PckNr = -1 Then Return Map
+        If PckNr = -1 Then
+            DisposeDrawingObjects(objgraphics, TextBrush, WayPointBrush, wypTeken, wypLine, StptFont, BoldFont)
+            Return Map
+        End If
         For ElmNr As Integer = 0 To PackageTable(PckNr).element.Length - 1
             flnr = GetFlightNr(PackageTable(PckNr).element(ElmNr))
             ' The selected flight is skipped here because DrawMapStpt draws it.
@@ -373,6 +378,7 @@ Partial Public Class fclsMain
                 If chbElm4.Checked = False And ElmNr = 3 Then Continue For
                 If chbElm5.Checked = False And ElmNr = 4 Then Continue For
 
+                lpdone = False
                 For Wayact = 0 To FlightTable(flnr).waypoints.Length - 1
                     ' rStpt and nrStpt hold the previous waypoint's pixel position (horizontal,
                     ' vertical) before X and Y are overwritten. A skipped (0,0) waypoint leaves
@@ -463,6 +469,7 @@ Partial Public Class fclsMain
                 Next
             End If
         Next
+        DisposeDrawingObjects(objgraphics, TextBrush, WayPointBrush, wypTeken, wypLine, StptFont, BoldFont)
         Return Map
     End Function
     ' Draws the steerpoints of the campaign or the mission on the map
@@ -541,9 +548,9 @@ Partial Public Class fclsMain
         lpdone = False
 
 
-        ' The loop stops at 23 but reads entry Wayact + 1, so both steerpoint tables must hold at
-        ' least 25 entries. Inside this loop the Wayact <> 24 test is never false.
-        For Wayact = 0 To 23
+        ' The loop runs to 24 and reads entry Wayact + 1 below that, so both steerpoint tables must
+        ' hold at least 25 entries. The Wayact <> 24 test guards the last entry.
+        For Wayact = 0 To 24
             ' Saved before X and Y are overwritten. A skipped (0,0) steerpoint leaves these at
             ' zero, so no leg is drawn from the map corner to the next point.
             PrevY = Y
@@ -665,6 +672,7 @@ Partial Public Class fclsMain
                 End If
             End If
         Next
+        DisposeDrawingObjects(objgraphics, TextBrush, WayPointBrush, wypTeken, wypLine, StptFont, BoldFont)
         Return Map
     End Function
     ''' <summary>
@@ -795,7 +803,14 @@ Partial Public Class fclsMain
 
         Next
 
+        DisposeDrawingObjects(g, myFont, TrkBrush)
         Return Map
 
     End Function
+
+    Private Sub DisposeDrawingObjects(ByVal ParamArray items() As IDisposable)
+        For Each item As IDisposable In items
+            If item IsNot Nothing Then item.Dispose()
+        Next
+    End Sub
 End Class
