@@ -84,6 +84,9 @@ Partial Public Class fclsMain
 
         End If
 
+        objPen_NavOff.Dispose()
+        g.Dispose()
+
         Return Map
 
     End Function
@@ -667,6 +670,29 @@ Partial Public Class fclsMain
             cnt = cnt + 1
         Loop
 
+        objBrushSam.Dispose()
+        objBrushSamSearch.Dispose()
+        objBrushLaunch.Dispose()
+        objBrushLaunchSearch.Dispose()
+        objBrushOwnside.Dispose()
+        objBrushOnMove.Dispose()
+        objBrushOwnSearch.Dispose()
+        objBrushOwnSamNoRadar.Dispose()
+        objBrushOwnSamOwnSides.Dispose()
+        objBrushOwnSamOwnSearch.Dispose()
+        objBrushWarn.Dispose()
+        objBrushWarnSearch.Dispose()
+        objPenLineSam.Dispose()
+        objPenLineSamLarge.Dispose()
+        objPenLineCheatLaunch.Dispose()
+        objPenLineCheatOnMove.Dispose()
+        objPenLineCheatInactive.Dispose()
+        objPenLineOwnSamNoRadar.Dispose()
+        objPenLineOwnSamOwnSide.Dispose()
+        objPenLineOwnSearch.Dispose()
+        objFont.Dispose()
+        objFontSam.Dispose()
+        g.Dispose()
 
         Return Map
 
@@ -717,10 +743,12 @@ Partial Public Class fclsMain
 
         Dim intLinePixPosXLast, intLinePixPosYLast As Integer
         Dim intLinePixPosX, intLinePixPosY As Integer
+        Dim blnLastEmpty As Boolean
         ' drawing nav line
         For cnt As Integer = 0 To 19
             ' The previous point is taken before the current one is loaded. After a 0,0 slot is
-            ' skipped, it still holds the raw unconverted values of that slot.
+            ' skipped, it still holds the raw unconverted values of that slot, so the next point
+            ' gets no segment from it.
             intLinePixPosXLast = intLinePixPosX
             intLinePixPosYLast = intLinePixPosY
             ' The callsign option wins over the mission option. With neither checked, the campaign
@@ -737,7 +765,12 @@ Partial Public Class fclsMain
             End If
 
             ' A point at 0,0 is treated as unused and gets no circle and no segment.
-            If intLinePixPosY = 0 And intLinePixPosX = 0 Then Continue For
+            If intLinePixPosY = 0 And intLinePixPosX = 0 Then
+                blnLastEmpty = True
+                Continue For
+            End If
+            Dim blnFromEmpty As Boolean = blnLastEmpty
+            blnLastEmpty = False
             intLinePixPosY = CInt(intLinePixPosY / FeetPerPixel)
             intLinePixPosX = CInt((CampH - intLinePixPosX) / FeetPerPixel)
 
@@ -752,7 +785,7 @@ Partial Public Class fclsMain
                 ' Points 0, 5, 10 and 15 start a new group. They get a circle but no segment from
                 ' the previous point, so the route draws as four separate lines of five points
                 ' each.
-                If cnt = 0 Or cnt = 5 Or cnt = 10 Or cnt = 15 Then Continue For
+                If cnt = 0 Or cnt = 5 Or cnt = 10 Or cnt = 15 Or blnFromEmpty Then Continue For
                 g.DrawLine(objPen_Line, intLinePixPosYLast - 1, intLinePixPosXLast - 1, intLinePixPosY - 1, intLinePixPosX - 1)
 
                 If objPen_Line.Width >= 2 Then
@@ -760,6 +793,10 @@ Partial Public Class fclsMain
 
             End If
         Next
+
+        objPen_Line.Dispose()
+        objPen_LineBorder.Dispose()
+        g.Dispose()
 
         Return Map
 
