@@ -151,6 +151,9 @@ Partial Public Class fclsMain
 NextStep:
             Next i
         End If
+        For Each d As IDisposable In New IDisposable() {g, p, sb1, sb2, NumberFont, NumberFontBold}
+            d.Dispose()
+        Next
         Return Map
     End Function
     ''' <summary>
@@ -205,6 +208,9 @@ NextStep:
 NextStep:
             End If
         Next i
+        For Each d As IDisposable In New IDisposable() {g, TrkPen, sb1, sb2}
+            d.Dispose()
+        Next
         Return Map
     End Function
     ''' <summary>
@@ -454,6 +460,9 @@ NextStep:
         f1 = New Font(FF, CSng(FontSize), FontStyle.Regular)
         f1b = New Font(FF, CSng(FontSize), FontStyle.Bold)
         f2 = New Font(FF, 8, FontStyle.Regular)
+        For Each d As IDisposable In New IDisposable() {g1, f1, f1b, f2, sb1, sb2, sb3, sb4, sb5, sb6, sb7, sb8, sb9, sb10, sb11, sb12, sb13, sb14, sb15, p1, p2, p3, p4, p5, p6, p7, p8, p9, p10, p11, p12, p13, p14, p15, p16, p17}
+            d.Dispose()
+        Next
 
         ' The lower bound of 1 is written back into MapZoom itself, not only passed to the
         ' control.
@@ -504,6 +513,7 @@ NextStep:
         BmpFile2 = BmpFile1.Clone(r, pxl)
         BmpFile3 = New Bitmap(BmpFile2, BmpFile1.Width, BmpFile1.Height)
         Dim g As Graphics = Graphics.FromImage(BmpFile3)
+        BmpFile2.Dispose()
 
         ' Both grid coordinates must be non-zero, because And is used here. A beacon with only one
         ' coordinate at zero is skipped as well, and then the displayed image is left unchanged.
@@ -523,6 +533,7 @@ NextStep:
             Dim Rectang As Rectangle
             Rectang = New Rectangle(ZoomXY.X, ZoomXY.Y, Ra * 2, Ra * 2)
             g.FillEllipse(sb3, Rectang)
+            g.Dispose()
 
             ' ZoomLimit is the control width over the bitmap width. For example, 800 / 3200 gives
             ' 0.25.
@@ -532,6 +543,9 @@ NextStep:
             cntMap.ZoomFactor = Me.MapZoom
             cntMap.Origin = Me.MapPoint
             BmpFile1.Dispose()
+            BmpFile3.Dispose()
+        Else
+            g.Dispose()
             BmpFile3.Dispose()
         End If
     End Sub
