@@ -47,9 +47,9 @@ Partial Public Class fclsMain
 
                 Dist = P.Distance(XYPos1, XYPos2)
 
-                ' BagDist of 0 means no distance has been taken yet, so it must be reset to 0
-                ' after each unit; with no waypoints DistToStpt stays 0.
-                If BagDist > Dist Or BagDist = 0 Then
+                ' The first waypoint always sets BagDist; it is reset to 0
+                ' after each unit, so with no waypoints DistToStpt stays 0.
+                If BagDist > Dist Or index = 0 Then
                     BagDist = Dist
                 End If
             Next
