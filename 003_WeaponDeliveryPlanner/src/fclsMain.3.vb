@@ -459,7 +459,7 @@ Partial Public Class fclsMain
 
         'TakeOff performance
         ini.INIWrite(strIniFileName, "Performance", "Apt", cntPerformance.lblAPT_VAL.Text)
-        ini.INIWrite(strIniFileName, "Performance", "Rwy", cntPerformance.cboRWY.SelectedText)
+        ini.INIWrite(strIniFileName, "Performance", "Rwy", cntPerformance.cboRWY.Text)
         ini.INIWrite(strIniFileName, "Performance", "Temp", cntPerformance.txtTemp.Text)
         ' Type and Power are saved as list indices, so they map back correctly only while the item
         ' order of those combos stays the same.
