@@ -30,8 +30,9 @@ Partial Public Class fclsMain
             Dim strLine As String
             Dim blnReadready As Boolean = False
             Do
+                Dim fileReader As System.IO.FileStream = Nothing
                 Try
-                    Dim fileReader As New System.IO.FileStream(TDF, IO.FileMode.Open)
+                    fileReader = New System.IO.FileStream(TDF, IO.FileMode.Open, IO.FileAccess.Read)
                     Dim sr_Input As New System.IO.StreamReader(fileReader)
 
                     ReDim Preserve arrTdf(0)
@@ -49,13 +50,15 @@ Partial Public Class fclsMain
                     Exit Do
                 Catch e As Exception
                     ' file is in use by another process, 
+                    If fileReader IsNot Nothing Then fileReader.Close()
                     If blnReadready = True Then
                         MessageBox.Show("An error has occurred with reading the TDF file! Error: " & e.Message, "Open System",
                                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Do
                     Else
-                        ' While the file cannot be opened, the read is retried once a second.
+                        ' When the file cannot be opened, the read is retried once after a second.
                         Threading.Thread.Sleep(1000)
+                        blnReadready = True
                     End If
                 End Try
             Loop
@@ -154,7 +157,7 @@ Partial Public Class fclsMain
                             Dim fName As String = arrTheaters(iCountTheater).artdir & "resource\campmap.idx"
                             Dim compFolder As String = ""
                             If arrTheaters(iCountTheater).artdir.Length > 4 Then
-                                compFolder = Mid(arrTheaters(iCountTheater).artdir, arrTheaters(iCountTheater).artdir.Length - 4, 4)
+                                compFolder = Mid(arrTheaters(iCountTheater).artdir, arrTheaters(iCountTheater).artdir.Length - 3, 4)
                             ElseIf arrTheaters(iCountTheater).artdir.Length <= 4 Then
                                 compFolder = Mid(arrTheaters(iCountTheater).artdir, arrTheaters(iCountTheater).artdir.Length - 3, 3)
                             End If
@@ -441,7 +444,7 @@ Partial Public Class fclsMain
                 t2 = temp.IndexOf(Chr(34)) + 2
                 temp = Mid(temp, t2, temp.Length)
                 t2 = temp.IndexOf(Chr(34))
-                temp = Mid(temp, 1, t2)
+                temp = Mid(temp, 1, Math.Max(t2, 0))
                 temp = Trim(temp)
 
             End If
@@ -552,7 +555,7 @@ Partial Public Class fclsMain
                 Do While sr_Input.EndOfStream = False
                     strBuffer = sr_Input.ReadLine
                     strFirstLetter = Mid(strBuffer, 1, 1)
-                    If strFirstLetter = "#" Then
+                    If strFirstLetter = "#" Or strBuffer.IndexOf("=") < 0 Then
                         Continue Do
                     End If
 
