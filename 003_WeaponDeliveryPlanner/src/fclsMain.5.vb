@@ -38,7 +38,7 @@ Partial Public Class fclsMain
         ' Mid is 1-based, so starting at Length-7 yields the last 8 characters, the length of
         ' "terrain\". The path is lowercased and trimmed first, so "C:\Theater\Terrain\" matches
         ' and is left as is.
-        rightPartOfPath = Mid(PathName, PathName.Length - 7, PathName.Length)
+        rightPartOfPath = Mid(PathName, Math.Max(1, PathName.Length - 7), PathName.Length)
         If rightPartOfPath <> ChosenTilefile Then PathName = PathName & ChosenTilefile
         terrainDB.TheaterDotMap = terrainDotMapFileReader.ReadTheaterDotMapFile(PathName & "theater.map")
         FALCON_ORIGIN_LONG = terrainDB.TheaterDotMap.baseLong
