@@ -549,7 +549,7 @@ SkipWCD:
                                 If IsNumeric(tempword) Then
                                     N = CInt(tempword)
                                 Else
-                                    N = N + N
+                                    N = N + 1
                                 End If
                                 Call FillGroup(N, readline)
                             ElseIf word = "Rack" Then
@@ -560,7 +560,7 @@ SkipWCD:
                                 If IsNumeric(tempword) Then
                                     N2 = CInt(tempword)
                                 Else
-                                    N2 = N2 + N2
+                                    N2 = N2 + 1
                                 End If
                                 Call FillRack(N2, readline)
                             End If
@@ -569,6 +569,8 @@ SkipWCD:
                 End While
             Catch
             End Try
+            P3DFileStream.Close()
+            P3DFileAccess.Dispose()
         End If
     End Sub
 
@@ -680,10 +682,10 @@ SkipWCD:
         For i = 0 To AirportTable.Length - 1
             CRow = GetCountryRow(AirportTable(i).countryId)
             cName = [lib].FixName(CountryTable(CRow).name)
-            jj = CountryTable(CRow).theaterId
-            ' An airport counts as in the theater when its country's theaterId equals the
-            ' theater's base value, not the theater's own ID.
-            If jj = theaterbase Then
+            jj = GetTheaterRow(CountryTable(CRow).theaterId)
+            ' An airport counts as in the theater when the base of its country's theater equals
+            ' the theater's base value.
+            If TheaterTable(jj).base = theaterbase Then
                 DisplName = [lib].FixName(AirportTable(i).name)
                 If AName = DisplName Then
                     AirId = AirportTable(i).id
