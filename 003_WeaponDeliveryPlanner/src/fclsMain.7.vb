@@ -94,7 +94,7 @@ Partial Public Class fclsMain
                     intFileVer = 73
                 End If
                 ' Tries subVer 0 to 4 and moves on after any exception. If subVer 4 also fails,
-                ' the loop exits with no message and blnTheaterInstalled keeps its earlier value.
+                ' a message is shown and blnTheaterInstalled is cleared.
                 Do
                     Try
                         ReadObjFile(CmpBuf, intFileVer, subVer)
@@ -104,6 +104,8 @@ Partial Public Class fclsMain
                     Catch ex As Exception
                         subVer += 1
                         If subVer < 5 Then Continue Do
+                        blnTheaterInstalled = False
+                        MessageBox.Show("Could not read: " & fName & vbCrLf & ex.Message)
                     End Try
                     Exit Do
                 Loop
@@ -166,21 +168,21 @@ Partial Public Class fclsMain
     End Function
 
     ''' <summary>
-    ''' Every test and every Replace works on the original Country. When several tags are present,
-    ''' the result drops only the last one found in the order ITO, BFS, ME: "X ITO BFS" gives "X
-    ''' ITO". Binary compare makes the matches case-sensitive.
+    ''' Every test works on the original Country, and each Replace works on the result so far, so
+    ''' every tag found is removed: "X ITO BFS" gives "X". Binary compare makes the matches
+    ''' case-sensitive.
     ''' </summary>
     Public Function CorrectCountyName(ByVal Country As String) As String
         Dim strResult As String
         strResult = Country
         If InStr(Country, " ITO", CompareMethod.Binary) > 0 Then
-            strResult = Country.Replace(" ITO", "")
+            strResult = strResult.Replace(" ITO", "")
         End If
         If InStr(Country, " BFS", CompareMethod.Binary) > 0 Then
-            strResult = Country.Replace(" BFS", "")
+            strResult = strResult.Replace(" BFS", "")
         End If
         If InStr(Country, " ME", CompareMethod.Binary) > 0 Then
-            strResult = Country.Replace(" ME", "")
+            strResult = strResult.Replace(" ME", "")
         End If
         Return strResult
     End Function
@@ -237,7 +239,7 @@ Partial Public Class fclsMain
 
     ''' <summary>
     ''' "AB CD EF": FirstSpace 3 and SecondSpace 6 give Mid(Line, 3, 3) = " CD", trimmed to "CD".
-    ''' The SecondSpace precondition applies.
+    ''' The SecondSpace rules apply.
     ''' </summary>
     Private Function SecondWord(ByVal Line As String) As String
         Dim Word As String
@@ -270,15 +272,14 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' Returns the 1-based position of the first space. The loop stops at Leng without testing the
     ''' last character, so a line with no space returns its length: "AB CD" gives 3 and "ABC" gives
-    ''' 3. Line must not be empty, because i starts at 1, Leng is 0 and the Until test never becomes
-    ''' true.
+    ''' 3. An empty line returns 1.
     ''' </summary>
     Private Function FirstSpace(ByVal Line As String) As Integer
         Dim Place, i, Leng As Integer
         Dim Znak As Char
         i = 1
         Leng = Line.Length
-        Do Until i = Leng
+        Do Until i >= Leng
             Znak = Mid(Line, i, 1)
             If Znak = " " Then Exit Do
             i = i + 1
@@ -294,7 +295,11 @@ Partial Public Class fclsMain
         Dim Word As String
         Dim FPlace As Integer
         FPlace = FirstSpace(Line)
-        Word = Mid(Line, FPlace, Line.Length)
+        If Mid(Line, FPlace, 1) = " " Then
+            Word = Mid(Line, FPlace, Line.Length)
+        Else
+            Word = ""
+        End If
         Word = Trim(Word)
         Return Word
     End Function
@@ -337,8 +342,8 @@ Partial Public Class fclsMain
 
     ''' <summary>
     ''' Searches from just past the first space and returns the position of the second space, or
-    ''' Leng. "AB CD EF" gives 6. Line needs a space before its last character. Otherwise i starts
-    ''' above Leng and the loop never ends.
+    ''' Leng. "AB CD EF" gives 6. Without a space before its last character, i starts above Leng
+    ''' and is returned as it is.
     ''' </summary>
     Private Function SecondSpace(ByVal Line As String) As Integer
         Dim Place, i, Leng As Integer
@@ -346,7 +351,7 @@ Partial Public Class fclsMain
         i = 1
         Leng = Line.Length
         i = FirstSpace(Line) + 1
-        Do Until i = Leng
+        Do Until i >= Leng
             Znak = Mid(Line, i, 1)
             If Znak = " " Then Exit Do
             i = i + 1
@@ -617,6 +622,7 @@ Partial Public Class fclsMain
             End If
             cntDTC.Check_Saved_Status()
         End If
+        ChangeLine.Dispose()
     End Sub
 
 #End Region
@@ -969,10 +975,12 @@ Partial Public Class fclsMain
             nPPT.PptNr = CType(CheckLastPPT(), Integer)
             nPPT.ShowDialog()
             If nPPT.DialogResult = Windows.Forms.DialogResult.OK Then
+                nPPT.Dispose()
                 MapPoint = cntMap.Origin
                 Draw(False)
                 Exit Sub
             End If
+            nPPT.Dispose()
         Else
             If lsbSelect.SelectedItem = "Line 1" Then
                 intLine = 1
@@ -1012,6 +1020,7 @@ Partial Public Class fclsMain
 
                 cntDTC.Check_Saved_Status()
             End If
+            cntSelect.Dispose()
         End If
     End Sub
 
