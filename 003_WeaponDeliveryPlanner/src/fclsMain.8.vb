@@ -404,6 +404,7 @@ Partial Public Class fclsMain
 
         'Make the other invisible
         cntPopUp.Visible = False
+        cntTOSS.Visible = False
         cntHADB.Visible = False
         cntPerformance.Visible = False
         cntDataCard.Visible = False
