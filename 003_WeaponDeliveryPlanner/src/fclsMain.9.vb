@@ -236,6 +236,9 @@ Partial Public Class fclsMain
 
         'Remove the graphics from memory
         objGraphics.Dispose()
+        objGraphics2.Dispose()
+        objBitmap.Dispose()
+        mapSize.Dispose()
         'Finds out if it's the last page
         e.HasMorePages = False
     End Sub
@@ -566,7 +569,7 @@ Partial Public Class fclsMain
             If ObjNr = -1 Then Return "Nowhere"
             CT = CType(ObjectiveTable(ObjNr), DorveTo.CampaignBase).entityType - 100
             DataType = classTableEntries(CT).dataType
-            If DataType <= ObjectDataEntries.Length Then
+            If DataType < ObjectDataEntries.Length Then
                 Name = New String(ObjectDataEntries(DataType).Name)
                 Return Name
             End If
@@ -602,7 +605,7 @@ Partial Public Class fclsMain
                 If Obj = -1 Then Return "Nowhere"
                 objCtype = CType(ObjectiveTable(Obj), DorveTo.CampaignBase).entityType - 100
                 Dim dT As Integer = classTableEntries(objCtype).dataType
-                If dT <= ObjectDataEntries.Length Then
+                If dT < ObjectDataEntries.Length Then
                     stNameObj = New String(ObjectDataEntries(dT).Name)
                     Return stNameObj
                 End If
@@ -616,7 +619,7 @@ Partial Public Class fclsMain
             If Obj = -1 Then Return "Nowhere"
             nONParent = GetObjNr(ObjectiveTable(Obj).parent)
             If nONParent <> -1 Then
-                If ObjectiveTable(nONParent).nameId <= ObjectsText.Length Then
+                If ObjectiveTable(nONParent).nameId < ObjectsText.Length Then
                     stNameObj = ObjectsText(ObjectiveTable(nONParent).nameId)
                 Else
                     MessageBox.Show("Could not find Objective name." & ControlChars.NewLine & _
