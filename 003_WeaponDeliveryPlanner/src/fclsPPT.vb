@@ -162,6 +162,7 @@ Public Class fclsPPT
         ' result is clamped to slot 0.
         selectedNr = CInt(cboNumber.SelectedItem - 56)
         If selectedNr < 0 Then selectedNr = 0
+        If Delete = True Then selectedNr = Me.PptNr
 
 
         ' PptNr of -1 means a new point. When an existing point is given another number, its old
