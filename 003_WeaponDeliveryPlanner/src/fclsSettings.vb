@@ -211,6 +211,7 @@ Public Class fclsSettings
 
 			lblDatacardPath.Text = m_DataCardPath
 		End If
+		fdlg.Dispose()
 
 	End Sub
 
