@@ -58,4 +58,27 @@ Public Class StandInReaderTests
             Directory.Delete(install, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TheaterList_OpenForReadingElsewhere_IsReadAtOnce()
+        Dim install = Path.Combine(Path.GetTempPath(), "wdp-readers-" & Guid.NewGuid().ToString("N"))
+        Dim standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
+        standIn.Write(install)
+        Dim frm = StartTests.NewMainForm()
+        Try
+            frm.strFalconDir = install
+            frm.blnFalconFound = True
+            Dim lst = install & "\Data\Terrdata\theaterdefinition\theater.lst"
+            ' another program (the game) has the list open for reading
+            Using other As New FileStream(lst, FileMode.Open, FileAccess.Read, FileShare.Read)
+                Dim reader As New Threading.Thread(Sub() frm.ReadTdf(lst)) With {.IsBackground = True}
+                reader.Start()
+                Assert.True(reader.Join(5000))
+            End Using
+            Assert.Equal(StandInInstall.TheaterName, frm.arrTheaters(0).Name)
+        Finally
+            frm.Dispose()
+            Directory.Delete(install, True)
+        End Try
+    End Sub
 End Class
