@@ -81,4 +81,23 @@ Public Class StandInReaderTests
             Directory.Delete(install, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TileSetWithoutQuotes_TerrainLoadsFromThePlainFiles()
+        Dim install = Path.Combine(Path.GetTempPath(), "wdp-readers-" & Guid.NewGuid().ToString("N"))
+        Dim standIn As New StandInInstall(StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
+        standIn.Write(install)
+        File.WriteAllLines(Path.Combine(install, "User", "Config", standIn.ConfigFileName), {"set g_sTileSet standin"})
+        Dim frm = StartTests.NewMainForm()
+        Try
+            frm.strFalconDir = install
+            frm.blnFalconFound = True
+            frm.ReadTdf(install & "\Data\Terrdata\theaterdefinition\theater.lst")
+            frm.tileSet = frm.arrTheaters(0).tileset
+            Assert.True(CBool(Run(frm, "CreateTerrainDB", frm.arrTheaters(0).terraindir)))
+        Finally
+            frm.Dispose()
+            Directory.Delete(install, True)
+        End Try
+    End Sub
 End Class
