@@ -81,7 +81,7 @@ Partial Public Class cntDTC
             theaterId = fclsMain.CountryTable(CountryRow).theaterId
             ' A base outside the current theater returns early. Card row 1 is left as it was, and
             ' no elevation or PPT is set.
-            If theaterId <> fclsMain.intTheaterBase Then
+            If fclsMain.TheaterTable(fclsMain.GetTheaterRow(theaterId)).base <> fclsMain.intTheaterBase Then
                 Return
             End If
             fclsMain.cntDataCard.tblApt(1).Name = L.FixName(CStr(fclsMain.AirportTable(intAptRow).name))
