@@ -66,7 +66,7 @@ Public Class fclsSelAPT
 
         Try
             For n = 0 To fclsMain.numCountries - 1
-                CountryId = fclsMain.CountryTable(n).theaterId
+                CountryId = fclsMain.TheaterTable(fclsMain.GetTheaterRow(fclsMain.CountryTable(n).theaterId)).base
                 If CountryId = fclsMain.intTheaterBase Then
                     count = L.FixName(New String(fclsMain.CountryTable(n).name))
                     If count = vbNullString Then
