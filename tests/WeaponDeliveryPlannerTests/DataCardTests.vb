@@ -249,6 +249,24 @@ Public Class DataCardTests
     End Sub
 
     <Fact>
+    Public Sub LoadDataCard_TheaterWhoseBaseDiffersFromItsID_FillsTheAirports()
+        OnTheMission(Sub(main, card)
+                         ' The theater (ID 1) on base 2: its countries name theater 1, not the base.
+                         main.TheaterTable(main.intTheaterRow).base = 2
+                         Dim fName As String = Path.Combine(Path.GetTempPath(), "card.bdc")
+                         card.GetType().GetMethod("SaveDataCard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(card, {fName})
+                         Dim shown As String() = {0, 1, 2}.Select(Function(r) card.tblApt(r).Name).ToArray()
+                         For r As Integer = 0 To 2
+                             card.tblApt(r).Name = ""
+                         Next
+                         AnsweringDialogs(main, Sub() card.LoadDataCard(fName))
+                         Assert.Equal({"Blue Airbase", "Blue Airbase", "Red Airbase"}, shown)
+                         Assert.Equal(shown, {0, 1, 2}.Select(Function(r) card.tblApt(r).Name).ToArray())
+                         File.Delete(fName)
+                     End Sub, False)
+    End Sub
+
+    <Fact>
     Public Sub SelectFlightCancelled_KeepsTheDtcUnsaved()
         OnTheMission(Sub(main, card)
                          Dim dtc As cntDTC = Find(Of cntDTC)(main, "cntDTC")
