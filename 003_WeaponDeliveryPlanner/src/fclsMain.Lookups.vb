@@ -469,6 +469,7 @@ Partial Public Class fclsMain
             W.DrawString(GetObjTName(ObjectiveTable(objNr).id), NameFont, Brushes.White, CSng(px), CSng(py))
         End If
 
+        W.Dispose()
         Return Map
     End Function
 
