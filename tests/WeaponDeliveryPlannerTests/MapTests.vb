@@ -146,6 +146,36 @@ Public Class MapTests
         End Try
     End Sub
 
+    ' The map's redraw after Open Mission on the stand-in installation, with two points 100 px apart in the middle of the
+    ' map (pixel = (FalconY, CampH - FalconX) / the scale Draw takes).
+    <Fact>
+    Public Sub Draw_ShowsTheTwentyFifthSteerpointAndItsLeg()
+        Dim install As String = IO.Path.Combine(IO.Path.GetTempPath(), "wdp-map-" & Guid.NewGuid().ToString("N"))
+        Using m As fclsMain = OpenedOnStandIn(install)
+            Dim fpp As Double = m.CampH / m.bitThrMap.Height, row As Integer = m.bitThrMap.Height \ 2, col As Integer = m.bitThrMap.Width \ 2
+            m.tblCampSTPT(23).FalconX = CSng(m.CampH - row * fpp) : m.tblCampSTPT(23).FalconY = CSng(col * fpp)
+            m.tblCampSTPT(24).FalconX = CSng(m.CampH - row * fpp) : m.tblCampSTPT(24).FalconY = CSng((col + 100) * fpp)
+            ' the leg from steerpoint 24 to 25, white on the dark map
+            Assert.Equal(Drawing.Color.White.ToArgb(), Drawn(m).GetPixel(col + 50, row).ToArgb())
+        End Using
+        IO.Directory.Delete(install, True)
+    End Sub
+
+    ''' <summary>The program started on the stand-in installation with its campaign opened (Open Mission's ClearTables and LoadTE).</summary>
+    Private Shared Function OpenedOnStandIn(ByVal install As String) As fclsMain
+        Dim m As fclsMain = DtcTests.StartedOnStandIn(install)
+        m.TeFile = m.strLastTeFile
+        m.ClearTables()
+        m.LoadTE()
+        Return m
+    End Function
+
+    ''' <summary>The map as the redraw leaves it on the screen.</summary>
+    Private Shared Function Drawn(ByVal m As fclsMain) As Drawing.Bitmap
+        m.Draw(True)
+        Return CType(CType(m.Controls.Find("cntMap", True)(0), cntImageControl).Image, Drawing.Bitmap)
+    End Function
+
     ''' <summary>
     ''' Open Mission's order: ClearTables, then LoadTE. The class table marks entity types 1100
     ''' and 1101 as an air unit flight and package, as LoadFalconDatabase would read them.
