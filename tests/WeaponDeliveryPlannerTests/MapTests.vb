@@ -161,6 +161,22 @@ Public Class MapTests
         IO.Directory.Delete(install, True)
     End Sub
 
+    ' A route line with its second slot empty: no segment from the map's top-left corner to the third point.
+    <Fact>
+    Public Sub Draw_RouteLineWithAnEmptySlot_DrawsNoSegmentFromTheCorner()
+        Dim install As String = IO.Path.Combine(IO.Path.GetTempPath(), "wdp-map-" & Guid.NewGuid().ToString("N"))
+        Using m As fclsMain = OpenedOnStandIn(install)
+            Dim fpp As Double = m.CampH / m.bitThrMap.Height, row As Integer = m.bitThrMap.Height \ 2, col As Integer = m.bitThrMap.Width \ 2
+            ' halfway between the corner (-1, -1) and the third point's segment end (col + 99, row - 1)
+            Dim x As Integer = (col + 98) \ 2, y As Integer = (row - 2) \ 2
+            Dim plain As Integer = Drawn(m).GetPixel(x, y).ToArgb()
+            m.tblCampLine(0).FalconX = CSng(m.CampH - row * fpp) : m.tblCampLine(0).FalconY = CSng(col * fpp)
+            m.tblCampLine(2).FalconX = CSng(m.CampH - row * fpp) : m.tblCampLine(2).FalconY = CSng((col + 100) * fpp)
+            Assert.Equal(plain, Drawn(m).GetPixel(x, y).ToArgb())
+        End Using
+        IO.Directory.Delete(install, True)
+    End Sub
+
     ''' <summary>The program started on the stand-in installation with its campaign opened (Open Mission's ClearTables and LoadTE).</summary>
     Private Shared Function OpenedOnStandIn(ByVal install As String) As fclsMain
         Dim m As fclsMain = DtcTests.StartedOnStandIn(install)
