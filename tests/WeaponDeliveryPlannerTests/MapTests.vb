@@ -192,6 +192,28 @@ Public Class MapTests
         Return CType(CType(m.Controls.Find("cntMap", True)(0), cntImageControl).Image, Drawing.Bitmap)
     End Function
 
+    <Fact>
+    Public Sub AutoPPT_UnitOnAMiddleSteerpoint_IsLoadedFirst()
+        Dim install = IO.Path.Combine(IO.Path.GetTempPath(), "wdp-autoppt-" & Guid.NewGuid().ToString("N"))
+        Dim standIn As New GameInstall.Builder.StandInInstall(GameInstall.Builder.StandInInstall.FindRepoRoot(AppDomain.CurrentDomain.BaseDirectory))
+        standIn.Write(install)
+        Try
+            Using f As fclsMain = MainFormWithTheTE(install, standIn)
+                ' Two threats of flight 1: one on its target (steerpoint 2), one a km beside its last steerpoint.
+                f.SelFlightNr = 0
+                Dim tgt = f.FlightTable(0).waypoints(2), last = f.FlightTable(0).waypoints(4)
+                Dim onTarget As New Camp_PPT With {.Name = "On", .FalconX = tgt.GridY * clsPhyconst.KM_TO_FT, .FalconY = tgt.GridX * clsPhyconst.KM_TO_FT}
+                Dim beside As New Camp_PPT With {.Name = "Beside", .FalconX = (last.GridY + 1) * clsPhyconst.KM_TO_FT, .FalconY = last.GridX * clsPhyconst.KM_TO_FT}
+                f.tblAF_PPT = {beside, onTarget}
+                f.nmbOfPPT = 2
+                Click(f, "btnAutoPPT")
+                Assert.Equal({"On", "Beside"}, {f.tblCampPPT(0).Name, f.tblCampPPT(1).Name})
+            End Using
+        Finally
+            IO.Directory.Delete(install, True)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Open Mission's order: ClearTables, then LoadTE. The class table marks entity types 1100
     ''' and 1101 as an air unit flight and package, as LoadFalconDatabase would read them.
