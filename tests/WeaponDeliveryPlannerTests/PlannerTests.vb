@@ -165,4 +165,18 @@ Public Class PlannerTests
         Directory.Delete(install, True)
     End Sub
 
+    ' The toolbar's TOSS, then its DTC: the DTC page shows, the TOSS page is hidden.
+    <Fact>
+    Public Sub TOSS_ThenDTC_HidesTheTOSSPage()
+        Dim install As String = Path.Combine(Path.GetTempPath(), "wdp-toss-" & Guid.NewGuid().ToString("N"))
+        Using m As fclsMain = DtcTests.StartedOnStandIn(install)
+            For Each name As String In {"tsbTOSS", "tsbDTC"}
+                CType(GetType(fclsMain).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m), ToolStripButton).PerformClick()
+            Next
+            Assert.True(m.Controls.Find("cntDTC", True)(0).Visible)
+            Assert.False(m.Controls.Find("cntTOSS", True)(0).Visible)
+        End Using
+        Directory.Delete(install, True)
+    End Sub
+
 End Class
