@@ -125,7 +125,7 @@ Partial Public Class fclsLoadout
         Dim fuel As Integer
 
         wpnIdx = fclsMain.WeaponDataEntries(WpnID).Index
-        If (wpnIdx > 0 And wpnIdx <= fclsMain.classTableEntries.Length) Then
+        If (wpnIdx > 0 And wpnIdx < fclsMain.classTableEntries.Length) Then
             classen = fclsMain.classTableEntries(wpnIdx).vuClassData.classInfo_(1)
             Simindex = fclsMain.classTableEntries(wpnIdx).vuClassData.classInfo_(2)
             If (classen = 7 And Simindex = 4) Then
