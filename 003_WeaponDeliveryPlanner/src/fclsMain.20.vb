@@ -84,8 +84,7 @@ Partial Public Class fclsMain
 
         End If
 
-        objPen_NavOff.Dispose()
-        g.Dispose()
+        DisposeDrawingObjects(objPen_NavOff, g)
 
         Return Map
 
@@ -670,29 +669,12 @@ Partial Public Class fclsMain
             cnt = cnt + 1
         Loop
 
-        objBrushSam.Dispose()
-        objBrushSamSearch.Dispose()
-        objBrushLaunch.Dispose()
-        objBrushLaunchSearch.Dispose()
-        objBrushOwnside.Dispose()
-        objBrushOnMove.Dispose()
-        objBrushOwnSearch.Dispose()
-        objBrushOwnSamNoRadar.Dispose()
-        objBrushOwnSamOwnSides.Dispose()
-        objBrushOwnSamOwnSearch.Dispose()
-        objBrushWarn.Dispose()
-        objBrushWarnSearch.Dispose()
-        objPenLineSam.Dispose()
-        objPenLineSamLarge.Dispose()
-        objPenLineCheatLaunch.Dispose()
-        objPenLineCheatOnMove.Dispose()
-        objPenLineCheatInactive.Dispose()
-        objPenLineOwnSamNoRadar.Dispose()
-        objPenLineOwnSamOwnSide.Dispose()
-        objPenLineOwnSearch.Dispose()
-        objFont.Dispose()
-        objFontSam.Dispose()
-        g.Dispose()
+        DisposeDrawingObjects(objBrushSam, objBrushSamSearch, objBrushLaunch, objBrushLaunchSearch,
+                              objBrushOwnside, objBrushOnMove, objBrushOwnSearch, objBrushOwnSamNoRadar,
+                              objBrushOwnSamOwnSides, objBrushOwnSamOwnSearch, objBrushWarn,
+                              objBrushWarnSearch, objPenLineSam, objPenLineSamLarge, objPenLineCheatLaunch,
+                              objPenLineCheatOnMove, objPenLineCheatInactive, objPenLineOwnSamNoRadar,
+                              objPenLineOwnSamOwnSide, objPenLineOwnSearch, objFont, objFontSam, g)
 
         Return Map
 
@@ -794,9 +776,7 @@ Partial Public Class fclsMain
             End If
         Next
 
-        objPen_Line.Dispose()
-        objPen_LineBorder.Dispose()
-        g.Dispose()
+        DisposeDrawingObjects(objPen_Line, objPen_LineBorder, g)
 
         Return Map
 

@@ -151,9 +151,7 @@ Partial Public Class fclsMain
 NextStep:
             Next i
         End If
-        For Each d As IDisposable In New IDisposable() {g, p, sb1, sb2, NumberFont, NumberFontBold}
-            d.Dispose()
-        Next
+        DisposeDrawingObjects(g, p, sb1, sb2, NumberFont, NumberFontBold)
         Return Map
     End Function
     ''' <summary>
@@ -208,9 +206,7 @@ NextStep:
 NextStep:
             End If
         Next i
-        For Each d As IDisposable In New IDisposable() {g, TrkPen, sb1, sb2}
-            d.Dispose()
-        Next
+        DisposeDrawingObjects(g, TrkPen, sb1, sb2)
         Return Map
     End Function
     ''' <summary>
@@ -460,9 +456,7 @@ NextStep:
         f1 = New Font(FF, CSng(FontSize), FontStyle.Regular)
         f1b = New Font(FF, CSng(FontSize), FontStyle.Bold)
         f2 = New Font(FF, 8, FontStyle.Regular)
-        For Each d As IDisposable In New IDisposable() {g1, f1, f1b, f2, sb1, sb2, sb3, sb4, sb5, sb6, sb7, sb8, sb9, sb10, sb11, sb12, sb13, sb14, sb15, p1, p2, p3, p4, p5, p6, p7, p8, p9, p10, p11, p12, p13, p14, p15, p16, p17}
-            d.Dispose()
-        Next
+        DisposeDrawingObjects(g1, f1, f1b, f2, sb1, sb2, sb3, sb4, sb5, sb6, sb7, sb8, sb9, sb10, sb11, sb12, sb13, sb14, sb15, p1, p2, p3, p4, p5, p6, p7, p8, p9, p10, p11, p12, p13, p14, p15, p16, p17)
 
         ' The lower bound of 1 is written back into MapZoom itself, not only passed to the
         ' control.
