@@ -11,7 +11,7 @@ install=${WDP_GAMEINSTALL:-/tmp/wdp-gameinstall-$(id -u)}
 case "$install" in
   *[A-Z]*) echo "WDP_GAMEINSTALL must be an all-lower-case path (the planner lower-cases the terrain path): $install" >&2; exit 1 ;;
 esac
-bin=003_WeaponDeliveryPlanner/src/bin/Debug/net48
+bin=WeaponDeliveryPlanner/src/bin/Debug/net48
 builder=stubs/GameInstall.Builder/bin/Debug/net48
 [ -f stubs/Bass/libbass.so ] || gcc -shared -fPIC -o stubs/Bass/libbass.so stubs/Bass/bass.c
 if [ ! -f "$bin/WeaponDeliveryPlanner.exe" ] || [ ! -f "$bin/libbass.so" ] || [ ! -f "$builder/GameInstall.Builder.exe" ]; then
@@ -26,7 +26,7 @@ fi
 # installation's default campaign file, which the stand-in holds. Other keys stay as they are; a new file starts as
 # the program's own first-run file (the lines My/MyApplication.vb writes).
 callsign=$(basename "$(ls "$install"/User/Config/*.ini | head -n 1)" .ini)
-python3 - "$bin/Setup.ini" "$install" "$callsign" 003_WeaponDeliveryPlanner/src/My/MyApplication.vb <<'PY'
+python3 - "$bin/Setup.ini" "$install" "$callsign" WeaponDeliveryPlanner/src/My/MyApplication.vb <<'PY'
 import os, re, sys
 setup, install, callsign, app = sys.argv[1:]
 values = [('Main', 'Version', 'True'), ('Main', 'FalconDir', install), ('Main', 'Username', callsign),

@@ -99,7 +99,7 @@ Public Class StandInInstall
     Public Const CT_BOMB As Short = 21, CT_AAM As Short = 22, CT_FUEL_TANK As Short = 23, CT_SAM_MISSILE As Short = 24
 
     Public Sub New(repoRoot As String)
-        Dim src As String = Path.Combine(repoRoot, "003_WeaponDeliveryPlanner", "src")
+        Dim src As String = Path.Combine(repoRoot, "WeaponDeliveryPlanner", "src")
         TablePrefix = FindInSource(Path.Combine(src, "fclsMain.6.vb"), "objectdir & ""(\w+)\.ct""")
         ConfigFileName = FindInSource(Path.Combine(src, "fclsMain.4.vb"), "\\User\\Config\\([^""\\]+\.cfg)""")
         TeFileName = FindInSource(Path.Combine(src, "fclsMain.3.vb"), "campaigndir & ""([^""]+\.tac)""")
