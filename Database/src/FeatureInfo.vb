@@ -91,20 +91,20 @@ Public Class FeatureInfo
         System.Array.Copy(bNumFedInfos, 0, FedInfoByt, 0, 2)
         pointer += 2
 
-        Dim shortFedInfoStartLtIdBytes(1) As Byte
+        Dim ignoreBytes(1) As Byte
         ' These buffers are reused for every record. Each copied byte is overwritten per record,
         ' so nothing carries over from the previous one.
         Dim charFedInfoNameBytes(30) As Byte
-        Dim shortFedInfoStartLtLayoutBytes(1) As Byte
-        Dim shortFedInfoStartLtIlsBytes(1) As Byte
-        Dim floatFedInfoStartLtXBytes(4) As Byte
-        Dim floatFedInfoStartLtYBytes(4) As Byte
-        Dim charFedInfoStartLtTypeBytes(11) As Byte
+        Dim shapeBytes(1) As Byte
+        Dim sizeBytes(1) As Byte
+        Dim lengthBytes(4) As Byte
+        Dim widthBytes(4) As Byte
+        Dim colorBytes(11) As Byte
         For i = 0 To numFedInfo - 1
             ' GetBytes on a Short gives 2 bytes. Copying only the first keeps the original Byte
             ' value on a little-endian machine. Shape and Size follow the same rule.
-            shortFedInfoStartLtIdBytes = System.BitConverter.GetBytes(CShort(FedInfoTable(i).Ignore))
-            System.Array.Copy(shortFedInfoStartLtIdBytes, 0, FedInfoByt, pointer, 1)
+            ignoreBytes = System.BitConverter.GetBytes(CShort(FedInfoTable(i).Ignore))
+            System.Array.Copy(ignoreBytes, 0, FedInfoByt, pointer, 1)
             pointer += 1
 
             '		Name[30];							//+1
@@ -116,30 +116,30 @@ Public Class FeatureInfo
             pointer += 30
 
             '		Shape;								//0=Circle, 2=Square, 1=Triangle, 3=Diamond
-            shortFedInfoStartLtLayoutBytes = System.BitConverter.GetBytes(CShort(FedInfoTable(i).Shape))
-            System.Array.Copy(shortFedInfoStartLtLayoutBytes, 0, FedInfoByt, pointer, 1)
+            shapeBytes = System.BitConverter.GetBytes(CShort(FedInfoTable(i).Shape))
+            System.Array.Copy(shapeBytes, 0, FedInfoByt, pointer, 1)
             pointer += 1
 
             '		Size;								//+1?
-            shortFedInfoStartLtIlsBytes = System.BitConverter.GetBytes(CShort(FedInfoTable(i).Size))
-            System.Array.Copy(shortFedInfoStartLtIlsBytes, 0, FedInfoByt, pointer, 1)
+            sizeBytes = System.BitConverter.GetBytes(CShort(FedInfoTable(i).Size))
+            System.Array.Copy(sizeBytes, 0, FedInfoByt, pointer, 1)
             pointer += 1
 
             '		Lenght;
-            floatFedInfoStartLtXBytes = System.BitConverter.GetBytes(CSng(FedInfoTable(i).Lenght))
-            System.Array.Copy(floatFedInfoStartLtXBytes, 0, FedInfoByt, pointer, 4)
+            lengthBytes = System.BitConverter.GetBytes(CSng(FedInfoTable(i).Lenght))
+            System.Array.Copy(lengthBytes, 0, FedInfoByt, pointer, 4)
             pointer += 4
 
             '		Width;
-            floatFedInfoStartLtYBytes = System.BitConverter.GetBytes(CSng(FedInfoTable(i).Width))
-            System.Array.Copy(floatFedInfoStartLtYBytes, 0, FedInfoByt, pointer, 4)
+            widthBytes = System.BitConverter.GetBytes(CSng(FedInfoTable(i).Width))
+            System.Array.Copy(widthBytes, 0, FedInfoByt, pointer, 4)
             pointer += 4
 
             '		Color
             For j As Integer = 0 To 10
-                charFedInfoStartLtTypeBytes(j) = CByte(AscW(FedInfoTable(i).Color(j)))
+                colorBytes(j) = CByte(AscW(FedInfoTable(i).Color(j)))
             Next
-            System.Array.Copy(charFedInfoStartLtTypeBytes, 0, FedInfoByt, pointer, 11)
+            System.Array.Copy(colorBytes, 0, FedInfoByt, pointer, 11)
             pointer += 11
         Next
 
