@@ -126,12 +126,12 @@ Public Class FeatureInfo
             pointer += 1
 
             '		Lenght;
-            lengthBytes = System.BitConverter.GetBytes(CSng(FedInfoTable(i).Lenght))
+            lengthBytes = System.BitConverter.GetBytes(FedInfoTable(i).Lenght)
             System.Array.Copy(lengthBytes, 0, FedInfoByt, pointer, 4)
             pointer += 4
 
             '		Width;
-            widthBytes = System.BitConverter.GetBytes(CSng(FedInfoTable(i).Width))
+            widthBytes = System.BitConverter.GetBytes(FedInfoTable(i).Width)
             System.Array.Copy(widthBytes, 0, FedInfoByt, pointer, 4)
             pointer += 4
 
