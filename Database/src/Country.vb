@@ -57,20 +57,20 @@ Public Class Country
             wholeByteLength += 2            'short       theaterId;
         Next
 
-        Dim FedInfoByt(wholeByteLength - 1) As Byte
+        Dim CountryByt(wholeByteLength - 1) As Byte
         Dim pointer As Integer = 0
 
         Dim bNumCount(2) As Byte
         Dim shortCountNumShortBytes As Int16 = numCountry
         bNumCount = System.BitConverter.GetBytes(shortCountNumShortBytes)
-        System.Array.Copy(bNumCount, 0, FedInfoByt, 0, 2)
+        System.Array.Copy(bNumCount, 0, CountryByt, 0, 2)
         pointer += 2
 
         Dim shortCountryCountryIdShortBytes(2) As Byte
         Dim shortCountryTheaterIdShortBytes(2) As Byte
         For i = 0 To numCountry - 1
                 shortCountryCountryIdShortBytes = System.BitConverter.GetBytes(CountryTable(i).id)
-                System.Array.Copy(shortCountryCountryIdShortBytes, 0, FedInfoByt, pointer, 2)
+                System.Array.Copy(shortCountryCountryIdShortBytes, 0, CountryByt, pointer, 2)
                 pointer += 2
 
                 Dim charNameBytes() As Byte = Nothing
@@ -80,19 +80,19 @@ Public Class Country
                     ' only code units 0 to 255.
                     charNameBytes(j) = CByte(AscW(CountryTable(i).name(j)))
                 Next
-                System.Array.Copy(charNameBytes, 0, FedInfoByt, pointer, 20)
+                System.Array.Copy(charNameBytes, 0, CountryByt, pointer, 20)
                 pointer += 20
 
                 shortCountryTheaterIdShortBytes = System.BitConverter.GetBytes(CountryTable(i).theaterId)
-                System.Array.Copy(shortCountryTheaterIdShortBytes, 0, FedInfoByt, pointer, 2)
+                System.Array.Copy(shortCountryTheaterIdShortBytes, 0, CountryByt, pointer, 2)
                 pointer += 2
         Next
 
         ' FileMode.Create truncates an existing file only here, after the buffer is built. An
         ' exception earlier leaves the old file untouched.
-        Dim FedInfoStream As New System.IO.FileStream(fileName, System.IO.FileMode.Create, System.IO.FileAccess.Write)
-        FedInfoStream.Write(FedInfoByt, 0, FedInfoByt.Length)
-        FedInfoStream.Close()
-        FedInfoStream.Dispose()
+        Dim CountryStream As New System.IO.FileStream(fileName, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+        CountryStream.Write(CountryByt, 0, CountryByt.Length)
+        CountryStream.Close()
+        CountryStream.Dispose()
     End Sub
 End Class
