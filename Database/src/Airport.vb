@@ -116,7 +116,6 @@ Public Class Airport
             ' width.
             For arrayCnt As Integer = 0 To 3
                 'runway.nr As Char
-                Dim nrtemp(2) As Byte
                 temp.runway(arrayCnt).nr = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 3)
                 index += 3
                 'runway.thressholdX As Single
@@ -159,7 +158,6 @@ Public Class Airport
 
             'Iata As Char
             Array.Resize(temp.Iata, 3)
-            Dim tempByte2(2) As Byte
             temp.Iata = System.Text.Encoding.GetEncoding("iso-8859-1").GetString(bytestring, index, 3)
             index += 3
 
