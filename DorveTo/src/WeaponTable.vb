@@ -148,9 +148,7 @@ Public Class WeaponTable
         Dim tmp4(2) As Byte
         Dim tmp9(2) As Byte
         Dim tmp12(2) As Byte
-        Dim tmp13(18) As Byte
         Dim tmp14(2) As Byte
-        Dim tmp15(2) As Byte
         Dim tmp16(2) As Byte
         Dim tmp17(2) As Byte
         Dim tmp18(2) As Byte
