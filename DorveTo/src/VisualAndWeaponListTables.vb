@@ -69,7 +69,7 @@ Public Class VisualDataTable
     End Function
     Private Function WriteVSD(VSD As F4Structs.VisualDataType) As Byte()
         ' Return the value as an array of bytes in little-endian order.
-        Dim tmpBytes(), falBits(), nominalRangeBytes(), topBytes(), bottomBytes(), leftBytes(), rightBytes() As Byte
+        Dim falBits(), nominalRangeBytes(), topBytes(), bottomBytes(), leftBytes(), rightBytes() As Byte
         Dim pos As Integer
         ReDim falBits(0)
         pos = 0
