@@ -2848,7 +2848,7 @@ Public Class CreateByteArray
     Private Function Callsigns(ByVal CallsignTable() As F4Structs.Callsigns) As Byte()
         Dim CmpCallsignsTable() As Byte = Nothing
         Dim Tempcount As Integer
-        Dim TempValue_short(2), Usage(2) As Byte
+        Dim TempValue_short(2) As Byte
 
         TempValue_short = BitConverter.GetBytes(CallsignTable.Length)
         Array.Resize(CmpCallsignsTable, 2)
@@ -2868,7 +2868,6 @@ Public Class CreateByteArray
     End Function
 
     Public Function Version(ByVal Ver As Integer) As Byte()
-        Dim i As Integer = 0
         Dim verBytes(2) As Byte
         verBytes = System.Text.Encoding.Default.GetBytes(CStr(Ver))
         Array.Resize(verBytes, 2)
