@@ -321,20 +321,20 @@ Public Class IRSTTable
                     Dim nfi As System.Globalization.NumberFormatInfo = New System.Globalization.CultureInfo("en-US", False).NumberFormat
                     ' The value is scaled by 10^digits, rounded, and scaled back. Math.Round
                     ' rounds halves to even, so 0.25 at one digit gives 0.2.
-                    nfi.NumberDecimalDigits = 1 : Dim multiplier As Single = CDbl(10 ^ nfi.NumberDecimalDigits)
+                    nfi.NumberDecimalDigits = 1 : Dim multiplier As Single = 10 ^ nfi.NumberDecimalDigits
 
                     .WriteElementString("DetectionRange", ((Math.Round(CDbl(IRSTDataTable(rNum).NominalRange * FT2NM * multiplier))) / multiplier).ToString("F", nfi)) '<DetectionRange>5.5</DetectionRange>
-                    nfi.NumberDecimalDigits = 1 : multiplier = CDbl(10 ^ nfi.NumberDecimalDigits)
+                    nfi.NumberDecimalDigits = 1 : multiplier = 10 ^ nfi.NumberDecimalDigits
 
                     .WriteElementString("FOV", ((Math.Round(CDbl(IRSTDataTable(rNum).FOVHalfAngle * RAD2DEG * 2 * multiplier))) / multiplier).ToString("F", nfi)) '<FOV>120</FOV>
-                    nfi.NumberDecimalDigits = 1 : multiplier = CDbl(10 ^ nfi.NumberDecimalDigits)
+                    nfi.NumberDecimalDigits = 1 : multiplier = 10 ^ nfi.NumberDecimalDigits
 
                     .WriteElementString("GimbalLimit", ((Math.Round(CDbl(IRSTDataTable(rNum).GimbalLimitHalfAngle * RAD2DEG * 2 * multiplier))) / multiplier).ToString("F", nfi)) '<GimbalLimit>0</GimbalLimit>
                     ' GroundFactor keeps three decimals and the other fields keep one.
-                    nfi.NumberDecimalDigits = 3 : multiplier = CDbl(10 ^ nfi.NumberDecimalDigits)
+                    nfi.NumberDecimalDigits = 3 : multiplier = 10 ^ nfi.NumberDecimalDigits
 
                     .WriteElementString("GroundFactor", ((Math.Round(CDbl(IRSTDataTable(rNum).GroundFactor * multiplier))) / multiplier).ToString("F", nfi)) '<GroundFactor>0.01</GroundFactor>
-                    nfi.NumberDecimalDigits = 1 : multiplier = CDbl(10 ^ nfi.NumberDecimalDigits)
+                    nfi.NumberDecimalDigits = 1 : multiplier = 10 ^ nfi.NumberDecimalDigits
 
                     .WriteElementString("FlareChance", ((Math.Round(CDbl(IRSTDataTable(rNum).FlareChance * 100 * multiplier))) / multiplier).ToString("F", nfi)) '<FlareChance>30</FlareChance>
 
