@@ -1281,7 +1281,7 @@ Public Class CreateByteArray
             Array.Copy(tpTime, 0, PackageTable, Tempcount, 4) '	long	tp_time;
             Tempcount += 4
 
-            packageFlags = BitConverter.GetBytes(CInt(thisPackage.package_flags))
+            packageFlags = BitConverter.GetBytes(thisPackage.package_flags)
             Array.Resize(PackageTable, PackageTable.Length + 4)
             Array.Copy(packageFlags, 0, PackageTable, Tempcount, 4) '	unsigned long package_flags;
             Tempcount += 4
@@ -2859,7 +2859,7 @@ Public Class CreateByteArray
         For i = 0 To CallsignTable.Length - 1
 
             Array.Resize(CmpCallsignsTable, CmpCallsignsTable.Length + 1)
-            CmpCallsignsTable(Tempcount) = CByte(CallsignTable(i).No)
+            CmpCallsignsTable(Tempcount) = CallsignTable(i).No
             Tempcount += 1
 
         Next i
