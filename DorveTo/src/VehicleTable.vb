@@ -338,9 +338,9 @@ Public Class VehicleTable
     ''' </summary>
     Public Function ReadXmlVCD(VehicleTableFilePath As String) As F4Structs.VehicleClassDataType()
         If Not File.Exists(VehicleTableFilePath) Then Return Nothing
-        Dim arrErr(-1) As F4Structs.VehicleClassDataType
+        Dim vehicleRecords(-1) As F4Structs.VehicleClassDataType
         Dim Iterator As Integer
-        Dim ParentNode As String, Node As String, txB As String, txBStr As String, SingleVCD As String
+        Dim damageName As String, Node As String, txB As String, txBStr As String, SingleVCD As String
         Dim NewEntry As New F4Structs
         SingleVCD = ""
         Dim xmlReader As XmlReader = XmlReader.Create(VehicleTableFilePath)
@@ -352,16 +352,16 @@ Public Class VehicleTable
                     ElseIf xmlReader.Name = "VCD" Then
                         SingleVCD = xmlReader("Num")
                         Iterator += 1
-                        Array.Resize(arrErr, Iterator)
+                        Array.Resize(vehicleRecords, Iterator)
                         ' Arrays are sized up front so WriteVCD and WriteXmlVCD can index every
                         ' slot even when elements are missing.
-                        Array.Resize(arrErr(Iterator - 1).HitChance, 8)
-                        Array.Resize(arrErr(Iterator - 1).Strength, 8)
-                        Array.Resize(arrErr(Iterator - 1).Range, 8)
-                        Array.Resize(arrErr(Iterator - 1).Detection, 8)
-                        Array.Resize(arrErr(Iterator - 1).Weapon, L.HARDPOINT_MAX)
-                        Array.Resize(arrErr(Iterator - 1).Weapons, L.HARDPOINT_MAX)
-                        Array.Resize(arrErr(Iterator - 1).DamageMod, 11)
+                        Array.Resize(vehicleRecords(Iterator - 1).HitChance, 8)
+                        Array.Resize(vehicleRecords(Iterator - 1).Strength, 8)
+                        Array.Resize(vehicleRecords(Iterator - 1).Range, 8)
+                        Array.Resize(vehicleRecords(Iterator - 1).Detection, 8)
+                        Array.Resize(vehicleRecords(Iterator - 1).Weapon, L.HARDPOINT_MAX)
+                        Array.Resize(vehicleRecords(Iterator - 1).Weapons, L.HARDPOINT_MAX)
+                        Array.Resize(vehicleRecords(Iterator - 1).DamageMod, 11)
                     End If
                 End If
 
@@ -381,127 +381,127 @@ Public Class VehicleTable
                     If Node = "CtIdx" AndAlso IsNumeric(txB) Then
                         ' Iterator stays 0 until the first VCD element, so a field element placed
                         ' before it indexes -1 and throws.
-                        arrErr(Iterator - 1).Index = CShort(txB)
+                        vehicleRecords(Iterator - 1).Index = CShort(txB)
                     End If
                     If Node = "HitPoints" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).HitPoints = CShort(txB)
+                        vehicleRecords(Iterator - 1).HitPoints = CShort(txB)
                     End If
                     If Node = "Flags" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).Flags = CUInt(txB)
+                        vehicleRecords(Iterator - 1).Flags = CUInt(txB)
                     End If
                     If Node = "Name" Then
                         txBStr = Trim(txB)
                         ' Trimmed and cut to the 15-char binary slot; WriteVCD pads shorter names
                         ' with nulls.
                         If txBStr.Length <= 15 Then
-                            arrErr(Iterator - 1).Name = txBStr
+                            vehicleRecords(Iterator - 1).Name = txBStr
                         Else
-                            arrErr(Iterator - 1).Name = Mid(txBStr, 1, 15)
+                            vehicleRecords(Iterator - 1).Name = Mid(txBStr, 1, 15)
                         End If
                     End If
                     If Node = "NCTR" Then
                         txBStr = Trim(txB)
                         ' Cut to the 5-char binary slot.
                         If txBStr.Length <= 5 Then
-                            arrErr(Iterator - 1).NCTR = txBStr
+                            vehicleRecords(Iterator - 1).NCTR = txBStr
                         Else
-                            arrErr(Iterator - 1).NCTR = Mid(txBStr, 1, 5)
+                            vehicleRecords(Iterator - 1).NCTR = Mid(txBStr, 1, 5)
                         End If
                     End If
                     Dim RadarCsValue As Single
                     If Node = "RadarCs" AndAlso Single.TryParse(txB, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, RadarCsValue) Then
-                        arrErr(Iterator - 1).RCSfactor = RadarCsValue
+                        vehicleRecords(Iterator - 1).RCSfactor = RadarCsValue
                     End If
                     If Node = "MaxWeight" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).MaxWt = CLng(txB)
+                        vehicleRecords(Iterator - 1).MaxWt = CLng(txB)
                     End If
                     If Node = "EmptyWeight" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).EmptyWt = CLng(txB)
+                        vehicleRecords(Iterator - 1).EmptyWt = CLng(txB)
                     End If
                     If Node = "FuelWeight" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).FuelWt = CLng(txB)
+                        vehicleRecords(Iterator - 1).FuelWt = CLng(txB)
                     End If
                     If Node = "FuelRate" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).FuelEcon = CShort(txB)
+                        vehicleRecords(Iterator - 1).FuelEcon = CShort(txB)
                     End If
                     If Node = "EngineSound" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).EngineSound = CShort(txB)
+                        vehicleRecords(Iterator - 1).EngineSound = CShort(txB)
                     End If
                     If Node = "MaxAlt" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).HighAlt = CShort(txB)
+                        vehicleRecords(Iterator - 1).HighAlt = CShort(txB)
                     End If
                     If Node = "MinAlt" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).LowAlt = CShort(txB)
+                        vehicleRecords(Iterator - 1).LowAlt = CShort(txB)
                     End If
                     If Node = "CruiseAlt" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).CruiseAlt = CShort(txB)
+                        vehicleRecords(Iterator - 1).CruiseAlt = CShort(txB)
                     End If
                     If Node = "MaxSpeed" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).MaxSpeed = CShort(txB)
+                        vehicleRecords(Iterator - 1).MaxSpeed = CShort(txB)
                     End If
                     If Node = "RadarIdx" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).RadarType = CShort(txB)
+                        vehicleRecords(Iterator - 1).RadarType = CShort(txB)
                     End If
                     If Node = "NumberOfCrew" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).NumberOfPilots = CShort(txB)
+                        vehicleRecords(Iterator - 1).NumberOfPilots = CShort(txB)
                     End If
                     If Node = "RackFlags" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).RackFlags = CUShort(txB)
+                        vehicleRecords(Iterator - 1).RackFlags = CUShort(txB)
                     End If
                     If Node = "VisibleFlags" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).VisibleFlags = CUShort(txB)
+                        vehicleRecords(Iterator - 1).VisibleFlags = CUShort(txB)
                     End If
                     'F4V1.3 fix
                     If Node = "CallsignIdx" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).CallsignIndex = CByte(txB)
+                        vehicleRecords(Iterator - 1).CallsignIndex = CByte(txB)
                     End If
                     If Node = "CallsignSlots" AndAlso IsNumeric(txB) Then
-                        arrErr(Iterator - 1).CallsignSlots = CByte(txB)
+                        vehicleRecords(Iterator - 1).CallsignSlots = CByte(txB)
                     End If
                     For x As Integer = 0 To 7
                         ' Element names are built by the same calls as in WriteXmlVCD, so changing
                         ' either side breaks the round trip. If MoveTypeToString returns the same
                         ' text for two indexes, one element fills both.
                         If Node = ("Hit_" + L.MoveTypeToString(x)) AndAlso IsNumeric(txB) Then
-                            arrErr(Iterator - 1).HitChance(x) = CByte(txB)
+                            vehicleRecords(Iterator - 1).HitChance(x) = CByte(txB)
                         End If
                     Next x
                     For x As Integer = 0 To 7
                         If Node = ("Str_" + L.MoveTypeToString(x)) AndAlso IsNumeric(txB) Then
-                            arrErr(Iterator - 1).Strength(x) = CByte(txB)
+                            vehicleRecords(Iterator - 1).Strength(x) = CByte(txB)
                         End If
                     Next x
                     For x As Integer = 0 To 7
                         If Node = ("Rng_" + L.MoveTypeToString(x)) AndAlso IsNumeric(txB) Then
-                            arrErr(Iterator - 1).Range(x) = CByte(txB)
+                            vehicleRecords(Iterator - 1).Range(x) = CByte(txB)
                         End If
                     Next x
                     For x As Integer = 0 To 7
                         If Node = ("Det_" + L.MoveTypeToString(x)) AndAlso IsNumeric(txB) Then
-                            arrErr(Iterator - 1).Detection(x) = CByte(txB)
+                            vehicleRecords(Iterator - 1).Detection(x) = CByte(txB)
                         End If
                     Next x
                     For x As Integer = 0 To L.HARDPOINT_MAX - 1
                         If Node = ("WpnOrHpIdx_" & x) AndAlso IsNumeric(txB) Then
-                            arrErr(Iterator - 1).Weapon(x) = CShort(txB)
+                            vehicleRecords(Iterator - 1).Weapon(x) = CShort(txB)
                         End If
                     Next x
                     For x As Integer = 0 To L.HARDPOINT_MAX - 1
                         If Node = ("WpnCount_" & x) AndAlso IsNumeric(txB) Then
-                            arrErr(Iterator - 1).Weapons(x) = CByte(txB)
+                            vehicleRecords(Iterator - 1).Weapons(x) = CByte(txB)
                         End If
                     Next x
                     ' Index 0 maps to Dam_None. Other names drop every occurrence of "Dam", not
                     ' just a prefix. This naming must stay identical to the naming in WriteXmlVCD.
                     For x As Integer = 0 To 10
                         If x = 0 Then
-                            ParentNode = "None"
+                            damageName = "None"
                         Else
-                            ParentNode = L.DamageDataTypeToString(x)
-                            ParentNode = ParentNode.Replace("Dam", "")
+                            damageName = L.DamageDataTypeToString(x)
+                            damageName = damageName.Replace("Dam", "")
                         End If
-                        If Node = ("Dam_" & ParentNode) AndAlso IsNumeric(txB) Then
-                            arrErr(Iterator - 1).DamageMod(x) = CByte(txB)
+                        If Node = ("Dam_" & damageName) AndAlso IsNumeric(txB) Then
+                            vehicleRecords(Iterator - 1).DamageMod(x) = CByte(txB)
                         End If
                     Next x
                 End If 'NodeType = Element
@@ -514,7 +514,7 @@ Public Class VehicleTable
             End If
         End Try
 
-        Return arrErr
+        Return vehicleRecords
     End Function
 
     ''' <summary>
