@@ -340,9 +340,7 @@ Public Class VehicleTable
         If Not File.Exists(VehicleTableFilePath) Then Return Nothing
         Dim vehicleRecords(-1) As F4Structs.VehicleClassDataType
         Dim Iterator As Integer
-        Dim damageName As String, Node As String, txB As String, txBStr As String, SingleVCD As String
-        Dim NewEntry As New F4Structs
-        SingleVCD = ""
+        Dim damageName As String, Node As String, txB As String, txBStr As String
         Dim xmlReader As XmlReader = XmlReader.Create(VehicleTableFilePath)
         Try
             While xmlReader.Read()
@@ -350,7 +348,6 @@ Public Class VehicleTable
                 If xmlReader.IsStartElement() Then
                     If xmlReader.Name = "VCDRecords" Then
                     ElseIf xmlReader.Name = "VCD" Then
-                        SingleVCD = xmlReader("Num")
                         Iterator += 1
                         Array.Resize(vehicleRecords, Iterator)
                         ' Arrays are sized up front so WriteVCD and WriteXmlVCD can index every
