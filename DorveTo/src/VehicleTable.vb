@@ -536,31 +536,31 @@ Public Class VehicleTable
             ' NumberDecimalDigits assignment below needs.
             Dim NumFormat As System.Globalization.NumberFormatInfo = New System.Globalization.CultureInfo("en-US", False).NumberFormat
             Dim NewEntry As New F4Structs
-            Dim ParentNode As String, txbb As String, txaN As String
+            Dim damageName As String, nctrText As String, vehicleName As String
             With VCDWriter
                 .WriteStartDocument()
                 .WriteStartElement("VCDRecords")
                 For row As Integer = 0 To VehicleDataEntries.Length - 1
 
-                    txaN = New String(VehicleDataEntries(row).Name)
+                    vehicleName = New String(VehicleDataEntries(row).Name)
                     ' Null padding becomes spaces so Trim removes it, and a name made only of
                     ' nulls ends up empty.
-                    txaN = txaN.Replace(CChar(vbNullChar), CChar(" "))
-                    txaN = Trim(txaN)
+                    vehicleName = vehicleName.Replace(CChar(vbNullChar), CChar(" "))
+                    vehicleName = Trim(vehicleName)
                     ' In VB an empty string equals Nothing, so this catches blank names: record 0
                     ' gets a single space, and any other blank record gets "Empty slot".
-                    If txaN = Nothing Then
+                    If vehicleName = Nothing Then
                         If Not row = 0 Then
-                            txaN = "Empty slot"
+                            vehicleName = "Empty slot"
                         Else
-                            txaN = " "
+                            vehicleName = " "
                         End If
                     End If
 
-                    txbb = New String(VehicleDataEntries(row).NCTR)
-                    txbb = txbb.Replace(CChar(vbNullChar), CChar(" "))
-                    txbb = Trim(txbb)
-                    If txbb = Nothing Then txbb = " "
+                    nctrText = New String(VehicleDataEntries(row).NCTR)
+                    nctrText = nctrText.Replace(CChar(vbNullChar), CChar(" "))
+                    nctrText = Trim(nctrText)
+                    If nctrText = Nothing Then nctrText = " "
 
                     .WriteStartElement("VCD")
                     ' Num is the array position; ReadXmlVCD does not use it to place records.
@@ -568,8 +568,8 @@ Public Class VehicleTable
                     .WriteElementString("CtIdx", (VehicleDataEntries(row).Index).ToString())
                     .WriteElementString("HitPoints", (VehicleDataEntries(row).HitPoints).ToString())
                     .WriteElementString("Flags", (VehicleDataEntries(row).Flags).ToString())
-                    .WriteElementString("Name", txaN)
-                    .WriteElementString("NCTR", txbb)
+                    .WriteElementString("Name", vehicleName)
+                    .WriteElementString("NCTR", nctrText)
 
                     NumFormat.NumberDecimalDigits = 6
                     ' Rounds to 6 decimals, away from zero, before formatting. The Single is
@@ -620,11 +620,11 @@ Public Class VehicleTable
                     Next x
                     For x As Integer = 0 To 10
                         If x = 0 Then
-                            ParentNode = "None"
+                            damageName = "None"
                         Else
-                            ParentNode = L.DamageDataTypeToString(x).Replace("Dam", "").ToString()
+                            damageName = L.DamageDataTypeToString(x).Replace("Dam", "").ToString()
                         End If
-                        .WriteElementString(("Dam_" & ParentNode), (VehicleDataEntries(row).DamageMod(x)).ToString())
+                        .WriteElementString(("Dam_" & damageName), (VehicleDataEntries(row).DamageMod(x)).ToString())
                     Next x
                     .WriteEndElement()
 
