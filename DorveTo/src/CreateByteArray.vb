@@ -927,7 +927,6 @@ Public Class CreateByteArray
     End Function
 
     Public Function Squadron(ByVal thisSquadron As Squadron, ByVal Version As Integer) As Byte()
-        Dim campLibrary As New CampLib
         Dim SquadronTable() As Byte = AirUnit(thisSquadron, Version)
         Dim Tempcount As Integer = SquadronTable.Length
         Dim fuel(4) As Byte

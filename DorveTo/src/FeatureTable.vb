@@ -180,7 +180,6 @@ Public Class FeatureTable
         'SanityCheck
         If IO.File.Exists(FeatureDataFilePath) = False Then Return Nothing
         'Init vars
-        Dim CurrentFeature As New F4Structs
         Dim damagemodName As String 'temp string for output of DamageDataTypeToString.
         Dim aFeatureClassData() As FeatureClassDataType
         Dim Fcdnumber As String = ""

@@ -535,7 +535,6 @@ Public Class VehicleTable
             ' regional settings are. A newly built CultureInfo is writable, which the
             ' NumberDecimalDigits assignment below needs.
             Dim NumFormat As System.Globalization.NumberFormatInfo = New System.Globalization.CultureInfo("en-US", False).NumberFormat
-            Dim NewEntry As New F4Structs
             Dim damageName As String, nctrText As String, vehicleName As String
             With VCDWriter
                 .WriteStartDocument()

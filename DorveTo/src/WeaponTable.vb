@@ -455,7 +455,6 @@ Public Class WeaponTable
         If WeaponDataEntries Is Nothing Then Return False
 
         If File.Exists(fName) Then File.Delete(fName)
-        Dim NewF4 As New F4Structs
         Dim FieldValue As String
 
         If Not File.Exists(fName) Then
