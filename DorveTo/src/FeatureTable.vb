@@ -157,12 +157,12 @@ Public Class FeatureTable
 
         For detectCounter As Integer = 0 To (FCD.Detection.Length - 1)
             Array.Resize(Fcdata, Fcdata.Length + 1)
-            Fcdata(OffsetF) = CByte(FCD.Detection(detectCounter)) : OffsetF += 1
+            Fcdata(OffsetF) = FCD.Detection(detectCounter) : OffsetF += 1
         Next
 
         For dmgCounter As Integer = 0 To (FCD.DamageMod.Length - 1)
             Array.Resize(Fcdata, Fcdata.Length + 1)
-            Fcdata(OffsetF) = CByte(FCD.DamageMod(dmgCounter)) : OffsetF += 1
+            Fcdata(OffsetF) = FCD.DamageMod(dmgCounter) : OffsetF += 1
         Next
         ' Array.Resize zero-fills the new bytes, so the padding is written as zeros.
         Array.Resize(Fcdata, Fcdata.Length + 3) 'padding
