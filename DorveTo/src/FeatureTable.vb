@@ -182,7 +182,6 @@ Public Class FeatureTable
         'Init vars
         Dim damagemodName As String 'temp string for output of DamageDataTypeToString.
         Dim aFeatureClassData() As FeatureClassDataType
-        Dim Fcdnumber As String = ""
         Dim Fcdcount As Integer
         ReDim aFeatureClassData(-1)
         Dim nodename As String
@@ -195,8 +194,6 @@ Public Class FeatureTable
                     If reader.Name = "FCDRecords" Then
                         ' Start of Fcd file
                     ElseIf reader.Name = "FCD" Then
-                        'get recordnumber
-                        Fcdnumber = CStr(reader("Num"))
                         'increase our globalcounter as we read an new record
                         Fcdcount += 1
                         'resize our classdata array
