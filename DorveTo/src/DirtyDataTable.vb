@@ -90,13 +90,11 @@ Public Class DirtyDataTable
         Dim numEntries As Integer
 
         Dim DDPEntries As DirtyDataClassType() = {}
-        Dim currentName As String = ""
         Using reader As XmlReader = XmlReader.Create(DDPFilePath)
             While reader.Read()
                 If reader.IsStartElement Then
                     If reader.Name <> "DDPRecords" Then
                         If reader.Name = "DDP" Then
-                            currentName = reader.Item("Num")
                             numEntries += 1
                             ' Entries are placed in document order, and the Num attribute does not
                             ' decide their position.

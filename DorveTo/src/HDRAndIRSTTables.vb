@@ -217,7 +217,6 @@ Public Class IRSTTable
         Dim NM2FT As Single = 6076.211
         Dim nICDs As Integer
 
-        Dim ICDnum As String = ""
         Using X As XmlReader = XmlReader.Create(IRSTTableFilePath)
 
             While X.Read()
@@ -226,7 +225,6 @@ Public Class IRSTTable
                         ' Each ICD element adds one slot. Records are stored in document
                         ' order, and every later field writes to the newest slot.
                         If X.Name = "ICD" Then
-                            ICDnum = X.Item("Num")
 
                             nICDs += 1
                             Array.Resize(F4IRST_ICD, nICDs)

@@ -234,7 +234,6 @@ Public Class RadarTable
         ' Example: a DetectionRange of 20 nm is stored as 20 × 6076.211 = 121524.22 ft.
         Dim NM_TO_FT As Single = 6076.211F
 
-        Dim record As String = ""
 
         Using reader As XmlReader = XmlReader.Create(RadarTableFilePath)
 
@@ -243,7 +242,6 @@ Public Class RadarTable
                     If reader.Name = "RCDRecords" Then
                         'do nothing
                     ElseIf reader.Name = "RCD" Then
-                        record = reader.Item("Num")
                         count += 1
                         Array.Resize(_RadarDataTable, count)
                         ' Sized per record so the two lethality fields below can be assigned.

@@ -121,7 +121,6 @@ Public Class RocketDataTable
         Dim _RocketDataTable(-1) As F4Structs.RocketClassDataType
         Dim DEG_TO_RAD As Single = Math.PI / 180
 
-        Dim record As String = ""
 
         Using reader As XmlReader = XmlReader.Create(RocketTableFilePath)
 
@@ -130,7 +129,6 @@ Public Class RocketDataTable
                     If reader.Name = "RKTRecords" Then
                         'do nothing
                     ElseIf reader.Name = "RKT" Then
-                        record = reader.Item("Num")
                         count += 1
                         Array.Resize(_RocketDataTable, count)
                     End If

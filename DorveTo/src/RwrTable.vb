@@ -114,7 +114,6 @@ Public Class RwrTable
         Dim RwrEntryCount As Integer
         Dim RwrTableEntries(-1) As F4Structs.RwrDataType
         Dim deg2rad As Single = 0.01745329
-        Dim propertyname As String = ""
         Dim elementName As String
         Dim elementValue As String
         Dim parsedValue As Double
@@ -127,7 +126,6 @@ Public Class RwrTable
 
                     If reader.Name = "RWDRecords" Then
                     ElseIf reader.Name = "RWD" Then
-                        propertyname = reader("Num")
                         RwrEntryCount += 1
                         Array.Resize(RwrTableEntries, RwrEntryCount)
                     End If

@@ -177,7 +177,6 @@ Public Class SimWeaponTable
         Dim SimWeaponDataEntries(-1) As F4Structs.SimWeaponDataType
 
         Dim elementName As String
-        Dim AttributeSWD As String = ""
         Dim elementValue As String
 
         Using reader As XmlReader = XmlReader.Create(SimWpnTableFilePath)
@@ -188,7 +187,6 @@ Public Class SimWeaponTable
 
                     If reader.Name = "SWDRecords" Then
                     ElseIf reader.Name = "SWD" Then
-                        AttributeSWD = reader("Num")
                         SimWpnCount += 1
                         Array.Resize(SimWeaponDataEntries, SimWpnCount)
                     End If

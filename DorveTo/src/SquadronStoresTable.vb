@@ -110,7 +110,6 @@ Public Class SquadronStoresTable
                 ' find an element node
                 If (Reader.IsStartElement()) Then
                     If Reader.Name = "SSD" Then
-                        Dim SSDno As String = Reader("Num")
 
                         ' Records are indexed by document order, not by the Num attribute.
                         i = i + 1

@@ -123,7 +123,6 @@ Public Class VisualDataTable
         Dim VSD(record - 1) As F4Structs.VisualDataType
         Dim DegRad As Single = System.Math.PI / 180
         Dim RangeToNMconv As Single = 6076.211F
-        Dim numRecord As String = ""
 
         Using reader As XmlReader = XmlReader.Create(VisualTableFilePath)
             While reader.Read()
@@ -134,11 +133,10 @@ Public Class VisualDataTable
                         Case "VSDRecords"
                         Case "VSD"
                             ' Detect this element.
-                            numRecord = reader("Num")
                             'Resize table
                             record += 1
-                            ' Records are placed in document order. The Num attribute is read
-                            ' but does not choose the slot. New entries start zeroed, so a
+                            ' Records are placed in document order. The Num attribute does
+                            ' not choose the slot. New entries start zeroed, so a
                             ' missing or non-numeric field stays 0.
                             ReDim Preserve VSD(record - 1)
                     End Select
@@ -386,7 +384,6 @@ Public Class WeaponListData
         End If
         Dim record As Integer
         Dim WLD(record - 1) As F4Structs.WeaponListDataType
-        Dim numRecord As String = ""
         Using reader As XmlReader = XmlReader.Create(WLDTableFilePath)
             While reader.Read()
                 ' Only detect start elements.
@@ -396,7 +393,6 @@ Public Class WeaponListData
                         Case "WLDRecords"
                         Case "WLD"
                             ' Detect this element.
-                            numRecord = reader("Num")
                             'Resize table
                             record += 1
                             ' Records are placed in document order, not by Num.

@@ -268,7 +268,6 @@ Public Class WeaponTable
         Dim currentFieldValue As String
         Dim FieldValue As Integer
         Dim WeaponTable(-1) As F4Structs.WeaponClassDataType
-        Dim CurrentRecord As String = ""
 
         Using NewReader As XmlReader = XmlReader.Create(WeaponTableFilePath)
 
@@ -278,7 +277,6 @@ Public Class WeaponTable
                 If NewReader.IsStartElement() Then
                     If NewReader.Name = "WCDRecords" Then
                     ElseIf NewReader.Name = "WCD" Then
-                        CurrentRecord = NewReader("Num")
                         NumWeaponEntries += 1
 
                         Array.Resize(WeaponTable, NumWeaponEntries)
