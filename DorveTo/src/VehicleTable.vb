@@ -621,7 +621,7 @@ Public Class VehicleTable
                         If x = 0 Then
                             damageName = "None"
                         Else
-                            damageName = L.DamageDataTypeToString(x).Replace("Dam", "").ToString()
+                            damageName = L.DamageDataTypeToString(x).Replace("Dam", "")
                         End If
                         .WriteElementString(("Dam_" & damageName), (VehicleDataEntries(row).DamageMod(x)).ToString())
                     Next x
