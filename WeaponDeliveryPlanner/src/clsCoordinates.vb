@@ -114,23 +114,23 @@ Public Class clsCoordinates
         Dim chrCoord As Char
         Dim decDegLatitude As Decimal
         Dim Longitude As Double
-        Dim decLongCos As Decimal
-        Dim fix As Integer = 0
+        Dim decLatCos As Decimal
+        Dim intDegLatitude As Integer = 0
         Dim minlong As Decimal = 0
         Dim i As Integer
         Dim ilenght As Integer
         Dim jlenght As Integer
-        Dim strOldCoord As String = ""
-        Dim decDegLongitude As Integer = 0
+        Dim strLatitude As String = ""
+        Dim intDegLongitude As Integer = 0
         Dim decMinLatitude As Decimal = 0
-        Dim strOldCoord1 As String = ""
+        Dim strLongitude As String = ""
         Dim ilenght1 As Integer = 0
         Dim i1 As Integer = 1
         Dim Location As String = ""
-        Dim Location1 As String = ""
+        Dim strMinLongitude As String = ""
         Dim strMinLatitude As String = ""
-        Dim final1 As Decimal
-        Dim final2 As Decimal
+        Dim FeetX As Decimal
+        Dim FeetY As Decimal
         Dim decLatitude As Decimal
         Dim decLongitude As Decimal
         Dim decMinLongitude As Decimal
@@ -162,7 +162,7 @@ Public Class clsCoordinates
             CoordsToFeet = "0.000000, 0.000000"
             Exit Function
         End If
-        strOldCoord = strCoord
+        strLatitude = strCoord
 
         Location = Mid(strCoord, 1, 1)
 
@@ -172,68 +172,68 @@ Public Class clsCoordinates
             Location = Mid(strCoord, i1, 1)
         Loop
 
-        strOldCoord = Mid(strCoord, 1, ilenght1)
+        strLatitude = Mid(strCoord, 1, ilenght1)
         ' Starting at ilenght1 + 2 skips the slash itself.
-        strOldCoord1 = Mid(strCoord, ilenght1 + 2, Len(strCoord))
-        ilenght = strOldCoord.Length
-        jlenght = strOldCoord1.Length
-        chrCoord = Mid(strOldCoord, 1, 1)
+        strLongitude = Mid(strCoord, ilenght1 + 2, Len(strCoord))
+        ilenght = strLatitude.Length
+        jlenght = strLongitude.Length
+        chrCoord = Mid(strLatitude, 1, 1)
         ' A non-numeric leading character, such as a hemisphere letter, is dropped and the rest is
         ' trimmed.
         If IsNumeric(chrCoord) = False Then
-            strOldCoord = Mid(strOldCoord, 2, ilenght)
-            strOldCoord = Trim(strOldCoord)
+            strLatitude = Mid(strLatitude, 2, ilenght)
+            strLatitude = Trim(strLatitude)
         End If
 
-        chrCoord = Mid(strOldCoord1, 1, 1)
+        chrCoord = Mid(strLongitude, 1, 1)
         If IsNumeric(chrCoord) = False Then
-            strOldCoord1 = Mid(strOldCoord1, 2, jlenght)
-            strOldCoord1 = Trim(strOldCoord1)
+            strLongitude = Mid(strLongitude, 2, jlenght)
+            strLongitude = Trim(strLongitude)
         End If
         ilenght1 = 0
         i1 = 1
         Location = ""
         Do Until Location = ","
             ilenght1 += 1 : i1 += 1
-            Location = Mid(strOldCoord, i1, 1)
+            Location = Mid(strLatitude, i1, 1)
         Loop
         ' Degrees are the text before the comma; minutes are the text after it.
-        fix = Mid(strOldCoord, 1, ilenght1)
-        strMinLatitude = Mid(strOldCoord, ilenght1 + 2, Len(strOldCoord))
+        intDegLatitude = Mid(strLatitude, 1, ilenght1)
+        strMinLatitude = Mid(strLatitude, ilenght1 + 2, Len(strLatitude))
         ilenght1 = 0
         i1 = 1
         Location = ""
         Do Until Location = ","
             ilenght1 += 1 : i1 += 1
-            Location = Mid(strOldCoord1, i1, 1)
+            Location = Mid(strLongitude, i1, 1)
         Loop
-        decDegLongitude = Mid(strOldCoord1, 1, ilenght1)
-        Location1 = Mid(strOldCoord1, ilenght1 + 2, Len(strOldCoord1))
+        intDegLongitude = Mid(strLongitude, 1, ilenght1)
+        strMinLongitude = Mid(strLongitude, ilenght1 + 2, Len(strLongitude))
         ' Convert NSEW representation origin into decimal 
         decMinLatitude = CDec(strMinLatitude)
         ' Minutes to decimal degrees, e.g. "37,30.000" gives 37 + 30/60 = 37.5°.
         decMinLatitude = decMinLatitude / 60
-        decLatitude = fix + decMinLatitude
-        decMinLongitude = CDec(Location1)
+        decLatitude = intDegLatitude + decMinLatitude
+        decMinLongitude = CDec(strMinLongitude)
         decMinLongitude = decMinLongitude / 60
-        decLongitude = decDegLongitude + decMinLongitude
+        decLongitude = intDegLongitude + decMinLongitude
 
         ' Convert into Radians 
         LatitudeRadians = CDec(Convert.ToSingle(decLatitude) * C.DTR)
         LongitudeRadians = CDec(Convert.ToSingle(decLongitude) * C.DTR)
 
         ' precalculate cosine Latitude 
-        decLongCos = CDec(Math.Cos(Convert.ToDouble(LatitudeRadians)))
+        decLatCos = CDec(Math.Cos(Convert.ToDouble(LatitudeRadians)))
 
         ' Calculate x value 
-        final1 = CDec(Convert.ToSingle(LatitudeRadians) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LAT * C.FT_PER_DEGREE)
+        FeetX = CDec(Convert.ToSingle(LatitudeRadians) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LAT * C.FT_PER_DEGREE)
         ' Calculate y value 
-        final2 = CDec(Convert.ToSingle(LongitudeRadians * decLongCos) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LONG * C.DTR * C.EARTH_RADIUS_FT * decLongCos)
+        FeetY = CDec(Convert.ToSingle(LongitudeRadians * decLatCos) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LONG * C.DTR * C.EARTH_RADIUS_FT * decLatCos)
         ' Return results 
         Dim AANF As String
         ' Six decimals with no grouping, e.g. 1234.5 gives "1234.500000".
-        Dim strX As String = Format(final1, "######0.000000")
-        Dim strY As String = Format(final2, "######0.000000")
+        Dim strX As String = Format(FeetX, "######0.000000")
+        Dim strY As String = Format(FeetY, "######0.000000")
         AANF = Format(strX & "," & strY, "")
         CoordsToFeet = AANF
     End Function
@@ -253,22 +253,22 @@ Public Class clsCoordinates
         Dim chrCoord As Char
         Dim decDegLatitude As Decimal
         Dim Longitude As Double
-        Dim decLongCos As Decimal
-        Dim fix As Integer = 0
+        Dim decLatCos As Decimal
+        Dim intDegLatitude As Integer = 0
         Dim minlong As Decimal = 0
         Dim i As Integer
         Dim ilenght As Integer
         Dim jlenght As Integer
-        Dim strOldCoord As String = ""
-        Dim decDegLongitude As Integer = 0
+        Dim strLatitude As String = ""
+        Dim intDegLongitude As Integer = 0
         Dim decMinLatitude As Decimal = 0
-        Dim strOldCoord1 As String = ""
+        Dim strLongitude As String = ""
         Dim ilenght1 As Integer = 0
         Dim i1 As Integer = 1
         Dim Location As String = ""
-        Dim Location1 As String = ""
-        Dim final1 As String = ""
-        Dim final2 As Decimal
+        Dim strMinLongitude As String = ""
+        Dim FeetX As String = ""
+        Dim FeetY As Decimal
         Dim decLatitude As Decimal
         Dim decMinLongitude As Decimal
         Dim LatitudeRadians As Decimal
@@ -298,7 +298,7 @@ Public Class clsCoordinates
             CoordsToFeetNew = "0.000000, 0.000000"
             Exit Function
         End If
-        strOldCoord = strCoord
+        strLatitude = strCoord
 
         Location = Mid(strCoord, 1, 1)
 
@@ -307,19 +307,19 @@ Public Class clsCoordinates
             Location = Mid(strCoord, i1, 1)
         Loop
 
-        strOldCoord = Mid(strCoord, 1, ilenght1)
-        strOldCoord1 = Mid(strCoord, ilenght1 + 2, Len(strCoord))
+        strLatitude = Mid(strCoord, 1, ilenght1)
+        strLongitude = Mid(strCoord, ilenght1 + 2, Len(strCoord))
 
 
         Dim Northdec As Decimal
         Dim eastdec As Decimal
         Dim NorthRad As Decimal
         Dim Eastrad As Decimal
-        Northdec = CoordStringToDecimal(strOldCoord)
-        eastdec = CoordStringToDecimal(strOldCoord1)
+        Northdec = CoordStringToDecimal(strLatitude)
+        eastdec = CoordStringToDecimal(strLongitude)
         NorthRad = CDec(Convert.ToSingle(Northdec) * C.DTR)
         Eastrad = CDec(Convert.ToSingle(eastdec) * C.DTR)
-        decLongCos = CDec(Math.Cos(Convert.ToDouble(NorthRad)))
+        decLatCos = CDec(Math.Cos(Convert.ToDouble(NorthRad)))
 
 
         ' Map centre on both axes, e.g. CampW 1000000 gives 500000.
@@ -337,7 +337,7 @@ Public Class clsCoordinates
 
         ' Offset from the centre in feet, computed the same way as in CoordsToFeet.
         Dim X As Decimal = CDec(Convert.ToSingle(NorthRad) * C.EARTH_RADIUS_FT - NorthDegFl * C.FT_PER_DEGREE)
-        Dim Y As Decimal = CDec(Convert.ToSingle(Eastrad * decLongCos) * C.EARTH_RADIUS_FT - EastDegFl * C.DTR * C.EARTH_RADIUS_FT * decLongCos)
+        Dim Y As Decimal = CDec(Convert.ToSingle(Eastrad * decLatCos) * C.EARTH_RADIUS_FT - EastDegFl * C.DTR * C.EARTH_RADIUS_FT * decLatCos)
 
         X = CDec(Convert.ToDouble(X) + MapX)
         Y = CDec(Convert.ToDouble(Y) + MapY)
@@ -356,23 +356,23 @@ Public Class clsCoordinates
         Dim chrCoord As Char
         Dim decDegLatitude As Decimal
         Dim Longitude As Double
-        Dim decLongCos As Decimal
-        Dim fix As Integer = 0
+        Dim decLatCos As Decimal
+        Dim intDegLatitude As Integer = 0
         Dim minlong As Decimal = 0
         Dim i As Integer
         Dim ilenght As Integer
         Dim jlenght As Integer
-        Dim strOldCoord As String = ""
-        Dim decDegLongitude As Integer = 0
+        Dim strLatitude As String = ""
+        Dim intDegLongitude As Integer = 0
         Dim decMinLatitude As Decimal = 0
-        Dim strOldCoord1 As String = ""
+        Dim strLongitude As String = ""
         Dim ilenght1 As Integer = 0
         Dim i1 As Integer = 1
         Dim Location As String = ""
-        Dim Location1 As String = ""
+        Dim strMinLongitude As String = ""
         Dim strMinLatitude As String = ""
-        Dim final1 As Decimal
-        Dim final2 As Decimal
+        Dim FeetX As Decimal
+        Dim FeetY As Decimal
         Dim decLatitude As Decimal
         Dim decLongitude As Decimal
         Dim decMinLongitude As Decimal
@@ -413,62 +413,62 @@ Public Class clsCoordinates
             Exit Function
         End If
 
-        strOldCoord = North
-        strOldCoord1 = East
-        ilenght = strOldCoord.Length
-        jlenght = strOldCoord1.Length
-        chrCoord = Mid(strOldCoord, 1, 1)
+        strLatitude = North
+        strLongitude = East
+        ilenght = strLatitude.Length
+        jlenght = strLongitude.Length
+        chrCoord = Mid(strLatitude, 1, 1)
         If IsNumeric(chrCoord) = False Then
-            strOldCoord = Mid(strOldCoord, 2, ilenght)
-            strOldCoord = Trim(strOldCoord)
+            strLatitude = Mid(strLatitude, 2, ilenght)
+            strLatitude = Trim(strLatitude)
         End If
 
-        chrCoord = Mid(strOldCoord1, 1, 1)
+        chrCoord = Mid(strLongitude, 1, 1)
         If IsNumeric(chrCoord) = False Then
-            strOldCoord1 = Mid(strOldCoord1, 2, jlenght)
-            strOldCoord1 = Trim(strOldCoord1)
+            strLongitude = Mid(strLongitude, 2, jlenght)
+            strLongitude = Trim(strLongitude)
         End If
         ilenght1 = 0
         i1 = 1
         Location = ""
         Do Until Location = ","
             ilenght1 += 1 : i1 += 1
-            Location = Mid(strOldCoord, i1, 1)
+            Location = Mid(strLatitude, i1, 1)
         Loop
-        fix = Mid(strOldCoord, 1, ilenght1)
-        strMinLatitude = Mid(strOldCoord, ilenght1 + 2, Len(strOldCoord))
+        intDegLatitude = Mid(strLatitude, 1, ilenght1)
+        strMinLatitude = Mid(strLatitude, ilenght1 + 2, Len(strLatitude))
         ilenght1 = 0
         i1 = 1
         Location = ""
         Do Until Location = ","
             ilenght1 += 1 : i1 += 1
-            Location = Mid(strOldCoord1, i1, 1)
+            Location = Mid(strLongitude, i1, 1)
         Loop
-        decDegLongitude = Mid(strOldCoord1, 1, ilenght1)
-        Location1 = Mid(strOldCoord1, ilenght1 + 2, Len(strOldCoord1))
+        intDegLongitude = Mid(strLongitude, 1, ilenght1)
+        strMinLongitude = Mid(strLongitude, ilenght1 + 2, Len(strLongitude))
         ' Convert NSEW representation origin into decimal 
         decMinLatitude = CDec(strMinLatitude)
         decMinLatitude = decMinLatitude / 60
-        decLatitude = fix + decMinLatitude
-        decMinLongitude = CDec(Location1)
+        decLatitude = intDegLatitude + decMinLatitude
+        decMinLongitude = CDec(strMinLongitude)
         decMinLongitude = decMinLongitude / 60
-        decLongitude = decDegLongitude + decMinLongitude
+        decLongitude = intDegLongitude + decMinLongitude
 
         ' Convert into Radians 
         LatitudeRadians = CDec(Convert.ToSingle(decLatitude) * C.DTR)
         LongitudeRadians = CDec(Convert.ToSingle(decLongitude) * C.DTR)
 
         ' precalculate cosine Latitude 
-        decLongCos = CDec(Math.Cos(Convert.ToDouble(LatitudeRadians)))
+        decLatCos = CDec(Math.Cos(Convert.ToDouble(LatitudeRadians)))
 
         ' Calculate x value 
-        final1 = CDec(Convert.ToSingle(LatitudeRadians) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LAT * C.FT_PER_DEGREE)
+        FeetX = CDec(Convert.ToSingle(LatitudeRadians) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LAT * C.FT_PER_DEGREE)
         ' Calculate y value 
-        final2 = CDec(Convert.ToSingle(LongitudeRadians * decLongCos) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LONG * C.DTR * C.EARTH_RADIUS_FT * decLongCos)
+        FeetY = CDec(Convert.ToSingle(LongitudeRadians * decLatCos) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LONG * C.DTR * C.EARTH_RADIUS_FT * decLatCos)
         ' Return results 
         Dim AANF As String
-        Dim strX As String = Format(final1, "######0.000000")
-        Dim strY As String = Format(final2, "######0.000000")
+        Dim strX As String = Format(FeetX, "######0.000000")
+        Dim strY As String = Format(FeetY, "######0.000000")
         AANF = Format(strX & "," & strY, "")
         CoordsToFeet = AANF
     End Function
@@ -661,30 +661,30 @@ Public Class clsCoordinates
     ''' Converts "DD,MM.mmm" to decimal degrees, e.g. "37,30.000" gives 37.5.
     ''' </summary>
     Private Function CoordStringToDecimal(ByVal strCoord As String) As Decimal
-        Dim decDegLatitude As Decimal
-        Dim fix As Integer
+        Dim decMinutes As Decimal
+        Dim intDegrees As Integer
         ' IndexOf is zero-based while Mid is one-based, so Mid(…, 1, firstComma) is the text
         ' before the comma and firstComma + 2 starts just after it.
         Dim firstComma As Integer = strCoord.IndexOf(",")
-        ' At least two characters must precede the comma. Otherwise fix and the minutes stay 0 and
+        ' At least two characters must precede the comma. Otherwise intDegrees and the minutes stay 0 and
         ' the result is 0.
         If firstComma > 1 Then
-            Dim Vorkomma As String = Mid(strCoord, 1, firstComma)
-            If IsNumeric(Vorkomma) Then
-                fix = CInt(Vorkomma)
+            Dim strDegrees As String = Mid(strCoord, 1, firstComma)
+            If IsNumeric(strDegrees) Then
+                intDegrees = CInt(strDegrees)
             End If
             strCoord = Mid(strCoord, firstComma + 2, strCoord.Length)
             ' Non-numeric minutes count as 0, leaving only the whole degrees.
             If IsNumeric(strCoord) Then
-                decDegLatitude = CDec(strCoord)
+                decMinutes = CDec(strCoord)
             Else
                 CoordStringToDecimal = Nothing
             End If
         Else
             CoordStringToDecimal = Nothing
         End If
-        Dim longitude As Decimal = decDegLatitude / CDec(60)
-        Return (fix + longitude)
+        Dim longitude As Decimal = decMinutes / CDec(60)
+        Return (intDegrees + longitude)
     End Function
 
 End Class
