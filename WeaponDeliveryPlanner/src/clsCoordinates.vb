@@ -230,12 +230,10 @@ Public Class clsCoordinates
         ' Calculate y value 
         FeetY = CDec(Convert.ToSingle(LongitudeRadians * decLatCos) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LONG * C.DTR * C.EARTH_RADIUS_FT * decLatCos)
         ' Return results 
-        Dim AANF As String
         ' Six decimals with no grouping, e.g. 1234.5 gives "1234.500000".
         Dim strX As String = Format(FeetX, "######0.000000")
         Dim strY As String = Format(FeetY, "######0.000000")
-        AANF = Format(strX & "," & strY, "")
-        CoordsToFeet = AANF
+        CoordsToFeet = Format(strX & "," & strY, "")
     End Function
     ''' <summary>
     ''' Unlike CoordsToFeet, this measures the position from the map centre and then adds the
@@ -344,9 +342,7 @@ Public Class clsCoordinates
         ' Return results 
         Dim strX As String = Format(X, "######0.000000")
         Dim strY As String = Format(Y, "######0.000000")
-        Dim AANF As String
-        AANF = Format(strX & "," & strY, "")
-        CoordsToFeetNew = AANF
+        CoordsToFeetNew = Format(strX & "," & strY, "")
     End Function
     ''' <summary>
     ''' Same parsing as the single-string overload, with latitude and longitude passed separately.
@@ -466,11 +462,9 @@ Public Class clsCoordinates
         ' Calculate y value 
         FeetY = CDec(Convert.ToSingle(LongitudeRadians * decLatCos) * C.EARTH_RADIUS_FT - fclsMain.FALCON_ORIGIN_LONG * C.DTR * C.EARTH_RADIUS_FT * decLatCos)
         ' Return results 
-        Dim AANF As String
         Dim strX As String = Format(FeetX, "######0.000000")
         Dim strY As String = Format(FeetY, "######0.000000")
-        AANF = Format(strX & "," & strY, "")
-        CoordsToFeet = AANF
+        CoordsToFeet = Format(strX & "," & strY, "")
     End Function
 
     ''' <summary>
@@ -683,8 +677,7 @@ Public Class clsCoordinates
         Else
             CoordStringToDecimal = Nothing
         End If
-        Dim longitude As Decimal = decMinutes / CDec(60)
-        Return (intDegrees + longitude)
+        Return (intDegrees + decMinutes / CDec(60))
     End Function
 
 End Class
