@@ -43,13 +43,13 @@ Public Class clsCoordinates
             ' When conversion throws, both axes fall back to 1, so a position is still produced.
             MessageBox.Show("Error during Coordinate transfer in STPT!", _
               "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            decFalconX = CDec(1)
-            decFalconY = CDec(1)
+            decFalconX = 1
+            decFalconY = 1
         End Try
         ' A zero on either axis returns the placeholder, which CoordsToFeet maps back to
         ' "0.000000, 0.000000".
-        If decFalconX = CDec(0) Then : strDegMin = "00,00.000/000,00.000"
-        ElseIf decFalconY = CDec(0) Then : strDegMin = "00,00.000/000,00.000"
+        If decFalconX = 0 Then : strDegMin = "00,00.000/000,00.000"
+        ElseIf decFalconY = 0 Then : strDegMin = "00,00.000/000,00.000"
         Else
             ' Calculate Latitude first 
             dblLatitude = (fclsMain.FALCON_ORIGIN_LAT * C.FT_PER_DEGREE + Convert.ToDouble(decFalconX)) / C.EARTH_RADIUS_FT
@@ -70,8 +70,8 @@ Public Class clsCoordinates
             decMinLatitude = Math.Round(decMinLatitude, 3)
             ' Rounding to three places can reach 60, e.g. 34° 59.9996' rounds to 60.000 and
             ' becomes "35,00.000".
-            If decMinLatitude >= CDec(60) Then
-                decMinLatitude = decMinLatitude - CDec(60)
+            If decMinLatitude >= 60 Then
+                decMinLatitude = decMinLatitude - 60
                 intDegLatitude = intDegLatitude + 1
             End If
             ' Pads the minutes to two digits, e.g. 5.25 gives "05.250".
@@ -87,8 +87,8 @@ Public Class clsCoordinates
             intDegLongitude = CInt(Fix(dblLongitude))
             decMinLongitude = CDec(Math.Abs(dblLongitude - intDegLongitude) * fclsMain.DEG_TO_MIN)
             decMinLongitude = Math.Round(decMinLongitude, 3)
-            If decMinLongitude >= CDec(60) Then
-                decMinLongitude = decMinLongitude - CDec(60)
+            If decMinLongitude >= 60 Then
+                decMinLongitude = decMinLongitude - 60
                 intDegLongitude = intDegLongitude + 1
             End If
             strMinLongitude = Format(decMinLongitude, "#00.000")
@@ -330,8 +330,8 @@ Public Class clsCoordinates
         NorthDeg = GetNorthDeg(Coord)
         EastDeg = GetEastDeg(Coord)
 
-        NorthDegFl = CDbl(CoordStringToDecimal(NorthDeg))
-        EastDegFl = CDbl(CoordStringToDecimal(EastDeg))
+        NorthDegFl = CoordStringToDecimal(NorthDeg)
+        EastDegFl = CoordStringToDecimal(EastDeg)
 
         ' Offset from the centre in feet, computed the same way as in CoordsToFeet.
         Dim X As Decimal = CDec(Convert.ToSingle(NorthRad) * C.EARTH_RADIUS_FT - NorthDegFl * C.FT_PER_DEGREE)
@@ -677,7 +677,7 @@ Public Class clsCoordinates
         Else
             CoordStringToDecimal = Nothing
         End If
-        Return (intDegrees + decMinutes / CDec(60))
+        Return (intDegrees + decMinutes / 60)
     End Function
 
 End Class
