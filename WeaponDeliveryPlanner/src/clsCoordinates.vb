@@ -479,8 +479,8 @@ Public Class clsCoordinates
         Dim X As Double
         Dim dblheading As Double
         Dim DistInFt As Integer
-        Dim Location As String
-        Dim Location2 As String
+        Dim strX As String
+        Dim strY As String
         Dim i As Integer
         Dim i1 As Integer
         Dim Heading As Double
@@ -516,23 +516,23 @@ Public Class clsCoordinates
             Exit Function
         End If
         ilenght = BeginCoord.Length
-        ' If there is no comma, Location2 ends up empty and the call returns an empty string.
+        ' If there is no comma, strY ends up empty and the call returns an empty string.
         While i <> ilenght
             chrLocation = Mid(BeginCoord, i, 1)
             If chrLocation = "," Then Exit While
             i += 1
         End While
-        Location = Mid(BeginCoord, 1, i - 1)
-        Location2 = Mid(BeginCoord, i + 1, Len(BeginCoord))
-        If IsNumeric(Location) = True Then
-            X = CDbl(Location)
+        strX = Mid(BeginCoord, 1, i - 1)
+        strY = Mid(BeginCoord, i + 1, Len(BeginCoord))
+        If IsNumeric(strX) = True Then
+            X = CDbl(strX)
         Else
             NextCoord = ""
             Exit Function
         End If
 
-        If IsNumeric(Location2) = True Then
-            y = CDbl(Location2)
+        If IsNumeric(strY) = True Then
+            y = CDbl(strY)
         Else
             NextCoord = ""
             Exit Function
