@@ -63,8 +63,7 @@ Public Class clsMeteo
         Else
             d = CInt((PressInch - 29.92) * 1000)
         End If
-        Dim Result As Integer = Alt - d
-        Return Result
+        Return Alt - d
     End Function
 
     Private Function HpaToInch(ByVal Hpa As Integer) As Double
@@ -88,17 +87,15 @@ Public Class clsMeteo
 
     Private Function DegCtoDegF(ByVal DegC As Double) As Double
         'Rev. 2007.07.26
-        Dim Result = CDbl(((DegC * 1.8) + 32))
-        Return Result
+        Return ((DegC * 1.8) + 32)
     End Function
     Private Function DegFtoDegC(ByVal DegF As Double) As Double
         'Rev. 2007.07.26
-        Dim Result = CDbl(((DegF - 32) * (5 / 9)))
-        Return Result
+        Return ((DegF - 32) * (5 / 9))
     End Function
     Private Function GetISADev(ByVal Elv As Integer, ByVal TempC As Double) As Integer
         'Rev. 2008.10.17
-        Dim Real As Double = 15.0 - (CDbl(Elv) / 1000.0 * 2.0)
+        Dim Real As Double = 15.0 - (Elv / 1000.0 * 2.0)
         ' The Double is rounded to an Integer, with halves going to the nearest even number. For
         ' example, 10°C at 5000 gives +5.
         Dim Result As Integer = TempC - Real
