@@ -28,8 +28,6 @@ Public Class clsBallistics
         Dim dblHeightStep As Double
         Dim dblDistanceStep As Double
         Dim dblOvershoot As Double
-        Dim dblOSH As Double
-        Dim dblOSRD As Double
 
         dblStepsize = 0.1
         dblMaxAvbw = 140d
@@ -103,15 +101,13 @@ Public Class clsBallistics
             dblHeight = dblHeight + dblHeightStep
             TOF += dblStepsize
         End While
-        dblOSH = dblDistance
-        dblOSRD = dblHeight
         ' Both values are negative here, which gives a positive fraction. For example, −2 ft over
         ' a −20 ft step takes off 0.01 s and a tenth of the last horizontal step.
-        dblOvershoot = dblOSRD / dblHeightStep
+        dblOvershoot = dblHeight / dblHeightStep
         TOF -= dblOvershoot * If(intCount = 0, 1, dblStepsize)
-        dblOSH = dblOSH - dblOvershoot * dblDistanceStep
+        dblDistance = dblDistance - dblOvershoot * dblDistanceStep
         TOF = Math.Round(TOF, 1)
-        Bombrange = Math.Round(dblOSH, 0)
+        Bombrange = Math.Round(dblDistance, 0)
     End Function
 
 End Class
