@@ -8,15 +8,15 @@ Partial Public Class clsPW220
     Public Function CruiseCeiling(ByVal GrossWeight As Integer, ByVal DragIndex As Double) As Integer
         'Determines the cruise ceiling in ft MSL
         Dim i As Double
-        Dim Weights() As Integer
-        Dim MinusFifty() As Integer
-        Dim Zeros() As Integer
-        Dim Fifty() As Integer
-        Dim Hundred() As Integer
-        Dim OnehundredFifty() As Integer
-        Dim Twohundred() As Integer
-        Dim Twohundredfifty() As Integer
-        Dim Threehundred() As Integer
+        Dim DI0() As Integer
+        Dim DI50() As Integer
+        Dim DI100() As Integer
+        Dim DI150() As Integer
+        Dim DI200() As Integer
+        Dim DI250() As Integer
+        Dim DI300() As Integer
+        Dim DI350() As Integer
+        Dim DI400() As Integer
 
         ' Any input that no branch below matches returns this 0. That covers a drag index below 0
         ' or above 400, NaN, and weights that round to under 16 thousand lb.
@@ -25,7 +25,7 @@ Partial Public Class clsPW220
         ' lb still goes to the chart, and 40,001 lb and up get this fixed value whatever the drag
         ' index.
         If GrossWeight > 40000 Then
-            ' 22,500 is also the chart's lowest entry, Threehundred(6) at 40,000 lb and drag index
+            ' 22,500 is also the chart's lowest entry, DI400(6) at 40,000 lb and drag index
             ' 400. At lower drag indexes the result drops sharply across 40,000 lb, e.g. from
             ' 35,600 to 22,500 at drag index 0.
             CruiseCeiling = 22500
@@ -34,82 +34,82 @@ Partial Public Class clsPW220
 
         ' Seven rows, indexes 0 to 6. Every branch below names these indexes directly, so adding
         ' or removing a chart row means changing every branch as well as these arrays.
-        ReDim Weights(0 To 6) '16,000 lbs to 40,000 lbs in 4,000 lbs increments in thousands of lbs.
-        ReDim MinusFifty(0 To 6) 'Minus 50 drag index
-        ReDim Zeros(0 To 6)
-        ReDim Fifty(0 To 6)
-        ReDim Hundred(0 To 6)
-        ReDim OnehundredFifty(0 To 6)
-        ReDim Twohundred(0 To 6)
-        ReDim Twohundredfifty(0 To 6)
-        ReDim Threehundred(0 To 6)
+        ReDim DI0(0 To 6) '16,000 lbs to 40,000 lbs in 4,000 lbs increments in thousands of lbs.
+        ReDim DI50(0 To 6) 'Drag index 50
+        ReDim DI100(0 To 6)
+        ReDim DI150(0 To 6)
+        ReDim DI200(0 To 6)
+        ReDim DI250(0 To 6)
+        ReDim DI300(0 To 6)
+        ReDim DI350(0 To 6)
+        ReDim DI400(0 To 6)
         ' Each array is one drag index column, and index k is the row for 16 + 4k thousand lb. The
-        ' code reads Weights for drag index 0, MinusFifty for 50, Zeros for 100, Fifty for 150,
-        ' Hundred for 200, OnehundredFifty for 250, Twohundred for 300, Twohundredfifty for 350
-        ' and Threehundred for 400. Any edit must keep that pairing with the branches below.
-        Weights(0) = 54000
-        Weights(1) = 49600
-        Weights(2) = 46000
-        Weights(3) = 43100
-        Weights(4) = 40500
-        Weights(5) = 38200
-        Weights(6) = 35600
-        MinusFifty(0) = 52000
-        MinusFifty(1) = 47600
-        MinusFifty(2) = 44000
-        MinusFifty(3) = 41050
-        MinusFifty(4) = 38500
-        MinusFifty(5) = 36200
-        MinusFifty(6) = 33950
-        Zeros(0) = 50000
-        Zeros(1) = 45600
-        Zeros(2) = 42000
-        Zeros(3) = 39100
-        Zeros(4) = 36500
-        Zeros(5) = 34200
-        Zeros(6) = 32300
-        Fifty(0) = 48000
-        Fifty(1) = 43700
-        Fifty(2) = 40050
-        Fifty(3) = 37200
-        Fifty(4) = 34600
-        Fifty(5) = 32250
-        Fifty(6) = 30250
-        Hundred(0) = 46000
-        Hundred(1) = 41800
-        Hundred(2) = 38100
-        Hundred(3) = 35300
-        Hundred(4) = 32700
-        Hundred(5) = 30300
-        Hundred(6) = 28200
-        OnehundredFifty(0) = 44000
-        OnehundredFifty(1) = 39950
-        OnehundredFifty(2) = 36750
-        OnehundredFifty(3) = 33900
-        OnehundredFifty(4) = 31300
-        OnehundredFifty(5) = 28850
-        OnehundredFifty(6) = 26600
-        Twohundred(0) = 42000
-        Twohundred(1) = 38100
-        Twohundred(2) = 35400
-        Twohundred(3) = 32500
-        Twohundred(4) = 29900
-        Twohundred(5) = 27400
-        Twohundred(6) = 25000
-        Twohundredfifty(0) = 41000
-        Twohundredfifty(1) = 37100
-        Twohundredfifty(2) = 34250
-        Twohundredfifty(3) = 31350
-        Twohundredfifty(4) = 28650
-        Twohundredfifty(5) = 26150
-        Twohundredfifty(6) = 23750
-        Threehundred(0) = 40000
-        Threehundred(1) = 36100
-        Threehundred(2) = 33100
-        Threehundred(3) = 30200
-        Threehundred(4) = 27400
-        Threehundred(5) = 24900
-        Threehundred(6) = 22500
+        ' code reads DI0 for drag index 0, DI50 for 50, DI100 for 100, DI150 for 150,
+        ' DI200 for 200, DI250 for 250, DI300 for 300, DI350 for 350
+        ' and DI400 for 400. Any edit must keep that pairing with the branches below.
+        DI0(0) = 54000
+        DI0(1) = 49600
+        DI0(2) = 46000
+        DI0(3) = 43100
+        DI0(4) = 40500
+        DI0(5) = 38200
+        DI0(6) = 35600
+        DI50(0) = 52000
+        DI50(1) = 47600
+        DI50(2) = 44000
+        DI50(3) = 41050
+        DI50(4) = 38500
+        DI50(5) = 36200
+        DI50(6) = 33950
+        DI100(0) = 50000
+        DI100(1) = 45600
+        DI100(2) = 42000
+        DI100(3) = 39100
+        DI100(4) = 36500
+        DI100(5) = 34200
+        DI100(6) = 32300
+        DI150(0) = 48000
+        DI150(1) = 43700
+        DI150(2) = 40050
+        DI150(3) = 37200
+        DI150(4) = 34600
+        DI150(5) = 32250
+        DI150(6) = 30250
+        DI200(0) = 46000
+        DI200(1) = 41800
+        DI200(2) = 38100
+        DI200(3) = 35300
+        DI200(4) = 32700
+        DI200(5) = 30300
+        DI200(6) = 28200
+        DI250(0) = 44000
+        DI250(1) = 39950
+        DI250(2) = 36750
+        DI250(3) = 33900
+        DI250(4) = 31300
+        DI250(5) = 28850
+        DI250(6) = 26600
+        DI300(0) = 42000
+        DI300(1) = 38100
+        DI300(2) = 35400
+        DI300(3) = 32500
+        DI300(4) = 29900
+        DI300(5) = 27400
+        DI300(6) = 25000
+        DI350(0) = 41000
+        DI350(1) = 37100
+        DI350(2) = 34250
+        DI350(3) = 31350
+        DI350(4) = 28650
+        DI350(5) = 26150
+        DI350(6) = 23750
+        DI400(0) = 40000
+        DI400(1) = 36100
+        DI400(2) = 33100
+        DI400(3) = 30200
+        DI400(4) = 27400
+        DI400(5) = 24900
+        DI400(6) = 22500
 
         ' GrossWeight is ByVal, so this changes only the local copy. The Double quotient is
         ' rounded back to Integer with round-half-to-even. 18,500 lb becomes 18 and 19,500 lb
@@ -124,41 +124,41 @@ Partial Public Class clsPW220
             ' intervals. Removing an equality test would make that weight fall through and return
             ' 0.
             If GrossWeight = 16 Then
-                CruiseCeiling = Weights(0)
+                CruiseCeiling = DI0(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
                 ' A - (A - B) * i runs linearly from A at i = 0 to B at i = 1, so the ceiling
                 ' falls as weight rises between the two rows.
-                CruiseCeiling = Weights(0) - (Weights(0) - Weights(1)) * i
+                CruiseCeiling = DI0(0) - (DI0(0) - DI0(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Weights(1)
+                CruiseCeiling = DI0(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = Weights(1) - (Weights(1) - Weights(2)) * i
+                CruiseCeiling = DI0(1) - (DI0(1) - DI0(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Weights(2)
+                CruiseCeiling = DI0(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = Weights(2) - (Weights(2) - Weights(3)) * i
+                CruiseCeiling = DI0(2) - (DI0(2) - DI0(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Weights(3)
+                CruiseCeiling = DI0(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 ' For 30,000 lb, i = (30 - 28) / 4 = 0.5. The result is 43,100 - (43,100 - 40,500)
                 ' * 0.5 = 41,800 ft.
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = Weights(3) - (Weights(3) - Weights(4)) * i
+                CruiseCeiling = DI0(3) - (DI0(3) - DI0(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Weights(4)
+                CruiseCeiling = DI0(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = Weights(4) - (Weights(4) - Weights(5)) * i
+                CruiseCeiling = DI0(4) - (DI0(4) - DI0(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Weights(5)
+                CruiseCeiling = DI0(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = Weights(5) - (Weights(5) - Weights(6)) * i
+                CruiseCeiling = DI0(5) - (DI0(5) - DI0(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Weights(6)
+                CruiseCeiling = DI0(6)
             End If
             ' Drag index 0 needs no interpolation across drag, so the answer is final here.
             Exit Function
@@ -180,608 +180,608 @@ Partial Public Class clsPW220
             If GrossWeight = 16 Then
                 ' On an exact weight row only the interpolation across drag is needed. With j =
                 ' 0.2 this gives 54,000 - 2,000 * 0.2 = 53,600 ft.
-                CruiseCeiling = Weights(0) - (Weights(0) - MinusFifty(0)) * j
+                CruiseCeiling = DI0(0) - (DI0(0) - DI50(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 ' Order matters. Both bounding weight rows are first interpolated across drag,
                 ' then the result is interpolated across weight. For 18,000 lb and drag index 25,
                 ' j = 0.5 gives Weight1 = 53,000 and Weight2 = 48,600. Then i = 0.5 gives 53,000 -
                 ' 4,400 * 0.5 = 50,800 ft.
-                Weight1 = Weights(0) - (Weights(0) - MinusFifty(0)) * j
-                Weight2 = Weights(1) - (Weights(1) - MinusFifty(1)) * j
+                Weight1 = DI0(0) - (DI0(0) - DI50(0)) * j
+                Weight2 = DI0(1) - (DI0(1) - DI50(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Weights(1) - (Weights(1) - MinusFifty(1)) * j
+                CruiseCeiling = DI0(1) - (DI0(1) - DI50(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = Weights(1) - (Weights(1) - MinusFifty(1)) * j
-                Weight2 = Weights(2) - (Weights(2) - MinusFifty(2)) * j
+                Weight1 = DI0(1) - (DI0(1) - DI50(1)) * j
+                Weight2 = DI0(2) - (DI0(2) - DI50(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Weights(2) - (Weights(2) - MinusFifty(2)) * j
+                CruiseCeiling = DI0(2) - (DI0(2) - DI50(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = Weights(2) - (Weights(2) - MinusFifty(2)) * j
-                Weight2 = Weights(3) - (Weights(3) - MinusFifty(3)) * j
+                Weight1 = DI0(2) - (DI0(2) - DI50(2)) * j
+                Weight2 = DI0(3) - (DI0(3) - DI50(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Weights(3) - (Weights(3) - MinusFifty(3)) * j
+                CruiseCeiling = DI0(3) - (DI0(3) - DI50(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = Weights(3) - (Weights(3) - MinusFifty(3)) * j
-                Weight2 = Weights(4) - (Weights(4) - MinusFifty(4)) * j
+                Weight1 = DI0(3) - (DI0(3) - DI50(3)) * j
+                Weight2 = DI0(4) - (DI0(4) - DI50(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Weights(4) - (Weights(4) - MinusFifty(4)) * j
+                CruiseCeiling = DI0(4) - (DI0(4) - DI50(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = Weights(4) - (Weights(4) - MinusFifty(4)) * j
-                Weight2 = Weights(5) - (Weights(5) - MinusFifty(5)) * j
+                Weight1 = DI0(4) - (DI0(4) - DI50(4)) * j
+                Weight2 = DI0(5) - (DI0(5) - DI50(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Weights(5) - (Weights(5) - MinusFifty(5)) * j
+                CruiseCeiling = DI0(5) - (DI0(5) - DI50(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = Weights(5) - (Weights(5) - MinusFifty(5)) * j
-                Weight2 = Weights(6) - (Weights(6) - MinusFifty(6)) * j
+                Weight1 = DI0(5) - (DI0(5) - DI50(5)) * j
+                Weight2 = DI0(6) - (DI0(6) - DI50(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Weights(6) - (Weights(6) - MinusFifty(6)) * j
+                CruiseCeiling = DI0(6) - (DI0(6) - DI50(6)) * j
             End If
 
         ElseIf DragIndex = 50 Then
-            ' Drag index exactly 50 reads the MinusFifty column directly and only interpolates
+            ' Drag index exactly 50 reads the DI50 column directly and only interpolates
             ' across weight.
             If GrossWeight = 16 Then
-                CruiseCeiling = MinusFifty(0)
+                CruiseCeiling = DI50(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = MinusFifty(0) - (MinusFifty(0) - MinusFifty(1)) * i
+                CruiseCeiling = DI50(0) - (DI50(0) - DI50(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = MinusFifty(1)
+                CruiseCeiling = DI50(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = MinusFifty(1) - (MinusFifty(1) - MinusFifty(2)) * i
+                CruiseCeiling = DI50(1) - (DI50(1) - DI50(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = MinusFifty(2)
+                CruiseCeiling = DI50(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = MinusFifty(2) - (MinusFifty(2) - MinusFifty(3)) * i
+                CruiseCeiling = DI50(2) - (DI50(2) - DI50(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = MinusFifty(3)
+                CruiseCeiling = DI50(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = MinusFifty(3) - (MinusFifty(3) - MinusFifty(4)) * i
+                CruiseCeiling = DI50(3) - (DI50(3) - DI50(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = MinusFifty(4)
+                CruiseCeiling = DI50(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = MinusFifty(4) - (MinusFifty(4) - MinusFifty(5)) * i
+                CruiseCeiling = DI50(4) - (DI50(4) - DI50(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = MinusFifty(5)
+                CruiseCeiling = DI50(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = MinusFifty(5) - (MinusFifty(5) - MinusFifty(6)) * i
+                CruiseCeiling = DI50(5) - (DI50(5) - DI50(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = MinusFifty(6)
+                CruiseCeiling = DI50(6)
             End If
 
         ElseIf DragIndex > 50 And DragIndex < 100 Then
-            ' For drag index 75, j = 0.5, which is halfway between the MinusFifty and Zeros
+            ' For drag index 75, j = 0.5, which is halfway between the DI50 and DI100
             ' columns.
             j = (DragIndex - 50) / 50
             If GrossWeight = 16 Then
-                CruiseCeiling = MinusFifty(0) - (MinusFifty(0) - Zeros(0)) * j
+                CruiseCeiling = DI50(0) - (DI50(0) - DI100(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
-                Weight1 = MinusFifty(0) - (MinusFifty(0) - Zeros(0)) * j
-                Weight2 = MinusFifty(1) - (MinusFifty(1) - Zeros(1)) * j
+                Weight1 = DI50(0) - (DI50(0) - DI100(0)) * j
+                Weight2 = DI50(1) - (DI50(1) - DI100(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = MinusFifty(1) - (MinusFifty(1) - Zeros(1)) * j
+                CruiseCeiling = DI50(1) - (DI50(1) - DI100(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = MinusFifty(1) - (MinusFifty(1) - Zeros(1)) * j
-                Weight2 = MinusFifty(2) - (MinusFifty(2) - Zeros(2)) * j
+                Weight1 = DI50(1) - (DI50(1) - DI100(1)) * j
+                Weight2 = DI50(2) - (DI50(2) - DI100(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = MinusFifty(2) - (MinusFifty(2) - Zeros(2)) * j
+                CruiseCeiling = DI50(2) - (DI50(2) - DI100(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = MinusFifty(2) - (MinusFifty(2) - Zeros(2)) * j
-                Weight2 = MinusFifty(3) - (MinusFifty(3) - Zeros(3)) * j
+                Weight1 = DI50(2) - (DI50(2) - DI100(2)) * j
+                Weight2 = DI50(3) - (DI50(3) - DI100(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = MinusFifty(3) - (MinusFifty(3) - Zeros(3)) * j
+                CruiseCeiling = DI50(3) - (DI50(3) - DI100(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = MinusFifty(3) - (MinusFifty(3) - Zeros(3)) * j
-                Weight2 = MinusFifty(4) - (MinusFifty(4) - Zeros(4)) * j
+                Weight1 = DI50(3) - (DI50(3) - DI100(3)) * j
+                Weight2 = DI50(4) - (DI50(4) - DI100(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = MinusFifty(4) - (MinusFifty(4) - Zeros(4)) * j
+                CruiseCeiling = DI50(4) - (DI50(4) - DI100(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = MinusFifty(4) - (MinusFifty(4) - Zeros(4)) * j
-                Weight2 = MinusFifty(5) - (MinusFifty(5) - Zeros(5)) * j
+                Weight1 = DI50(4) - (DI50(4) - DI100(4)) * j
+                Weight2 = DI50(5) - (DI50(5) - DI100(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = MinusFifty(5) - (MinusFifty(5) - Zeros(5)) * j
+                CruiseCeiling = DI50(5) - (DI50(5) - DI100(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = MinusFifty(5) - (MinusFifty(5) - Zeros(5)) * j
-                Weight2 = MinusFifty(6) - (MinusFifty(6) - Zeros(6)) * j
+                Weight1 = DI50(5) - (DI50(5) - DI100(5)) * j
+                Weight2 = DI50(6) - (DI50(6) - DI100(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = MinusFifty(6) - (MinusFifty(6) - Zeros(6)) * j
+                CruiseCeiling = DI50(6) - (DI50(6) - DI100(6)) * j
             End If
 
         ElseIf DragIndex = 100 Then
-            ' Drag index exactly 100 reads the Zeros column directly.
+            ' Drag index exactly 100 reads the DI100 column directly.
             If GrossWeight = 16 Then
-                CruiseCeiling = Zeros(0)
+                CruiseCeiling = DI100(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = Zeros(0) - (Zeros(0) - Zeros(1)) * i
+                CruiseCeiling = DI100(0) - (DI100(0) - DI100(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Zeros(1)
+                CruiseCeiling = DI100(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = Zeros(1) - (Zeros(1) - Zeros(2)) * i
+                CruiseCeiling = DI100(1) - (DI100(1) - DI100(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Zeros(2)
+                CruiseCeiling = DI100(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = Zeros(2) - (Zeros(2) - Zeros(3)) * i
+                CruiseCeiling = DI100(2) - (DI100(2) - DI100(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Zeros(3)
+                CruiseCeiling = DI100(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 ' 30,600 lb has been rounded to 31, so i = 0.75. The result is 39,100 - 2,600 *
                 ' 0.75 = 37,150 ft.
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = Zeros(3) - (Zeros(3) - Zeros(4)) * i
+                CruiseCeiling = DI100(3) - (DI100(3) - DI100(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Zeros(4)
+                CruiseCeiling = DI100(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = Zeros(4) - (Zeros(4) - Zeros(5)) * i
+                CruiseCeiling = DI100(4) - (DI100(4) - DI100(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Zeros(5)
+                CruiseCeiling = DI100(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = Zeros(5) - (Zeros(5) - Zeros(6)) * i
+                CruiseCeiling = DI100(5) - (DI100(5) - DI100(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Zeros(6)
+                CruiseCeiling = DI100(6)
             End If
 
         ElseIf DragIndex > 100 And DragIndex < 150 Then
-            ' Interpolates between the Zeros and Fifty columns. For 24,000 lb and drag index 120,
+            ' Interpolates between the DI100 and DI150 columns. For 24,000 lb and drag index 120,
             ' j = 0.4 and the result is 42,000 - 1,950 * 0.4 = 41,220 ft.
             j = (DragIndex - 100) / 50
             If GrossWeight = 16 Then
-                CruiseCeiling = Zeros(0) - (Zeros(0) - Fifty(0)) * j
+                CruiseCeiling = DI100(0) - (DI100(0) - DI150(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
-                Weight1 = Zeros(0) - (Zeros(0) - Fifty(0)) * j
-                Weight2 = Zeros(1) - (Zeros(1) - Fifty(1)) * j
+                Weight1 = DI100(0) - (DI100(0) - DI150(0)) * j
+                Weight2 = DI100(1) - (DI100(1) - DI150(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Zeros(1) - (Zeros(1) - Fifty(1)) * j
+                CruiseCeiling = DI100(1) - (DI100(1) - DI150(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = Zeros(1) - (Zeros(1) - Fifty(1)) * j
-                Weight2 = Zeros(2) - (Zeros(2) - Fifty(2)) * j
+                Weight1 = DI100(1) - (DI100(1) - DI150(1)) * j
+                Weight2 = DI100(2) - (DI100(2) - DI150(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Zeros(2) - (Zeros(2) - Fifty(2)) * j
+                CruiseCeiling = DI100(2) - (DI100(2) - DI150(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = Zeros(2) - (Zeros(2) - Fifty(2)) * j
-                Weight2 = Zeros(3) - (Zeros(3) - Fifty(3)) * j
+                Weight1 = DI100(2) - (DI100(2) - DI150(2)) * j
+                Weight2 = DI100(3) - (DI100(3) - DI150(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Zeros(3) - (Zeros(3) - Fifty(3)) * j
+                CruiseCeiling = DI100(3) - (DI100(3) - DI150(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = Zeros(3) - (Zeros(3) - Fifty(3)) * j
-                Weight2 = Zeros(4) - (Zeros(4) - Fifty(4)) * j
+                Weight1 = DI100(3) - (DI100(3) - DI150(3)) * j
+                Weight2 = DI100(4) - (DI100(4) - DI150(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Zeros(4) - (Zeros(4) - Fifty(4)) * j
+                CruiseCeiling = DI100(4) - (DI100(4) - DI150(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = Zeros(4) - (Zeros(4) - Fifty(4)) * j
-                Weight2 = Zeros(5) - (Zeros(5) - Fifty(5)) * j
+                Weight1 = DI100(4) - (DI100(4) - DI150(4)) * j
+                Weight2 = DI100(5) - (DI100(5) - DI150(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Zeros(5) - (Zeros(5) - Fifty(5)) * j
+                CruiseCeiling = DI100(5) - (DI100(5) - DI150(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = Zeros(5) - (Zeros(5) - Fifty(5)) * j
-                Weight2 = Zeros(6) - (Zeros(6) - Fifty(6)) * j
+                Weight1 = DI100(5) - (DI100(5) - DI150(5)) * j
+                Weight2 = DI100(6) - (DI100(6) - DI150(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Zeros(6) - (Zeros(6) - Fifty(6)) * j
+                CruiseCeiling = DI100(6) - (DI100(6) - DI150(6)) * j
             End If
 
         ElseIf DragIndex = 150 Then
-            ' Drag index exactly 150 reads the Fifty column directly.
+            ' Drag index exactly 150 reads the DI150 column directly.
             If GrossWeight = 16 Then
-                CruiseCeiling = Fifty(0)
+                CruiseCeiling = DI150(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = Fifty(0) - (Fifty(0) - Fifty(1)) * i
+                CruiseCeiling = DI150(0) - (DI150(0) - DI150(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Fifty(1)
+                CruiseCeiling = DI150(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = Fifty(1) - (Fifty(1) - Fifty(2)) * i
+                CruiseCeiling = DI150(1) - (DI150(1) - DI150(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Fifty(2)
+                CruiseCeiling = DI150(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = Fifty(2) - (Fifty(2) - Fifty(3)) * i
+                CruiseCeiling = DI150(2) - (DI150(2) - DI150(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Fifty(3)
+                CruiseCeiling = DI150(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = Fifty(3) - (Fifty(3) - Fifty(4)) * i
+                CruiseCeiling = DI150(3) - (DI150(3) - DI150(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Fifty(4)
+                CruiseCeiling = DI150(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = Fifty(4) - (Fifty(4) - Fifty(5)) * i
+                CruiseCeiling = DI150(4) - (DI150(4) - DI150(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Fifty(5)
+                CruiseCeiling = DI150(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = Fifty(5) - (Fifty(5) - Fifty(6)) * i
+                CruiseCeiling = DI150(5) - (DI150(5) - DI150(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Fifty(6)
+                CruiseCeiling = DI150(6)
             End If
 
         ElseIf DragIndex > 150 And DragIndex < 200 Then
-            ' Interpolates between the Fifty and Hundred columns, with j measured from drag index
+            ' Interpolates between the DI150 and DI200 columns, with j measured from drag index
             ' 150.
             j = (DragIndex - 150) / 50
             If GrossWeight = 16 Then
-                CruiseCeiling = Fifty(0) - (Fifty(0) - Hundred(0)) * j
+                CruiseCeiling = DI150(0) - (DI150(0) - DI200(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
-                Weight1 = Fifty(0) - (Fifty(0) - Hundred(0)) * j
-                Weight2 = Fifty(1) - (Fifty(1) - Hundred(1)) * j
+                Weight1 = DI150(0) - (DI150(0) - DI200(0)) * j
+                Weight2 = DI150(1) - (DI150(1) - DI200(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Fifty(1) - (Fifty(1) - Hundred(1)) * j
+                CruiseCeiling = DI150(1) - (DI150(1) - DI200(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = Fifty(1) - (Fifty(1) - Hundred(1)) * j
-                Weight2 = Fifty(2) - (Fifty(2) - Hundred(2)) * j
+                Weight1 = DI150(1) - (DI150(1) - DI200(1)) * j
+                Weight2 = DI150(2) - (DI150(2) - DI200(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Fifty(2) - (Fifty(2) - Hundred(2)) * j
+                CruiseCeiling = DI150(2) - (DI150(2) - DI200(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = Fifty(2) - (Fifty(2) - Hundred(2)) * j
-                Weight2 = Fifty(3) - (Fifty(3) - Hundred(3)) * j
+                Weight1 = DI150(2) - (DI150(2) - DI200(2)) * j
+                Weight2 = DI150(3) - (DI150(3) - DI200(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Fifty(3) - (Fifty(3) - Hundred(3)) * j
+                CruiseCeiling = DI150(3) - (DI150(3) - DI200(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = Fifty(3) - (Fifty(3) - Hundred(3)) * j
-                Weight2 = Fifty(4) - (Fifty(4) - Hundred(4)) * j
+                Weight1 = DI150(3) - (DI150(3) - DI200(3)) * j
+                Weight2 = DI150(4) - (DI150(4) - DI200(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Fifty(4) - (Fifty(4) - Hundred(4)) * j
+                CruiseCeiling = DI150(4) - (DI150(4) - DI200(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = Fifty(4) - (Fifty(4) - Hundred(4)) * j
-                Weight2 = Fifty(5) - (Fifty(5) - Hundred(5)) * j
+                Weight1 = DI150(4) - (DI150(4) - DI200(4)) * j
+                Weight2 = DI150(5) - (DI150(5) - DI200(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Fifty(5) - (Fifty(5) - Hundred(5)) * j
+                CruiseCeiling = DI150(5) - (DI150(5) - DI200(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = Fifty(5) - (Fifty(5) - Hundred(5)) * j
-                Weight2 = Fifty(6) - (Fifty(6) - Hundred(6)) * j
+                Weight1 = DI150(5) - (DI150(5) - DI200(5)) * j
+                Weight2 = DI150(6) - (DI150(6) - DI200(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Fifty(6) - (Fifty(6) - Hundred(6)) * j
+                CruiseCeiling = DI150(6) - (DI150(6) - DI200(6)) * j
             End If
 
         ElseIf DragIndex = 200 Then
-            ' Drag index exactly 200 reads the Hundred column directly.
+            ' Drag index exactly 200 reads the DI200 column directly.
             If GrossWeight = 16 Then
-                CruiseCeiling = Hundred(0)
+                CruiseCeiling = DI200(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = Hundred(0) - (Hundred(0) - Hundred(1)) * i
+                CruiseCeiling = DI200(0) - (DI200(0) - DI200(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Hundred(1)
+                CruiseCeiling = DI200(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = Hundred(1) - (Hundred(1) - Hundred(2)) * i
+                CruiseCeiling = DI200(1) - (DI200(1) - DI200(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Hundred(2)
+                CruiseCeiling = DI200(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = Hundred(2) - (Hundred(2) - Hundred(3)) * i
+                CruiseCeiling = DI200(2) - (DI200(2) - DI200(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Hundred(3)
+                CruiseCeiling = DI200(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = Hundred(3) - (Hundred(3) - Hundred(4)) * i
+                CruiseCeiling = DI200(3) - (DI200(3) - DI200(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Hundred(4)
+                CruiseCeiling = DI200(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = Hundred(4) - (Hundred(4) - Hundred(5)) * i
+                CruiseCeiling = DI200(4) - (DI200(4) - DI200(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Hundred(5)
+                CruiseCeiling = DI200(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = Hundred(5) - (Hundred(5) - Hundred(6)) * i
+                CruiseCeiling = DI200(5) - (DI200(5) - DI200(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Hundred(6)
+                CruiseCeiling = DI200(6)
             End If
 
         ElseIf DragIndex > 200 And DragIndex < 250 Then
-            ' Interpolates between the Hundred and OnehundredFifty columns, with j measured from
+            ' Interpolates between the DI200 and DI250 columns, with j measured from
             ' drag index 200.
             j = (DragIndex - 200) / 50
             If GrossWeight = 16 Then
-                CruiseCeiling = Hundred(0) - (Hundred(0) - OnehundredFifty(0)) * j
+                CruiseCeiling = DI200(0) - (DI200(0) - DI250(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
-                Weight1 = Hundred(0) - (Hundred(0) - OnehundredFifty(0)) * j
-                Weight2 = Hundred(1) - (Hundred(1) - OnehundredFifty(1)) * j
+                Weight1 = DI200(0) - (DI200(0) - DI250(0)) * j
+                Weight2 = DI200(1) - (DI200(1) - DI250(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Hundred(1) - (Hundred(1) - OnehundredFifty(1)) * j
+                CruiseCeiling = DI200(1) - (DI200(1) - DI250(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = Hundred(1) - (Hundred(1) - OnehundredFifty(1)) * j
-                Weight2 = Hundred(2) - (Hundred(2) - OnehundredFifty(2)) * j
+                Weight1 = DI200(1) - (DI200(1) - DI250(1)) * j
+                Weight2 = DI200(2) - (DI200(2) - DI250(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Hundred(2) - (Hundred(2) - OnehundredFifty(2)) * j
+                CruiseCeiling = DI200(2) - (DI200(2) - DI250(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = Hundred(2) - (Hundred(2) - OnehundredFifty(2)) * j
-                Weight2 = Hundred(3) - (Hundred(3) - OnehundredFifty(3)) * j
+                Weight1 = DI200(2) - (DI200(2) - DI250(2)) * j
+                Weight2 = DI200(3) - (DI200(3) - DI250(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Hundred(3) - (Hundred(3) - OnehundredFifty(3)) * j
+                CruiseCeiling = DI200(3) - (DI200(3) - DI250(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = Hundred(3) - (Hundred(3) - OnehundredFifty(3)) * j
-                Weight2 = Hundred(4) - (Hundred(4) - OnehundredFifty(4)) * j
+                Weight1 = DI200(3) - (DI200(3) - DI250(3)) * j
+                Weight2 = DI200(4) - (DI200(4) - DI250(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Hundred(4) - (Hundred(4) - OnehundredFifty(4)) * j
+                CruiseCeiling = DI200(4) - (DI200(4) - DI250(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = Hundred(4) - (Hundred(4) - OnehundredFifty(4)) * j
-                Weight2 = Hundred(5) - (Hundred(5) - OnehundredFifty(5)) * j
+                Weight1 = DI200(4) - (DI200(4) - DI250(4)) * j
+                Weight2 = DI200(5) - (DI200(5) - DI250(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Hundred(5) - (Hundred(5) - OnehundredFifty(5)) * j
+                CruiseCeiling = DI200(5) - (DI200(5) - DI250(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = Hundred(5) - (Hundred(5) - OnehundredFifty(5)) * j
-                Weight2 = Hundred(6) - (Hundred(6) - OnehundredFifty(6)) * j
+                Weight1 = DI200(5) - (DI200(5) - DI250(5)) * j
+                Weight2 = DI200(6) - (DI200(6) - DI250(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Hundred(6) - (Hundred(6) - OnehundredFifty(6)) * j
+                CruiseCeiling = DI200(6) - (DI200(6) - DI250(6)) * j
             End If
 
         ElseIf DragIndex = 250 Then
-            ' Drag index exactly 250 reads the OnehundredFifty column directly.
+            ' Drag index exactly 250 reads the DI250 column directly.
             If GrossWeight = 16 Then
-                CruiseCeiling = OnehundredFifty(0)
+                CruiseCeiling = DI250(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = OnehundredFifty(0) - (OnehundredFifty(0) - OnehundredFifty(1)) * i
+                CruiseCeiling = DI250(0) - (DI250(0) - DI250(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = OnehundredFifty(1)
+                CruiseCeiling = DI250(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = OnehundredFifty(1) - (OnehundredFifty(1) - OnehundredFifty(2)) * i
+                CruiseCeiling = DI250(1) - (DI250(1) - DI250(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = OnehundredFifty(2)
+                CruiseCeiling = DI250(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = OnehundredFifty(2) - (OnehundredFifty(2) - OnehundredFifty(3)) * i
+                CruiseCeiling = DI250(2) - (DI250(2) - DI250(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = OnehundredFifty(3)
+                CruiseCeiling = DI250(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = OnehundredFifty(3) - (OnehundredFifty(3) - OnehundredFifty(4)) * i
+                CruiseCeiling = DI250(3) - (DI250(3) - DI250(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = OnehundredFifty(4)
+                CruiseCeiling = DI250(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = OnehundredFifty(4) - (OnehundredFifty(4) - OnehundredFifty(5)) * i
+                CruiseCeiling = DI250(4) - (DI250(4) - DI250(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = OnehundredFifty(5)
+                CruiseCeiling = DI250(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = OnehundredFifty(5) - (OnehundredFifty(5) - OnehundredFifty(6)) * i
+                CruiseCeiling = DI250(5) - (DI250(5) - DI250(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = OnehundredFifty(6)
+                CruiseCeiling = DI250(6)
             End If
 
         ElseIf DragIndex > 250 And DragIndex < 300 Then
-            ' Interpolates between the OnehundredFifty and Twohundred columns, with j measured
+            ' Interpolates between the DI250 and DI300 columns, with j measured
             ' from drag index 250.
             j = (DragIndex - 250) / 50
             If GrossWeight = 16 Then
-                CruiseCeiling = OnehundredFifty(0) - (OnehundredFifty(0) - Twohundred(0)) * j
+                CruiseCeiling = DI250(0) - (DI250(0) - DI300(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
-                Weight1 = OnehundredFifty(0) - (OnehundredFifty(0) - Twohundred(0)) * j
-                Weight2 = OnehundredFifty(1) - (OnehundredFifty(1) - Twohundred(1)) * j
+                Weight1 = DI250(0) - (DI250(0) - DI300(0)) * j
+                Weight2 = DI250(1) - (DI250(1) - DI300(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = OnehundredFifty(1) - (OnehundredFifty(1) - Twohundred(1)) * j
+                CruiseCeiling = DI250(1) - (DI250(1) - DI300(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = OnehundredFifty(1) - (OnehundredFifty(1) - Twohundred(1)) * j
-                Weight2 = OnehundredFifty(2) - (OnehundredFifty(2) - Twohundred(2)) * j
+                Weight1 = DI250(1) - (DI250(1) - DI300(1)) * j
+                Weight2 = DI250(2) - (DI250(2) - DI300(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = OnehundredFifty(2) - (OnehundredFifty(2) - Twohundred(2)) * j
+                CruiseCeiling = DI250(2) - (DI250(2) - DI300(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = OnehundredFifty(2) - (OnehundredFifty(2) - Twohundred(2)) * j
-                Weight2 = OnehundredFifty(3) - (OnehundredFifty(3) - Twohundred(3)) * j
+                Weight1 = DI250(2) - (DI250(2) - DI300(2)) * j
+                Weight2 = DI250(3) - (DI250(3) - DI300(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = OnehundredFifty(3) - (OnehundredFifty(3) - Twohundred(3)) * j
+                CruiseCeiling = DI250(3) - (DI250(3) - DI300(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = OnehundredFifty(3) - (OnehundredFifty(3) - Twohundred(3)) * j
-                Weight2 = OnehundredFifty(4) - (OnehundredFifty(4) - Twohundred(4)) * j
+                Weight1 = DI250(3) - (DI250(3) - DI300(3)) * j
+                Weight2 = DI250(4) - (DI250(4) - DI300(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = OnehundredFifty(4) - (OnehundredFifty(4) - Twohundred(4)) * j
+                CruiseCeiling = DI250(4) - (DI250(4) - DI300(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = OnehundredFifty(4) - (OnehundredFifty(4) - Twohundred(4)) * j
-                Weight2 = OnehundredFifty(5) - (OnehundredFifty(5) - Twohundred(5)) * j
+                Weight1 = DI250(4) - (DI250(4) - DI300(4)) * j
+                Weight2 = DI250(5) - (DI250(5) - DI300(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = OnehundredFifty(5) - (OnehundredFifty(5) - Twohundred(5)) * j
+                CruiseCeiling = DI250(5) - (DI250(5) - DI300(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = OnehundredFifty(5) - (OnehundredFifty(5) - Twohundred(5)) * j
-                Weight2 = OnehundredFifty(6) - (OnehundredFifty(6) - Twohundred(6)) * j
+                Weight1 = DI250(5) - (DI250(5) - DI300(5)) * j
+                Weight2 = DI250(6) - (DI250(6) - DI300(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = OnehundredFifty(6) - (OnehundredFifty(6) - Twohundred(6)) * j
+                CruiseCeiling = DI250(6) - (DI250(6) - DI300(6)) * j
             End If
 
         ElseIf DragIndex = 300 Then
-            ' Drag index exactly 300 reads the Twohundred column directly.
+            ' Drag index exactly 300 reads the DI300 column directly.
             If GrossWeight = 16 Then
-                CruiseCeiling = Twohundred(0)
+                CruiseCeiling = DI300(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = Twohundred(0) - (Twohundred(0) - Twohundred(1)) * i
+                CruiseCeiling = DI300(0) - (DI300(0) - DI300(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Twohundred(1)
+                CruiseCeiling = DI300(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = Twohundred(1) - (Twohundred(1) - Twohundred(2)) * i
+                CruiseCeiling = DI300(1) - (DI300(1) - DI300(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Twohundred(2)
+                CruiseCeiling = DI300(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = Twohundred(2) - (Twohundred(2) - Twohundred(3)) * i
+                CruiseCeiling = DI300(2) - (DI300(2) - DI300(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Twohundred(3)
+                CruiseCeiling = DI300(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = Twohundred(3) - (Twohundred(3) - Twohundred(4)) * i
+                CruiseCeiling = DI300(3) - (DI300(3) - DI300(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Twohundred(4)
+                CruiseCeiling = DI300(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = Twohundred(4) - (Twohundred(4) - Twohundred(5)) * i
+                CruiseCeiling = DI300(4) - (DI300(4) - DI300(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Twohundred(5)
+                CruiseCeiling = DI300(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = Twohundred(5) - (Twohundred(5) - Twohundred(6)) * i
+                CruiseCeiling = DI300(5) - (DI300(5) - DI300(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Twohundred(6)
+                CruiseCeiling = DI300(6)
             End If
 
         ElseIf DragIndex > 300 And DragIndex < 350 Then
-            ' Interpolates between the Twohundred and Twohundredfifty columns, with j measured
+            ' Interpolates between the DI300 and DI350 columns, with j measured
             ' from drag index 300.
             j = (DragIndex - 300) / 50
             If GrossWeight = 16 Then
-                CruiseCeiling = Twohundred(0) - (Twohundred(0) - Twohundredfifty(0)) * j
+                CruiseCeiling = DI300(0) - (DI300(0) - DI350(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
-                Weight1 = Twohundred(0) - (Twohundred(0) - Twohundredfifty(0)) * j
-                Weight2 = Twohundred(1) - (Twohundred(1) - Twohundredfifty(1)) * j
+                Weight1 = DI300(0) - (DI300(0) - DI350(0)) * j
+                Weight2 = DI300(1) - (DI300(1) - DI350(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Twohundred(1) - (Twohundred(1) - Twohundredfifty(1)) * j
+                CruiseCeiling = DI300(1) - (DI300(1) - DI350(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = Twohundred(1) - (Twohundred(1) - Twohundredfifty(1)) * j
-                Weight2 = Twohundred(2) - (Twohundred(2) - Twohundredfifty(2)) * j
+                Weight1 = DI300(1) - (DI300(1) - DI350(1)) * j
+                Weight2 = DI300(2) - (DI300(2) - DI350(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Twohundred(2) - (Twohundred(2) - Twohundredfifty(2)) * j
+                CruiseCeiling = DI300(2) - (DI300(2) - DI350(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = Twohundred(2) - (Twohundred(2) - Twohundredfifty(2)) * j
-                Weight2 = Twohundred(3) - (Twohundred(3) - Twohundredfifty(3)) * j
+                Weight1 = DI300(2) - (DI300(2) - DI350(2)) * j
+                Weight2 = DI300(3) - (DI300(3) - DI350(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Twohundred(3) - (Twohundred(3) - Twohundredfifty(3)) * j
+                CruiseCeiling = DI300(3) - (DI300(3) - DI350(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = Twohundred(3) - (Twohundred(3) - Twohundredfifty(3)) * j
-                Weight2 = Twohundred(4) - (Twohundred(4) - Twohundredfifty(4)) * j
+                Weight1 = DI300(3) - (DI300(3) - DI350(3)) * j
+                Weight2 = DI300(4) - (DI300(4) - DI350(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Twohundred(4) - (Twohundred(4) - Twohundredfifty(4)) * j
+                CruiseCeiling = DI300(4) - (DI300(4) - DI350(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = Twohundred(4) - (Twohundred(4) - Twohundredfifty(4)) * j
-                Weight2 = Twohundred(5) - (Twohundred(5) - Twohundredfifty(5)) * j
+                Weight1 = DI300(4) - (DI300(4) - DI350(4)) * j
+                Weight2 = DI300(5) - (DI300(5) - DI350(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Twohundred(5) - (Twohundred(5) - Twohundredfifty(5)) * j
+                CruiseCeiling = DI300(5) - (DI300(5) - DI350(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = Twohundred(5) - (Twohundred(5) - Twohundredfifty(5)) * j
-                Weight2 = Twohundred(6) - (Twohundred(6) - Twohundredfifty(6)) * j
+                Weight1 = DI300(5) - (DI300(5) - DI350(5)) * j
+                Weight2 = DI300(6) - (DI300(6) - DI350(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Twohundred(6) - (Twohundred(6) - Twohundredfifty(6)) * j
+                CruiseCeiling = DI300(6) - (DI300(6) - DI350(6)) * j
             End If
 
         ElseIf DragIndex = 350 Then
-            ' Drag index exactly 350 reads the Twohundredfifty column directly.
+            ' Drag index exactly 350 reads the DI350 column directly.
             If GrossWeight = 16 Then
-                CruiseCeiling = Twohundredfifty(0)
+                CruiseCeiling = DI350(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = Twohundredfifty(0) - (Twohundredfifty(0) - Twohundredfifty(1)) * i
+                CruiseCeiling = DI350(0) - (DI350(0) - DI350(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Twohundredfifty(1)
+                CruiseCeiling = DI350(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = Twohundredfifty(1) - (Twohundredfifty(1) - Twohundredfifty(2)) * i
+                CruiseCeiling = DI350(1) - (DI350(1) - DI350(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Twohundredfifty(2)
+                CruiseCeiling = DI350(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = Twohundredfifty(2) - (Twohundredfifty(2) - Twohundredfifty(3)) * i
+                CruiseCeiling = DI350(2) - (DI350(2) - DI350(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Twohundredfifty(3)
+                CruiseCeiling = DI350(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = Twohundredfifty(3) - (Twohundredfifty(3) - Twohundredfifty(4)) * i
+                CruiseCeiling = DI350(3) - (DI350(3) - DI350(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Twohundredfifty(4)
+                CruiseCeiling = DI350(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = Twohundredfifty(4) - (Twohundredfifty(4) - Twohundredfifty(5)) * i
+                CruiseCeiling = DI350(4) - (DI350(4) - DI350(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Twohundredfifty(5)
+                CruiseCeiling = DI350(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = Twohundredfifty(5) - (Twohundredfifty(5) - Twohundredfifty(6)) * i
+                CruiseCeiling = DI350(5) - (DI350(5) - DI350(6)) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Twohundredfifty(6)
+                CruiseCeiling = DI350(6)
             End If
 
         ElseIf DragIndex > 350 And DragIndex < 400 Then
@@ -789,88 +789,88 @@ Partial Public Class clsPW220
             ' and the result is 23,750 - 1,250 * 0.5 = 23,125 ft.
             j = (DragIndex - 350) / 50
             If GrossWeight = 16 Then
-                CruiseCeiling = Twohundredfifty(0) - (Twohundredfifty(0) - Threehundred(0)) * j
+                CruiseCeiling = DI350(0) - (DI350(0) - DI400(0)) * j
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
-                Weight1 = Twohundredfifty(0) - (Twohundredfifty(0) - Threehundred(0)) * j
-                Weight2 = Twohundredfifty(1) - (Twohundredfifty(1) - Threehundred(1)) * j
+                Weight1 = DI350(0) - (DI350(0) - DI400(0)) * j
+                Weight2 = DI350(1) - (DI350(1) - DI400(1)) * j
                 i = (GrossWeight - 16) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Twohundredfifty(1) - (Twohundredfifty(1) - Threehundred(1)) * j
+                CruiseCeiling = DI350(1) - (DI350(1) - DI400(1)) * j
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
-                Weight1 = Twohundredfifty(1) - (Twohundredfifty(1) - Threehundred(1)) * j
-                Weight2 = Twohundredfifty(2) - (Twohundredfifty(2) - Threehundred(2)) * j
+                Weight1 = DI350(1) - (DI350(1) - DI400(1)) * j
+                Weight2 = DI350(2) - (DI350(2) - DI400(2)) * j
                 i = (GrossWeight - 20) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Twohundredfifty(2) - (Twohundredfifty(2) - Threehundred(2)) * j
+                CruiseCeiling = DI350(2) - (DI350(2) - DI400(2)) * j
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
-                Weight1 = Twohundredfifty(2) - (Twohundredfifty(2) - Threehundred(2)) * j
-                Weight2 = Twohundredfifty(3) - (Twohundredfifty(3) - Threehundred(3)) * j
+                Weight1 = DI350(2) - (DI350(2) - DI400(2)) * j
+                Weight2 = DI350(3) - (DI350(3) - DI400(3)) * j
                 i = (GrossWeight - 24) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Twohundredfifty(3) - (Twohundredfifty(3) - Threehundred(3)) * j
+                CruiseCeiling = DI350(3) - (DI350(3) - DI400(3)) * j
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
-                Weight1 = Twohundredfifty(3) - (Twohundredfifty(3) - Threehundred(3)) * j
-                Weight2 = Twohundredfifty(4) - (Twohundredfifty(4) - Threehundred(4)) * j
+                Weight1 = DI350(3) - (DI350(3) - DI400(3)) * j
+                Weight2 = DI350(4) - (DI350(4) - DI400(4)) * j
                 i = (GrossWeight - 28) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Twohundredfifty(4) - (Twohundredfifty(4) - Threehundred(4)) * j
+                CruiseCeiling = DI350(4) - (DI350(4) - DI400(4)) * j
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
-                Weight1 = Twohundredfifty(4) - (Twohundredfifty(4) - Threehundred(4)) * j
-                Weight2 = Twohundredfifty(5) - (Twohundredfifty(5) - Threehundred(5)) * j
+                Weight1 = DI350(4) - (DI350(4) - DI400(4)) * j
+                Weight2 = DI350(5) - (DI350(5) - DI400(5)) * j
                 i = (GrossWeight - 32) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Twohundredfifty(5) - (Twohundredfifty(5) - Threehundred(5)) * j
+                CruiseCeiling = DI350(5) - (DI350(5) - DI400(5)) * j
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
-                Weight1 = Twohundredfifty(5) - (Twohundredfifty(5) - Threehundred(5)) * j
-                Weight2 = Twohundredfifty(6) - (Twohundredfifty(6) - Threehundred(6)) * j
+                Weight1 = DI350(5) - (DI350(5) - DI400(5)) * j
+                Weight2 = DI350(6) - (DI350(6) - DI400(6)) * j
                 i = (GrossWeight - 36) / 4
                 CruiseCeiling = Weight1 - (Weight1 - Weight2) * i
             ElseIf GrossWeight = 40 Then
-                CruiseCeiling = Twohundredfifty(6) - (Twohundredfifty(6) - Threehundred(6)) * j
+                CruiseCeiling = DI350(6) - (DI350(6) - DI400(6)) * j
             End If
 
         ElseIf DragIndex = 400 Then
             ' Drag index 400 is the last column. Nothing extrapolates beyond it, so any larger
             ' drag index matches no branch and returns 0.
             If GrossWeight = 16 Then
-                CruiseCeiling = Threehundred(0)
+                CruiseCeiling = DI400(0)
             ElseIf GrossWeight > 16 And GrossWeight < 20 Then
                 i = (GrossWeight - 16) / 4
-                CruiseCeiling = Threehundred(0) - (Threehundred(0) - Threehundred(1)) * i
+                CruiseCeiling = DI400(0) - (DI400(0) - DI400(1)) * i
             ElseIf GrossWeight = 20 Then
-                CruiseCeiling = Threehundred(1)
+                CruiseCeiling = DI400(1)
             ElseIf GrossWeight > 20 And GrossWeight < 24 Then
                 i = (GrossWeight - 20) / 4
-                CruiseCeiling = Threehundred(1) - (Threehundred(1) - Threehundred(2)) * i
+                CruiseCeiling = DI400(1) - (DI400(1) - DI400(2)) * i
             ElseIf GrossWeight = 24 Then
-                CruiseCeiling = Threehundred(2)
+                CruiseCeiling = DI400(2)
             ElseIf GrossWeight > 24 And GrossWeight < 28 Then
                 i = (GrossWeight - 24) / 4
-                CruiseCeiling = Threehundred(2) - (Threehundred(2) - Threehundred(3)) * i
+                CruiseCeiling = DI400(2) - (DI400(2) - DI400(3)) * i
             ElseIf GrossWeight = 28 Then
-                CruiseCeiling = Threehundred(3)
+                CruiseCeiling = DI400(3)
             ElseIf GrossWeight > 28 And GrossWeight < 32 Then
                 i = (GrossWeight - 28) / 4
-                CruiseCeiling = Threehundred(3) - (Threehundred(3) - Threehundred(4)) * i
+                CruiseCeiling = DI400(3) - (DI400(3) - DI400(4)) * i
             ElseIf GrossWeight = 32 Then
-                CruiseCeiling = Threehundred(4)
+                CruiseCeiling = DI400(4)
             ElseIf GrossWeight > 32 And GrossWeight < 36 Then
                 i = (GrossWeight - 32) / 4
-                CruiseCeiling = Threehundred(4) - (Threehundred(4) - Threehundred(5)) * i
+                CruiseCeiling = DI400(4) - (DI400(4) - DI400(5)) * i
             ElseIf GrossWeight = 36 Then
-                CruiseCeiling = Threehundred(5)
+                CruiseCeiling = DI400(5)
             ElseIf GrossWeight > 36 And GrossWeight < 40 Then
                 i = (GrossWeight - 36) / 4
-                CruiseCeiling = Threehundred(5) - (Threehundred(5) - Threehundred(6)) * i
+                CruiseCeiling = DI400(5) - (DI400(5) - DI400(6)) * i
             ElseIf GrossWeight = 40 Then
                 ' At 40,000 lb and drag index 400 the chart gives 22,500, the same value returned
                 ' above 40,000 lb, so the two meet only at this corner of the chart.
-                CruiseCeiling = Threehundred(6)
+                CruiseCeiling = DI400(6)
             End If
 
         End If
