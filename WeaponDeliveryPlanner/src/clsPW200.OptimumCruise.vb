@@ -506,14 +506,12 @@ Partial Public Class clsPW200
             End If
         End If
 
-        Dim OptCruise_Renamed As Double
         Dim RoundBy As Integer = 100
         ' Math.Round on a Double sends an exact tie to the even integer, so a halfway altitude
         ' goes to the even hundred: 47350 becomes 47400, but 47250 becomes 47200. If no branch
         ' above matched, XINTERP is still 0 and the function returns 0 rather than raising an
         ' error.
-        OptCruise_Renamed = System.Math.Round(XINTERP / RoundBy) * RoundBy
-        OptCruise = OptCruise_Renamed
+        OptCruise = System.Math.Round(XINTERP / RoundBy) * RoundBy
     End Function
 
     ''' <summary>
