@@ -5,39 +5,39 @@ Partial Public Class clsPW229
         ' the curves below take weight in thousands.
         GrossWeight = GrossWeight / 1000
         ' Held as a Double, so each step keeps its fraction until the value is rounded on return.
-        Dim HOGE As Double
+        Dim CombatCeilingFeet As Double
         If DragIndex = 0 Then
-            HOGE = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241
+            CombatCeilingFeet = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241
         ElseIf DragIndex > 0 And DragIndex < 100 Then
-            HOGE = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - (0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241)
+            CombatCeilingFeet = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 - (0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241)
             ' Spreads the gap between the two neighbouring drag curves over 100 drag units; the
             ' Double keeps its fractional value.
-            HOGE = HOGE / 100
-            HOGE = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 + HOGE * DragIndex
+            CombatCeilingFeet = CombatCeilingFeet / 100
+            CombatCeilingFeet = 0.0007 * GrossWeight ^ 2 - 0.8557 * GrossWeight + 68.241 + CombatCeilingFeet * DragIndex
         ElseIf DragIndex = 100 Then
-            HOGE = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083
+            CombatCeilingFeet = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083
         ElseIf DragIndex > 100 And DragIndex < 200 Then
-            HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083)
-            HOGE = HOGE / 100
-            HOGE = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 + HOGE * (DragIndex - 100)
+            CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 - (0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083)
+            CombatCeilingFeet = CombatCeilingFeet / 100
+            CombatCeilingFeet = 0.008 * GrossWeight ^ 2 - 1.1869 * GrossWeight + 68.083 + CombatCeilingFeet * (DragIndex - 100)
         ElseIf DragIndex = 200 Then
-            HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979
+            CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979
         ElseIf DragIndex > 200 And DragIndex < 300 Then
-            HOGE = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
-            HOGE = HOGE / 100
-            HOGE = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 + HOGE * (DragIndex - 200)
+            CombatCeilingFeet = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 - (0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979)
+            CombatCeilingFeet = CombatCeilingFeet / 100
+            CombatCeilingFeet = 0.0074 * GrossWeight ^ 2 - 1.1316 * GrossWeight + 62.979 + CombatCeilingFeet * (DragIndex - 200)
         ElseIf DragIndex = 300 Then
-            HOGE = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248
+            CombatCeilingFeet = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248
         ElseIf DragIndex > 300 And DragIndex < 400 Then
-            HOGE = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152 - (0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248)
-            HOGE = HOGE / 100
-            HOGE = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 + HOGE * (DragIndex - 300)
+            CombatCeilingFeet = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152 - (0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248)
+            CombatCeilingFeet = CombatCeilingFeet / 100
+            CombatCeilingFeet = 0.0072 * GrossWeight ^ 2 - 1.1424 * GrossWeight + 60.248 + CombatCeilingFeet * (DragIndex - 300)
         Else
             ' Negative drag indexes and those of 400 or more use this curve.
-            HOGE = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152
+            CombatCeilingFeet = 0.0062 * GrossWeight ^ 2 - 1.0597 * GrossWeight + 56.152
         End If
         ' Scales back from thousands, so the result is always a multiple of 1000.
-        Return CInt(HOGE) * 1000
+        Return CInt(CombatCeilingFeet) * 1000
     End Function
 
     ''' <summary>
