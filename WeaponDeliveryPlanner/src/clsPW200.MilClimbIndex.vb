@@ -6,13 +6,13 @@ Partial Public Class clsPW200
     ''' interpolated in two directions. Between rows it is linear in altitude, and between columns
     ''' it is linear in weight. The result is 0.0 whenever CruiseAlt is 0, negative or above 50000.
     ''' It is also 0.0 when the rounded weight falls outside 16 to 36, because no branch assigns
-    ''' nming in that case.
+    ''' ClimbIndex in that case.
     ''' </summary>
     Function MilClimbIndex(ByVal GrossWeight As Integer, ByVal CruiseAlt As Integer) As Double
 
         ' Starts at the Double default of 0.0, and no later line resets it before the branches. A
         ' weight that matches no inner branch therefore returns 0.0 rather than failing.
-        Dim nming As Double
+        Dim ClimbIndex As Double
         ' New Double(10) {} takes the upper bound, so each row has 11 entries, indexed 0 to 10.
         ' Index i is the column for weight 16 + 2*i thousand, so 16 is index 0, 26 is index 5 and
         ' 36 is index 10. Every branch below hard-codes that mapping, so adding or removing a
@@ -189,7 +189,7 @@ Partial Public Class clsPW200
         ' the all-zero bottom row, so the result is continuous as the altitude rises from 0 into
         ' the first band.
         If (CruiseAlt = 0) Then  'BASE AIRFIELD
-            nming = 0.0
+            ClimbIndex = 0.0
 
         ElseIf (CruiseAlt > 0 And CruiseAlt < 5000) Then
             ' The altitude fraction within the 0 to 5000 band. The endpoints have their own
@@ -202,7 +202,7 @@ Partial Public Class clsPW200
             If (GrossWeight = 16) Then
                 ' At a table weight only the altitude is interpolated, between the zero row and
                 ' the 5000 row. Example: weight 16 at 2500 gives 0 + (0.25 - 0) * 0.5 = 0.125.
-                nming = SLValue(0) + (SL5000(0) - SLValue(0)) * percent
+                ClimbIndex = SLValue(0) + (SL5000(0) - SLValue(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 ' Between two table weights, Interpolate receives the following arguments: the
                 ' lower column's weight (16), the column spacing (2), the rounded weight, the
@@ -210,56 +210,56 @@ Partial Public Class clsPW200
                 ' column, and the altitude fraction. The argument order pairs rows within a
                 ' column, so swapping the 2nd and 3rd value arguments changes which corners are
                 ' combined.
-                nming = Interpolate(16, 2, GrossWeight, SLValue(0), SL5000(0), SLValue(1), SL5000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SLValue(0), SL5000(0), SLValue(1), SL5000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SLValue(1) + (SL5000(1) - SLValue(1)) * percent
+                ClimbIndex = SLValue(1) + (SL5000(1) - SLValue(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SLValue(1), SL5000(1), SLValue(2), SL5000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SLValue(1), SL5000(1), SLValue(2), SL5000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SLValue(2) + (SL5000(2) - SLValue(2)) * percent
+                ClimbIndex = SLValue(2) + (SL5000(2) - SLValue(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SLValue(2), SL5000(2), SLValue(3), SL5000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SLValue(2), SL5000(2), SLValue(3), SL5000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SLValue(3) + (SL5000(3) - SLValue(3)) * percent
+                ClimbIndex = SLValue(3) + (SL5000(3) - SLValue(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SLValue(3), SL5000(3), SLValue(4), SL5000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SLValue(3), SL5000(3), SLValue(4), SL5000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SLValue(4) + (SL5000(4) - SLValue(4)) * percent
+                ClimbIndex = SLValue(4) + (SL5000(4) - SLValue(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SLValue(4), SL5000(4), SLValue(5), SL5000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SLValue(4), SL5000(4), SLValue(5), SL5000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SLValue(5) + (SL5000(5) - SLValue(5)) * percent
+                ClimbIndex = SLValue(5) + (SL5000(5) - SLValue(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SLValue(5), SL5000(5), SLValue(6), SL5000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SLValue(5), SL5000(5), SLValue(6), SL5000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SLValue(6) + (SL5000(6) - SLValue(6)) * percent
+                ClimbIndex = SLValue(6) + (SL5000(6) - SLValue(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SLValue(6), SL5000(6), SLValue(7), SL5000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SLValue(6), SL5000(6), SLValue(7), SL5000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SLValue(7) + (SL5000(7) - SLValue(7)) * percent
+                ClimbIndex = SLValue(7) + (SL5000(7) - SLValue(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SLValue(7), SL5000(7), SLValue(8), SL5000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SLValue(7), SL5000(7), SLValue(8), SL5000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SLValue(8) + (SL5000(8) - SLValue(8)) * percent
+                ClimbIndex = SLValue(8) + (SL5000(8) - SLValue(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SLValue(8), SL5000(8), SLValue(9), SL5000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SLValue(8), SL5000(8), SLValue(9), SL5000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SLValue(9) + (SL5000(9) - SLValue(9)) * percent
+                ClimbIndex = SLValue(9) + (SL5000(9) - SLValue(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 ' The last weight interval uses indices 9 and 10. No branch reads index 11, so the
                 ' top column is 36.
-                nming = Interpolate(34, 2, GrossWeight, SLValue(9), SL5000(9), SLValue(10), SL5000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SLValue(9), SL5000(9), SLValue(10), SL5000(10), percent)
             ElseIf (GrossWeight = 36) Then
                 ' 36 is the heaviest column. A rounded weight of 37 or more falls through every
-                ' test in this band and leaves nming at 0.0.
-                nming = SLValue(10) + (SL5000(10) - SLValue(10)) * percent
+                ' test in this band and leaves ClimbIndex at 0.0.
+                ClimbIndex = SLValue(10) + (SL5000(10) - SLValue(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 5000) Then
             ' At an exact row altitude no altitude interpolation is done, and the row value is
             ' read directly at table weights.
             If (GrossWeight = 16) Then
-                nming = SL5000(0)
+                ClimbIndex = SL5000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 ' gwAdjust is the weight fraction across the 2-thousand column gap. With the
                 ' rounding above it is always (17 - 16) / 2 = 0.5. Declaring it As Double keeps
@@ -269,67 +269,67 @@ Partial Public Class clsPW200
                 ' Subtracting the negative difference moves toward the heavier column, so this is
                 ' plain linear interpolation. Example: weight 17 at 5000 gives 0.25 - (0.25 -
                 ' 0.28) * 0.5 = 0.265.
-                nming = SL5000(0) - (SL5000(0) - SL5000(1)) * gwAdjust
+                ClimbIndex = SL5000(0) - (SL5000(0) - SL5000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL5000(1)
+                ClimbIndex = SL5000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
                 ' Same pattern as above, one column over. Example: weight 19 at 5000 gives 0.28 -
                 ' (0.28 - 0.3) * 0.5 = 0.29.
-                nming = SL5000(1) - (SL5000(1) - SL5000(2)) * gwAdjust
+                ClimbIndex = SL5000(1) - (SL5000(1) - SL5000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL5000(2)
+                ClimbIndex = SL5000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL5000(2) - (SL5000(2) - SL5000(3)) * gwAdjust
+                ClimbIndex = SL5000(2) - (SL5000(2) - SL5000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL5000(3)
+                ClimbIndex = SL5000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL5000(3) - (SL5000(3) - SL5000(4)) * gwAdjust
+                ClimbIndex = SL5000(3) - (SL5000(3) - SL5000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL5000(4)
+                ClimbIndex = SL5000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL5000(4) - (SL5000(4) - SL5000(5)) * gwAdjust
+                ClimbIndex = SL5000(4) - (SL5000(4) - SL5000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL5000(5)
+                ClimbIndex = SL5000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL5000(5) - (SL5000(5) - SL5000(6)) * gwAdjust
+                ClimbIndex = SL5000(5) - (SL5000(5) - SL5000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL5000(6)
+                ClimbIndex = SL5000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL5000(6) - (SL5000(6) - SL5000(7)) * gwAdjust
+                ClimbIndex = SL5000(6) - (SL5000(6) - SL5000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL5000(7)
+                ClimbIndex = SL5000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL5000(7) - (SL5000(7) - SL5000(8)) * gwAdjust
+                ClimbIndex = SL5000(7) - (SL5000(7) - SL5000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL5000(8)
+                ClimbIndex = SL5000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL5000(8) - (SL5000(8) - SL5000(9)) * gwAdjust
+                ClimbIndex = SL5000(8) - (SL5000(8) - SL5000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL5000(9)
+                ClimbIndex = SL5000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL5000(9) - (SL5000(9) - SL5000(10)) * gwAdjust
+                ClimbIndex = SL5000(9) - (SL5000(9) - SL5000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
                 ' At exactly 5000 the heaviest column returns 0.7. Any heavier rounded weight
                 ' returns 0.0 because no branch matches.
-                nming = SL5000(10)
+                ClimbIndex = SL5000(10)
             End If
 
         ElseIf (CruiseAlt > 5000 And CruiseAlt < 10000) Then
@@ -340,118 +340,118 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 7500 gives 0.25 + (0.5 - 0.25) * 0.5 = 0.375.
-                nming = SL5000(0) + (SL10000(0) - SL5000(0)) * percent
+                ClimbIndex = SL5000(0) + (SL10000(0) - SL5000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 ' Both rows are paired at each of the two columns. The 5000 row comes first in
                 ' each pair and the 10000 row second, matching the order used in the 0 to 5000
                 ' band.
-                nming = Interpolate(16, 2, GrossWeight, SL5000(0), SL10000(0), SL5000(1), SL10000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL5000(0), SL10000(0), SL5000(1), SL10000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL5000(1) + (SL10000(1) - SL5000(1)) * percent
+                ClimbIndex = SL5000(1) + (SL10000(1) - SL5000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL5000(1), SL10000(1), SL5000(2), SL10000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL5000(1), SL10000(1), SL5000(2), SL10000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL5000(2) + (SL10000(2) - SL5000(2)) * percent
+                ClimbIndex = SL5000(2) + (SL10000(2) - SL5000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL5000(2), SL10000(2), SL5000(3), SL10000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL5000(2), SL10000(2), SL5000(3), SL10000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL5000(3) + (SL10000(3) - SL5000(3)) * percent
+                ClimbIndex = SL5000(3) + (SL10000(3) - SL5000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL5000(3), SL10000(3), SL5000(4), SL10000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL5000(3), SL10000(3), SL5000(4), SL10000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL5000(4) + (SL10000(4) - SL5000(4)) * percent
+                ClimbIndex = SL5000(4) + (SL10000(4) - SL5000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL5000(4), SL10000(4), SL5000(5), SL10000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL5000(4), SL10000(4), SL5000(5), SL10000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL5000(5) + (SL10000(5) - SL5000(5)) * percent
+                ClimbIndex = SL5000(5) + (SL10000(5) - SL5000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL5000(5), SL10000(5), SL5000(6), SL10000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL5000(5), SL10000(5), SL5000(6), SL10000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL5000(6) + (SL10000(6) - SL5000(6)) * percent
+                ClimbIndex = SL5000(6) + (SL10000(6) - SL5000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL5000(6), SL10000(6), SL5000(7), SL10000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL5000(6), SL10000(6), SL5000(7), SL10000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL5000(7) + (SL10000(7) - SL5000(7)) * percent
+                ClimbIndex = SL5000(7) + (SL10000(7) - SL5000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL5000(7), SL10000(7), SL5000(8), SL10000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL5000(7), SL10000(7), SL5000(8), SL10000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL5000(8) + (SL10000(8) - SL5000(8)) * percent
+                ClimbIndex = SL5000(8) + (SL10000(8) - SL5000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL5000(8), SL10000(8), SL5000(9), SL10000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL5000(8), SL10000(8), SL5000(9), SL10000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL5000(9) + (SL10000(9) - SL5000(9)) * percent
+                ClimbIndex = SL5000(9) + (SL10000(9) - SL5000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL5000(9), SL10000(9), SL5000(10), SL10000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL5000(9), SL10000(9), SL5000(10), SL10000(10), percent)
             ElseIf (GrossWeight = 36) Then
-                nming = SL5000(10) + (SL10000(10) - SL5000(10)) * percent
+                ClimbIndex = SL5000(10) + (SL10000(10) - SL5000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 10000) Then
             ' At exactly 10000 only the weight is interpolated, and only for the odd rounded
             ' weights.
             If (GrossWeight = 16) Then
-                nming = SL10000(0)
+                ClimbIndex = SL10000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 10000 gives 0.5 - (0.5 - 0.58) * 0.5 = 0.54.
-                nming = SL10000(0) - (SL10000(0) - SL10000(1)) * gwAdjust
+                ClimbIndex = SL10000(0) - (SL10000(0) - SL10000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL10000(1)
+                ClimbIndex = SL10000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL10000(1) - (SL10000(1) - SL10000(2)) * gwAdjust
+                ClimbIndex = SL10000(1) - (SL10000(1) - SL10000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL10000(2)
+                ClimbIndex = SL10000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL10000(2) - (SL10000(2) - SL10000(3)) * gwAdjust
+                ClimbIndex = SL10000(2) - (SL10000(2) - SL10000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL10000(3)
+                ClimbIndex = SL10000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL10000(3) - (SL10000(3) - SL10000(4)) * gwAdjust
+                ClimbIndex = SL10000(3) - (SL10000(3) - SL10000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL10000(4)
+                ClimbIndex = SL10000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL10000(4) - (SL10000(4) - SL10000(5)) * gwAdjust
+                ClimbIndex = SL10000(4) - (SL10000(4) - SL10000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL10000(5)
+                ClimbIndex = SL10000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL10000(5) - (SL10000(5) - SL10000(6)) * gwAdjust
+                ClimbIndex = SL10000(5) - (SL10000(5) - SL10000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL10000(6)
+                ClimbIndex = SL10000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL10000(6) - (SL10000(6) - SL10000(7)) * gwAdjust
+                ClimbIndex = SL10000(6) - (SL10000(6) - SL10000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL10000(7)
+                ClimbIndex = SL10000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL10000(7) - (SL10000(7) - SL10000(8)) * gwAdjust
+                ClimbIndex = SL10000(7) - (SL10000(7) - SL10000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL10000(8)
+                ClimbIndex = SL10000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL10000(8) - (SL10000(8) - SL10000(9)) * gwAdjust
+                ClimbIndex = SL10000(8) - (SL10000(8) - SL10000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL10000(9)
+                ClimbIndex = SL10000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL10000(9) - (SL10000(9) - SL10000(10)) * gwAdjust
+                ClimbIndex = SL10000(9) - (SL10000(9) - SL10000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL10000(10)
+                ClimbIndex = SL10000(10)
             End If
 
         ElseIf (CruiseAlt > 10000 And CruiseAlt < 15000) Then
@@ -462,114 +462,114 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 12000 gives 0.5 + (0.83 - 0.5) * 0.4 = 0.632.
-                nming = SL10000(0) + (SL15000(0) - SL10000(0)) * percent
+                ClimbIndex = SL10000(0) + (SL15000(0) - SL10000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL10000(0), SL15000(0), SL10000(1), SL15000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL10000(0), SL15000(0), SL10000(1), SL15000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL10000(1) + (SL15000(1) - SL10000(1)) * percent
+                ClimbIndex = SL10000(1) + (SL15000(1) - SL10000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL10000(1), SL15000(1), SL10000(2), SL15000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL10000(1), SL15000(1), SL10000(2), SL15000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL10000(2) + (SL15000(2) - SL10000(2)) * percent
+                ClimbIndex = SL10000(2) + (SL15000(2) - SL10000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL10000(2), SL15000(2), SL10000(3), SL15000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL10000(2), SL15000(2), SL10000(3), SL15000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL10000(3) + (SL15000(3) - SL10000(3)) * percent
+                ClimbIndex = SL10000(3) + (SL15000(3) - SL10000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL10000(3), SL15000(3), SL10000(4), SL15000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL10000(3), SL15000(3), SL10000(4), SL15000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL10000(4) + (SL15000(4) - SL10000(4)) * percent
+                ClimbIndex = SL10000(4) + (SL15000(4) - SL10000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL10000(4), SL15000(4), SL10000(5), SL15000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL10000(4), SL15000(4), SL10000(5), SL15000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL10000(5) + (SL15000(5) - SL10000(5)) * percent
+                ClimbIndex = SL10000(5) + (SL15000(5) - SL10000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL10000(5), SL15000(5), SL10000(6), SL15000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL10000(5), SL15000(5), SL10000(6), SL15000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL10000(6) + (SL15000(6) - SL10000(6)) * percent
+                ClimbIndex = SL10000(6) + (SL15000(6) - SL10000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL10000(6), SL15000(6), SL10000(7), SL15000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL10000(6), SL15000(6), SL10000(7), SL15000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL10000(7) + (SL15000(7) - SL10000(7)) * percent
+                ClimbIndex = SL10000(7) + (SL15000(7) - SL10000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL10000(7), SL15000(7), SL10000(8), SL15000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL10000(7), SL15000(7), SL10000(8), SL15000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL10000(8) + (SL15000(8) - SL10000(8)) * percent
+                ClimbIndex = SL10000(8) + (SL15000(8) - SL10000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL10000(8), SL15000(8), SL10000(9), SL15000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL10000(8), SL15000(8), SL10000(9), SL15000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL10000(9) + (SL15000(9) - SL10000(9)) * percent
+                ClimbIndex = SL10000(9) + (SL15000(9) - SL10000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL10000(9), SL15000(9), SL10000(10), SL15000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL10000(9), SL15000(9), SL10000(10), SL15000(10), percent)
             ElseIf (GrossWeight = 36) Then
-                nming = SL10000(10) + (SL15000(10) - SL10000(10)) * percent
+                ClimbIndex = SL10000(10) + (SL15000(10) - SL10000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 15000) Then
             ' At exactly 15000 the row is read directly or halved between neighbouring columns.
             If (GrossWeight = 16) Then
-                nming = SL15000(0)
+                ClimbIndex = SL15000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 15000 gives 0.83 - (0.83 - 1.0) * 0.5 = 0.915.
-                nming = SL15000(0) - (SL15000(0) - SL15000(1)) * gwAdjust
+                ClimbIndex = SL15000(0) - (SL15000(0) - SL15000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL15000(1)
+                ClimbIndex = SL15000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL15000(1) - (SL15000(1) - SL15000(2)) * gwAdjust
+                ClimbIndex = SL15000(1) - (SL15000(1) - SL15000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL15000(2)
+                ClimbIndex = SL15000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL15000(2) - (SL15000(2) - SL15000(3)) * gwAdjust
+                ClimbIndex = SL15000(2) - (SL15000(2) - SL15000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL15000(3)
+                ClimbIndex = SL15000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL15000(3) - (SL15000(3) - SL15000(4)) * gwAdjust
+                ClimbIndex = SL15000(3) - (SL15000(3) - SL15000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL15000(4)
+                ClimbIndex = SL15000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL15000(4) - (SL15000(4) - SL15000(5)) * gwAdjust
+                ClimbIndex = SL15000(4) - (SL15000(4) - SL15000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL15000(5)
+                ClimbIndex = SL15000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL15000(5) - (SL15000(5) - SL15000(6)) * gwAdjust
+                ClimbIndex = SL15000(5) - (SL15000(5) - SL15000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL15000(6)
+                ClimbIndex = SL15000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL15000(6) - (SL15000(6) - SL15000(7)) * gwAdjust
+                ClimbIndex = SL15000(6) - (SL15000(6) - SL15000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL15000(7)
+                ClimbIndex = SL15000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL15000(7) - (SL15000(7) - SL15000(8)) * gwAdjust
+                ClimbIndex = SL15000(7) - (SL15000(7) - SL15000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL15000(8)
+                ClimbIndex = SL15000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL15000(8) - (SL15000(8) - SL15000(9)) * gwAdjust
+                ClimbIndex = SL15000(8) - (SL15000(8) - SL15000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL15000(9)
+                ClimbIndex = SL15000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL15000(9) - (SL15000(9) - SL15000(10)) * gwAdjust
+                ClimbIndex = SL15000(9) - (SL15000(9) - SL15000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL15000(10)
+                ClimbIndex = SL15000(10)
             End If
 
         ElseIf (CruiseAlt > 15000 And CruiseAlt < 20000) Then
@@ -580,114 +580,114 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 16000 gives 0.83 + (1.2 - 0.83) * 0.2 = 0.904.
-                nming = SL15000(0) + (SL20000(0) - SL15000(0)) * percent
+                ClimbIndex = SL15000(0) + (SL20000(0) - SL15000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL15000(0), SL20000(0), SL15000(1), SL20000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL15000(0), SL20000(0), SL15000(1), SL20000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL15000(1) + (SL20000(1) - SL15000(1)) * percent
+                ClimbIndex = SL15000(1) + (SL20000(1) - SL15000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL15000(1), SL20000(1), SL15000(2), SL20000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL15000(1), SL20000(1), SL15000(2), SL20000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL15000(2) + (SL20000(2) - SL15000(2)) * percent
+                ClimbIndex = SL15000(2) + (SL20000(2) - SL15000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL15000(2), SL20000(2), SL15000(3), SL20000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL15000(2), SL20000(2), SL15000(3), SL20000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL15000(3) + (SL20000(3) - SL15000(3)) * percent
+                ClimbIndex = SL15000(3) + (SL20000(3) - SL15000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL15000(3), SL20000(3), SL15000(4), SL20000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL15000(3), SL20000(3), SL15000(4), SL20000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL15000(4) + (SL20000(4) - SL15000(4)) * percent
+                ClimbIndex = SL15000(4) + (SL20000(4) - SL15000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL15000(4), SL20000(4), SL15000(5), SL20000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL15000(4), SL20000(4), SL15000(5), SL20000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL15000(5) + (SL20000(5) - SL15000(5)) * percent
+                ClimbIndex = SL15000(5) + (SL20000(5) - SL15000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL15000(5), SL20000(5), SL15000(6), SL20000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL15000(5), SL20000(5), SL15000(6), SL20000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL15000(6) + (SL20000(6) - SL15000(6)) * percent
+                ClimbIndex = SL15000(6) + (SL20000(6) - SL15000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL15000(6), SL20000(6), SL15000(7), SL20000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL15000(6), SL20000(6), SL15000(7), SL20000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL15000(7) + (SL20000(7) - SL15000(7)) * percent
+                ClimbIndex = SL15000(7) + (SL20000(7) - SL15000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL15000(7), SL20000(7), SL15000(8), SL20000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL15000(7), SL20000(7), SL15000(8), SL20000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL15000(8) + (SL20000(8) - SL15000(8)) * percent
+                ClimbIndex = SL15000(8) + (SL20000(8) - SL15000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL15000(8), SL20000(8), SL15000(9), SL20000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL15000(8), SL20000(8), SL15000(9), SL20000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL15000(9) + (SL20000(9) - SL15000(9)) * percent
+                ClimbIndex = SL15000(9) + (SL20000(9) - SL15000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL15000(9), SL20000(9), SL15000(10), SL20000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL15000(9), SL20000(9), SL15000(10), SL20000(10), percent)
             ElseIf (GrossWeight = 36) Then
-                nming = SL15000(10) + (SL20000(10) - SL15000(10)) * percent
+                ClimbIndex = SL15000(10) + (SL20000(10) - SL15000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 20000) Then
             ' At exactly 20000 the row is read directly or halved between neighbouring columns.
             If (GrossWeight = 16) Then
-                nming = SL20000(0)
+                ClimbIndex = SL20000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 20000 gives 1.2 - (1.2 - 1.3) * 0.5 = 1.25.
-                nming = SL20000(0) - (SL20000(0) - SL20000(1)) * gwAdjust
+                ClimbIndex = SL20000(0) - (SL20000(0) - SL20000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL20000(1)
+                ClimbIndex = SL20000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL20000(1) - (SL20000(1) - SL20000(2)) * gwAdjust
+                ClimbIndex = SL20000(1) - (SL20000(1) - SL20000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL20000(2)
+                ClimbIndex = SL20000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL20000(2) - (SL20000(2) - SL20000(3)) * gwAdjust
+                ClimbIndex = SL20000(2) - (SL20000(2) - SL20000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL20000(3)
+                ClimbIndex = SL20000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL20000(3) - (SL20000(3) - SL20000(4)) * gwAdjust
+                ClimbIndex = SL20000(3) - (SL20000(3) - SL20000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL20000(4)
+                ClimbIndex = SL20000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL20000(4) - (SL20000(4) - SL20000(5)) * gwAdjust
+                ClimbIndex = SL20000(4) - (SL20000(4) - SL20000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL20000(5)
+                ClimbIndex = SL20000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL20000(5) - (SL20000(5) - SL20000(6)) * gwAdjust
+                ClimbIndex = SL20000(5) - (SL20000(5) - SL20000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL20000(6)
+                ClimbIndex = SL20000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL20000(6) - (SL20000(6) - SL20000(7)) * gwAdjust
+                ClimbIndex = SL20000(6) - (SL20000(6) - SL20000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL20000(7)
+                ClimbIndex = SL20000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL20000(7) - (SL20000(7) - SL20000(8)) * gwAdjust
+                ClimbIndex = SL20000(7) - (SL20000(7) - SL20000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL20000(8)
+                ClimbIndex = SL20000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL20000(8) - (SL20000(8) - SL20000(9)) * gwAdjust
+                ClimbIndex = SL20000(8) - (SL20000(8) - SL20000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL20000(9)
+                ClimbIndex = SL20000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL20000(9) - (SL20000(9) - SL20000(10)) * gwAdjust
+                ClimbIndex = SL20000(9) - (SL20000(9) - SL20000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL20000(10)
+                ClimbIndex = SL20000(10)
             End If
 
         ElseIf (CruiseAlt > 20000 And CruiseAlt < 25000) Then
@@ -697,114 +697,114 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 22500 gives 1.2 + (1.5 - 1.2) * 0.5 = 1.35.
-                nming = SL20000(0) + (SL25000(0) - SL20000(0)) * percent
+                ClimbIndex = SL20000(0) + (SL25000(0) - SL20000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL20000(0), SL25000(0), SL20000(1), SL25000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL20000(0), SL25000(0), SL20000(1), SL25000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL20000(1) + (SL25000(1) - SL20000(1)) * percent
+                ClimbIndex = SL20000(1) + (SL25000(1) - SL20000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL20000(1), SL25000(1), SL20000(2), SL25000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL20000(1), SL25000(1), SL20000(2), SL25000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL20000(2) + (SL25000(2) - SL20000(2)) * percent
+                ClimbIndex = SL20000(2) + (SL25000(2) - SL20000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL20000(2), SL25000(2), SL20000(3), SL25000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL20000(2), SL25000(2), SL20000(3), SL25000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL20000(3) + (SL25000(3) - SL20000(3)) * percent
+                ClimbIndex = SL20000(3) + (SL25000(3) - SL20000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL20000(3), SL25000(3), SL20000(4), SL25000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL20000(3), SL25000(3), SL20000(4), SL25000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL20000(4) + (SL25000(4) - SL20000(4)) * percent
+                ClimbIndex = SL20000(4) + (SL25000(4) - SL20000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL20000(4), SL25000(4), SL20000(5), SL25000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL20000(4), SL25000(4), SL20000(5), SL25000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL20000(5) + (SL25000(5) - SL20000(5)) * percent
+                ClimbIndex = SL20000(5) + (SL25000(5) - SL20000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL20000(5), SL25000(5), SL20000(6), SL25000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL20000(5), SL25000(5), SL20000(6), SL25000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL20000(6) + (SL25000(6) - SL20000(6)) * percent
+                ClimbIndex = SL20000(6) + (SL25000(6) - SL20000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL20000(6), SL25000(6), SL20000(7), SL25000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL20000(6), SL25000(6), SL20000(7), SL25000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL20000(7) + (SL25000(7) - SL20000(7)) * percent
+                ClimbIndex = SL20000(7) + (SL25000(7) - SL20000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL20000(7), SL25000(7), SL20000(8), SL25000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL20000(7), SL25000(7), SL20000(8), SL25000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL20000(8) + (SL25000(8) - SL20000(8)) * percent
+                ClimbIndex = SL20000(8) + (SL25000(8) - SL20000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL20000(8), SL25000(8), SL20000(9), SL25000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL20000(8), SL25000(8), SL20000(9), SL25000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL20000(9) + (SL25000(9) - SL20000(9)) * percent
+                ClimbIndex = SL20000(9) + (SL25000(9) - SL20000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL20000(9), SL25000(9), SL20000(10), SL25000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL20000(9), SL25000(9), SL20000(10), SL25000(10), percent)
             ElseIf (GrossWeight = 36) Then
-                nming = SL20000(10) + (SL25000(10) - SL20000(10)) * percent
+                ClimbIndex = SL20000(10) + (SL25000(10) - SL20000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 25000) Then
             ' At exactly 25000 the row is read directly or halved between neighbouring columns.
             If (GrossWeight = 16) Then
-                nming = SL25000(0)
+                ClimbIndex = SL25000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 25000 gives 1.5 - (1.5 - 1.7) * 0.5 = 1.6.
-                nming = SL25000(0) - (SL25000(0) - SL25000(1)) * gwAdjust
+                ClimbIndex = SL25000(0) - (SL25000(0) - SL25000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL25000(1)
+                ClimbIndex = SL25000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL25000(1) - (SL25000(1) - SL25000(2)) * gwAdjust
+                ClimbIndex = SL25000(1) - (SL25000(1) - SL25000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL25000(2)
+                ClimbIndex = SL25000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL25000(2) - (SL25000(2) - SL25000(3)) * gwAdjust
+                ClimbIndex = SL25000(2) - (SL25000(2) - SL25000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL25000(3)
+                ClimbIndex = SL25000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL25000(3) - (SL25000(3) - SL25000(4)) * gwAdjust
+                ClimbIndex = SL25000(3) - (SL25000(3) - SL25000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL25000(4)
+                ClimbIndex = SL25000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL25000(4) - (SL25000(4) - SL25000(5)) * gwAdjust
+                ClimbIndex = SL25000(4) - (SL25000(4) - SL25000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL25000(5)
+                ClimbIndex = SL25000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL25000(5) - (SL25000(5) - SL25000(6)) * gwAdjust
+                ClimbIndex = SL25000(5) - (SL25000(5) - SL25000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL25000(6)
+                ClimbIndex = SL25000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL25000(6) - (SL25000(6) - SL25000(7)) * gwAdjust
+                ClimbIndex = SL25000(6) - (SL25000(6) - SL25000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL25000(7)
+                ClimbIndex = SL25000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL25000(7) - (SL25000(7) - SL25000(8)) * gwAdjust
+                ClimbIndex = SL25000(7) - (SL25000(7) - SL25000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL25000(8)
+                ClimbIndex = SL25000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL25000(8) - (SL25000(8) - SL25000(9)) * gwAdjust
+                ClimbIndex = SL25000(8) - (SL25000(8) - SL25000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL25000(9)
+                ClimbIndex = SL25000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL25000(9) - (SL25000(9) - SL25000(10)) * gwAdjust
+                ClimbIndex = SL25000(9) - (SL25000(9) - SL25000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL25000(10)
+                ClimbIndex = SL25000(10)
             End If
 
         ElseIf (CruiseAlt > 25000 And CruiseAlt < 30000) Then
@@ -814,114 +814,114 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 27500 gives 1.5 + (1.95 - 1.5) * 0.5 = 1.725.
-                nming = SL25000(0) + (SL30000(0) - SL25000(0)) * percent
+                ClimbIndex = SL25000(0) + (SL30000(0) - SL25000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL25000(0), SL30000(0), SL25000(1), SL30000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL25000(0), SL30000(0), SL25000(1), SL30000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL25000(1) + (SL30000(1) - SL25000(1)) * percent
+                ClimbIndex = SL25000(1) + (SL30000(1) - SL25000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL25000(1), SL30000(1), SL25000(2), SL30000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL25000(1), SL30000(1), SL25000(2), SL30000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL25000(2) + (SL30000(2) - SL25000(2)) * percent
+                ClimbIndex = SL25000(2) + (SL30000(2) - SL25000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL25000(2), SL30000(2), SL25000(3), SL30000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL25000(2), SL30000(2), SL25000(3), SL30000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL25000(3) + (SL30000(3) - SL25000(3)) * percent
+                ClimbIndex = SL25000(3) + (SL30000(3) - SL25000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL25000(3), SL30000(3), SL25000(4), SL30000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL25000(3), SL30000(3), SL25000(4), SL30000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL25000(4) + (SL30000(4) - SL25000(4)) * percent
+                ClimbIndex = SL25000(4) + (SL30000(4) - SL25000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL25000(4), SL30000(4), SL25000(5), SL30000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL25000(4), SL30000(4), SL25000(5), SL30000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL25000(5) + (SL30000(5) - SL25000(5)) * percent
+                ClimbIndex = SL25000(5) + (SL30000(5) - SL25000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL25000(5), SL30000(5), SL25000(6), SL30000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL25000(5), SL30000(5), SL25000(6), SL30000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL25000(6) + (SL30000(6) - SL25000(6)) * percent
+                ClimbIndex = SL25000(6) + (SL30000(6) - SL25000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL25000(6), SL30000(6), SL25000(7), SL30000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL25000(6), SL30000(6), SL25000(7), SL30000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL25000(7) + (SL30000(7) - SL25000(7)) * percent
+                ClimbIndex = SL25000(7) + (SL30000(7) - SL25000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL25000(7), SL30000(7), SL25000(8), SL30000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL25000(7), SL30000(7), SL25000(8), SL30000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL25000(8) + (SL30000(8) - SL25000(8)) * percent
+                ClimbIndex = SL25000(8) + (SL30000(8) - SL25000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL25000(8), SL30000(8), SL25000(9), SL30000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL25000(8), SL30000(8), SL25000(9), SL30000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL25000(9) + (SL30000(9) - SL25000(9)) * percent
+                ClimbIndex = SL25000(9) + (SL30000(9) - SL25000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL25000(9), SL30000(9), SL25000(10), SL30000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL25000(9), SL30000(9), SL25000(10), SL30000(10), percent)
             ElseIf (GrossWeight = 36) Then
-                nming = SL25000(10) + (SL30000(10) - SL25000(10)) * percent
+                ClimbIndex = SL25000(10) + (SL30000(10) - SL25000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 30000) Then
             ' At exactly 30000 the row is read directly or halved between neighbouring columns.
             If (GrossWeight = 16) Then
-                nming = SL30000(0)
+                ClimbIndex = SL30000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 30000 gives 1.95 - (1.95 - 2.18) * 0.5 = 2.065.
-                nming = SL30000(0) - (SL30000(0) - SL30000(1)) * gwAdjust
+                ClimbIndex = SL30000(0) - (SL30000(0) - SL30000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL30000(1)
+                ClimbIndex = SL30000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL30000(1) - (SL30000(1) - SL30000(2)) * gwAdjust
+                ClimbIndex = SL30000(1) - (SL30000(1) - SL30000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL30000(2)
+                ClimbIndex = SL30000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL30000(2) - (SL30000(2) - SL30000(3)) * gwAdjust
+                ClimbIndex = SL30000(2) - (SL30000(2) - SL30000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL30000(3)
+                ClimbIndex = SL30000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL30000(3) - (SL30000(3) - SL30000(4)) * gwAdjust
+                ClimbIndex = SL30000(3) - (SL30000(3) - SL30000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL30000(4)
+                ClimbIndex = SL30000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL30000(4) - (SL30000(4) - SL30000(5)) * gwAdjust
+                ClimbIndex = SL30000(4) - (SL30000(4) - SL30000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL30000(5)
+                ClimbIndex = SL30000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL30000(5) - (SL30000(5) - SL30000(6)) * gwAdjust
+                ClimbIndex = SL30000(5) - (SL30000(5) - SL30000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL30000(6)
+                ClimbIndex = SL30000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL30000(6) - (SL30000(6) - SL30000(7)) * gwAdjust
+                ClimbIndex = SL30000(6) - (SL30000(6) - SL30000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL30000(7)
+                ClimbIndex = SL30000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL30000(7) - (SL30000(7) - SL30000(8)) * gwAdjust
+                ClimbIndex = SL30000(7) - (SL30000(7) - SL30000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL30000(8)
+                ClimbIndex = SL30000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL30000(8) - (SL30000(8) - SL30000(9)) * gwAdjust
+                ClimbIndex = SL30000(8) - (SL30000(8) - SL30000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL30000(9)
+                ClimbIndex = SL30000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL30000(9) - (SL30000(9) - SL30000(10)) * gwAdjust
+                ClimbIndex = SL30000(9) - (SL30000(9) - SL30000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL30000(10)
+                ClimbIndex = SL30000(10)
             End If
 
         ElseIf (CruiseAlt > 30000 And CruiseAlt < 35000) Then
@@ -931,114 +931,114 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 32500 gives 1.95 + (2.3 - 1.95) * 0.5 = 2.125.
-                nming = SL30000(0) + (SL35000(0) - SL30000(0)) * percent
+                ClimbIndex = SL30000(0) + (SL35000(0) - SL30000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL30000(0), SL35000(0), SL30000(1), SL35000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL30000(0), SL35000(0), SL30000(1), SL35000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL30000(1) + (SL35000(1) - SL30000(1)) * percent
+                ClimbIndex = SL30000(1) + (SL35000(1) - SL30000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL30000(1), SL35000(1), SL30000(2), SL35000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL30000(1), SL35000(1), SL30000(2), SL35000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL30000(2) + (SL35000(2) - SL30000(2)) * percent
+                ClimbIndex = SL30000(2) + (SL35000(2) - SL30000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL30000(2), SL35000(2), SL30000(3), SL35000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL30000(2), SL35000(2), SL30000(3), SL35000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL30000(3) + (SL35000(3) - SL30000(3)) * percent
+                ClimbIndex = SL30000(3) + (SL35000(3) - SL30000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL30000(3), SL35000(3), SL30000(4), SL35000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL30000(3), SL35000(3), SL30000(4), SL35000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL30000(4) + (SL35000(4) - SL30000(4)) * percent
+                ClimbIndex = SL30000(4) + (SL35000(4) - SL30000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL30000(4), SL35000(4), SL30000(5), SL35000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL30000(4), SL35000(4), SL30000(5), SL35000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL30000(5) + (SL35000(5) - SL30000(5)) * percent
+                ClimbIndex = SL30000(5) + (SL35000(5) - SL30000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL30000(5), SL35000(5), SL30000(6), SL35000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL30000(5), SL35000(5), SL30000(6), SL35000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL30000(6) + (SL35000(6) - SL30000(6)) * percent
+                ClimbIndex = SL30000(6) + (SL35000(6) - SL30000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL30000(6), SL35000(6), SL30000(7), SL35000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL30000(6), SL35000(6), SL30000(7), SL35000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL30000(7) + (SL35000(7) - SL30000(7)) * percent
+                ClimbIndex = SL30000(7) + (SL35000(7) - SL30000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL30000(7), SL35000(7), SL30000(8), SL35000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL30000(7), SL35000(7), SL30000(8), SL35000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL30000(8) + (SL35000(8) - SL30000(8)) * percent
+                ClimbIndex = SL30000(8) + (SL35000(8) - SL30000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL30000(8), SL35000(8), SL30000(9), SL35000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL30000(8), SL35000(8), SL30000(9), SL35000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL30000(9) + (SL35000(9) - SL30000(9)) * percent
+                ClimbIndex = SL30000(9) + (SL35000(9) - SL30000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL30000(9), SL35000(9), SL30000(10), SL35000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL30000(9), SL35000(9), SL30000(10), SL35000(10), percent)
             ElseIf (GrossWeight = 36) Then
-                nming = SL30000(10) + (SL35000(10) - SL30000(10)) * percent
+                ClimbIndex = SL30000(10) + (SL35000(10) - SL30000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 35000) Then
             ' At exactly 35000 the row is read directly or halved between neighbouring columns.
             If (GrossWeight = 16) Then
-                nming = SL35000(0)
+                ClimbIndex = SL35000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 35000 gives 2.3 - (2.3 - 2.73) * 0.5 = 2.515.
-                nming = SL35000(0) - (SL35000(0) - SL35000(1)) * gwAdjust
+                ClimbIndex = SL35000(0) - (SL35000(0) - SL35000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL35000(1)
+                ClimbIndex = SL35000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL35000(1) - (SL35000(1) - SL35000(2)) * gwAdjust
+                ClimbIndex = SL35000(1) - (SL35000(1) - SL35000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL35000(2)
+                ClimbIndex = SL35000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL35000(2) - (SL35000(2) - SL35000(3)) * gwAdjust
+                ClimbIndex = SL35000(2) - (SL35000(2) - SL35000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL35000(3)
+                ClimbIndex = SL35000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL35000(3) - (SL35000(3) - SL35000(4)) * gwAdjust
+                ClimbIndex = SL35000(3) - (SL35000(3) - SL35000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL35000(4)
+                ClimbIndex = SL35000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL35000(4) - (SL35000(4) - SL35000(5)) * gwAdjust
+                ClimbIndex = SL35000(4) - (SL35000(4) - SL35000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL35000(5)
+                ClimbIndex = SL35000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL35000(5) - (SL35000(5) - SL35000(6)) * gwAdjust
+                ClimbIndex = SL35000(5) - (SL35000(5) - SL35000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL35000(6)
+                ClimbIndex = SL35000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL35000(6) - (SL35000(6) - SL35000(7)) * gwAdjust
+                ClimbIndex = SL35000(6) - (SL35000(6) - SL35000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL35000(7)
+                ClimbIndex = SL35000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL35000(7) - (SL35000(7) - SL35000(8)) * gwAdjust
+                ClimbIndex = SL35000(7) - (SL35000(7) - SL35000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL35000(8)
+                ClimbIndex = SL35000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL35000(8) - (SL35000(8) - SL35000(9)) * gwAdjust
+                ClimbIndex = SL35000(8) - (SL35000(8) - SL35000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL35000(9)
+                ClimbIndex = SL35000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL35000(9) - (SL35000(9) - SL35000(10)) * gwAdjust
+                ClimbIndex = SL35000(9) - (SL35000(9) - SL35000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL35000(10)
+                ClimbIndex = SL35000(10)
             End If
 
         ElseIf (CruiseAlt > 35000 And CruiseAlt < 40000) Then
@@ -1048,115 +1048,115 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 37500 gives 2.3 + (3.14 - 2.3) * 0.5 = 2.72.
-                nming = SL35000(0) + (SL40000(0) - SL35000(0)) * percent
+                ClimbIndex = SL35000(0) + (SL40000(0) - SL35000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL35000(0), SL40000(0), SL35000(1), SL40000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL35000(0), SL40000(0), SL35000(1), SL40000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL35000(1) + (SL40000(1) - SL35000(1)) * percent
+                ClimbIndex = SL35000(1) + (SL40000(1) - SL35000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL35000(1), SL40000(1), SL35000(2), SL40000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL35000(1), SL40000(1), SL35000(2), SL40000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL35000(2) + (SL40000(2) - SL35000(2)) * percent
+                ClimbIndex = SL35000(2) + (SL40000(2) - SL35000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL35000(2), SL40000(2), SL35000(3), SL40000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL35000(2), SL40000(2), SL35000(3), SL40000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL35000(3) + (SL40000(3) - SL35000(3)) * percent
+                ClimbIndex = SL35000(3) + (SL40000(3) - SL35000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL35000(3), SL40000(3), SL35000(4), SL40000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL35000(3), SL40000(3), SL35000(4), SL40000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL35000(4) + (SL40000(4) - SL35000(4)) * percent
+                ClimbIndex = SL35000(4) + (SL40000(4) - SL35000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL35000(4), SL40000(4), SL35000(5), SL40000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL35000(4), SL40000(4), SL35000(5), SL40000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL35000(5) + (SL40000(5) - SL35000(5)) * percent
+                ClimbIndex = SL35000(5) + (SL40000(5) - SL35000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL35000(5), SL40000(5), SL35000(6), SL40000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL35000(5), SL40000(5), SL35000(6), SL40000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL35000(6) + (SL40000(6) - SL35000(6)) * percent
+                ClimbIndex = SL35000(6) + (SL40000(6) - SL35000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL35000(6), SL40000(6), SL35000(7), SL40000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL35000(6), SL40000(6), SL35000(7), SL40000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL35000(7) + (SL40000(7) - SL35000(7)) * percent
+                ClimbIndex = SL35000(7) + (SL40000(7) - SL35000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL35000(7), SL40000(7), SL35000(8), SL40000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL35000(7), SL40000(7), SL35000(8), SL40000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL35000(8) + (SL40000(8) - SL35000(8)) * percent
+                ClimbIndex = SL35000(8) + (SL40000(8) - SL35000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL35000(8), SL40000(8), SL35000(9), SL40000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL35000(8), SL40000(8), SL35000(9), SL40000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL35000(9) + (SL40000(9) - SL35000(9)) * percent
+                ClimbIndex = SL35000(9) + (SL40000(9) - SL35000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL35000(9), SL40000(9), SL35000(10), SL40000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL35000(9), SL40000(9), SL35000(10), SL40000(10), percent)
             ElseIf (GrossWeight = 36) Then
                 ' Example: weight 36 at 37500 gives 7.13 + (13.0 - 7.13) * 0.5 = 10.065.
-                nming = SL35000(10) + (SL40000(10) - SL35000(10)) * percent
+                ClimbIndex = SL35000(10) + (SL40000(10) - SL35000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 40000) Then
             ' At exactly 40000 the row is read directly or halved between neighbouring columns.
             If (GrossWeight = 16) Then
-                nming = SL40000(0)
+                ClimbIndex = SL40000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 40000 gives 3.14 - (3.14 - 3.55) * 0.5 = 3.345.
-                nming = SL40000(0) - (SL40000(0) - SL40000(1)) * gwAdjust
+                ClimbIndex = SL40000(0) - (SL40000(0) - SL40000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL40000(1)
+                ClimbIndex = SL40000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL40000(1) - (SL40000(1) - SL40000(2)) * gwAdjust
+                ClimbIndex = SL40000(1) - (SL40000(1) - SL40000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL40000(2)
+                ClimbIndex = SL40000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL40000(2) - (SL40000(2) - SL40000(3)) * gwAdjust
+                ClimbIndex = SL40000(2) - (SL40000(2) - SL40000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL40000(3)
+                ClimbIndex = SL40000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL40000(3) - (SL40000(3) - SL40000(4)) * gwAdjust
+                ClimbIndex = SL40000(3) - (SL40000(3) - SL40000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL40000(4)
+                ClimbIndex = SL40000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL40000(4) - (SL40000(4) - SL40000(5)) * gwAdjust
+                ClimbIndex = SL40000(4) - (SL40000(4) - SL40000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL40000(5)
+                ClimbIndex = SL40000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL40000(5) - (SL40000(5) - SL40000(6)) * gwAdjust
+                ClimbIndex = SL40000(5) - (SL40000(5) - SL40000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL40000(6)
+                ClimbIndex = SL40000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL40000(6) - (SL40000(6) - SL40000(7)) * gwAdjust
+                ClimbIndex = SL40000(6) - (SL40000(6) - SL40000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL40000(7)
+                ClimbIndex = SL40000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL40000(7) - (SL40000(7) - SL40000(8)) * gwAdjust
+                ClimbIndex = SL40000(7) - (SL40000(7) - SL40000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL40000(8)
+                ClimbIndex = SL40000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL40000(8) - (SL40000(8) - SL40000(9)) * gwAdjust
+                ClimbIndex = SL40000(8) - (SL40000(8) - SL40000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL40000(9)
+                ClimbIndex = SL40000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL40000(9) - (SL40000(9) - SL40000(10)) * gwAdjust
+                ClimbIndex = SL40000(9) - (SL40000(9) - SL40000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL40000(10)
+                ClimbIndex = SL40000(10)
             End If
 
         ElseIf (CruiseAlt > 40000 And CruiseAlt < 45000) Then
@@ -1166,119 +1166,119 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 42500 gives 3.14 + (3.95 - 3.14) * 0.5 = 3.545.
-                nming = SL40000(0) + (SL45000(0) - SL40000(0)) * percent
+                ClimbIndex = SL40000(0) + (SL45000(0) - SL40000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL40000(0), SL45000(0), SL40000(1), SL45000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL40000(0), SL45000(0), SL40000(1), SL45000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL40000(1) + (SL45000(1) - SL40000(1)) * percent
+                ClimbIndex = SL40000(1) + (SL45000(1) - SL40000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL40000(1), SL45000(1), SL40000(2), SL45000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL40000(1), SL45000(1), SL40000(2), SL45000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL40000(2) + (SL45000(2) - SL40000(2)) * percent
+                ClimbIndex = SL40000(2) + (SL45000(2) - SL40000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL40000(2), SL45000(2), SL40000(3), SL45000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL40000(2), SL45000(2), SL40000(3), SL45000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL40000(3) + (SL45000(3) - SL40000(3)) * percent
+                ClimbIndex = SL40000(3) + (SL45000(3) - SL40000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL40000(3), SL45000(3), SL40000(4), SL45000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL40000(3), SL45000(3), SL40000(4), SL45000(4), percent)
             ElseIf (GrossWeight = 24) Then
-                nming = SL40000(4) + (SL45000(4) - SL40000(4)) * percent
+                ClimbIndex = SL40000(4) + (SL45000(4) - SL40000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL40000(4), SL45000(4), SL40000(5), SL45000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL40000(4), SL45000(4), SL40000(5), SL45000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL40000(5) + (SL45000(5) - SL40000(5)) * percent
+                ClimbIndex = SL40000(5) + (SL45000(5) - SL40000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL40000(5), SL45000(5), SL40000(6), SL45000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL40000(5), SL45000(5), SL40000(6), SL45000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL40000(6) + (SL45000(6) - SL40000(6)) * percent
+                ClimbIndex = SL40000(6) + (SL45000(6) - SL40000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL40000(6), SL45000(6), SL40000(7), SL45000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL40000(6), SL45000(6), SL40000(7), SL45000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL40000(7) + (SL45000(7) - SL40000(7)) * percent
+                ClimbIndex = SL40000(7) + (SL45000(7) - SL40000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL40000(7), SL45000(7), SL40000(8), SL45000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL40000(7), SL45000(7), SL40000(8), SL45000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL40000(8) + (SL45000(8) - SL40000(8)) * percent
+                ClimbIndex = SL40000(8) + (SL45000(8) - SL40000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL40000(8), SL45000(8), SL40000(9), SL45000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL40000(8), SL45000(8), SL40000(9), SL45000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL40000(9) + (SL45000(9) - SL40000(9)) * percent
+                ClimbIndex = SL40000(9) + (SL45000(9) - SL40000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL40000(9), SL45000(9), SL40000(10), SL45000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL40000(9), SL45000(9), SL40000(10), SL45000(10), percent)
             ElseIf (GrossWeight = 36) Then
                 ' The upper row is flat at 12.3 from index 6 up. At index 10 the 40000 value
                 ' (13.0) is higher than the 45000 value, so the result falls as altitude rises
                 ' here. Example: weight 36 at 42500 gives 13.0 + (12.3 - 13.0) * 0.5 = 12.65.
-                nming = SL40000(10) + (SL45000(10) - SL40000(10)) * percent
+                ClimbIndex = SL40000(10) + (SL45000(10) - SL40000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 45000) Then
             ' At exactly 45000 the row is read directly or halved between neighbouring columns.
             If (GrossWeight = 16) Then
-                nming = SL45000(0)
+                ClimbIndex = SL45000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 45000 gives 3.95 - (3.95 - 4.75) * 0.5 = 4.35.
-                nming = SL45000(0) - (SL45000(0) - SL45000(1)) * gwAdjust
+                ClimbIndex = SL45000(0) - (SL45000(0) - SL45000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL45000(1)
+                ClimbIndex = SL45000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL45000(1) - (SL45000(1) - SL45000(2)) * gwAdjust
+                ClimbIndex = SL45000(1) - (SL45000(1) - SL45000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL45000(2)
+                ClimbIndex = SL45000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL45000(2) - (SL45000(2) - SL45000(3)) * gwAdjust
+                ClimbIndex = SL45000(2) - (SL45000(2) - SL45000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL45000(3)
+                ClimbIndex = SL45000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
-                nming = SL45000(3) - (SL45000(3) - SL45000(4)) * gwAdjust
+                ClimbIndex = SL45000(3) - (SL45000(3) - SL45000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL45000(4)
+                ClimbIndex = SL45000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL45000(4) - (SL45000(4) - SL45000(5)) * gwAdjust
+                ClimbIndex = SL45000(4) - (SL45000(4) - SL45000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL45000(5)
+                ClimbIndex = SL45000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL45000(5) - (SL45000(5) - SL45000(6)) * gwAdjust
+                ClimbIndex = SL45000(5) - (SL45000(5) - SL45000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL45000(6)
+                ClimbIndex = SL45000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
                 ' Indices 6 and 7 are both 12.3, so the difference is zero and weight 29 also
                 ' returns 12.3. The same holds for every odd weight from 29 to 35 in this row.
-                nming = SL45000(6) - (SL45000(6) - SL45000(7)) * gwAdjust
+                ClimbIndex = SL45000(6) - (SL45000(6) - SL45000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL45000(7)
+                ClimbIndex = SL45000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL45000(7) - (SL45000(7) - SL45000(8)) * gwAdjust
+                ClimbIndex = SL45000(7) - (SL45000(7) - SL45000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL45000(8)
+                ClimbIndex = SL45000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL45000(8) - (SL45000(8) - SL45000(9)) * gwAdjust
+                ClimbIndex = SL45000(8) - (SL45000(8) - SL45000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL45000(9)
+                ClimbIndex = SL45000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL45000(9) - (SL45000(9) - SL45000(10)) * gwAdjust
+                ClimbIndex = SL45000(9) - (SL45000(9) - SL45000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL45000(10)
+                ClimbIndex = SL45000(10)
             End If
 
         ElseIf (CruiseAlt > 45000 And CruiseAlt < 50000) Then
@@ -1288,131 +1288,131 @@ Partial Public Class clsPW200
 
             If (GrossWeight = 16) Then
                 ' Example: weight 16 at 47500 gives 3.95 + (6.08 - 3.95) * 0.5 = 5.015.
-                nming = SL45000(0) + (SL500000(0) - SL45000(0)) * percent
+                ClimbIndex = SL45000(0) + (SL500000(0) - SL45000(0)) * percent
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
-                nming = Interpolate(16, 2, GrossWeight, SL45000(0), SL500000(0), SL45000(1), SL500000(1), percent)
+                ClimbIndex = Interpolate(16, 2, GrossWeight, SL45000(0), SL500000(0), SL45000(1), SL500000(1), percent)
             ElseIf (GrossWeight = 18) Then
-                nming = SL45000(1) + (SL500000(1) - SL45000(1)) * percent
+                ClimbIndex = SL45000(1) + (SL500000(1) - SL45000(1)) * percent
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
-                nming = Interpolate(18, 2, GrossWeight, SL45000(1), SL500000(1), SL45000(2), SL500000(2), percent)
+                ClimbIndex = Interpolate(18, 2, GrossWeight, SL45000(1), SL500000(1), SL45000(2), SL500000(2), percent)
             ElseIf (GrossWeight = 20) Then
-                nming = SL45000(2) + (SL500000(2) - SL45000(2)) * percent
+                ClimbIndex = SL45000(2) + (SL500000(2) - SL45000(2)) * percent
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
-                nming = Interpolate(20, 2, GrossWeight, SL45000(2), SL500000(2), SL45000(3), SL500000(3), percent)
+                ClimbIndex = Interpolate(20, 2, GrossWeight, SL45000(2), SL500000(2), SL45000(3), SL500000(3), percent)
             ElseIf (GrossWeight = 22) Then
-                nming = SL45000(3) + (SL500000(3) - SL45000(3)) * percent
+                ClimbIndex = SL45000(3) + (SL500000(3) - SL45000(3)) * percent
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
-                nming = Interpolate(22, 2, GrossWeight, SL45000(3), SL500000(3), SL45000(4), SL500000(4), percent)
+                ClimbIndex = Interpolate(22, 2, GrossWeight, SL45000(3), SL500000(3), SL45000(4), SL500000(4), percent)
             ElseIf (GrossWeight = 24) Then
                 ' From index 3 up, the upper row is 14.0, so the result depends on the 45000 row
                 ' and the altitude fraction. Example: weight 24 at 47500 gives 8.0 + (14.0 - 8.0)
                 ' * 0.5 = 11.0.
-                nming = SL45000(4) + (SL500000(4) - SL45000(4)) * percent
+                ClimbIndex = SL45000(4) + (SL500000(4) - SL45000(4)) * percent
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
-                nming = Interpolate(24, 2, GrossWeight, SL45000(4), SL500000(4), SL45000(5), SL500000(5), percent)
+                ClimbIndex = Interpolate(24, 2, GrossWeight, SL45000(4), SL500000(4), SL45000(5), SL500000(5), percent)
             ElseIf (GrossWeight = 26) Then
-                nming = SL45000(5) + (SL500000(5) - SL45000(5)) * percent
+                ClimbIndex = SL45000(5) + (SL500000(5) - SL45000(5)) * percent
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
-                nming = Interpolate(26, 2, GrossWeight, SL45000(5), SL500000(5), SL45000(6), SL500000(6), percent)
+                ClimbIndex = Interpolate(26, 2, GrossWeight, SL45000(5), SL500000(5), SL45000(6), SL500000(6), percent)
             ElseIf (GrossWeight = 28) Then
-                nming = SL45000(6) + (SL500000(6) - SL45000(6)) * percent
+                ClimbIndex = SL45000(6) + (SL500000(6) - SL45000(6)) * percent
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
-                nming = Interpolate(28, 2, GrossWeight, SL45000(6), SL500000(6), SL45000(7), SL500000(7), percent)
+                ClimbIndex = Interpolate(28, 2, GrossWeight, SL45000(6), SL500000(6), SL45000(7), SL500000(7), percent)
             ElseIf (GrossWeight = 30) Then
-                nming = SL45000(7) + (SL500000(7) - SL45000(7)) * percent
+                ClimbIndex = SL45000(7) + (SL500000(7) - SL45000(7)) * percent
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
-                nming = Interpolate(30, 2, GrossWeight, SL45000(7), SL500000(7), SL45000(8), SL500000(8), percent)
+                ClimbIndex = Interpolate(30, 2, GrossWeight, SL45000(7), SL500000(7), SL45000(8), SL500000(8), percent)
             ElseIf (GrossWeight = 32) Then
-                nming = SL45000(8) + (SL500000(8) - SL45000(8)) * percent
+                ClimbIndex = SL45000(8) + (SL500000(8) - SL45000(8)) * percent
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
-                nming = Interpolate(32, 2, GrossWeight, SL45000(8), SL500000(8), SL45000(9), SL500000(9), percent)
+                ClimbIndex = Interpolate(32, 2, GrossWeight, SL45000(8), SL500000(8), SL45000(9), SL500000(9), percent)
             ElseIf (GrossWeight = 34) Then
-                nming = SL45000(9) + (SL500000(9) - SL45000(9)) * percent
+                ClimbIndex = SL45000(9) + (SL500000(9) - SL45000(9)) * percent
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
-                nming = Interpolate(34, 2, GrossWeight, SL45000(9), SL500000(9), SL45000(10), SL500000(10), percent)
+                ClimbIndex = Interpolate(34, 2, GrossWeight, SL45000(9), SL500000(9), SL45000(10), SL500000(10), percent)
             ElseIf (GrossWeight = 36) Then
                 ' Example: weight 36 at 47500 gives 12.3 + (14.0 - 12.3) * 0.5 = 13.15.
-                nming = SL45000(10) + (SL500000(10) - SL45000(10)) * percent
+                ClimbIndex = SL45000(10) + (SL500000(10) - SL45000(10)) * percent
             End If
 
         ElseIf (CruiseAlt = 50000) Then
             ' 50000 is the highest altitude with a row. There is no band above it, so anything
             ' over 50000 falls to the final Else.
             If (GrossWeight = 16) Then
-                nming = SL500000(0)
+                ClimbIndex = SL500000(0)
             ElseIf (GrossWeight > 16 And GrossWeight < 18) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 16) / 2
                 ' Example: weight 17 at 50000 gives 6.08 - (6.08 - 7.55) * 0.5 = 6.815.
-                nming = SL500000(0) - (SL500000(0) - SL500000(1)) * gwAdjust
+                ClimbIndex = SL500000(0) - (SL500000(0) - SL500000(1)) * gwAdjust
             ElseIf (GrossWeight = 18) Then
-                nming = SL500000(1)
+                ClimbIndex = SL500000(1)
             ElseIf (GrossWeight > 18 And GrossWeight < 20) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 18) / 2
-                nming = SL500000(1) - (SL500000(1) - SL500000(2)) * gwAdjust
+                ClimbIndex = SL500000(1) - (SL500000(1) - SL500000(2)) * gwAdjust
             ElseIf (GrossWeight = 20) Then
-                nming = SL500000(2)
+                ClimbIndex = SL500000(2)
             ElseIf (GrossWeight > 20 And GrossWeight < 22) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 20) / 2
-                nming = SL500000(2) - (SL500000(2) - SL500000(3)) * gwAdjust
+                ClimbIndex = SL500000(2) - (SL500000(2) - SL500000(3)) * gwAdjust
             ElseIf (GrossWeight = 22) Then
-                nming = SL500000(3)
+                ClimbIndex = SL500000(3)
             ElseIf (GrossWeight > 22 And GrossWeight < 24) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 22) / 2
                 ' Indices 3 and 4 are both 14.0, so weight 23 returns 14.0. The same holds for
                 ' every odd weight from 23 to 35 in this row.
-                nming = SL500000(3) - (SL500000(3) - SL500000(4)) * gwAdjust
+                ClimbIndex = SL500000(3) - (SL500000(3) - SL500000(4)) * gwAdjust
             ElseIf (GrossWeight = 24) Then
-                nming = SL500000(4)
+                ClimbIndex = SL500000(4)
             ElseIf (GrossWeight > 24 And GrossWeight < 26) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 24) / 2
-                nming = SL500000(4) - (SL500000(4) - SL500000(5)) * gwAdjust
+                ClimbIndex = SL500000(4) - (SL500000(4) - SL500000(5)) * gwAdjust
             ElseIf (GrossWeight = 26) Then
-                nming = SL500000(5)
+                ClimbIndex = SL500000(5)
             ElseIf (GrossWeight > 26 And GrossWeight < 28) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 26) / 2
-                nming = SL500000(5) - (SL500000(5) - SL500000(6)) * gwAdjust
+                ClimbIndex = SL500000(5) - (SL500000(5) - SL500000(6)) * gwAdjust
             ElseIf (GrossWeight = 28) Then
-                nming = SL500000(6)
+                ClimbIndex = SL500000(6)
             ElseIf (GrossWeight > 28 And GrossWeight < 30) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 28) / 2
-                nming = SL500000(6) - (SL500000(6) - SL500000(7)) * gwAdjust
+                ClimbIndex = SL500000(6) - (SL500000(6) - SL500000(7)) * gwAdjust
             ElseIf (GrossWeight = 30) Then
-                nming = SL500000(7)
+                ClimbIndex = SL500000(7)
             ElseIf (GrossWeight > 30 And GrossWeight < 32) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 30) / 2
-                nming = SL500000(7) - (SL500000(7) - SL500000(8)) * gwAdjust
+                ClimbIndex = SL500000(7) - (SL500000(7) - SL500000(8)) * gwAdjust
             ElseIf (GrossWeight = 32) Then
-                nming = SL500000(8)
+                ClimbIndex = SL500000(8)
             ElseIf (GrossWeight > 32 And GrossWeight < 34) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 32) / 2
-                nming = SL500000(8) - (SL500000(8) - SL500000(9)) * gwAdjust
+                ClimbIndex = SL500000(8) - (SL500000(8) - SL500000(9)) * gwAdjust
             ElseIf (GrossWeight = 34) Then
-                nming = SL500000(9)
+                ClimbIndex = SL500000(9)
             ElseIf (GrossWeight > 34 And GrossWeight < 36) Then
                 Dim gwAdjust As Double
                 gwAdjust = (GrossWeight - 34) / 2
-                nming = SL500000(9) - (SL500000(9) - SL500000(10)) * gwAdjust
+                ClimbIndex = SL500000(9) - (SL500000(9) - SL500000(10)) * gwAdjust
             ElseIf (GrossWeight = 36) Then
-                nming = SL500000(10)
+                ClimbIndex = SL500000(10)
             End If
         Else
             ' Reached for negative CruiseAlt and for anything above 50000. Both give 0.0, the same
             ' value as the base-airfield case, so a caller cannot tell them apart by the result.
-            nming = 0.0
+            ClimbIndex = 0.0
         End If
 
         ' Assigning to the function name sets the return value. The value is 0.0 whenever neither
         ' the altitude nor the weight test matched.
-        MilClimbIndex = nming
+        MilClimbIndex = ClimbIndex
 
 
     End Function
