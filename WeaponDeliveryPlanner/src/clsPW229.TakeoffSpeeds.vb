@@ -12,49 +12,49 @@ Partial Public Class clsPW229
         ' even: 19500 gives 20 and 18500 gives 18, so the interpolation below only ever sees whole
         ' thousands.
         GrossWt = GrossWt / 1000
-        Dim fractexp, total As Double
+        Dim fraction, total As Double
         ' Weights under 18, and from 48 up, are held at the end speeds.
         If GrossWt < 18 Then total = speeds(0)
         If GrossWt = 18 Then total = speeds(0)
         If GrossWt > 18 And GrossWt < 20 Then
-            fractexp = (GrossWt - 18) / 2
-            total = speeds(0) + (speeds(1) - speeds(0)) * fractexp
+            fraction = (GrossWt - 18) / 2
+            total = speeds(0) + (speeds(1) - speeds(0)) * fraction
         End If
         If GrossWt = 20 Then total = speeds(1)
         If GrossWt > 20 And GrossWt < 24 Then
             ' Example: 22 gives 127.55 + (141.8 - 127.55) * 0.5 = 134.675.
-            fractexp = (GrossWt - 20) / 4
-            total = speeds(1) + (speeds(2) - speeds(1)) * fractexp
+            fraction = (GrossWt - 20) / 4
+            total = speeds(1) + (speeds(2) - speeds(1)) * fraction
         End If
         If GrossWt = 24 Then total = speeds(2)
         If GrossWt > 24 And GrossWt < 28 Then
-            fractexp = (GrossWt - 24) / 4
-            total = speeds(2) + (speeds(3) - speeds(2)) * fractexp
+            fraction = (GrossWt - 24) / 4
+            total = speeds(2) + (speeds(3) - speeds(2)) * fraction
         End If
         If GrossWt = 28 Then total = speeds(3)
         If GrossWt > 28 And GrossWt < 32 Then
-            fractexp = (GrossWt - 28) / 4
-            total = speeds(3) + (speeds(4) - speeds(3)) * fractexp
+            fraction = (GrossWt - 28) / 4
+            total = speeds(3) + (speeds(4) - speeds(3)) * fraction
         End If
         If GrossWt = 32 Then total = speeds(4)
         If GrossWt > 32 And GrossWt < 36 Then
-            fractexp = (GrossWt - 32) / 4
-            total = speeds(4) + (speeds(5) - speeds(4)) * fractexp
+            fraction = (GrossWt - 32) / 4
+            total = speeds(4) + (speeds(5) - speeds(4)) * fraction
         End If
         If GrossWt = 36 Then total = speeds(5)
         If GrossWt > 36 And GrossWt < 40 Then
-            fractexp = (GrossWt - 36) / 4
-            total = speeds(5) + (speeds(6) - speeds(5)) * fractexp
+            fraction = (GrossWt - 36) / 4
+            total = speeds(5) + (speeds(6) - speeds(5)) * fraction
         End If
         If GrossWt = 40 Then total = speeds(6)
         If GrossWt > 40 And GrossWt < 44 Then
-            fractexp = (GrossWt - 40) / 4
-            total = speeds(6) + (speeds(7) - speeds(6)) * fractexp
+            fraction = (GrossWt - 40) / 4
+            total = speeds(6) + (speeds(7) - speeds(6)) * fraction
         End If
         If GrossWt = 44 Then total = speeds(7)
         If GrossWt > 44 And GrossWt < 48 Then
-            fractexp = (GrossWt - 44) / 4
-            total = speeds(7) + (speeds(8) - speeds(7)) * fractexp
+            fraction = (GrossWt - 44) / 4
+            total = speeds(7) + (speeds(8) - speeds(7)) * fraction
         End If
         If GrossWt >= 48 Then total = speeds(8)
         ' Pitch 10, and any value outside 8 to 13, leaves the speed unchanged.
