@@ -142,7 +142,7 @@ Partial Public Class cntHADB
         TgtPiont.North = oCoordinates.GetNorthDeg(strTgtCoords)
         TgtPiont.East = oCoordinates.GetEastDeg(strTgtCoords)
         If IsNumeric(decOrig_TGT.Z) Then
-            fltHelper = CType(decOrig_TGT.Z, Double)
+            fltHelper = decOrig_TGT.Z
         Else
             fltHelper = 0
         End If
@@ -152,7 +152,7 @@ Partial Public Class cntHADB
         IpPiont.North = oCoordinates.GetNorthDeg(strIPCoords)
         IpPiont.East = oCoordinates.GetEastDeg(strIPCoords)
         If IsNumeric(decOrig_IP.Z) Then
-            fltHelper = CType(decOrig_IP.Z, Double)
+            fltHelper = decOrig_IP.Z
         Else
             fltHelper = 0
         End If
