@@ -137,32 +137,32 @@ Partial Public Class cntHADB
             blnDoVIP = True
         End If
         blnGettingCoords = True
-        Dim fltHelper As Double
+        Dim dblElevation As Double
         strTgtCoords = oCoordinates.FeetToCoords(CStr(decOrig_TGT.X), CStr(decOrig_TGT.Y))
-        TgtPiont.North = oCoordinates.GetNorthDeg(strTgtCoords)
-        TgtPiont.East = oCoordinates.GetEastDeg(strTgtCoords)
+        TgtPoint.North = oCoordinates.GetNorthDeg(strTgtCoords)
+        TgtPoint.East = oCoordinates.GetEastDeg(strTgtCoords)
         If IsNumeric(decOrig_TGT.Z) Then
-            fltHelper = decOrig_TGT.Z
+            dblElevation = decOrig_TGT.Z
         Else
-            fltHelper = 0
+            dblElevation = 0
         End If
         ' The sign is dropped and the value rounded, so -1234.6 shows as 1235.
-        TgtPiont.Elv = CStr(Math.Abs(Math.Round(fltHelper, 0)))
+        TgtPoint.Elv = CStr(Math.Abs(Math.Round(dblElevation, 0)))
         strIPCoords = oCoordinates.FeetToCoords(CStr(decOrig_IP.X), CStr(decOrig_IP.Y))
-        IpPiont.North = oCoordinates.GetNorthDeg(strIPCoords)
-        IpPiont.East = oCoordinates.GetEastDeg(strIPCoords)
+        IpPoint.North = oCoordinates.GetNorthDeg(strIPCoords)
+        IpPoint.East = oCoordinates.GetEastDeg(strIPCoords)
         If IsNumeric(decOrig_IP.Z) Then
-            fltHelper = decOrig_IP.Z
+            dblElevation = decOrig_IP.Z
         Else
-            fltHelper = 0
+            dblElevation = 0
         End If
-        IpPiont.Elv = CStr(Math.Abs(Math.Round(fltHelper, 0)))
-        lblTGT_N.Text = TgtPiont.North
-        lblTGT_E.Text = TgtPiont.East
-        lblTGT_elv.Text = TgtPiont.Elv
-        lblIP_N.Text = IpPiont.North
-        lblIP_E.Text = IpPiont.East
-        lblIP_elv.Text = IpPiont.Elv
+        IpPoint.Elv = CStr(Math.Abs(Math.Round(dblElevation, 0)))
+        lblTGT_N.Text = TgtPoint.North
+        lblTGT_E.Text = TgtPoint.East
+        lblTGT_elv.Text = TgtPoint.Elv
+        lblIP_N.Text = IpPoint.North
+        lblIP_E.Text = IpPoint.East
+        lblIP_elv.Text = IpPoint.Elv
 
 
         ' one or more coordinates missing --> remove the label row from the panel
@@ -618,7 +618,7 @@ Partial Public Class cntHADB
         Next actpoint
         ' Draw PPT TGTS
 
-        Dim DATaaCIRC As System.Drawing.Point
+        Dim ptCircleCorner As System.Drawing.Point
         For actpoint = 0 To 14
             Dim sngPointX As Integer
             Dim sngPointY As Integer
@@ -637,18 +637,18 @@ Partial Public Class cntHADB
             Const circleThickness As Integer = 1
             If blnCampTE Then
                 ' FalconRNG is in feet. At 0.01 px per foot, a 30,000 ft range gives a 300 px
-                ' radius inside a 600 px square starting at DATaaCIRC.
+                ' radius inside a 600 px square starting at ptCircleCorner.
                 PPTRange = CInt(fclsMain.tblCampPPT(actpoint).FalconRNG * dblScaleFactor)
             Else
                 PPTRange = CInt(fclsMain.tblMissionPPT(actpoint).FalconRNG * dblScaleFactor)
             End If
-            DATaaCIRC.X = ptDot.X - PPTRange
-            DATaaCIRC.Y = ptDot.Y - PPTRange
+            ptCircleCorner.X = ptDot.X - PPTRange
+            ptCircleCorner.Y = ptDot.Y - PPTRange
             ' draws the PPT
             graphic.DrawRectangle(Pens.Red, ptDot.X, ptDot.Y, circleThickness, circleThickness)
             graphic.DrawRectangle(Pens.Black, ptDot.X - 1, ptDot.Y - 1, 1 + circleThickness, 1 + circleThickness)
             '########################### Red range ring ##########################
-            graphic.DrawEllipse(Pens.Red, DATaaCIRC.X, DATaaCIRC.Y, PPTRange * 2, PPTRange * 2)
+            graphic.DrawEllipse(Pens.Red, ptCircleCorner.X, ptCircleCorner.Y, PPTRange * 2, PPTRange * 2)
 
             Dim pointNamedescFontSize As Integer = 10
             Dim pointNameFont As New Font("Arial", pointNamedescFontSize, FontStyle.Regular)

@@ -209,12 +209,12 @@ Partial Public Class cntHADB
     Private intFileLenght As Integer
 
     'Coord class non-statics
-    Private TgtPiont As Coords
+    Private TgtPoint As Coords
     ''' <summary>
     ''' These are instance fields, so two cntHADB controls on one form keep separate target and IP
     ''' points.
     ''' </summary>
-    Private IpPiont As Coords
+    Private IpPoint As Coords
 
     'Coordinates
     Private decOrig_TGT As STPT
