@@ -336,11 +336,6 @@ Partial Public Class cntHADB
     End Sub
 
     Private Sub FillLabelsBMS()
-        Dim intMAPnm As Double
-        Dim intBombarenm As Double
-
-        intMAPnm = intMAP / dblNMtoFeet
-        intBombarenm = intBombRange / dblNMtoFeet
 
         lblVRPwp.Text = numWaypoint.Value
         lblVRPbrg.Text = Format(dblVRPBearingDeg, "##0.0")
@@ -377,11 +372,6 @@ Partial Public Class cntHADB
     End Sub
 
     Private Sub FillLabelsAF()
-        Dim intMAPnm As Double
-        Dim intBombarenm As Double
-        '// Distance
-        intMAPnm = intMAP / dblNMtoFeet
-        intBombarenm = intBombRange / dblNMtoFeet
         '// VRP
         lblVRPwp.Text = numWaypoint.Value
         lblVRPbrg.Text = Format(dblVRPBearingDeg, "##0.0")
