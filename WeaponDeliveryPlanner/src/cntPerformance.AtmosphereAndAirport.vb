@@ -302,19 +302,19 @@ Partial Public Class cntPerformance
     ''' </summary>
     Public Function TasToIas(ByVal TAS As Integer, ByVal Alt As Integer) As Integer
         Dim ias As Single
-        Dim machcallas As Single
-        Dim soundcallas As Single
+        Dim sngMach As Single
+        Dim sngSpeedOfSound As Single
         Dim dblP_0calcIas As Single
         Dim dblPalcIas As Single
 
         dblP_0calcIas = 29.92126
         Dim TempIsa As Single = (IsaTemp(Alt) - 32) / 1.8
 
-        soundcallas = 38.967854 * Math.Sqrt(TempIsa + 273.15)
-        machcallas = TAS / soundcallas
+        sngSpeedOfSound = 38.967854 * Math.Sqrt(TempIsa + 273.15)
+        sngMach = TAS / sngSpeedOfSound
 
         dblPalcIas = (1 - 0.0000068755856 * Alt) ^ 5.2558797
-        ias = soundcallas * (5 * ((1 + dblPalcIas * ((1 + machcallas ^ 2 / 5) ^ 3.5 - 1)) ^ (2 / 7) - 1)) ^ 0.5
+        ias = sngSpeedOfSound * (5 * ((1 + dblPalcIas * ((1 + sngMach ^ 2 / 5) ^ 3.5 - 1)) ^ (2 / 7) - 1)) ^ 0.5
         ias = ias + 20
         Return CInt(ias)
     End Function
@@ -332,9 +332,8 @@ Partial Public Class cntPerformance
     Public Function IsaTemp(ByVal Alt As Integer) As Single
         ' Uses 1.98 degrees per 1000 ft and returns Fahrenheit: 10000 ft gives -4.8 C, which is
         ' 23.36 F.
-        Dim a1 As Single = (15 - (Alt / 1000 * 1.98))
-        Dim temp1 As Single = (a1 * 1.8) + 32
-        IsaTemp = temp1
+        Dim sngTempC As Single = (15 - (Alt / 1000 * 1.98))
+        IsaTemp = (sngTempC * 1.8) + 32
     End Function
 
     Private Sub TurnRad()
