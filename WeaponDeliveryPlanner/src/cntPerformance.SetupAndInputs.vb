@@ -246,11 +246,11 @@ Partial Public Class cntPerformance
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         '--- SELECT BUTTON --------------------------------------------------------------------------------------------------
         fclsMain.intSelApt = fclsMain.GetAirportID(lblAPT_VAL.Text, fclsMain.ThrDatabaseName)         'save for select apt Button
-        Dim elsSelApt As New fclsSelAPT                                                     'definieren von fclsSelAPT as new ... 
-        elsSelApt.StartPosition = FormStartPosition.CenterParent       'set Position of Departure in Window
-        elsSelApt.ShowDialog()                                      'show select airport
+        Dim frmSelApt As New fclsSelAPT                                                     'definieren von fclsSelAPT as new ... 
+        frmSelApt.StartPosition = FormStartPosition.CenterParent       'set Position of Departure in Window
+        frmSelApt.ShowDialog()                                      'show select airport
         ' Wenn der Status der DialogBox OK ist, werden die Namen von Flugplatz und Bahn gesetzt und die MainForm Labels gesetzt
-        If elsSelApt.DialogResult = Windows.Forms.DialogResult.OK Then
+        If frmSelApt.DialogResult = Windows.Forms.DialogResult.OK Then
             ' The ID is looked up from fclsMain.strAptName, not from lblAPT_VAL, after the dialog
             ' returns.
             Dim intAirport As Integer = fclsMain.GetAirportID(fclsMain.strAptName, fclsMain.ThrDatabaseName)  'get ID for airport
@@ -261,7 +261,7 @@ Partial Public Class cntPerformance
             fclsMain.cntDTC.Departure(intAirport, 0)          'Initialise data for DTC Departure
         End If
         ' DialogResult has been read above, so disposing the dialog here loses nothing.
-        elsSelApt.Dispose()                                 'dispos it
+        frmSelApt.Dispose()                                 'dispos it
     End Sub
 
 

@@ -447,7 +447,7 @@ Partial Public Class cntThreats
     ''' name for an Ogg file.
     ''' </summary>
     Private Sub PlayOgg()
-        Dim AJB As New Audio
+        Dim objAudio As New Audio
         Dim strFile2 As String
         If blnSearchAcq Then
             Dim Source As String
@@ -467,8 +467,8 @@ Partial Public Class cntThreats
         ' A "src.ogg" path has no ".wav" left and passes through unchanged. Otherwise "sa6.wav"
         ' becomes "sa6.ogg".
         strFile2 = Replace(strFile2, ".wav", ".ogg")
-        AJB.AddSound(strFile2)
-        AJB.PlaySound(1)
+        objAudio.AddSound(strFile2)
+        objAudio.PlaySound(1)
     End Sub
 
 End Class
