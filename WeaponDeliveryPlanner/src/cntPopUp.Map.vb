@@ -38,13 +38,13 @@ Partial Public Class cntPopUp
         ' Pixels per foot across the picture box, since intZoomFactor is the view width in
         ' feet. For example, a 400 px box at 50000 ft gives 0.008. Until ZoomLevel has run,
         ' intZoomFactor is 0 and this Double division yields Infinity instead of throwing.
-        Dim dsngScaleFactor As Double = (CType(picSatView.Width, Double) / intZoomFactor)
+        Dim dblScaleFactor As Double = (CType(picSatView.Width, Double) / intZoomFactor)
 
         'feet
-        Dim intOrigX As Double = Convert.ToDouble(decOrig_TGT(0)) + intHalfW / dsngScaleFactor
+        Dim dblOrigX As Double = Convert.ToDouble(decOrig_TGT(0)) + intHalfW / dblScaleFactor
         ' This is the top-left corner of the view in feet. With a 200 px half width at 0.008
         ' px/ft, it sits 25000 ft from the target on each axis.
-        Dim intOrigY As Double = Convert.ToDouble(decOrig_TGT(1)) - intHalfW / dsngScaleFactor
+        Dim dblOrigY As Double = Convert.ToDouble(decOrig_TGT(1)) - intHalfW / dblScaleFactor
 
         'scalepointtomap uses feet as input
         Dim RefIP As Point
@@ -101,17 +101,17 @@ Partial Public Class cntPopUp
         End If
 
         ' When X is 0 the scaled point keeps its default of 0,0 pixels.
-        If Not TGT.X = 0 Then ScaledTGT = ScalePointToMap(intOrigX, intOrigY, TGT.X, TGT.Y, dsngScaleFactor)
-        If Not RefIP.X = 0 Then ScaledRefIP = ScalePointToMap(intOrigX, intOrigY, RefIP.X, RefIP.Y, dsngScaleFactor)
+        If Not TGT.X = 0 Then ScaledTGT = ScalePointToMap(dblOrigX, dblOrigY, TGT.X, TGT.Y, dblScaleFactor)
+        If Not RefIP.X = 0 Then ScaledRefIP = ScalePointToMap(dblOrigX, dblOrigY, RefIP.X, RefIP.Y, dblScaleFactor)
 
-        ScaledVIP = ScalePointToMap(intOrigX, intOrigY, VIP.X, VIP.Y, dsngScaleFactor)
-        ScaledVRP = ScalePointToMap(intOrigX, intOrigY, VRP.X, VRP.Y, dsngScaleFactor)
-        ScaledVIPPrePUP = ScalePointToMap(intOrigX, intOrigY, VIPPrePUP.X, VIPPrePUP.Y, dsngScaleFactor)
+        ScaledVIP = ScalePointToMap(dblOrigX, dblOrigY, VIP.X, VIP.Y, dblScaleFactor)
+        ScaledVRP = ScalePointToMap(dblOrigX, dblOrigY, VRP.X, VRP.Y, dblScaleFactor)
+        ScaledVIPPrePUP = ScalePointToMap(dblOrigX, dblOrigY, VIPPrePUP.X, VIPPrePUP.Y, dblScaleFactor)
 
-        Dim ScaledOA1 As Point = ScalePointToMap(intOrigX, intOrigY, OA1.X, OA1.Y, dsngScaleFactor)
-        Dim ScaledOA2 As Point = ScalePointToMap(intOrigX, intOrigY, OA2.X, OA2.Y, dsngScaleFactor)
-        Dim ScaledMap As Point = ScalePointToMap(intOrigX, intOrigY, Map.X, Map.Y, dsngScaleFactor)
-        Dim ScaledApex As Point = ScalePointToMap(intOrigX, intOrigY, Apex.X, Apex.Y, dsngScaleFactor)
+        Dim ScaledOA1 As Point = ScalePointToMap(dblOrigX, dblOrigY, OA1.X, OA1.Y, dblScaleFactor)
+        Dim ScaledOA2 As Point = ScalePointToMap(dblOrigX, dblOrigY, OA2.X, OA2.Y, dblScaleFactor)
+        Dim ScaledMap As Point = ScalePointToMap(dblOrigX, dblOrigY, Map.X, Map.Y, dblScaleFactor)
+        Dim ScaledApex As Point = ScalePointToMap(dblOrigX, dblOrigY, Apex.X, Apex.Y, dblScaleFactor)
 
         Dim intOriginN As Integer
         Dim intOriginE As Integer
@@ -119,8 +119,8 @@ Partial Public Class cntPopUp
         ' Feet Y becomes the crop's left column and CampH minus feet X becomes its top row, so
         ' X runs upward on the map. The N value feeds Rectangle.X and the E value feeds
         ' Rectangle.Y.
-        Dim tmpOriginN As Integer = Math.Round(intOrigY / fclsMain.FeetPerPixel)
-        Dim tmpOriginE As Integer = Math.Round((fclsMain.CampH - intOrigX) / fclsMain.FeetPerPixel)
+        Dim tmpOriginN As Integer = Math.Round(dblOrigY / fclsMain.FeetPerPixel)
+        Dim tmpOriginE As Integer = Math.Round((fclsMain.CampH - dblOrigX) / fclsMain.FeetPerPixel)
 
         If tmpOriginN <= 0 Then tmpOriginN = 0
         If tmpOriginE <= 0 Then tmpOriginE = 0
@@ -128,8 +128,8 @@ Partial Public Class cntPopUp
         ' The crop size in map pixels equals the view size in feet divided by FeetPerPixel.
         ' For example, 50000 ft at 100 ft per pixel crops 500 pixels. The height uses the box
         ' height, so a non-square box keeps its aspect ratio.
-        Dim tmpMMDW As Integer = Math.Round(picSatView.Width / dsngScaleFactor / fclsMain.FeetPerPixel)
-        Dim tmpMMDH As Integer = Math.Round(picSatView.Height / dsngScaleFactor / fclsMain.FeetPerPixel)
+        Dim tmpMMDW As Integer = Math.Round(picSatView.Width / dblScaleFactor / fclsMain.FeetPerPixel)
+        Dim tmpMMDH As Integer = Math.Round(picSatView.Height / dblScaleFactor / fclsMain.FeetPerPixel)
 
         ' The size is capped at the map size before the origin is pulled back below, so that
         ' subtraction never makes the origin negative.
@@ -215,7 +215,7 @@ Partial Public Class cntPopUp
             'stops once there is 0,0
             If STPTX = 0 And STPTY = 0 Then Exit While
 
-            NextPoint = ScalePointToMap(intOrigX, intOrigY, STPTX, STPTY, dsngScaleFactor)
+            NextPoint = ScalePointToMap(dblOrigX, dblOrigY, STPTX, STPTY, dblScaleFactor)
 
             If intT = 1 Then 'IP/STPT1
                 g.DrawRectangle(myPen, NextPoint.X - 8, NextPoint.Y - 8, 16, 16)
@@ -283,7 +283,7 @@ Partial Public Class cntPopUp
             If PPTX = 0 And PPTY = 0 Then GoTo next_stpt
 
             Dim PPTPoint As Point
-            PPTPoint = ScalePointToMap(intOrigX, intOrigY, PPTX, PPTY, dsngScaleFactor)
+            PPTPoint = ScalePointToMap(dblOrigX, dblOrigY, PPTX, PPTY, dblScaleFactor)
 
             Dim intdiam As Integer
             Dim decPPTRng As Double
@@ -295,7 +295,7 @@ Partial Public Class cntPopUp
             ' Despite its name, this is a radius in pixels, with the range taken as feet. For
             ' example, 30000 ft at 0.008 px/ft gives 240 px, and the ellipse box is twice
             ' that.
-            intdiam = decPPTRng * dsngScaleFactor
+            intdiam = decPPTRng * dblScaleFactor
 
             Dim PPTDiamPoint As New Point
             PPTDiamPoint.X = PPTPoint.X - intdiam

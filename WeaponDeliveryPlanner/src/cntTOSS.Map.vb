@@ -310,26 +310,26 @@ Partial Public Class cntTOSS
         Cursor = Cursors.WaitCursor
 
         Dim intHalfW As Integer = CInt(Math.Round(picSatView.Width / 2))
-        Dim dsngScaleFactor As Double = (CType(picSatView.Width, Double) / intZoomFactor)
+        Dim dblScaleFactor As Double = (CType(picSatView.Width, Double) / intZoomFactor)
 
         ' Top-left corner of the view in feet.
-        Dim intOrigX As Double = Convert.ToDouble(decOrig_TGT(0)) + intHalfW / dsngScaleFactor
-        Dim intOrigY As Double = Convert.ToDouble(decOrig_TGT(1)) - intHalfW / dsngScaleFactor
+        Dim dblOrigX As Double = Convert.ToDouble(decOrig_TGT(0)) + intHalfW / dblScaleFactor
+        Dim dblOrigY As Double = Convert.ToDouble(decOrig_TGT(1)) - intHalfW / dblScaleFactor
 
-        Dim ScaledIP As Point = ScalePointToMap(intOrigX, intOrigY, decOrig_IP(0), decOrig_IP(1), dsngScaleFactor)
-        Dim ScaledVRP As Point = ScalePointToMap(intOrigX, intOrigY, dblVRP(0), dblVRP(1), dsngScaleFactor)
-        Dim ScaledPUP As Point = ScalePointToMap(intOrigX, intOrigY, dblPUP(0), dblPUP(1), dsngScaleFactor)
-        Dim ScaledOA1 As Point = ScalePointToMap(intOrigX, intOrigY, dblOA1(0), dblOA1(1), dsngScaleFactor)
-        Dim ScaledOA2 As Point = ScalePointToMap(intOrigX, intOrigY, dblOA2(0), dblOA2(1), dsngScaleFactor)
+        Dim ScaledIP As Point = ScalePointToMap(dblOrigX, dblOrigY, decOrig_IP(0), decOrig_IP(1), dblScaleFactor)
+        Dim ScaledVRP As Point = ScalePointToMap(dblOrigX, dblOrigY, dblVRP(0), dblVRP(1), dblScaleFactor)
+        Dim ScaledPUP As Point = ScalePointToMap(dblOrigX, dblOrigY, dblPUP(0), dblPUP(1), dblScaleFactor)
+        Dim ScaledOA1 As Point = ScalePointToMap(dblOrigX, dblOrigY, dblOA1(0), dblOA1(1), dblScaleFactor)
+        Dim ScaledOA2 As Point = ScalePointToMap(dblOrigX, dblOrigY, dblOA2(0), dblOA2(1), dblScaleFactor)
 
         ' Map crop: feet Y gives the left column and CampH minus feet X the top row.
-        Dim tmpOriginN As Integer = CInt(Math.Round(intOrigY / fclsMain.FeetPerPixel))
-        Dim tmpOriginE As Integer = CInt(Math.Round((fclsMain.CampH - intOrigX) / fclsMain.FeetPerPixel))
+        Dim tmpOriginN As Integer = CInt(Math.Round(dblOrigY / fclsMain.FeetPerPixel))
+        Dim tmpOriginE As Integer = CInt(Math.Round((fclsMain.CampH - dblOrigX) / fclsMain.FeetPerPixel))
         If tmpOriginN <= 0 Then tmpOriginN = 0
         If tmpOriginE <= 0 Then tmpOriginE = 0
 
-        Dim tmpMMDW As Integer = CInt(Math.Round(picSatView.Width / dsngScaleFactor / fclsMain.FeetPerPixel))
-        Dim tmpMMDH As Integer = CInt(Math.Round(picSatView.Height / dsngScaleFactor / fclsMain.FeetPerPixel))
+        Dim tmpMMDW As Integer = CInt(Math.Round(picSatView.Width / dblScaleFactor / fclsMain.FeetPerPixel))
+        Dim tmpMMDH As Integer = CInt(Math.Round(picSatView.Height / dblScaleFactor / fclsMain.FeetPerPixel))
         If tmpMMDW >= fclsMain.bitThrMap.Width Then tmpMMDW = fclsMain.bitThrMap.Width
         If tmpMMDH >= fclsMain.bitThrMap.Height Then tmpMMDH = fclsMain.bitThrMap.Height
         If tmpOriginN + tmpMMDW >= fclsMain.bitThrMap.Width Then
@@ -378,7 +378,7 @@ Partial Public Class cntTOSS
             End If
             If STPTX = 0 And STPTY = 0 Then Exit While
 
-            NextPoint = ScalePointToMap(intOrigX, intOrigY, STPTX, STPTY, dsngScaleFactor)
+            NextPoint = ScalePointToMap(dblOrigX, dblOrigY, STPTX, STPTY, dblScaleFactor)
 
             If intT = 1 Then 'IP/STPT1
                 g.DrawRectangle(myPen, NextPoint.X - 8, NextPoint.Y - 8, 16, 16)
@@ -425,8 +425,8 @@ Partial Public Class cntTOSS
             End If
             If PPTX = 0 And PPTY = 0 Then Continue For
 
-            Dim PPTPoint As Point = ScalePointToMap(intOrigX, intOrigY, PPTX, PPTY, dsngScaleFactor)
-            Dim intRadius As Integer = CInt(decPPTRng * dsngScaleFactor)
+            Dim PPTPoint As Point = ScalePointToMap(dblOrigX, dblOrigY, PPTX, PPTY, dblScaleFactor)
+            Dim intRadius As Integer = CInt(decPPTRng * dblScaleFactor)
             g.DrawRectangle(Pens.Red, PPTPoint.X, PPTPoint.Y, 1, 1)
             g.DrawRectangle(Pens.Black, PPTPoint.X - 1, PPTPoint.Y - 1, 2, 2)
             g.DrawEllipse(Pens.Red, PPTPoint.X - intRadius, PPTPoint.Y - intRadius, intRadius * 2, intRadius * 2)
