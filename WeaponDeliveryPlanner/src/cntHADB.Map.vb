@@ -392,7 +392,7 @@ Partial Public Class cntHADB
         Dim intCircleMargin As Integer = CInt(picSatView.Width / 2)
 
         ' get ratio between map size and original picture
-        Dim dblScaleFactor As Double = CDbl(picSatView.Width) / intZoomFactor
+        Dim dblScaleFactor As Double = picSatView.Width / intZoomFactor
 
         ' calculate NW coords of zoomed Image => TGT - margins
         Dim dblImageLeft As Double = decOrig_TGT.X + intCircleMargin / dblScaleFactor

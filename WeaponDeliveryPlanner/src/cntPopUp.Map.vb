@@ -38,7 +38,7 @@ Partial Public Class cntPopUp
         ' Pixels per foot across the picture box, since intZoomFactor is the view width in
         ' feet. For example, a 400 px box at 50000 ft gives 0.008. Until ZoomLevel has run,
         ' intZoomFactor is 0 and this Double division yields Infinity instead of throwing.
-        Dim dblScaleFactor As Double = (CType(picSatView.Width, Double) / intZoomFactor)
+        Dim dblScaleFactor As Double = (picSatView.Width / intZoomFactor)
 
         'feet
         Dim dblOrigX As Double = Convert.ToDouble(decOrig_TGT(0)) + intHalfW / dblScaleFactor

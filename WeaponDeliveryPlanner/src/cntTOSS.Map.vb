@@ -310,7 +310,7 @@ Partial Public Class cntTOSS
         Cursor = Cursors.WaitCursor
 
         Dim intHalfW As Integer = CInt(Math.Round(picSatView.Width / 2))
-        Dim dblScaleFactor As Double = (CType(picSatView.Width, Double) / intZoomFactor)
+        Dim dblScaleFactor As Double = (picSatView.Width / intZoomFactor)
 
         ' Top-left corner of the view in feet.
         Dim dblOrigX As Double = Convert.ToDouble(decOrig_TGT(0)) + intHalfW / dblScaleFactor
