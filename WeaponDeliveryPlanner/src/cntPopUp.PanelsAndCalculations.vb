@@ -804,7 +804,7 @@ Partial Public Class cntPopUp
 
 
     Private Sub OA_Points()
-        Dim tvMinor As Integer
+        Dim intTurnShare As Integer
         Dim BrgToExtra As Double
         Dim sidestep As Double
 
@@ -816,7 +816,7 @@ Partial Public Class cntPopUp
         Dim VRPelv As String
         Dim VRPoa2 As String = ""
 
-        Dim tvVrp2 As String = ""
+        Dim OA2BrgTGT As String = ""
         Dim offOA2 As String = ""
 
         Dim OA1ApxBrg As Double
@@ -825,13 +825,13 @@ Partial Public Class cntPopUp
         ' 90°, full beyond.
         Select Case dblAngleOffDeg
             Case Is < 90.0#
-                TVMinor = CInt(Math.Sin(dblAngleOffRad) * (0.5 * intTurnRadius))
+                intTurnShare = CInt(Math.Sin(dblAngleOffRad) * (0.5 * intTurnRadius))
 
             Case Is = 90.0#
-                TVMinor = CInt(Math.Sin(dblAngleOffRad) * (0.75 * intTurnRadius))
+                intTurnShare = CInt(Math.Sin(dblAngleOffRad) * (0.75 * intTurnRadius))
 
             Case Is > 90.0#
-                TVMinor = CInt(Math.Sin(dblAngleOffRad) * (1.0# * intTurnRadius))
+                intTurnShare = CInt(Math.Sin(dblAngleOffRad) * (1.0# * intTurnRadius))
 
         End Select
 
@@ -839,9 +839,9 @@ Partial Public Class cntPopUp
         ' distance flips.
         If dblAngleOffDeg <= 90.0# Then
             'if tv is behind offset point
-            intPDPtoExtraDist = intAtttoExtraDist + TVMinor
+            intPDPtoExtraDist = intAtttoExtraDist + intTurnShare
         Else
-            intPDPtoExtraDist = TVMinor - intAtttoExtraDist
+            intPDPtoExtraDist = intTurnShare - intAtttoExtraDist
         End If
 
         ' A zero intExtraToTgt gives Infinity from /, so sidestep becomes 90.0 rather than
@@ -913,22 +913,22 @@ Partial Public Class cntPopUp
         If chbOA2.CheckState = CheckState.Checked Then
             'make second attack point
             VRPoa2 = intAimOffDist
-            tvVrp2 = Format(CDbl(intAttackHeadingDeg), "##0.0")
+            OA2BrgTGT = Format(CDbl(intAttackHeadingDeg), "##0.0")
             offOA2 = "0"
         ElseIf chbOA2.CheckState = CheckState.Unchecked Then
             'change second attack waypoint with the first attack point
             VRPoa2 = VRPalt
-            tvVrp2 = OA1BrgTGT
+            OA2BrgTGT = OA1BrgTGT
             offOA2 = "0"
         End If
 
-        strVRP_OA2brg = tvVrp2
+        strVRP_OA2brg = OA2BrgTGT
         strVRP_OA2rng = VRPoa2
         strVRP_OA2elv = offOA2
 
         ' The bearing round-trips through the formatted string, so it is rounded to 0.1°. Format
         ' and CDbl both use the current culture's decimal separator.
-        dblOA2toTGTbrg = CDbl(tvVrp2)
+        dblOA2toTGTbrg = CDbl(OA2BrgTGT)
         dblOA2toTGTbrgRad = dblOA2toTGTbrg * C.DTR
 
         'calculate the apex bearing
