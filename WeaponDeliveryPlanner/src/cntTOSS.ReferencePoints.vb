@@ -313,8 +313,6 @@ Partial Public Class cntTOSS
     Private Sub FillLabelsBMS()
         ' The MAP label shows intVRPPUPToTgt, not intMAP.
         lblMAPVal.Text = CStr(intVRPPUPToTgt)
-        Dim dblMAPnm As Double = CDbl(intMAP / C.NM_TO_FT)
-        Dim dblBOMBnm As Double = CDbl(intBombRange / C.NM_TO_FT)
         If blnRef = True Then
             lblVIPwp.Text = strIPpoint
             lblVIPbrg.Text = strVIPbrg
@@ -368,8 +366,6 @@ Partial Public Class cntTOSS
     ''' </summary>
     Private Sub FillLabelsAF()
         lblMAPVal.Text = CStr(intVRPPUPToTgt)
-        Dim dblMAPnm As Double = CDbl(intMAP / C.NM_TO_FT)
-        Dim dblBOMBnm As Double = CDbl(intBombRange / C.NM_TO_FT)
         If blnRef = True Then
             lblVIPwp.Text = strIPpoint
             lblVIPbrg.Text = strVIPbrg
