@@ -336,8 +336,7 @@ Partial Public Class cntHADB
         ' Bearing measures clockwise from north, so cosine gives the north component and sine the
         ' east one. With Brg = π/2 and Dist = 10, north stays put and east grows by 10.
         Dim helpDist As Double = Math.Cos(Brg) * Dist
-        Dim Dist_N As Double = BeginN + helpDist
-        Return Dist_N
+        Return BeginN + helpDist
     End Function
 
     Public Function NewPos_E(ByVal BeginN As Double, ByVal BeginE As Double, ByVal Brg As Double, ByVal Dist As Integer) As Double
@@ -349,8 +348,7 @@ Partial Public Class cntHADB
         If BeginE = 0 Then Return (CDbl("0.000000"))
         If Dist = 0 Then Return (BeginE)
         Dim helpDist As Double = Math.Sin(Brg) * Dist
-        Dim Dist_E As Double = BeginE + helpDist
-        Return Dist_E
+        Return BeginE + helpDist
     End Function
 
 #End Region
