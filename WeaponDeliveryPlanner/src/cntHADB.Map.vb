@@ -24,8 +24,6 @@ Partial Public Class cntHADB
         Dim oCoordinates As New clsCoordinates
         Dim strIPCoords As String
         Dim strTgtCoords As String
-        Dim TgtDegCoordsString As String = ""
-        Dim TGTDegCoordsStringVIP As String = ""
         Dim dblNorthV As Single
         Dim dblEastV As Single
         Dim dblNorthTGT As Single

@@ -107,7 +107,6 @@ Partial Public Class cntHADB
     Private Sub Setup()
         'This sub loads all the setup information from the setup file
         Dim strSetupFile As String = ProgramPath & "\Setup.ini"
-        Dim strSetupText As String = ""
         ' With no setup file, the trackbars keep their designer values and none of the Change
         ' procedures run from here.
         If IO.File.Exists(strSetupFile) Then

@@ -113,9 +113,6 @@ Partial Public Class cntPopUp
         Dim ScaledMap As Point = ScalePointToMap(dblOrigX, dblOrigY, Map.X, Map.Y, dblScaleFactor)
         Dim ScaledApex As Point = ScalePointToMap(dblOrigX, dblOrigY, Apex.X, Apex.Y, dblScaleFactor)
 
-        Dim intOriginN As Integer
-        Dim intOriginE As Integer
-
         ' Feet Y becomes the crop's left column and CampH minus feet X becomes its top row, so
         ' X runs upward on the map. The N value feeds Rectangle.X and the E value feeds
         ' Rectangle.Y.
