@@ -146,18 +146,18 @@ Partial Public Class cntDataCard
 
     ''' ------------------------------------------------------------------------
     ''' <summary>
-    ''' Build the string of known ground threads
+    ''' Build the string of known ground threats
     ''' </summary>
     ''' <param name="Team"></param>
     ''' <returns></returns>
     ''' ------------------------------------------------------------------------
-    Private Function GndThreads(Team As Integer) As String
+    Private Function GndThreats(Team As Integer) As String
         Dim i As Integer, j As Integer, k As Integer, Idx As Integer, c As Integer
         Dim Entity As Integer, Domain As Integer, [Class] As Integer
         Dim VehName As String
         Dim Unique As Boolean
         Dim GndList As String = ""
-        Dim Threads() As String = {}
+        Dim Threats() As String = {}
 
         ' Without a battalion table, the list is empty.
         If IsNothing(fclsMain.BattalionTable) Then Return GndList
@@ -179,34 +179,34 @@ Partial Public Class cntDataCard
                         VehName = fclsMain.GetBatVehName(Entity)
                         Unique = True
                         'check if this vehicle name has been recognized before
-                        For k = 0 To Threads.Length - 1
-                            If Threads(k) = VehName Then Unique = False
+                        For k = 0 To Threats.Length - 1
+                            If Threats(k) = VehName Then Unique = False
                         Next k
                         If Unique Then
-                            'else add it to the thread list
-                            If Threads.Length = 0 Then
-                                Array.Resize(Threads, 1)
+                            'else add it to the threat list
+                            If Threats.Length = 0 Then
+                                Array.Resize(Threats, 1)
                             Else
-                                Array.Resize(Threads, Threads.Length + 1)
+                                Array.Resize(Threats, Threats.Length + 1)
                             End If
-                            Threads(Threads.Length - 1) = VehName
+                            Threats(Threats.Length - 1) = VehName
                         End If
                     End If
                 End If
             End If
         Next i
 
-        'sort the list of thread names
-        Array.Sort(Threads)
+        'sort the list of threat names
+        Array.Sort(Threats)
         'merge the array to a string list
         GndList = ""
         ' Joins the names as "A, B, C" with no trailing separator; with no match the result is an
         ' empty string.
-        For k = 0 To Threads.Length - 1
-            If k = Threads.Length - 1 Then
-                GndList &= Threads(k)
+        For k = 0 To Threats.Length - 1
+            If k = Threats.Length - 1 Then
+                GndList &= Threats(k)
             Else
-                GndList &= Threads(k) & ", "
+                GndList &= Threats(k) & ", "
             End If
         Next k
         Return GndList
@@ -214,18 +214,18 @@ Partial Public Class cntDataCard
 
     ''' ------------------------------------------------------------------------
     ''' <summary>
-    ''' Build the string of known air threads
+    ''' Build the string of known air threats
     ''' </summary>
     ''' <param name="Team"></param>
     ''' <returns></returns>
     ''' ------------------------------------------------------------------------
-    Private Function AirThreads(Team As Integer) As String
+    Private Function AirThreats(Team As Integer) As String
         Dim i As Integer, j As Integer, k As Integer, Idx As Integer
         Dim Entity As Integer, Domain As Integer, [Class] As Integer
         Dim VehName As String
         Dim Unique As Boolean
         Dim AirList As String = ""
-        Dim Threads() As String = {}
+        Dim Threats() As String = {}
 
         If IsNothing(fclsMain.SquadronTable) Then Return AirList
 
@@ -242,34 +242,34 @@ Partial Public Class cntDataCard
                     If Domain = 8 Then
                         Unique = True
                         'check if this vehicle name has been recognized before
-                        For k = 0 To Threads.Length - 1
-                            If Threads(k) = VehName Then Unique = False
+                        For k = 0 To Threats.Length - 1
+                            If Threats(k) = VehName Then Unique = False
                         Next k
                         If Unique Then
-                            'add it to the thread list
-                            If Threads.Length = 0 Then
-                                Array.Resize(Threads, 1)
+                            'add it to the threat list
+                            If Threats.Length = 0 Then
+                                Array.Resize(Threats, 1)
                             Else
-                                Array.Resize(Threads, Threads.Length + 1)
+                                Array.Resize(Threats, Threats.Length + 1)
                             End If
-                            Threads(Threads.Length - 1) = VehName
+                            Threats(Threats.Length - 1) = VehName
                         End If
                     End If
                 End If
             End If
         Next i
 
-        'sort the list of thread names
-        Array.Sort(Threads)
+        'sort the list of threat names
+        Array.Sort(Threats)
         'merge the array to a string list
         AirList = ""
         ' Joins the names with ", " and no trailing separator; with no match the result is an
         ' empty string.
-        For k = 0 To Threads.Length - 1
-            If k = Threads.Length - 1 Then
-                AirList &= Threads(k)
+        For k = 0 To Threats.Length - 1
+            If k = Threats.Length - 1 Then
+                AirList &= Threats(k)
             Else
-                AirList &= Threads(k) & ", "
+                AirList &= Threats(k) & ", "
             End If
         Next k
         Return AirList
@@ -277,18 +277,18 @@ Partial Public Class cntDataCard
 
     ''' ------------------------------------------------------------------------
     ''' <summary>
-    ''' Build an string with known air fighter/bomber thread
+    ''' Build an string with known air fighter/bomber threat
     ''' </summary>
     ''' <param name="Team"></param>
     ''' <returns></returns>
     ''' ------------------------------------------------------------------------
-    Private Function AirFighterBomberThreads(Team As Integer) As String
+    Private Function AirFighterBomberThreats(Team As Integer) As String
         Dim i As Integer, j As Integer, k As Integer, Idx As Integer
         Dim Entity As Integer, Domain As Integer, [Class] As Integer
         Dim VehName As String
         Dim Unique As Boolean
         Dim AirList As String = ""
-        Dim Threads() As String = {}
+        Dim Threats() As String = {}
 
         If IsNothing(fclsMain.SquadronTable) Then Return AirList
 
@@ -303,32 +303,32 @@ Partial Public Class cntDataCard
                     If Domain = 9 Then
                         Unique = True
                         'check if this vehicle name has been recognized before
-                        For k = 0 To Threads.Length - 1
-                            If Threads(k) = VehName Then Unique = False
+                        For k = 0 To Threats.Length - 1
+                            If Threats(k) = VehName Then Unique = False
                         Next k
                         If Unique Then
-                            'add it to the thread list
-                            If Threads.Length = 0 Then
-                                Array.Resize(Threads, 1)
+                            'add it to the threat list
+                            If Threats.Length = 0 Then
+                                Array.Resize(Threats, 1)
                             Else
-                                Array.Resize(Threads, Threads.Length + 1)
+                                Array.Resize(Threats, Threats.Length + 1)
                             End If
-                            Threads(Threads.Length - 1) = VehName
+                            Threats(Threats.Length - 1) = VehName
                         End If
                     End If
                 End If
             End If
         Next i
 
-        'sort the list of thread names
-        Array.Sort(Threads)
+        'sort the list of threat names
+        Array.Sort(Threats)
         'merge the array to a string list
         AirList = ""
-        For k = 0 To Threads.Length - 1
-            If k = Threads.Length - 1 Then
-                AirList &= Threads(k)
+        For k = 0 To Threats.Length - 1
+            If k = Threats.Length - 1 Then
+                AirList &= Threats(k)
             Else
-                AirList &= Threads(k) & ", "
+                AirList &= Threats(k) & ", "
             End If
         Next k
         Return AirList
@@ -336,18 +336,18 @@ Partial Public Class cntDataCard
 
     ''' ------------------------------------------------------------------------
     ''' <summary>
-    ''' Build a string with known airborne bomber thread
+    ''' Build a string with known airborne bomber threat
     ''' </summary>
     ''' <param name="Team"></param>
     ''' <returns></returns>
     ''' ------------------------------------------------------------------------
-    Private Function AirBomberThreads(Team As Integer) As String
+    Private Function AirBomberThreats(Team As Integer) As String
         Dim i As Integer, j As Integer, k As Integer, Idx As Integer
         Dim Entity As Integer, Domain As Integer, [Class] As Integer
         Dim VehName As String
         Dim Unique As Boolean
         Dim AirList As String = ""
-        Dim Threads() As String = {}
+        Dim Threats() As String = {}
 
         If IsNothing(fclsMain.SquadronTable) Then Return AirList
 
@@ -364,32 +364,32 @@ Partial Public Class cntDataCard
                     If [Class] = 3 Or [Class] = 6 Then
                         Unique = True
                         'check if this vehicle name has been recognized before
-                        For k = 0 To Threads.Length - 1
-                            If Threads(k) = VehName Then Unique = False
+                        For k = 0 To Threats.Length - 1
+                            If Threats(k) = VehName Then Unique = False
                         Next k
                         If Unique Then
-                            'add it to the thread list
-                            If Threads.Length = 0 Then
-                                Array.Resize(Threads, 1)
+                            'add it to the threat list
+                            If Threats.Length = 0 Then
+                                Array.Resize(Threats, 1)
                             Else
-                                Array.Resize(Threads, Threads.Length + 1)
+                                Array.Resize(Threats, Threats.Length + 1)
                             End If
-                            Threads(Threads.Length - 1) = VehName
+                            Threats(Threats.Length - 1) = VehName
                         End If
                     End If
                 End If
             End If
         Next i
 
-        'sort the list of thread names
-        Array.Sort(Threads)
+        'sort the list of threat names
+        Array.Sort(Threats)
         'merge the array to a string list
         AirList = ""
-        For k = 0 To Threads.Length - 1
-            If k = Threads.Length - 1 Then
-                AirList &= Threads(k)
+        For k = 0 To Threats.Length - 1
+            If k = Threats.Length - 1 Then
+                AirList &= Threats(k)
             Else
-                AirList &= Threads(k) & ", "
+                AirList &= Threats(k) & ", "
             End If
         Next k
         Return AirList
@@ -397,18 +397,18 @@ Partial Public Class cntDataCard
 
     ''' ------------------------------------------------------------------------
     ''' <summary>
-    ''' Build a string with known air support thread
+    ''' Build a string with known air support threat
     ''' </summary>
     ''' <param name="Team"></param>
     ''' <returns></returns>
     ''' ------------------------------------------------------------------------
-    Private Function AirSupportThreads(Team As Integer) As String
+    Private Function AirSupportThreats(Team As Integer) As String
         Dim i As Integer, j As Integer, k As Integer, Idx As Integer
         Dim Entity As Integer, Domain As Integer, [Class] As Integer
         Dim VehName As String
         Dim Unique As Boolean
         Dim AirList As String = ""
-        Dim Threads() As String = {}
+        Dim Threats() As String = {}
 
         If IsNothing(fclsMain.SquadronTable) Then Return AirList
 
@@ -424,32 +424,32 @@ Partial Public Class cntDataCard
                         [Class] = 10 Or [Class] = 11 Or [Class] = 13 Or [Class] = 13 Then
                         Unique = True
                         'check if this vehicle name has been recognized before
-                        For k = 0 To Threads.Length - 1
-                            If Threads(k) = VehName Then Unique = False
+                        For k = 0 To Threats.Length - 1
+                            If Threats(k) = VehName Then Unique = False
                         Next k
                         If Unique Then
-                            'add it to the thread list
-                            If Threads.Length = 0 Then
-                                Array.Resize(Threads, 1)
+                            'add it to the threat list
+                            If Threats.Length = 0 Then
+                                Array.Resize(Threats, 1)
                             Else
-                                Array.Resize(Threads, Threads.Length + 1)
+                                Array.Resize(Threats, Threats.Length + 1)
                             End If
-                            Threads(Threads.Length - 1) = VehName
+                            Threats(Threats.Length - 1) = VehName
                         End If
                     End If
                 End If
             End If
         Next i
 
-        'sort the list of thread names
-        Array.Sort(Threads)
+        'sort the list of threat names
+        Array.Sort(Threats)
         'merge the array to a string list
         AirList = ""
-        For k = 0 To Threads.Length - 1
-            If k = Threads.Length - 1 Then
-                AirList &= Threads(k)
+        For k = 0 To Threats.Length - 1
+            If k = Threats.Length - 1 Then
+                AirList &= Threats(k)
             Else
-                AirList &= Threads(k) & ", "
+                AirList &= Threats(k) & ", "
             End If
         Next k
         Return AirList
@@ -457,18 +457,18 @@ Partial Public Class cntDataCard
 
     ''' ------------------------------------------------------------------------
     ''' <summary>
-    ''' Build a string with known air helicopter thread
+    ''' Build a string with known air helicopter threat
     ''' </summary>
     ''' <param name="Team"></param>
     ''' <returns></returns>
     ''' ------------------------------------------------------------------------
-    Private Function AirHeloThreads(Team As Integer) As String
+    Private Function AirHeloThreats(Team As Integer) As String
         Dim i As Integer, j As Integer, k As Integer, Idx As Integer
         Dim Entity As Integer, Domain As Integer, [Class] As Integer
         Dim VehName As String
         Dim Unique As Boolean
         Dim AirList As String = ""
-        Dim Threads() As String = {}
+        Dim Threats() As String = {}
 
         If IsNothing(fclsMain.SquadronTable) Then Return AirList
 
@@ -483,32 +483,32 @@ Partial Public Class cntDataCard
                     If [Class] = 4 Or [Class] = 12 Or [Class] = 14 Then
                         Unique = True
                         'check if this vehicle name has been recognized before
-                        For k = 0 To Threads.Length - 1
-                            If Threads(k) = VehName Then Unique = False
+                        For k = 0 To Threats.Length - 1
+                            If Threats(k) = VehName Then Unique = False
                         Next k
                         If Unique Then
-                            'add it to the thread list
-                            If Threads.Length = 0 Then
-                                Array.Resize(Threads, 1)
+                            'add it to the threat list
+                            If Threats.Length = 0 Then
+                                Array.Resize(Threats, 1)
                             Else
-                                Array.Resize(Threads, Threads.Length + 1)
+                                Array.Resize(Threats, Threats.Length + 1)
                             End If
-                            Threads(Threads.Length - 1) = VehName
+                            Threats(Threats.Length - 1) = VehName
                         End If
                     End If
                 End If
             End If
         Next i
 
-        'sort the list of thread names
-        Array.Sort(Threads)
+        'sort the list of threat names
+        Array.Sort(Threats)
         'merge the array to a string list
         AirList = ""
-        For k = 0 To Threads.Length - 1
-            If k = Threads.Length - 1 Then
-                AirList &= Threads(k)
+        For k = 0 To Threats.Length - 1
+            If k = Threats.Length - 1 Then
+                AirList &= Threats(k)
             Else
-                AirList &= Threads(k) & ", "
+                AirList &= Threats(k) & ", "
             End If
         Next k
         Return AirList

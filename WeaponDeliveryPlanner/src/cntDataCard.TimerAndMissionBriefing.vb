@@ -420,14 +420,14 @@ Partial Public Class cntDataCard
         txtBrfIntel8.Text = ""
         txtBrfIntel9.Text = ""
 
-        sGndThreat = GndThreads(fclsMain.SelTeam)
+        sGndThreat = GndThreats(fclsMain.SelTeam)
         If sGndThreat <> "" Then
             txtBrfIntel1.Text = "Ground threats: " & sGndThreat
         Else
             txtBrfIntel1.Text = ""
         End If
         'sAirThreat is a long string too, we split this in a field of max 7 entries per line
-        sAirThreat = AirThreads(fclsMain.SelTeam)
+        sAirThreat = AirThreats(fclsMain.SelTeam)
         Dim sArray() As String
 
         sArray = Split(sAirThreat, ",")
@@ -465,7 +465,7 @@ Partial Public Class cntDataCard
         ' Each later category takes the first empty box. The Else box is the lowest it can need,
         ' since ground plus split air use at most three boxes. Bombers reach Intel5, support
         ' Intel6 and helicopters Intel7; Intel8 and Intel9 are never written here.
-        sAirBombThreat = AirFighterBomberThreads(fclsMain.SelTeam)
+        sAirBombThreat = AirFighterBomberThreats(fclsMain.SelTeam)
         If sAirBombThreat <> "" Then
             If txtBrfIntel1.Text = "" Then
                 txtBrfIntel1.Text = "Fighter Bomber: " & sAirBombThreat
@@ -478,7 +478,7 @@ Partial Public Class cntDataCard
             End If
         End If
 
-        sBomberThreat = AirBomberThreads(fclsMain.SelTeam)
+        sBomberThreat = AirBomberThreats(fclsMain.SelTeam)
         If sBomberThreat <> "" Then
             If txtBrfIntel1.Text = "" Then
                 txtBrfIntel1.Text = "Bombers: " & sBomberThreat
@@ -493,7 +493,7 @@ Partial Public Class cntDataCard
             End If
         End If
 
-        sSupportThreat = AirSupportThreads(fclsMain.SelTeam)
+        sSupportThreat = AirSupportThreats(fclsMain.SelTeam)
         If sSupportThreat <> "" Then
             If txtBrfIntel1.Text = "" Then
                 txtBrfIntel1.Text = "Support: " & sSupportThreat
@@ -510,7 +510,7 @@ Partial Public Class cntDataCard
             End If
         End If
 
-        sHeloThreat = AirHeloThreads(fclsMain.SelTeam)
+        sHeloThreat = AirHeloThreats(fclsMain.SelTeam)
         If sHeloThreat <> "" Then
             If txtBrfIntel1.Text = "" Then
                 txtBrfIntel1.Text = "Heli: " & sHeloThreat
