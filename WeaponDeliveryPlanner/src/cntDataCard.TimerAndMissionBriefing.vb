@@ -129,7 +129,7 @@ Partial Public Class cntDataCard
         If TgtColType = -1 Then Exit Sub
 
         Dim tmpAction As Integer
-        Dim cSto As New clsCoordinates
+        Dim objCoordinates As New clsCoordinates
         Dim TgtFeet As Double
         Dim TgtEast As Double
         Dim TgtCoord As String
@@ -161,18 +161,18 @@ Partial Public Class cntDataCard
             TgtEast = (fclsMain.ObjectiveTable(ObjNr).x + 0.5F) * P.KM_TO_FT
             TgtFeet = TgtFeet + fclsMain.FeatureEntryDataTable(FeatureNr).Offset.y
             TgtEast = TgtEast + fclsMain.FeatureEntryDataTable(FeatureNr).Offset.x
-            TgtCoord = cSto.FeetToCoords(TgtFeet, TgtEast)
-            tmpNorth = cSto.GetNorthDeg(TgtCoord)
-            tmpEast = cSto.GetEastDeg(TgtCoord)
+            TgtCoord = objCoordinates.FeetToCoords(TgtFeet, TgtEast)
+            tmpNorth = objCoordinates.GetNorthDeg(TgtCoord)
+            tmpEast = objCoordinates.GetEastDeg(TgtCoord)
 
             SetTargetSTPTs(STPT, TgtFeet, TgtEast, tmpNorth, tmpEast)
             ' The objective number is read again from the stored TargetID to refresh the target
             ' panels.
-            Dim dummy As Integer = fclsMain.GetObjNr(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(STPT).TargetID)
-            Dim dummyTgtBld As Integer = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(STPT).TargetBuilding
+            Dim TgtObjNr As Integer = fclsMain.GetObjNr(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(STPT).TargetID)
+            Dim TgtBld As Integer = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(STPT).TargetBuilding
             ' If the same steerpoint is both primary and secondary, both panels are refreshed.
-            If STPT = Me.PriStrikeStpt Then FillPriTarget(True, dummy, dummyTgtBld)
-            If STPT = Me.SecStrikeStpt Then FillSecTarget(True, dummy, dummyTgtBld)
+            If STPT = Me.PriStrikeStpt Then FillPriTarget(True, TgtObjNr, TgtBld)
+            If STPT = Me.SecStrikeStpt Then FillSecTarget(True, TgtObjNr, TgtBld)
         End If
         ' A form shown with ShowDialog is not disposed when it closes, so it is released here
         ' after both OK and cancel.
