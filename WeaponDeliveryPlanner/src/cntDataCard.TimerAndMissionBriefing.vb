@@ -235,13 +235,13 @@ Partial Public Class cntDataCard
 
     Private Function GetDecimal(ByVal Number As Single)
 
-        Dim afHele As Integer
-        Dim tafSec As Integer
-        afHele = CInt(Int(Number))
+        Dim WholePart As Integer
+        Dim Decimals As Integer
+        WholePart = CInt(Int(Number))
         ' Assigning to an Integer rounds to the nearest whole number, which absorbs Single error:
         ' (2.49 - 2) * 100 comes out a hair off 49 and still gives 49.
-        tafSec = (Number - afHele) * 100
-        Return tafSec
+        Decimals = (Number - WholePart) * 100
+        Return Decimals
 
     End Function
 
