@@ -540,15 +540,15 @@ Partial Public Class cntDataCard
     ''' the performance weights are then taken from its vehicle data before the fuel is set.
     ''' </summary>
     Private Sub SetLoadout()
-        Dim iDIA As New fclsLoadout
-        iDIA.Version = blnVersion
-        iDIA.DoClose = True
-        iDIA.Visible = False
+        Dim frmLoadout As New fclsLoadout
+        frmLoadout.Version = blnVersion
+        frmLoadout.DoClose = True
+        frmLoadout.Visible = False
 
-        iDIA.PilotSeat = SelPilotSeat
+        frmLoadout.PilotSeat = SelPilotSeat
 
-        iDIA.ShowDialog()
-        iDIA.Dispose()
+        frmLoadout.ShowDialog()
+        frmLoadout.Dispose()
 
         If IsF16(fclsMain.GetFlightVehId(fclsMain.SelFlightNr)) = False Then
             Dim vehicle As String = fclsMain.GetFlightVehName(fclsMain.GetFlightNr(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.CampaignBase).id))
