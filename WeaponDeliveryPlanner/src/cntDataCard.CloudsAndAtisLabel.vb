@@ -232,8 +232,8 @@ Partial Public Class cntDataCard
         If fclsMain.FlightTable.Length <= fclsMain.SelFlightNr Then fclsMain.SelFlightNr = 0
         ' Grid coordinates 0–1024 are scaled to a 128 × 128 cell map; the cell index is row-major,
         ' Y * 128 + X.
-        Dim X As Integer = CInt(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridX / 1024 * 128)
-        Dim Y As Integer = CInt(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridY / 1024 * 128)
+        Dim X As Integer = CInt(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX / 1024 * 128)
+        Dim Y As Integer = CInt(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridY / 1024 * 128)
         Dim TmpCell As Integer = Y * 128 + X
 
         ' This overwrites the type-0 table entry with the cell at the flight's first waypoint, so
@@ -275,8 +275,8 @@ Partial Public Class cntDataCard
     Private Function CheckCavokAF() As Boolean
         Dim TmpCavok As Boolean = False
         If fclsMain.FlightTable.Length <= fclsMain.SelFlightNr Then fclsMain.SelFlightNr = 0
-        Dim X As Integer = CInt(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridX / 1024 * 128)
-        Dim Y As Integer = CInt(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridY / 1024 * 128)
+        Dim X As Integer = CInt(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX / 1024 * 128)
+        Dim Y As Integer = CInt(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridY / 1024 * 128)
         Dim TmpCell As Integer = Y * 128 + X
 
         Dim Type As Integer = fclsMain.CellState(TmpCell).Type

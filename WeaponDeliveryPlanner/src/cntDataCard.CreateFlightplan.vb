@@ -42,9 +42,9 @@ Partial Public Class cntDataCard
             ' x indexes FlightPlan, tblCampSTPT and tblMissionSTPT as well as the waypoints, so
             ' each must be at least as long as the unit's waypoint list. Any exception ends the
             ' whole build in the Catch below.
-            For x = 0 To CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints.Length - 1
+            For x = 0 To fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints.Length - 1
 
-                FlightPlan(x).Action = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).Action
+                FlightPlan(x).Action = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).Action
                 'section to actuate the ActionButton on every
                 'class of weapon delivery if a Primary STPT is triggered
                 'the rest is ignored
@@ -56,16 +56,16 @@ Partial Public Class cntDataCard
                     If PriStrikeStpt = -1 Then
                         'only the first strike is used =primary
                         PriStrikeStpt = x
-                        z = fclsMain.GetObjNr(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).TargetID)
+                        z = fclsMain.GetObjNr(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).TargetID)
                         If z <> -1 Then
-                            y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).TargetBuilding
+                            y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).TargetBuilding
                             Call FillPriTarget(True, z, y)
                         End If
                     ElseIf SecStrikeStpt = -1 Then
                         SecStrikeStpt = x
-                        z = fclsMain.GetObjNr(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).TargetID)
+                        z = fclsMain.GetObjNr(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).TargetID)
                         If z <> -1 Then
-                            y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).TargetBuilding
+                            y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).TargetBuilding
                             Call FillSecTarget(True, z, y)
                         End If
                     ElseIf TerStrikeStpt = -1 Then
@@ -88,17 +88,17 @@ Partial Public Class cntDataCard
                     fclsMain.cntTOSS.STPTChange()
                 End If
 
-                FlightPlan(x).Arrive = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).Arrive
-                FlightPlan(x).Depart = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).Depart
+                FlightPlan(x).Arrive = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).Arrive
+                FlightPlan(x).Depart = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).Depart
                 'Calc heading,distance and Speed, based on the distance
                 'with the waypoint before
 
                 If x <> 0 Then
-                    PointA.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x - 1).GridX
-                    PointA.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x - 1).GridY
+                    PointA.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x - 1).GridX
+                    PointA.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x - 1).GridY
                     'point b is the next waypoint
-                    PointB.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).GridX
-                    PointB.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).GridY
+                    PointB.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).GridX
+                    PointB.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).GridY
 
                     ' A waypoint at grid 0,0 ends the loop and later entries keep their cleared
                     ' values, although the fuel pass below still walks numWaypoints.
@@ -135,27 +135,27 @@ Partial Public Class cntDataCard
                     ' is later than the start; any other leg gets 999.
                     If ATime > DTime Then Dspeed = Speed(fTemp, DTime, ATime) Else Dspeed = 999
                     If FlightPlan(x).Action = 7 Then
-                        DAlt = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x - 1).GridZ * 10
+                        DAlt = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x - 1).GridZ * 10
                         DAlt = DAlt / 2
-                    Else : DAlt = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).GridZ * 10
+                    Else : DAlt = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).GridZ * 10
                     End If
                     FlightPlan(x).Speed = RoundSpeed(Dspeed)
 
                 End If
                 'Altitude is transformed to BMS Units
-                FlightPlan(x).Alt = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).GridZ * 10
+                FlightPlan(x).Alt = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).GridZ * 10
                 'Formation is stored 
-                FlightPlan(x).Formation = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).Formation
+                FlightPlan(x).Formation = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).Formation
 
                 intTemp1 = fclsMain.cntPerformance.TasToIas(FlightPlan(x).Speed, FlightPlan(x).Alt)
                 If Precision = True Then
                     fclsMain.cntDTC.GetCampFile()
                 Else
                     'convert km to feet and round on top
-                    fclsMain.tblCampSTPT(x).FalconX = (CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).GridY + 0.5) * P.KM_TO_FT
-                    fclsMain.tblCampSTPT(x).FalconY = (CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).GridX + 0.5) * P.KM_TO_FT
-                    fclsMain.tblCampSTPT(x).FalconZ = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).GridZ * 10
-                    fclsMain.tblCampSTPT(x).Action = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(x).Action
+                    fclsMain.tblCampSTPT(x).FalconX = (fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).GridY + 0.5) * P.KM_TO_FT
+                    fclsMain.tblCampSTPT(x).FalconY = (fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).GridX + 0.5) * P.KM_TO_FT
+                    fclsMain.tblCampSTPT(x).FalconZ = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).GridZ * 10
+                    fclsMain.tblCampSTPT(x).Action = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(x).Action
                     fclsMain.tblCampSTPT(x).Distance = FlightPlan(x).Distance
                     fclsMain.tblCampSTPT(x).Track = FlightPlan(x).Heading
                     'Missionfile is not available, so fill it also
@@ -222,8 +222,8 @@ Partial Public Class cntDataCard
             ' 5000 ft, 15 up to 25000 ft and 10 above. An action-4 waypoint restarts the sum at
             ' AltnFuel. Example: AltnFuel 1500 and a 40 nm last leg at 20000 ft give 1500 at the
             ' last waypoint and 2100 at the one before.
-            For y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints - 1 To 0 Step -1
-                If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(y).Action = 4 Then FuelTotal = AltnFuel
+            For y = fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints - 1 To 0 Step -1
+                If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(y).Action = 4 Then FuelTotal = AltnFuel
                 FlightPlan(y).Fuel = FuelTotal
                 If FlightPlan(y).Alt <= 5000 Then 'enter the fuel consumption in the flightplan 20lbs per nm if Alt below 5kft
                     FuelTotal = FuelTotal + (20 * FlightPlan(y).Distance)
@@ -445,10 +445,10 @@ Partial Public Class cntDataCard
         Dim WPTIndex, Lastwpt As Integer
         Dim WPTAct As Integer
         'assumin that the first waypoint is half the total count find the first strike waypoint
-        Lastwpt = (CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints.Length / 2)
+        Lastwpt = (fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints.Length / 2)
         'Actions >=9 are the possible bombing action number
-        For WPTIndex = 0 To (CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints.Length - 1)
-            WPTAct = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(WPTIndex).Action
+        For WPTIndex = 0 To (fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints.Length - 1)
+            WPTAct = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(WPTIndex).Action
             If WPTAct >= 9 Then
                 'we got it!
                 Lastwpt = WPTIndex

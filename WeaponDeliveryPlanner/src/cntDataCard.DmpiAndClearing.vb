@@ -95,7 +95,7 @@ Partial Public Class cntDataCard
 		If fclsMain.SelFlightNr = -1 Then
 			Exit Sub
 		End If
-		If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints.Length <= 1 Then
+		If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints.Length <= 1 Then
 			Exit Sub
 		End If
 
@@ -105,7 +105,7 @@ Partial Public Class cntDataCard
 			Dim frmTgt As fclsTargetSelection = New fclsTargetSelection
 			Dim retval As DialogResult = frmTgt.ShowDialog()
 			If retval = DialogResult.OK Then
-				uid = CType(fclsMain.ObjectiveTable(frmTgt.SelObjective), DorveTo.CampaignBase).id
+				uid = fclsMain.ObjectiveTable(frmTgt.SelObjective).id
                 ObjID = fclsMain.GetObjNr(uid)
                 ObjNr = frmTgt.TgtBld
 				ok = False
@@ -117,7 +117,7 @@ Partial Public Class cntDataCard
 		Else
 			' The target comes from the strike waypoint itself. Building selection and the
 			' coordinate update only happen in this branch.
-			uid = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(PriStrikeStpt).TargetID
+			uid = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(PriStrikeStpt).TargetID
             ok = True
 		End If
 
@@ -148,13 +148,13 @@ Partial Public Class cntDataCard
 						frmFed.SelObj = ObjType
 						frmFed.SelObjective = TargetNr
 						' The dialog opens on the building currently stored on the waypoint.
-						frmFed.TgtBld = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(PriStrikeStpt).TargetBuilding
+						frmFed.TgtBld = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(PriStrikeStpt).TargetBuilding
                         Dim val As DialogResult = frmFed.ShowDialog()
 						' The building index is written to the waypoint before the coordinates are
 						' worked out. CByte throws if the index is outside 0..255.
 						If val = DialogResult.OK Then
 							'save info to waypoint
-							CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(PriStrikeStpt).TargetBuilding = CByte(frmFed.TgtBld)
+							fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(PriStrikeStpt).TargetBuilding = CByte(frmFed.TgtBld)
 
 							Dim f_refpt As Integer
                             Dim strDMPI_LatLon, DMPI_Lat, DMPI_Long As String
@@ -167,8 +167,8 @@ Partial Public Class cntDataCard
 							' The objective's x and y are swapped on purpose: DMPI_X comes from .y
 							' and DMPI_Y from .x. Adding 0.5 moves to the middle of the kilometre
 							' cell. Example: y = 100 gives 100.5 * KM_TO_FT feet.
-							DMPI_X = (CType(fclsMain.ObjectiveTable(TargetNr), DorveTo.CampaignBase).y + 0.5F) * P.KM_TO_FT
-							DMPI_Y = (CType(fclsMain.ObjectiveTable(TargetNr), DorveTo.CampaignBase).x + 0.5F) * P.KM_TO_FT
+							DMPI_X = (fclsMain.ObjectiveTable(TargetNr).y + 0.5F) * P.KM_TO_FT
+							DMPI_Y = (fclsMain.ObjectiveTable(TargetNr).x + 0.5F) * P.KM_TO_FT
 							' Despite their names, DMPI_Alt and DMPI_Heading hold the two
 							' horizontal positions in feet: objective centre plus the building's
 							' offset, again with y and x crossed.
@@ -214,7 +214,7 @@ Partial Public Class cntDataCard
 		If fclsMain.SelFlightNr = -1 Then
 			Exit Sub
 		End If
-		If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints.Length <= 1 Then
+		If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints.Length <= 1 Then
 			Exit Sub
 		End If
 
@@ -224,7 +224,7 @@ Partial Public Class cntDataCard
 			Dim retval As DialogResult = frmTgt.ShowDialog()
 
 			If retval = DialogResult.OK Then
-				uid = CType(fclsMain.ObjectiveTable(frmTgt.SelObjective), DorveTo.CampaignBase).id
+				uid = fclsMain.ObjectiveTable(frmTgt.SelObjective).id
                 ObjID = fclsMain.GetObjNr(uid)
                 ObjNr = frmTgt.TgtBld
 				ok = False
@@ -234,7 +234,7 @@ Partial Public Class cntDataCard
 				Exit Sub
 			End If
 		Else
-			uid = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(SecStrikeStpt).TargetID
+			uid = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(SecStrikeStpt).TargetID
             ok = True
 		End If
 
@@ -261,12 +261,12 @@ Partial Public Class cntDataCard
 						frmFed.SelectTgt = True
 						frmFed.SelObj = ObjType
 						frmFed.SelObjective = TargetNr
-						frmFed.TgtBld = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(SecStrikeStpt).TargetBuilding
+						frmFed.TgtBld = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(SecStrikeStpt).TargetBuilding
 						Dim val As DialogResult = frmFed.ShowDialog()
 
 						If val = DialogResult.OK Then
 							'save info to waypoint
-							CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(SecStrikeStpt).TargetBuilding = CByte(frmFed.TgtBld)
+							fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(SecStrikeStpt).TargetBuilding = CByte(frmFed.TgtBld)
 
 							Dim f_refpt As Integer
                             Dim strDMPI_LatLon, DMPI_Lat, DMPI_Long As String
@@ -276,8 +276,8 @@ Partial Public Class cntDataCard
 							' Same feature offset, swapped-axis and half-cell rules as the primary
 							' target.
 							f_refpt = fclsMain.ObjectDataEntries(ObjType).FirstFeature + frmFed.TgtBld
-							DMPI_X = (CType(fclsMain.ObjectiveTable(TargetNr), DorveTo.CampaignBase).y + 0.5F) * P.KM_TO_FT
-							DMPI_Y = (CType(fclsMain.ObjectiveTable(TargetNr), DorveTo.CampaignBase).x + 0.5F) * P.KM_TO_FT
+							DMPI_X = (fclsMain.ObjectiveTable(TargetNr).y + 0.5F) * P.KM_TO_FT
+							DMPI_Y = (fclsMain.ObjectiveTable(TargetNr).x + 0.5F) * P.KM_TO_FT
 							DMPI_Alt = DMPI_X + fclsMain.FeatureEntryDataTable(f_refpt).Offset.y
 							DMPI_Heading = DMPI_Y + fclsMain.FeatureEntryDataTable(f_refpt).Offset.x
 							strDMPI_LatLon = objC.FeetToCoords(

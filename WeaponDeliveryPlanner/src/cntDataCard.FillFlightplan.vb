@@ -30,7 +30,7 @@ Partial Public Class cntDataCard
 
         ' The row tests below all compare against this count. It therefore also bounds which
         ' FlightPlan and waypoints indices are read.
-        Dim NrWaypoints As Byte = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints
+        Dim NrWaypoints As Byte = fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints
 
         ' With zero waypoints no row is written, but EnableSpeed and EnableFuel at the end still
         ' run.
@@ -38,8 +38,8 @@ Partial Public Class cntDataCard
             ' Waypoint 0's grid position is the fixed reference for every swing-mode bearing and
             ' distance. ActualWaypoint is never reassigned, so each row measures from the start
             ' point, not from the row before it.
-            ActualWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(0).GridX
-            ActualWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(0).GridY
+            ActualWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX
+            ActualWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridY
             lblAction1.Text = L.ActionString(FlightPlan(0).Action)
             ' Two leading spaces line a single time up with the "arrive-depart" ranges used in
             ' later rows.
@@ -56,8 +56,8 @@ Partial Public Class cntDataCard
             If blnSwingFlpn Then
                 ' Row 1 compares waypoint 0 with itself. Its swing formation cell shows the
                 ' placeholder whenever the rounded distance comes out as 0.
-                NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(0).GridX
-                NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(0).GridY
+                NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX
+                NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridY
                 offset = Heading(ActualWaypoint, NextWaypoint)
                 ' "#000" pads to at least three digits: a bearing of 5 becomes "005º", 45 becomes
                 ' "045º" and 270 stays "270º".
@@ -127,8 +127,8 @@ Partial Public Class cntDataCard
                 fclsMain.cntPerformance.ProgramFlow()
                 If blnSwingFlpn Then
                     ' In swing mode, bearing and distance run from waypoint 0 to waypoint 1.
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(1).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(1).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(1).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(1).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -198,8 +198,8 @@ Partial Public Class cntDataCard
 
                 ' The swing reference here is still waypoint 0, not waypoint 1.
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(2).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(2).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(2).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(2).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -259,8 +259,8 @@ Partial Public Class cntDataCard
                 ' This is the offset of waypoint 3 from the start point, not the length of the leg
                 ' from waypoint 2. The leg figures are in lblHdg4 and lblDist4.
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(3).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(3).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(3).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(3).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -318,8 +318,8 @@ Partial Public Class cntDataCard
                     lblAlt5.Text = CStr(FlightPlan(4).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(4).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(4).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(4).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(4).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -376,8 +376,8 @@ Partial Public Class cntDataCard
                     lblAlt6.Text = CStr(FlightPlan(5).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(5).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(5).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(5).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(5).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -434,8 +434,8 @@ Partial Public Class cntDataCard
                     lblAlt7.Text = CStr(FlightPlan(6).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(6).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(6).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(6).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(6).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -492,8 +492,8 @@ Partial Public Class cntDataCard
                     lblAlt8.Text = CStr(FlightPlan(7).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(7).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(7).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(7).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(7).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -553,8 +553,8 @@ Partial Public Class cntDataCard
                     lblAlt9.Text = CStr(FlightPlan(8).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(8).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(8).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(8).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(8).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -611,8 +611,8 @@ Partial Public Class cntDataCard
                     lblAlt10.Text = CStr(FlightPlan(9).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(9).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(9).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(9).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(9).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -669,8 +669,8 @@ Partial Public Class cntDataCard
                     lblAlt11.Text = CStr(FlightPlan(10).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(10).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(10).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(10).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(10).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -728,8 +728,8 @@ Partial Public Class cntDataCard
                     lblAlt12.Text = CStr(FlightPlan(11).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(11).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(11).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(11).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(11).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -786,8 +786,8 @@ Partial Public Class cntDataCard
                     lblAlt13.Text = CStr(FlightPlan(12).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(12).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(12).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(12).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(12).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -844,8 +844,8 @@ Partial Public Class cntDataCard
                     lblAlt14.Text = CStr(FlightPlan(13).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(13).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(13).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(13).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(13).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -902,8 +902,8 @@ Partial Public Class cntDataCard
                     lblAlt15.Text = CStr(FlightPlan(14).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(14).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(14).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(14).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(14).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -960,8 +960,8 @@ Partial Public Class cntDataCard
                     lblAlt16.Text = CStr(FlightPlan(15).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(15).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(15).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(15).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(15).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1018,8 +1018,8 @@ Partial Public Class cntDataCard
                     lblAlt17.Text = CStr(FlightPlan(16).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(16).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(16).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(16).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(16).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1076,8 +1076,8 @@ Partial Public Class cntDataCard
                     lblAlt18.Text = CStr(FlightPlan(17).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(17).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(17).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(17).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(17).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1134,8 +1134,8 @@ Partial Public Class cntDataCard
                     lblAlt19.Text = CStr(FlightPlan(18).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(18).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(18).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(18).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(18).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1192,8 +1192,8 @@ Partial Public Class cntDataCard
                     lblAlt20.Text = CStr(FlightPlan(19).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(19).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(19).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(19).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(19).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1250,8 +1250,8 @@ Partial Public Class cntDataCard
                     lblAlt21.Text = CStr(FlightPlan(20).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(20).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(20).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(20).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(20).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1308,8 +1308,8 @@ Partial Public Class cntDataCard
                     lblAlt22.Text = CStr(FlightPlan(21).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(21).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(21).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(21).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(21).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1366,8 +1366,8 @@ Partial Public Class cntDataCard
                     lblAlt23.Text = CStr(FlightPlan(22).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(22).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(22).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(22).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(22).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)
@@ -1425,8 +1425,8 @@ Partial Public Class cntDataCard
                     lblAlt24.Text = CStr(FlightPlan(23).Alt)
                 End If
                 If blnSwingFlpn Then
-                    NextWaypoint.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(23).GridX
-                    NextWaypoint.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(23).GridY
+                    NextWaypoint.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(23).GridX
+                    NextWaypoint.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(23).GridY
                     offset = Heading(ActualWaypoint, NextWaypoint)
                     strHeading = Format(offset, "#000") & "º"
                     flt = CType(Math.Round(Distance(ActualWaypoint, NextWaypoint) / P.NM_TO_FT, 0), Single)

@@ -150,7 +150,7 @@ Partial Public Class cntDataCard
 
         ' Box N only applies when the selected flight has at least N waypoints. For example, with
         ' numWaypoints = 5, boxes 2 to 5 recalculate and box 6 is blanked.
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 2 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 2 Then
             ' The text is passed as typed, with the box number as the waypoint the recalculation
             ' starts from. IsNumeric has already accepted it, but it is not rounded or
             ' range-checked here.
@@ -174,11 +174,11 @@ Partial Public Class cntDataCard
 
         ' The same waypoint-count rule as box 2: box 3 needs at least 3 waypoints or it is
         ' blanked.
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 3 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 3 Then
             ' Box N reads waypoints(N - 2), which is two below its own number. For example, box 3
             ' reads waypoints(1) and box 22 reads waypoints(20). Any change to how boxes map to
             ' waypoints must keep this offset in step.
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(1).Action <> 7 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(1).Action <> 7 Then
                 ' When the Action is 7, the typed value stays in the box but no recalculation
                 ' happens and nothing is cleared, unlike the too-few-waypoints case.
                 Call CalculateFuel(txtFuel3.Text, 3)
@@ -199,10 +199,10 @@ Partial Public Class cntDataCard
         If txtFuel4.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel4.Text) Then txtFuel4.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 4 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 4 Then
             ' The index is the box number minus two, not minus one. Copying a handler for another
             ' box needs both the count and this index updated.
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(2).Action <> 7 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(2).Action <> 7 Then
                 Call CalculateFuel(txtFuel4.Text, 4)
             End If
         Else
@@ -217,8 +217,8 @@ Partial Public Class cntDataCard
         If txtFuel5.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel5.Text) Then txtFuel5.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 5 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(3).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 5 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(3).Action <> 7 Then
                 Call CalculateFuel(txtFuel5.Text, 5)
             End If
         Else
@@ -233,8 +233,8 @@ Partial Public Class cntDataCard
         If txtFuel6.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel6.Text) Then txtFuel6.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 6 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(4).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 6 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(4).Action <> 7 Then
                 Call CalculateFuel(txtFuel6.Text, 6)
             End If
         Else
@@ -249,8 +249,8 @@ Partial Public Class cntDataCard
         If txtFuel7.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel7.Text) Then txtFuel7.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 7 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(5).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 7 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(5).Action <> 7 Then
                 Call CalculateFuel(txtFuel7.Text, 7)
             End If
         Else
@@ -265,8 +265,8 @@ Partial Public Class cntDataCard
         If txtFuel8.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel8.Text) Then txtFuel8.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 8 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(6).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 8 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(6).Action <> 7 Then
                 Call CalculateFuel(txtFuel8.Text, 8)
             End If
         Else
@@ -281,8 +281,8 @@ Partial Public Class cntDataCard
         If txtFuel9.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel9.Text) Then txtFuel9.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 9 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(7).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 9 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(7).Action <> 7 Then
                 Call CalculateFuel(txtFuel9.Text, 9)
             End If
         Else
@@ -304,8 +304,8 @@ Partial Public Class cntDataCard
         ' FlightTable(SelFlightNr) is cast to DorveTo.Unit on each access. The flight is looked
         ' up again rather than held, so a change of selected flight between the two checks would
         ' be seen by the second one.
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 10 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(8).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 10 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(8).Action <> 7 Then
                 Call CalculateFuel(txtFuel10.Text, 10)
             End If
         Else
@@ -320,8 +320,8 @@ Partial Public Class cntDataCard
         If txtFuel11.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel11.Text) Then txtFuel11.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 11 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(9).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 11 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(9).Action <> 7 Then
                 Call CalculateFuel(txtFuel11.Text, 11)
             End If
         Else
@@ -336,8 +336,8 @@ Partial Public Class cntDataCard
         If txtFuel12.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel12.Text) Then txtFuel12.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 12 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(10).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 12 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(10).Action <> 7 Then
                 Call CalculateFuel(txtFuel12.Text, 12)
             End If
         Else
@@ -352,8 +352,8 @@ Partial Public Class cntDataCard
         If txtFuel13.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel13.Text) Then txtFuel13.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 13 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(11).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 13 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(11).Action <> 7 Then
                 Call CalculateFuel(txtFuel13.Text, 13)
             End If
         Else
@@ -368,8 +368,8 @@ Partial Public Class cntDataCard
         If txtFuel14.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel14.Text) Then txtFuel14.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 14 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(12).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 14 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(12).Action <> 7 Then
                 Call CalculateFuel(txtFuel14.Text, 14)
             End If
         Else
@@ -384,8 +384,8 @@ Partial Public Class cntDataCard
         If txtFuel15.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel15.Text) Then txtFuel15.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 15 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(13).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 15 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(13).Action <> 7 Then
                 Call CalculateFuel(txtFuel15.Text, 15)
             End If
         Else
@@ -400,8 +400,8 @@ Partial Public Class cntDataCard
         If txtFuel16.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel16.Text) Then txtFuel16.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 16 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(14).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 16 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(14).Action <> 7 Then
                 Call CalculateFuel(txtFuel16.Text, 16)
             End If
         Else
@@ -416,8 +416,8 @@ Partial Public Class cntDataCard
         If txtFuel17.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel17.Text) Then txtFuel17.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 17 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(15).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 17 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(15).Action <> 7 Then
                 Call CalculateFuel(txtFuel17.Text, 17)
             End If
         Else
@@ -431,8 +431,8 @@ Partial Public Class cntDataCard
         If txtFuel18.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel18.Text) Then txtFuel18.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 18 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(16).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 18 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(16).Action <> 7 Then
                 Call CalculateFuel(txtFuel18.Text, 18)
             End If
         Else
@@ -446,8 +446,8 @@ Partial Public Class cntDataCard
         If txtFuel19.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel19.Text) Then txtFuel19.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 19 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(17).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 19 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(17).Action <> 7 Then
                 Call CalculateFuel(txtFuel19.Text, 19)
             End If
         Else
@@ -462,8 +462,8 @@ Partial Public Class cntDataCard
         If txtFuel20.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel20.Text) Then txtFuel20.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 20 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(18).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 20 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(18).Action <> 7 Then
                 Call CalculateFuel(txtFuel20.Text, 20)
             End If
         Else
@@ -478,8 +478,8 @@ Partial Public Class cntDataCard
         If txtFuel21.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel21.Text) Then txtFuel21.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 21 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(19).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 21 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(19).Action <> 7 Then
                 Call CalculateFuel(txtFuel21.Text, 21)
             End If
         Else
@@ -497,8 +497,8 @@ Partial Public Class cntDataCard
         If txtFuel22.Text = "" Then Exit Sub
         If Not IsNumeric(txtFuel22.Text) Then txtFuel22.Text = 0 : Exit Sub
 
-        If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).numWaypoints >= 22 Then
-            If CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(20).Action <> 7 Then
+        If fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints >= 22 Then
+            If fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(20).Action <> 7 Then
                 Call CalculateFuel(txtFuel22.Text, 22)
             End If
         Else

@@ -26,8 +26,8 @@ Partial Public Class cntDataCard
             Exit Sub
         End If
 
-        Dim totalStart As UInt32 = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(0).Depart
-        Dim totalEnd As UInt32 = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.Unit).waypoints(fclsMain.SelFlightArrStpt).Arrive
+        Dim totalStart As UInt32 = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).Depart
+        Dim totalEnd As UInt32 = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(fclsMain.SelFlightArrStpt).Arrive
 
         Dim firstIdx As Integer = -1
         Dim secondIdx As Integer = -1
@@ -551,7 +551,7 @@ Partial Public Class cntDataCard
         frmLoadout.Dispose()
 
         If IsF16(fclsMain.GetFlightVehId(fclsMain.SelFlightNr)) = False Then
-            Dim vehicle As String = fclsMain.GetFlightVehName(fclsMain.GetFlightNr(CType(fclsMain.FlightTable(fclsMain.SelFlightNr), DorveTo.CampaignBase).id))
+            Dim vehicle As String = fclsMain.GetFlightVehName(fclsMain.GetFlightNr(fclsMain.FlightTable(fclsMain.SelFlightNr).id))
             Dim VCD_ID As Integer = fclsMain.GetVCDIDfromName(vehicle)
             fclsMain.cntPerformance.intEmpty = CInt(fclsMain.VehicleDataEntries(VCD_ID).EmptyWt)
             fclsMain.cntPerformance.intIntFuel = CInt(fclsMain.VehicleDataEntries(VCD_ID).FuelWt)

@@ -53,7 +53,7 @@ Partial Public Class cntDataCard
 
         ' Every report on the card uses the first waypoint's departure time, including the reports
         ' for the target and alternate.
-        tmpMissionTime = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).Depart
+        tmpMissionTime = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).Depart
 
         'Topics as taf, metar, astro, notams, tacan etc
         StartX = MyFont.Height * 2
@@ -75,8 +75,8 @@ Partial Public Class cntDataCard
 
         i = TargetStpt()
 
-        TargetLoc.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(i).GridX
-        TargetLoc.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(i).GridY
+        TargetLoc.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(i).GridX
+        TargetLoc.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(i).GridY
 
         ' Target reports get -1 as the objective index, the same value GetObjNrFromCampId gives
         ' when no objective matches.
@@ -122,18 +122,18 @@ Partial Public Class cntDataCard
         objX = fclsMain.GetObjNrFromCampId(tblApt(0).CampId)
 
         If objX = -1 Then
-            TargetID = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).TargetID
+            TargetID = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).TargetID
             tmpStr = fclsMain.GetObjTName(TargetID)
-            TargetLoc.X = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridX
-            TargetLoc.Y = CType(fclsMain.FlightTable(fclsMain.SelFlightNr), Unit).waypoints(0).GridY
+            TargetLoc.X = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX
+            TargetLoc.Y = fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridY
             ' tgtLoc keeps the departure position for the radius search below, because TargetLoc
             ' is overwritten by the alternate and by each objective in the scan.
             tgtLoc.X = TargetLoc.X
             tgtLoc.Y = TargetLoc.Y
         Else
             tmpStr = WxAptName(objX)
-            TargetLoc.X = CType(fclsMain.ObjectiveTable(objX), CampaignBase).X
-            TargetLoc.Y = CType(fclsMain.ObjectiveTable(objX), CampaignBase).Y
+            TargetLoc.X = fclsMain.ObjectiveTable(objX).X
+            TargetLoc.Y = fclsMain.ObjectiveTable(objX).Y
             tgtLoc.X = TargetLoc.X
             tgtLoc.Y = TargetLoc.Y
         End If
@@ -175,8 +175,8 @@ Partial Public Class cntDataCard
         ' fallback here.
         d = fclsMain.GetObjNrFromCampId(tblApt(2).CampId)
 
-        TargetLoc.X = CType(fclsMain.ObjectiveTable(d), CampaignBase).X
-        TargetLoc.Y = CType(fclsMain.ObjectiveTable(d), CampaignBase).Y
+        TargetLoc.X = fclsMain.ObjectiveTable(d).X
+        TargetLoc.Y = fclsMain.ObjectiveTable(d).Y
 
         tmpStr = WxAptName(d)
 
@@ -221,7 +221,7 @@ Partial Public Class cntDataCard
             If IsNothing(fclsMain.ObjectiveTable(objx_1)) = False Then
                 ' The class table index is EntityType minus 100, so every objective present here
                 ' must have an EntityType of at least 100.
-                ClassNr = CType(fclsMain.ObjectiveTable(objx_1), CampaignBase).EntityType - 100
+                ClassNr = fclsMain.ObjectiveTable(objx_1).EntityType - 100
                 icls(0) = fclsMain.classTableEntries(ClassNr).vuClassData.classInfo_(0)
                 icls(1) = fclsMain.classTableEntries(ClassNr).vuClassData.classInfo_(1)
                 icls(2) = fclsMain.classTableEntries(ClassNr).vuClassData.classInfo_(2)
@@ -230,8 +230,8 @@ Partial Public Class cntDataCard
 
                 If (OwnSideOnly = True) Then
                     If (icls(0) = 3 And icls(1) = 4 And (icls(2) = 1 Or icls(2) = 2)) = True Then
-                        TargetLoc.X = CType(fclsMain.ObjectiveTable(objx_1), CampaignBase).X
-                        TargetLoc.Y = CType(fclsMain.ObjectiveTable(objx_1), CampaignBase).Y
+                        TargetLoc.X = fclsMain.ObjectiveTable(objx_1).X
+                        TargetLoc.Y = fclsMain.ObjectiveTable(objx_1).Y
                         ' CInt rounds the grid distance to the nearest whole number, so 199.6
                         ' becomes 200 and fails the strict test below.
                         dX = CInt(P.DistanceGrid(tgtLoc, TargetLoc))
@@ -249,8 +249,8 @@ Partial Public Class cntDataCard
         For k = 0 To NewObjCount - 1
 
             d = AirportList(k, 0)
-            TargetLoc.X = CType(fclsMain.ObjectiveTable(d), CampaignBase).X
-            TargetLoc.Y = CType(fclsMain.ObjectiveTable(d), CampaignBase).Y
+            TargetLoc.X = fclsMain.ObjectiveTable(d).X
+            TargetLoc.Y = fclsMain.ObjectiveTable(d).Y
             tmpStr = WxAptName(d)
 
             G.DrawString(tmpStr, BoldFont, txt, StartX, StartY)
