@@ -58,7 +58,7 @@ Partial Public Class cntDataCard
         If IsF16(fclsMain.GetFlightVehId(fclsMain.SelFlightNr)) = False Then
             ' For non-F16 flights, weights come from the lead vehicle's data entry. They must be
             ' set before FuelNonF16, which reads intIntFuel.
-            Dim strLead As String = fclsMain.GetFlightVehName(fclsMain.GetFlightNr(DirectCast(fclsMain.FlightTable(fclsMain.SelFlightNr), CampaignBase).id))
+            Dim strLead As String = fclsMain.GetFlightVehName(fclsMain.GetFlightNr(fclsMain.FlightTable(fclsMain.SelFlightNr).id))
             Dim VCDPos As Integer = fclsMain.GetVCDIDfromName(strLead)
             fclsMain.cntPerformance.intEmpty = fclsMain.VehicleDataEntries(VCDPos).EmptyWt
             fclsMain.cntPerformance.intIntFuel = fclsMain.VehicleDataEntries(VCDPos).FuelWt
