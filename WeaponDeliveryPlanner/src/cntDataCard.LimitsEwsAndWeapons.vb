@@ -439,7 +439,7 @@ Partial Public Class cntDataCard
             txtWpn_Ripple1.Text = fclsMain.cntDTC.mxtP1_Pulse.Text
         End If
 
-        fclsMain.CampAGB.Profile1.Release_Pulse = CInt(intProgPulse)
+        fclsMain.CampAGB.Profile1.Release_Pulse = intProgPulse
 
         ' And change font to red
         fclsMain.cntDTC.blnCallsignSaved = False
@@ -731,7 +731,7 @@ Partial Public Class cntDataCard
             txtWpn_Ripple2.Text = fclsMain.cntDTC.mxtP2_Pulse.Text
         End If
 
-        fclsMain.CampAGB.Profile2.Release_Pulse = CInt(intProgPulse)
+        fclsMain.CampAGB.Profile2.Release_Pulse = intProgPulse
 
         ' And change font to red
         fclsMain.cntDTC.blnCallsignSaved = False
