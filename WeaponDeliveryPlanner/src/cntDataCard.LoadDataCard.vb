@@ -836,9 +836,9 @@ skip10:
         'is there a swing?
         Dim strSwing As String
         Dim strMap As String
-        Dim intLocX As String
-        Dim intLocY As String
-        Dim intZoom As String
+        Dim strMapLocX As String
+        Dim strMapLocY As String
+        Dim strMapZoom As String
 
 
         ' The flag is stored inverted: a saved "True", "true" or "1" leaves blnSwingFlpn False,
@@ -1621,13 +1621,13 @@ skip10:
 
 
         strMap = ini.INIRead(fName, "Map", "LocX")
-        ' The intLocX, intLocY and intZoom variables hold strings and are converted only after the
+        ' The strMapLocX, strMapLocY and strMapZoom variables hold strings and are converted only after the
         ' IsNumeric checks below. A non-numeric entry keeps the current map point or zoom.
-        intLocX = strMap
+        strMapLocX = strMap
         strMap = ini.INIRead(fName, "Map", "LocY")
-        intLocY = strMap
+        strMapLocY = strMap
         strMap = ini.INIRead(fName, "Map", "Zoom")
-        intZoom = strMap
+        strMapZoom = strMap
 
         strMap = ini.INIRead(fName, "Map", "White")
         ' Only "True" or "1" checks the white map. "true" and any other value uncheck it.
@@ -1636,14 +1636,14 @@ skip10:
         Else
             fclsMain.chbWhiteMap.CheckState = CheckState.Unchecked
         End If
-        If IsNumeric(intLocX) Then
-            fclsMain.MapPoint.X = CInt(intLocX)
+        If IsNumeric(strMapLocX) Then
+            fclsMain.MapPoint.X = CInt(strMapLocX)
         End If
-        If IsNumeric(intLocY) Then
-            fclsMain.MapPoint.Y = CInt(intLocY)
+        If IsNumeric(strMapLocY) Then
+            fclsMain.MapPoint.Y = CInt(strMapLocY)
         End If
-        If IsNumeric(intZoom) Then
-            fclsMain.MapZoom = CDbl(intZoom)
+        If IsNumeric(strMapZoom) Then
+            fclsMain.MapZoom = CDbl(strMapZoom)
         End If
 
         ' ProgramFlow runs after all attack values, the steerpoint and the map view are set, so it
