@@ -208,10 +208,9 @@ Partial Public Class cntDataCard
         ' -1 means no vehicle.
         If vhlNr = -1 Then Return False
         Dim VehName As String = L.FixName(fclsMain.VehicleDataEntries(vhlNr).Name)
-        Dim Sstr As String = "F-16"
         ' Matches "F-16" anywhere in the name, so any name containing it counts. A nonzero InStr
         ' position converts to True.
-        If InStr(VehName, Sstr) Then
+        If InStr(VehName, "F-16") Then
             Return True
         Else
             Return False
