@@ -134,9 +134,9 @@ Public Class clsSortData
                 ' Takes the last 11 characters, so a space before the tag is trimmed off. For
                 ' example, "Strike (Diverted)" has 17 characters, so Mid(s, 7, 17) gives "
                 ' (Diverted)", and Mid(s, 1, 7) below gives "Strike ".
-                Dim test As String = Mid(sTmp2, sTmp2.Length - 10, sTmp2.Length)
-                test = Trim(test)
-                If test = "(Diverted)" Then
+                Dim Tail As String = Mid(sTmp2, sTmp2.Length - 10, sTmp2.Length)
+                Tail = Trim(Tail)
+                If Tail = "(Diverted)" Then
                     sTmp2 = Mid(sTmp2, 1, sTmp2.Length - 10)
                     sTmp2 = Trim(sTmp2)
                 End If
