@@ -6,7 +6,7 @@ Partial Public Class cntDataCard
     Private Sub CreateWeatherList()
         Dim icls(2) As Integer
         Dim objX As Integer
-        Dim objx_1 As Integer
+        Dim ObjNr As Integer
         Dim AirportList(5, 1) As Integer
         Dim NewObjCount As Integer
         Dim tmpStr As String
@@ -217,26 +217,26 @@ Partial Public Class cntDataCard
         ' within 200 grid units of the departure point. The first five in table order are kept,
         ' not the nearest five. The departure field itself, if it matches, is at distance 0 and is
         ' listed too.
-        For objx_1 = 0 To (fclsMain.ObjectiveTable.Length - 1)
-            If IsNothing(fclsMain.ObjectiveTable(objx_1)) = False Then
+        For ObjNr = 0 To (fclsMain.ObjectiveTable.Length - 1)
+            If IsNothing(fclsMain.ObjectiveTable(ObjNr)) = False Then
                 ' The class table index is EntityType minus 100, so every objective present here
                 ' must have an EntityType of at least 100.
-                ClassNr = fclsMain.ObjectiveTable(objx_1).EntityType - 100
+                ClassNr = fclsMain.ObjectiveTable(ObjNr).EntityType - 100
                 icls(0) = fclsMain.classTableEntries(ClassNr).vuClassData.classInfo_(0)
                 icls(1) = fclsMain.classTableEntries(ClassNr).vuClassData.classInfo_(1)
                 icls(2) = fclsMain.classTableEntries(ClassNr).vuClassData.classInfo_(2)
 
-                OwnSideOnly = fclsMain.CheckOwnSideObj(objx_1)
+                OwnSideOnly = fclsMain.CheckOwnSideObj(ObjNr)
 
                 If (OwnSideOnly = True) Then
                     If (icls(0) = 3 And icls(1) = 4 And (icls(2) = 1 Or icls(2) = 2)) = True Then
-                        TargetLoc.X = fclsMain.ObjectiveTable(objx_1).X
-                        TargetLoc.Y = fclsMain.ObjectiveTable(objx_1).Y
+                        TargetLoc.X = fclsMain.ObjectiveTable(ObjNr).X
+                        TargetLoc.Y = fclsMain.ObjectiveTable(ObjNr).Y
                         ' CInt rounds the grid distance to the nearest whole number, so 199.6
                         ' becomes 200 and fails the strict test below.
                         dX = CInt(P.DistanceGrid(tgtLoc, TargetLoc))
                         If dX < 200 Then
-                            AirportList(NewObjCount, 0) = objx_1
+                            AirportList(NewObjCount, 0) = ObjNr
                             AirportList(NewObjCount, 1) = dX
                             NewObjCount = NewObjCount + 1
                             If NewObjCount = 5 Then Exit For
