@@ -292,7 +292,7 @@ Partial Public Class cntDataCard
     ''' </summary>
     Private Function GetTrend(ByVal W_Type As Integer, ByVal Time As Long, ByVal Day As Integer, ByRef Tr As Integer, ByVal Loc As PointF) As String
         Dim W_StartTime As Integer : Dim W_EndTime As Integer : Dim WettersetzungsTyp As Integer = 3 : Dim CloudBase As Integer = 7000
-        Dim WetterTab As Integer = 0 : Dim Taf11 As String = "" : Dim WindCurrent As String = "" : Dim Rain As String = ""
+        Dim WetterTab As Integer = 0 : Dim TrendBegin As String = "" : Dim CloudGroup As String = "" : Dim Rain As String = ""
         Dim TmpMilCol As String = "" : Dim TmpVis As String = "" : Dim TrendEnd As String = "" : Dim TrendStart As String = ""
         Dim TmpString As String
         'Wettersetzung auf was?
@@ -339,7 +339,7 @@ Partial Public Class cntDataCard
 
         ' The start label is formatted before the time is advanced, so the group runs from the
         ' shift time to one CampaignHours later.
-        Taf11 = TafTime(CUInt(W_StartTime))                         'Zeit
+        TrendBegin = TafTime(CUInt(W_StartTime))                         'Zeit
         W_StartTime = W_StartTime + 1 * L.CampaignHours             'Zeitrechnung
         W_EndTime = W_StartTime
         TrendEnd = TafTime(CUInt(W_EndTime))                     'Zeit
@@ -359,29 +359,29 @@ Partial Public Class cntDataCard
         ' visibility empty.
         If Day = 1 Then
             If blnVersion Then
-                WindCurrent = CreateCloud(WettersetzungsTyp, CloudBase)
+                CloudGroup = CreateCloud(WettersetzungsTyp, CloudBase)
                 Rain = Precipitation(WettersetzungsTyp, CloudBase, tblWeather(WettersetzungsTyp).TempNight)
             Else
-                WindCurrent = CreateCloudAF(tblWeather(WettersetzungsTyp).FogEnd)
+                CloudGroup = CreateCloudAF(tblWeather(WettersetzungsTyp).FogEnd)
             End If
             ' CAVOK already implies visibility, so no separate visibility group is added.
-            If WindCurrent = "CAVOK " Then TmpVis = "" Else TmpVis = Visibility(WettersetzungsTyp)
+            If CloudGroup = "CAVOK " Then TmpVis = "" Else TmpVis = Visibility(WettersetzungsTyp)
         ElseIf Day = 2 Then
             If blnVersion Then
-                WindCurrent = CreateCloud(WettersetzungsTyp, CloudBase)
+                CloudGroup = CreateCloud(WettersetzungsTyp, CloudBase)
                 Rain = Precipitation(WettersetzungsTyp, CloudBase, tblWeather(WettersetzungsTyp).TempDawn)
             Else
-                WindCurrent = CreateCloudAF(tblWeather(WettersetzungsTyp).FogEnd)
+                CloudGroup = CreateCloudAF(tblWeather(WettersetzungsTyp).FogEnd)
             End If
-            If WindCurrent = "CAVOK " Then TmpVis = "" Else TmpVis = Visibility(WettersetzungsTyp)
+            If CloudGroup = "CAVOK " Then TmpVis = "" Else TmpVis = Visibility(WettersetzungsTyp)
         ElseIf Day = 3 Then
             If blnVersion Then
-                WindCurrent = CreateCloud(WettersetzungsTyp, CloudBase)
+                CloudGroup = CreateCloud(WettersetzungsTyp, CloudBase)
                 Rain = Precipitation(WettersetzungsTyp, CloudBase, tblWeather(WettersetzungsTyp).TempDay)
             Else
-                WindCurrent = CreateCloudAF(tblWeather(WettersetzungsTyp).FogEnd)
+                CloudGroup = CreateCloudAF(tblWeather(WettersetzungsTyp).FogEnd)
             End If
-            If WindCurrent = "CAVOK " Then TmpVis = "" Else TmpVis = Visibility(WettersetzungsTyp)
+            If CloudGroup = "CAVOK " Then TmpVis = "" Else TmpVis = Visibility(WettersetzungsTyp)
         End If
         Tr = WettersetzungsTyp
         TmpMilCol = MilColCode(tblWeather(WettersetzungsTyp).FogEnd, CloudBase)
@@ -389,9 +389,9 @@ Partial Public Class cntDataCard
         ' The civil form carries visibility, precipitation and cloud; the military form replaces
         ' visibility and cloud with the single colour state.
         If blnAtis Then
-            TmpString = String.Concat("BCMG ", Taf11, "/", TrendEnd, " ", TmpVis, Rain, WindCurrent)
+            TmpString = String.Concat("BCMG ", TrendBegin, "/", TrendEnd, " ", TmpVis, Rain, CloudGroup)
         Else
-            TmpString = String.Concat("BCMG ", Taf11, "/", TrendEnd, " ", TmpMilCol, Rain)
+            TmpString = String.Concat("BCMG ", TrendBegin, "/", TrendEnd, " ", TmpMilCol, Rain)
         End If
         GetTrend = TmpString
     End Function
