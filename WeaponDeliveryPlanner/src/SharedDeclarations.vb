@@ -398,7 +398,7 @@ Public Module SharedDeclarations
         Munition
     End Enum
 
-    'Team stances that make a side's objects foreign (values as fclsMain.12 tests them: 3, 4, 5)
+    'Team stances that make a side's objects foreign (values as fclsMain.TankersAwacsJstar tests them: 3, 4, 5)
     Public Enum eStances
         Hostile = 3
         Enemy = 4
