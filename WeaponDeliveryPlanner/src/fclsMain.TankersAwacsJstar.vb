@@ -259,7 +259,7 @@ Partial Public Class fclsMain
         Dim Siz1 As Double
         Dim Siz2 As Double
         Dim Trk As Integer
-        Dim VarHour As Integer
+        Dim TacanChannel As Integer
         Dim Cen1 As PointF
         Dim Cen2 As PointF
         ' Tracks are built in this array and copied to tblTankerTrack only when at least one
@@ -524,11 +524,11 @@ Partial Public Class fclsMain
         ' The first tanker always gets 92Y, and the rest count down from 126Y. Example: three
         ' tankers get 92Y, 126Y, 125Y in FlightTable order. Channels stay distinct only while
         ' TankerNR is 35 or less, since the 36th tanker would get 92Y again.
-        VarHour = 127
+        TacanChannel = 127
         tblTankerTrack(0).Tcn = CStr("92Y")
         For b = 1 To TankerNR - 1
-            VarHour = VarHour - 1
-            tblTankerTrack(b).Tcn = CStr(VarHour) & CStr("Y")
+            TacanChannel = TacanChannel - 1
+            tblTankerTrack(b).Tcn = CStr(TacanChannel) & CStr("Y")
         Next
     End Sub
 
