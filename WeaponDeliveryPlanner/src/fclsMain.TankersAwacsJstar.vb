@@ -525,10 +525,10 @@ Partial Public Class fclsMain
         ' tankers get 92Y, 126Y, 125Y in FlightTable order. Channels stay distinct only while
         ' TankerNR is 35 or less, since the 36th tanker would get 92Y again.
         TacanChannel = 127
-        tblTankerTrack(0).Tcn = CStr("92Y")
+        tblTankerTrack(0).Tcn = "92Y"
         For b = 1 To TankerNR - 1
             TacanChannel = TacanChannel - 1
-            tblTankerTrack(b).Tcn = CStr(TacanChannel) & CStr("Y")
+            tblTankerTrack(b).Tcn = CStr(TacanChannel) & "Y"
         Next
     End Sub
 
