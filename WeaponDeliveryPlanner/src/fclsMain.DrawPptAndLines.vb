@@ -100,8 +100,7 @@ Partial Public Class fclsMain
         Dim g As Graphics = Graphics.FromImage(Map)
         Dim objPenLineSam, objPenLineSamLarge, objPenLineCheatLaunch, objPenLineCheatOnMove, objPenLineCheatInactive As Pen
         Dim objPenLineOwnSamNoRadar, objPenLineOwnSamOwnSide, objPenLineOwnSearch As Pen
-        Dim intPenSize As Integer
-        Dim intSamRngPix, intSamRngPiy As Integer
+        Dim intSamRngPix As Integer
         Dim dblSamRng As Double
         Dim objFont, objFontSam As Font
         Dim intTextLengthPix As Integer
@@ -691,7 +690,6 @@ Partial Public Class fclsMain
         Dim objPen_Line As Pen = New Pen(objPenColorNav, 2)
         Dim objPen_LineBorder As Pen = New Pen(Brushes.Black, 1)
 
-        Dim intPenSize As Integer
         ' Widths follow the same map-size and zoom bands as the threat rings. On the small map at
         ' zoom 2 or more, the border pen keeps its default width of 1.
         If blnLargeMap = True Then

@@ -27,8 +27,7 @@ Partial Public Class fclsMain
         Dim CpIcon As Integer
         Dim Slot_class, sub_class, Sp_class As Integer
         Dim Color1, Color2 As Color
-        Dim Fnt_DetUHF, Fnt_DetVHF As Integer
-        Dim TcnX, TcnY, TcnName, UHF, VHF As String
+        Dim TcnX, TcnY, UHF As String
         Dim Fnt_STPT As Integer
 
 
@@ -168,12 +167,9 @@ Partial Public Class fclsMain
     Private Function DrawMapVortac(ByVal Map As Bitmap) As Bitmap
         '**************************************************************************************************
         ' Draws the Navaids in the core areas on the map
-        Dim nav As Integer
         Dim River, Border As Color
         Dim LineBrush As SolidBrush
-        Dim PenB As Pen
-        Dim FontThickness, Fnt_DetUHF, Fnt_DetVHF As Integer
-        Dim tcn As String
+        Dim FontThickness As Integer
         Dim objgraphics As Graphics
         Dim teken As Pen
         Dim RangeNM, RangeFt, RangePixls As Double
@@ -295,7 +291,6 @@ Partial Public Class fclsMain
         Dim color1, color2 As Color
         Dim flnr As Integer
 
-        Dim BullsEyeX, BullsEyeY As Integer
 
         Dim objgraphics As Graphics
         objgraphics = Graphics.FromImage(Map)
@@ -311,9 +306,8 @@ Partial Public Class fclsMain
         Dim Wayact As Integer
 
         Dim rStpt, nrStpt As Integer
-        Dim X, Y, Xnext, Ynext, Xprev, Yprev As Integer
+        Dim X, Y, Xprev As Integer
 
-        Dim Fnt_STPT As Integer
 
         Dim BoldFont As Font
         Dim StptFont As Font
@@ -479,7 +473,6 @@ Partial Public Class fclsMain
         Dim WayPointBrush, TextBrush As SolidBrush
         Dim color1, color2 As Color
 
-        Dim BullsEyeX, BullsEyeY As Integer
 
 
         Dim objgraphics As Graphics
@@ -500,10 +493,9 @@ Partial Public Class fclsMain
         Dim Wayact As Integer
 
         Dim rStpt, nrStpt As Integer
-        Dim X, Y, Xnext, Ynext, Xprev, Yprev As Integer
+        Dim X, Y, Xprev As Integer
         Dim PrevY, PrevX As Integer
 
-        Dim Fnt_STPT As Integer
 
         Dim BoldFont As Font
         Dim StptFont As Font

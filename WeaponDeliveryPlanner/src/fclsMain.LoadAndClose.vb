@@ -18,7 +18,6 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub fclsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim blnReturnMoveWindow As Boolean
         Dim tmpTheaterTable As Database.Theater
         Dim tmpAirportTable As Database.Airport
         Dim tmpCountryTable As Database.Country

@@ -180,7 +180,6 @@ Partial Public Class fclsMain
     Sub SetPosLabels()
         Dim North, East As String
         Dim mapWidth As Integer
-        Dim mapHeight As Integer
         Dim worldWidth As Integer
         Dim worldHeight As Integer
         Dim zoom As Integer

@@ -210,7 +210,6 @@ Partial Public Class fclsMain
         End Using
 
         Dim utFiles As Integer
-        Dim utHeader As Integer
         Dim stcHeader As Integer
 
         If Buff.Length < 4 Then
@@ -266,7 +265,6 @@ Partial Public Class fclsMain
             If fiTeFile.Extension.ToUpperInvariant = ".CMP" Then ' Is it a .cmp file? 
                 Dim cmpSize As Integer
                 Dim ucmpSize As Integer
-                Dim cmpStart As Integer
                 Dim TmpOffset As Integer
                 Dim FileOffset As Integer
 
