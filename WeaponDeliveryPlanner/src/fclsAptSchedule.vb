@@ -234,17 +234,10 @@ Public Class fclsAptSchedule
         Dim idcarrier As Integer
         Dim PackageCampID As String
         Dim oVuId As VU_ID
-        Dim CarrierNr As Integer
         Dim TalkingShip As Boolean
         Dim ShipNr As Integer
-        Dim ShipName As String
         Dim BrushToARGB As System.Drawing.SolidBrush
-        Dim FontToARGB As Font
         Dim Time As UInteger
-        Dim TimeFrom As UInteger
-        Dim TimeTo As UInteger
-        Dim Dim1 As Integer
-        Dim Dim2 As Integer
         Dim y As Integer
         Dim x As Integer
         Dim AOL As String
@@ -259,20 +252,13 @@ Public Class fclsAptSchedule
         Dim Depart As UInteger
         Dim FlightDepart As UInteger
         Dim DepartTime As String
-        Dim KeepSel As Boolean
         Dim gr As Graphics
         '
-        Dim CallsignNr As Integer
         Dim SquadName As String
         '
         'Squadron Name
         Dim SquadNameID As Integer
         Dim SquadNum As Integer
-
-        '
-        'SelFlightnr
-        '
-        Dim FlNr As Integer
 
         '
         'init
