@@ -59,8 +59,6 @@ Public Class fclsChangeLineSTPT
     Private Function CheckCoords() As Boolean
 
 
-        Dim dblLat As Double
-        Dim dblLong As Double
         Dim dblLat2 As Double
         Dim dblLong2 As Double
         Dim StrLong As Integer, StrLat As Double

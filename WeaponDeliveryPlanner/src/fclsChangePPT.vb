@@ -172,7 +172,6 @@ X:
         Dim J As Integer = 0
         Dim commapos As Integer
         Dim strdegN As String
-        Dim strminN As String
         Dim strdeg2 As String
         Dim strS2 As String
         Dim dN As Integer
