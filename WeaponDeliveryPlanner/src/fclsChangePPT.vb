@@ -168,8 +168,6 @@ X:
     Private Function CheckCoords() As Boolean
         Dim dblE As Double
         Dim dblN As Double
-        Dim I As Integer = 0
-        Dim J As Integer = 0
         Dim commapos As Integer
         Dim strdegN As String
         Dim strdeg2 As String

@@ -14,7 +14,6 @@ Partial Public Class fclsLoadout
     ''' </summary>
     Private Function CanBeLoaded(ByVal WpnID As Integer) As Boolean
 
-        Dim Counter As Integer = 0
         ' Loadable starts as False but is only ever set to True just before it is returned. A
         ' False result comes from the function's default return value, not from this variable.
         Dim Loadable As Boolean = False

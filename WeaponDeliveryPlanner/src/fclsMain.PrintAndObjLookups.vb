@@ -466,7 +466,6 @@ Partial Public Class fclsMain
 
     Public Function GetObjCt(ByVal ID As DorveTo.F4Structs.VU_ID) As Integer
         Dim n As Integer = -1
-        Dim Creator As Integer = 0
 
         For i As Integer = 0 To ObjectiveTable.Length - 1
             If ID.num_ = CType(ObjectiveTable(i), DorveTo.CampaignBase).id.num_ AndAlso _

@@ -175,7 +175,6 @@ Namespace My
             Dim strBase As String = "4.3"
             Dim intVersion As Integer = 7
 
-            Dim intBase As Integer = 0
             Dim strSubKey As String = "Falcon"
             Dim strValue As String = "baseDir"
             Dim strSubdir As String = "4.0"
