@@ -47,7 +47,7 @@ Partial Public Class fclsMain
 		Dim Report As String
 		Dim FoundSam As Boolean
 		Dim SamRng As Integer
-		Dim verstuurd As Integer
+		Dim BatNr As Integer
 		Dim FoundVeh As Integer
 		Dim unitID As Integer
 		Dim Jrev As UInteger
@@ -78,10 +78,10 @@ Partial Public Class fclsMain
 		nmbOfSamNoRadar = 0
 		nmbOfSamOwnSide = 0
 
-		For verstuurd = 0 To BattalionTable.Length - 1
+		For BatNr = 0 To BattalionTable.Length - 1
 			' Class table entries sit 100 below the battalion's entityType. The same offset is
 			' passed to SamRadarAlive further down.
-			baseID = BattalionTable(verstuurd).entityType - 100
+			baseID = BattalionTable(BatNr).entityType - 100
 			typeID = classTableEntries(baseID).dataType
 			' Name is a character array. All name tests below compare against the text L.FixName
 			' returns, so spelling and spacing must match that output exactly.
@@ -100,7 +100,7 @@ Partial Public Class fclsMain
 
 			If pointClass = 1 Or pointClass = 6 Or pointClass = 3 Or pointClass = 11 Then
 				' Battalion is a Sead Iads or Airdefence Vehicle unit 
-				If CheckOwnSideBat(verstuurd) = False Then
+				If CheckOwnSideBat(BatNr) = False Then
 					' Battalion is not played by the playerside
 
 					'------------------------------------------------------------------------
@@ -171,18 +171,18 @@ Partial Public Class fclsMain
 
 					' This is the default time for the battalion. The unspotted branch replaces it
 					' with spotTime or last_combat.
-					Jrev = BattalionTable(verstuurd).spotTime
+					Jrev = BattalionTable(BatNr).spotTime
 
 					' With no waypoints, numWaypoints - 1 would index -1, so 0 is used in that
 					' case.
-					If BattalionTable(verstuurd).numWaypoints <> 0 Then
-						arriveTime = BattalionTable(verstuurd).waypoints(BattalionTable(verstuurd).numWaypoints - 1).Arrive
+					If BattalionTable(BatNr).numWaypoints <> 0 Then
+						arriveTime = BattalionTable(BatNr).waypoints(BattalionTable(BatNr).numWaypoints - 1).Arrive
 					Else
 						arriveTime = 0
 					End If
 
 					'--------- Battalion remains on PPT list when InActive
-					If (BattalionTable(verstuurd).unit_flags And 131072) = 131072 Then
+					If (BattalionTable(BatNr).unit_flags And 131072) = 131072 Then
 						'-- InActive
 						FoundSam = False  'remain on PPT if InActive
 						' This text goes into this battalion's safe-spot log line. It is set again
@@ -197,9 +197,9 @@ Partial Public Class fclsMain
 						' half a kilometre before the km-to-feet conversion; y = 12 becomes 12.5 *
 						' P.KM_TO_FT. Every list below uses the same mapping, so entries in
 						' different lists line up.
-						tblCheat_PptInActive(nmbOfCheatPPTInActive).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-						tblCheat_PptInActive(nmbOfCheatPPTInActive).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-						tblCheat_PptInActive(nmbOfCheatPPTInActive).FalconZ = BattalionTable(verstuurd).z
+						tblCheat_PptInActive(nmbOfCheatPPTInActive).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+						tblCheat_PptInActive(nmbOfCheatPPTInActive).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+						tblCheat_PptInActive(nmbOfCheatPPTInActive).FalconZ = BattalionTable(BatNr).z
 
 						tblCheat_PptInActive(nmbOfCheatPPTInActive).FalconRNG = GetSAMRng(vehicleName)
 						tblCheat_PptInActive(nmbOfCheatPPTInActive).Code = GetSAMCode(vehicleName)
@@ -216,7 +216,7 @@ Partial Public Class fclsMain
 							' MaxJstarRange jumps straight to samCheck, which skips both the
 							' spot-age test and the moving check at verderko, so a moving site in
 							' JSTAR range stays found.
-							SamRng = DistToJstar(verstuurd)
+							SamRng = DistToJstar(BatNr)
 
 							If SamRng <= MaxJstarRange And SamRng <> -1 Then
 								FoundSam = True  'found one
@@ -225,19 +225,19 @@ Partial Public Class fclsMain
 						End If
 
 						'--------- Battalion remains on PPT list When Active and Not Spotted
-						If BattalionTable(verstuurd).spotted = 0 Then
+						If BattalionTable(BatNr).spotted = 0 Then
 							' -- Not InActive, so Active - Not Spotted
 							' -- Checks if battalion is spotted that you pick up spotTime
 							' -- Or last combatTime
 							' -- Or for playerSide last TE time
 
 							' -- Check if battalion is spotted we check the spottime 
-							If BattalionTable(verstuurd).spotTime = 0 Then
+							If BattalionTable(BatNr).spotTime = 0 Then
 								'-- use last combat time 
-								Jrev = BattalionTable(verstuurd).last_combat
+								Jrev = BattalionTable(BatNr).last_combat
 							Else
 								'-- Use spot time of Battalion 
-								Jrev = BattalionTable(verstuurd).spotTime
+								Jrev = BattalionTable(BatNr).spotTime
 							End If
 
 							'-- Not InActive, so Active - Not Spotted - Check if spot time is outdated
@@ -272,13 +272,13 @@ Partial Public Class fclsMain
 airblock:
 							FoundSam = False  'remain on PPT 
 							status = " Battalion Not spotted"
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								'-- Not Spotted Ppt for PPT Cheat list
 								ReDim Preserve tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot)
 
-								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).FalconZ = BattalionTable(verstuurd).z
+								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).FalconZ = BattalionTable(BatNr).z
 
 								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).FalconRNG = GetSAMRng(vehicleName)
 								tblCheat_PptNoSpot(nmbOfCheatPPTNoSpot).Code = GetSAMCode(vehicleName)
@@ -296,7 +296,7 @@ verderko:
 					' included, so an inactive battalion that is also moving lands in both the
 					' inactive and the moving lists. Clearing FoundSam here overrides a fresh
 					' spot, and a moving site then goes to the log instead of the PPT.
-					If (BattalionTable(verstuurd).unit_flags And 1024) = 1024 Then
+					If (BattalionTable(BatNr).unit_flags And 1024) = 1024 Then
 						'-- Moving
 						FoundSam = False  'remain on PPT if battalion is moving
 						status = " Battalion is on the move"
@@ -304,9 +304,9 @@ verderko:
 						'-- OnTheMove Ppt for PPT Cheat list
 						ReDim Preserve tblCheat_PptOnMove(nmbOfCheatPPTOnMove)
 
-						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).FalconZ = BattalionTable(verstuurd).z
+						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).FalconZ = BattalionTable(BatNr).z
 
 						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).FalconRNG = GetSAMRng(vehicleName)
 						tblCheat_PptOnMove(nmbOfCheatPPTOnMove).Code = GetSAMCode(vehicleName)
@@ -320,12 +320,12 @@ samCheck:
 						' radar puts them on this list and also keeps them off tblAF_PPT, whose
 						' adds need a live radar. They get no safe-spot log line, since that is
 						' written only when FoundSam is false.
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = False Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = False Then
 							ReDim Preserve tblSamNoRadar(nmbOfSamNoRadar)
 
-							tblSamNoRadar(nmbOfSamNoRadar).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamNoRadar(nmbOfSamNoRadar).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamNoRadar(nmbOfSamNoRadar).FalconZ = BattalionTable(verstuurd).z
+							tblSamNoRadar(nmbOfSamNoRadar).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamNoRadar(nmbOfSamNoRadar).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamNoRadar(nmbOfSamNoRadar).FalconZ = BattalionTable(BatNr).z
 
 							tblSamNoRadar(nmbOfSamNoRadar).FalconRNG = GetSAMRng(vehicleName)
 							tblSamNoRadar(nmbOfSamNoRadar).Code = GetSAMCode(vehicleName)
@@ -363,17 +363,17 @@ samCheck:
 						If FoundSam = True Then
 							' A found site with a dead radar gets no PPT entry here and no log
 							' line; it shows up only on the no-radar list above.
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -389,7 +389,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-2 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y=" & CInt(BattalionTable(verstuurd).y) & status
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-2 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y=" & CInt(BattalionTable(BatNr).y) & status
 							teStr = Report
 						End If
 					End If
@@ -397,17 +397,17 @@ samCheck:
 					If chbSA3.Checked = True And vehicleName = "SA-3" Then
 						'SA-3
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -423,7 +423,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-3 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y=" & CInt(BattalionTable(verstuurd).y) & status
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-3 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y=" & CInt(BattalionTable(BatNr).y) & status
 							teStr = Report
 						End If
 					End If
@@ -431,19 +431,19 @@ samCheck:
 					If chbSA4.Checked = True And vehicleName = "SA-4" Then
 						'SA-4
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								' SA-4 is the only type whose PPT entry also records CampId.
-								tblAF_PPT(nmbOfPPT).CampId = BattalionTable(verstuurd).campId
+								tblAF_PPT(nmbOfPPT).CampId = BattalionTable(BatNr).campId
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -460,7 +460,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-4 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y=" & CInt(BattalionTable(verstuurd).y) & status
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-4 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y=" & CInt(BattalionTable(BatNr).y) & status
 							teStr = Report
 						End If
 					End If
@@ -468,17 +468,17 @@ samCheck:
 					If chbSA5.Checked = True And vehicleName = "SA-5" Then
 						'SA-5
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -494,7 +494,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-5 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y=" & CInt(BattalionTable(verstuurd).y) & status
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-5 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y=" & CInt(BattalionTable(BatNr).y) & status
 							teStr = Report
 						End If
 					End If
@@ -502,17 +502,17 @@ samCheck:
 					If chbSA6.Checked = True And vehicleName = "SA-6" Then
 						'SA-6
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -528,7 +528,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-6 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-6 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -536,17 +536,17 @@ samCheck:
 					If chbSA8.Checked = True And vehicleName = "SA-8" Then
 						'SA-8
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -562,7 +562,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-8 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-8 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -570,17 +570,17 @@ samCheck:
 					If chbSA10.Checked = True And vehicleName = "SA-10" Then
 						'SA-10
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -596,7 +596,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-10 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-10 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -604,17 +604,17 @@ samCheck:
 					If chbSA11.Checked = True And vehicleName = "SA-11" Then
 						'SA-11
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -630,7 +630,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-11 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-11 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -638,17 +638,17 @@ samCheck:
 					If chbSA13.Checked = True And vehicleName = "SA-13" Then
 						'SA-13
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -664,7 +664,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-13 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-13 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -672,17 +672,17 @@ samCheck:
 					If chbSA15.Checked = True And vehicleName = "SA-15" Then
 						' SA-15
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -698,7 +698,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-15 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-15 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -706,17 +706,17 @@ samCheck:
 					If chbSA17.Checked = True And vehicleName = "SA-17" Then
 						'SA-17
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -733,7 +733,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " SA-17 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " SA-17 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -741,17 +741,17 @@ samCheck:
 					If chb2S6.Checked = True And vehicleName = "2S6" Then
 						' 2s6
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -767,7 +767,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " 2S6 " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " 2S6 " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -775,17 +775,17 @@ samCheck:
 					If chbSkyGuard.Checked = True And vehicleName = "Skyguard" Then
 						' Skyguard
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -801,7 +801,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " Skyguard " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y=" & CInt(BattalionTable(verstuurd).y) & status
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " Skyguard " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y=" & CInt(BattalionTable(BatNr).y) & status
 							teStr = Report
 						End If
 					End If
@@ -809,17 +809,17 @@ samCheck:
 					If chbNike.Checked = True And vehicleName = "Nike ADS" Then
 						' Nike ADS
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -835,7 +835,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " Nike ADS " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y=" & CInt(BattalionTable(verstuurd).y) & status
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " Nike ADS " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y=" & CInt(BattalionTable(BatNr).y) & status
 							teStr = Report
 						End If
 					End If
@@ -843,12 +843,12 @@ samCheck:
 					If chbHawk.Checked = True And vehicleName = "Hawk ADS" Then
 						' Hawk ADS
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								' Hawk is looked up as "Hawk" first, falling back to "I-Hawk" when
 								' the range comes back 0 or the code comes back empty. The two
@@ -863,7 +863,7 @@ samCheck:
 									tblAF_PPT(nmbOfPPT).Code = GetSAMCode("I-Hawk")
 								End If
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -879,7 +879,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "BatNr: " & verstuurd & " Hawk ADS " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y=" & CInt(BattalionTable(verstuurd).y) & status
+							Report = teStr & vbCrLf & "BatNr: " & BatNr & " Hawk ADS " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y=" & CInt(BattalionTable(BatNr).y) & status
 							teStr = Report
 						End If
 					End If
@@ -887,17 +887,17 @@ samCheck:
 					If chbPatriot.Checked = True And vehicleName = "Patriot ADS" Then
 						'Patriot ADS 
 						If FoundSam = True Then
-							If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+							If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 								ReDim Preserve tblAF_PPT(nmbOfPPT)
 
-								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(verstuurd).z
+								tblAF_PPT(nmbOfPPT).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+								tblAF_PPT(nmbOfPPT).FalconZ = BattalionTable(BatNr).z
 
 								tblAF_PPT(nmbOfPPT).FalconRNG = GetSAMRng(vehicleName)
 								tblAF_PPT(nmbOfPPT).Code = GetSAMCode(vehicleName)
 								tblAF_PPT(nmbOfPPT).Name = GetSAMName(tblAF_PPT(nmbOfPPT).Code)
-								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(verstuurd).name_id
+								tblAF_PPT(nmbOfPPT).NameId = BattalionTable(BatNr).name_id
 
 								myDecimalCoordinates = myCoordinates.FeetToCoords(tblAF_PPT(nmbOfPPT).FalconX, tblAF_PPT(nmbOfPPT).FalconY)
 								FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -913,7 +913,7 @@ samCheck:
 							End If
 						Else
 							'-- declare safe spot
-							Report = teStr & vbCrLf & "Patriot " & CInt(BattalionTable(verstuurd).name_id) & GetNumExt(BattalionTable(verstuurd).name_id) & " X=" & CInt(BattalionTable(verstuurd).x) & " Y= No JSTAR"
+							Report = teStr & vbCrLf & "Patriot " & CInt(BattalionTable(BatNr).name_id) & GetNumExt(BattalionTable(BatNr).name_id) & " X=" & CInt(BattalionTable(BatNr).x) & " Y= No JSTAR"
 							teStr = Report
 						End If
 					End If
@@ -927,21 +927,21 @@ samCheck:
 
 					If chbSA2.Checked = True And vehicleName = "SA-2" Then
 						' Sa-2
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							' A friendly site is listed when its checkbox is ticked and its radar
 							' works. Spotting, activity and movement are not checked, and nothing
 							' is logged for it.
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -959,18 +959,18 @@ samCheck:
 
 					If chbSA3.Checked = True And vehicleName = "SA-3" Then
 						'SA-3
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -988,18 +988,18 @@ samCheck:
 
 					If chbSA4.Checked = True And vehicleName = "SA-4" Then
 						'SA-4
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1017,18 +1017,18 @@ samCheck:
 
 					If chbSA5.Checked = True And vehicleName = "SA-5" Then
 						'SA-5
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1046,18 +1046,18 @@ samCheck:
 
 					If chbSA6.Checked = True And vehicleName = "SA-6" Then
 						'SA-6
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1075,18 +1075,18 @@ samCheck:
 
 					If chbSA8.Checked = True And vehicleName = "SA-8" Then
 						'SA-8
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1104,18 +1104,18 @@ samCheck:
 
 					If chbSA10.Checked = True And vehicleName = "SA-10" Then
 						'SA-10
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1133,18 +1133,18 @@ samCheck:
 
 					If chbSA11.Checked = True And vehicleName = "SA-11" Then
 						'SA-11
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1162,18 +1162,18 @@ samCheck:
 
 					If chbSA13.Checked = True And vehicleName = "SA-13" Then
 						'SA-13
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1191,18 +1191,18 @@ samCheck:
 
 					If chbSA15.Checked = True And vehicleName = "SA-15" Then
 						' SA-15
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1220,18 +1220,18 @@ samCheck:
 
 					If chbSA17.Checked = True And vehicleName = "SA-17" Then
 						'SA-17
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1249,18 +1249,18 @@ samCheck:
 
 					If chb2S6.Checked = True And vehicleName = "2S6" Then
 						' 2S6
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1278,18 +1278,18 @@ samCheck:
 
 					If chbSkyGuard.Checked = True And vehicleName = "Skyguard" Then
 						' Skyguard
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
 
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1307,17 +1307,17 @@ samCheck:
 
 					If chbNike.Checked = True And vehicleName = "Nike ADS" Then
 						' Nike ADS
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1335,17 +1335,17 @@ samCheck:
 
 					If chbHawk.Checked = True And vehicleName = "Hawk ADS" Then
 						' Hawk ADS
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1363,17 +1363,17 @@ samCheck:
 
 					If chbPatriot.Checked = True And vehicleName = "Patriot ADS" Then
 						' Patriot 
-						If SamRadarAlive(BattalionTable(verstuurd).roster, BattalionTable(verstuurd).entityType - 100) = True Then
+						If SamRadarAlive(BattalionTable(BatNr).roster, BattalionTable(BatNr).entityType - 100) = True Then
 							ReDim Preserve tblSamOwnSide(nmbOfSamOwnSide)
 
-							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(verstuurd).y + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(verstuurd).x + 0.5F) * P.KM_TO_FT
-							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(verstuurd).z
+							tblSamOwnSide(nmbOfSamOwnSide).FalconX = (BattalionTable(BatNr).y + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconY = (BattalionTable(BatNr).x + 0.5F) * P.KM_TO_FT
+							tblSamOwnSide(nmbOfSamOwnSide).FalconZ = BattalionTable(BatNr).z
 
 							tblSamOwnSide(nmbOfSamOwnSide).FalconRNG = GetSAMRng(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Code = GetSAMCode(vehicleName)
 							tblSamOwnSide(nmbOfSamOwnSide).Name = GetSAMName(tblSamOwnSide(nmbOfSamOwnSide).Code)
-							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(verstuurd).name_id
+							tblSamOwnSide(nmbOfSamOwnSide).NameId = BattalionTable(BatNr).name_id
 
 							myDecimalCoordinates = myCoordinates.FeetToCoords(tblSamOwnSide(nmbOfSamOwnSide).FalconX, tblSamOwnSide(nmbOfSamOwnSide).FalconY)
 							FoundComma = myDecimalCoordinates.LastIndexOf("/")
@@ -1393,7 +1393,7 @@ samCheck:
 
 			End If
 			' Get next baseID
-		Next verstuurd
+		Next BatNr
 
 		' The log always ends with an "End" line, even when no site was skipped.
 		teStr = teStr & vbCrLf & "End"
