@@ -324,7 +324,7 @@ Partial Public Class fclsMain
             WeatherTable(i).HumidityNight = CLng(Num(sec, "HumidityNight"))
         Next
         cntDataCard.tblWeather = WeatherTable
-        ' Model 3 also reads its weather map: the flight selection (cntDataCard.18) reads the grids
+        ' Model 3 also reads its weather map: the flight selection (cntDataCard.FlightButtonsAndLabels) reads the grids
         ' after ReadWeather alone.
         If cntDataCard.BasicWeather.Model = 3 Then GetFmap()
         Return True
