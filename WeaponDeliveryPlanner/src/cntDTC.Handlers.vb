@@ -145,7 +145,7 @@ Partial Public Class cntDTC
     End Sub
 
     ''' <summary>
-    ''' As the MSL handlers for MFD1 to MFD3 (cntDTC.31): MFD4 of MSL and MFD1 to MFD4 of DGFT.
+    ''' As the MSL handlers for MFD1 to MFD3 (cntDTC.MfdCheckBoxes): MFD4 of MSL and MFD1 to MFD4 of DGFT.
     ''' Left writes 2, Center 1, Right 0.
     ''' </summary>
     Private Sub chbMSL_MFD4_Left_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chbMSL_MFD4_Left.CheckedChanged

@@ -1,5 +1,5 @@
-' Older copy of InitializeComponentPart10 and the start of Part11 (cntDTC.9/.10.Designer.vb), moved here verbatim from
-' cntDTC.8.Designer.vb lines 895-2149; kept in the repo, out of the build (<Compile Remove>).
+' Older copy of InitializeComponentPart10 and the start of Part11 (cntDTC.PptRows/.PptManagerTab.Designer.vb), moved here verbatim from
+' cntDTC.PptTab.Designer.vb lines 895-2149; kept in the repo, out of the build (<Compile Remove>).
         Me.btnPPT_11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnPPT_11.ForeColor = System.Drawing.Color.Black
         Me.btnPPT_11.Location = New System.Drawing.Point(876, 469)
