@@ -337,11 +337,11 @@ Partial Public Class cntDTC
         ' caller, which is LoadPTH.
         Dim srPT As New StreamReader(fsPT)
         Dim str As String = ""
-        Dim fooArray() As String
+        Dim fileLines() As String
         Dim fBlnHeader As Boolean = False
         Dim n As Integer
 
-        ReDim fooArray(0)
+        ReDim fileLines(0)
         n = 0
 
         ' Read errors are swallowed. The lines read up to that point are kept and the header flag
@@ -350,11 +350,11 @@ Partial Public Class cntDTC
             Do While srPT.EndOfStream = False
                 ' Grows the array by one slot before each read, so it always ends with one extra
                 ' slot left as Nothing. Lines A and B give {A, B, Nothing}.
-                ReDim Preserve fooArray(UBound(fooArray) + 1)
-                fooArray(n) = srPT.ReadLine
+                ReDim Preserve fileLines(UBound(fileLines) + 1)
+                fileLines(n) = srPT.ReadLine
 
                 'See if have header
-                If fooArray(n) = "[STPT]" Then
+                If fileLines(n) = "[STPT]" Then
                     fBlnHeader = True
                 End If
 
@@ -374,21 +374,21 @@ Partial Public Class cntDTC
             Dim srPTw As StreamWriter = Nothing
 
             'File
-            Dim sFs As String = "[STPT]"
+            Dim fileText As String = "[STPT]"
             Dim nn As Integer
 
             'Save the file
-            For nn = 0 To UBound(fooArray) 'The last line has carriage return
+            For nn = 0 To UBound(fileLines) 'The last line has carriage return
                 ' The Nothing slot joins as an empty string, which leaves the rewritten file
                 ' ending in a line break. Lines A and B become "[STPT]" CRLF "A" CRLF "B" CRLF. An
                 ' empty file becomes "[STPT]" CRLF.
-                sFs = sFs & vbCrLf & fooArray(nn)
+                fileText = fileText & vbCrLf & fileLines(nn)
             Next
 
             Try
                 ' CreateText truncates the file and writes UTF-8.
                 srPTw = File.CreateText(fName)
-                srPTw.Write(sFs)
+                srPTw.Write(fileText)
                 srPTw.Flush()
             Catch ex As Exception
                 CheckPPTHeader = False

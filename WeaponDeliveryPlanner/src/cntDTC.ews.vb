@@ -239,8 +239,8 @@ Partial Public Class cntDTC
         ' changed by loading alone.
         If Not CheckEwsHeader(fName) Then Exit Sub
 
-        Dim lofFile As New clsLoadDTC
-        lofFile.GetCallsignEWS(fName)
+        Dim loadFile As New clsLoadDTC
+        loadFile.GetCallsignEWS(fName)
 
         ' Refreshes the controls from the data just loaded.
         FillEWS()
@@ -259,15 +259,15 @@ Partial Public Class cntDTC
         Dim Ret As Boolean = True
 
         'Put text file contents into temp array
-        Dim path(0) As String
+        Dim fileLines(0) As String
         Dim cntr As Integer = 0
         Try
             Do Until sr.EndOfStream
                 ' The array grows by one before each read, so it always holds one more slot than
                 ' lines read. The last slot stays Nothing.
-                ReDim Preserve path(path.Length)
-                path(cntr) = sr.ReadLine
-                If path(cntr) = "[EWS]" Then
+                ReDim Preserve fileLines(fileLines.Length)
+                fileLines(cntr) = sr.ReadLine
+                If fileLines(cntr) = "[EWS]" Then
                     ExistHeader = True
                 End If
                 cntr = cntr + 1
@@ -285,16 +285,16 @@ Partial Public Class cntDTC
             ' The rewrite writes every slot, including the trailing empty one. A file holding "A"
             ' and "B" becomes "[EWS]", "A", "B" followed by a final line break, and an empty file
             ' becomes "[EWS]" and a line break.
-            Dim newLine As String = "[EWS]"
-            For cntr = 0 To path.Length - 1
-                newLine = newLine & System.Environment.NewLine & path(cntr)
+            Dim fileText As String = "[EWS]"
+            For cntr = 0 To fileLines.Length - 1
+                fileText = fileText & System.Environment.NewLine & fileLines(cntr)
             Next
 
             Dim w As IO.StreamWriter = Nothing
             Try
                 ' CreateText truncates the existing file and writes UTF-8 text.
                 w = IO.File.CreateText(fName)
-                w.Write(newLine)
+                w.Write(fileText)
                 w.Flush()
             Catch ex As Exception
                 Ret = False
