@@ -488,10 +488,10 @@ Partial Public Class cntDTC
 
         ' The copy prompt appears only in mission mode, and only after OK.
         If blnCamp_TE = False Then
-            Dim dresultTest As DialogResult
+            Dim copyAnswer As DialogResult
             ' The prompt is asked on every call, so each edit offers the copy again.
-            dresultTest = MessageBox.Show("Do you want to copy the STPT to your callsign.ini?", "Question", MessageBoxButtons.YesNo)
-            If dresultTest = DialogResult.Yes Then
+            copyAnswer = MessageBox.Show("Do you want to copy the STPT to your callsign.ini?", "Question", MessageBoxButtons.YesNo)
+            If copyAnswer = DialogResult.Yes Then
                 Call CopyHpnMtoC()
             End If
         End If

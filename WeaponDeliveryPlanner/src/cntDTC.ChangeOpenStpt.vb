@@ -434,12 +434,12 @@ Partial Public Class cntDTC
         ' The copy to callsign.ini is offered only in mission mode. In campaign mode the data is
         ' already in the campaign table.
         If blnCamp_TE = False Then
-            Dim xx As DialogResult
-            xx = MessageBox.Show("Do you want to copy the STPT to your callsign.ini?", "Question", MessageBoxButtons.YesNo)
+            Dim copyAnswer As DialogResult
+            copyAnswer = MessageBox.Show("Do you want to copy the STPT to your callsign.ini?", "Question", MessageBoxButtons.YesNo)
 
             ' Any answer other than Yes leaves callsign.ini untouched. The mission change is still
             ' marked unsaved below.
-            If xx = DialogResult.Yes Then
+            If copyAnswer = DialogResult.Yes Then
                 Call CopyOpenMtoC()
             End If
         End If

@@ -1290,8 +1290,8 @@ Partial Public Class cntDTC
         If blnCamp_TE = False Then
             ' The copy is offered only for mission edits. For campaign edits the question is never
             ' shown.
-            Dim answer3 As DialogResult = MessageBox.Show("Do you want to copy the STPT to your callsign.ini?", "Question", System.Windows.Forms.MessageBoxButtons.YesNo)
-            If answer3 = System.Windows.Forms.DialogResult.Yes Then
+            Dim copyAnswer As DialogResult = MessageBox.Show("Do you want to copy the STPT to your callsign.ini?", "Question", System.Windows.Forms.MessageBoxButtons.YesNo)
+            If copyAnswer = System.Windows.Forms.DialogResult.Yes Then
                 ' Runs only after the user answers Yes, and only after the mission row has been
                 ' updated above.
                 CopySTPTMtoC()
