@@ -17,10 +17,10 @@ Partial Public Class cntDTC
         Dim strF As String
         Dim strT As String
 
-        Dim strCheck1 As String
-        Dim strCheck2 As String
-        strCheck1 = "00,00.000/000,00.000"
-        strCheck2 = "0.000000, 0.000000"
+        Dim strEmptyCoords As String
+        Dim strZeroFeet As String
+        strEmptyCoords = "00,00.000/000,00.000"
+        strZeroFeet = "0.000000, 0.000000"
 
         ' When blnVersion is False, campaign mode is forced on. Every edit then goes to
         ' tblCampHpn, and the callsign.ini prompt below never appears.
@@ -52,11 +52,11 @@ Partial Public Class cntDTC
                     End If
                     lblHpnAction1.Text = strSTPT_Act
 
-                    ' The combined text follows the "N/E" shape of strCheck1, with north and east
+                    ' The combined text follows the "N/E" shape of strEmptyCoords, with north and east
                     ' joined by a single slash.
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     ' strT is always replaced by the CoordsToFeet result here. The value set just
                     ' above does not reach the lines below.
@@ -121,8 +121,8 @@ Partial Public Class cntDTC
                     lblHpnAction2.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -161,8 +161,8 @@ Partial Public Class cntDTC
                     lblHpnAction3.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -201,8 +201,8 @@ Partial Public Class cntDTC
                     lblHpnAction4.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -241,8 +241,8 @@ Partial Public Class cntDTC
                     lblHpnAction5.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -281,8 +281,8 @@ Partial Public Class cntDTC
                     lblHpnAction6.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -321,8 +321,8 @@ Partial Public Class cntDTC
                     lblHpnAction7.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -361,8 +361,8 @@ Partial Public Class cntDTC
                     lblHpnAction8.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -401,8 +401,8 @@ Partial Public Class cntDTC
                     lblHpnAction9.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)
@@ -441,8 +441,8 @@ Partial Public Class cntDTC
                     lblHpnAction10.Text = strSTPT_Act
 
                     strF = strSTPT_N & "/" & strSTPT_E
-                    If strF = strCheck1 Then
-                        strT = strCheck2
+                    If strF = strEmptyCoords Then
+                        strT = strZeroFeet
                     End If
                     strT = objC.CoordsToFeet(strF)
                     strN = objC.GetNorthFeet(strT)

@@ -18,12 +18,12 @@ Partial Public Class cntDTC
 		Dim strCoords As String 'variable for the degrees position of the point
 		Dim EastFeet As String 'variable for feet based East position
 		Dim NorthFeet As String 'variable for feet based North position
-		Dim strstpt As String 'variable for handling 0.00000 degrees position
-		Dim stpt2 As String 'variable for handling feet output of 0.000000 degrees position
+		Dim strEmptyCoords As String 'variable for handling 0.00000 degrees position
+		Dim strZeroFeet As String 'variable for handling feet output of 0.000000 degrees position
 		
 		'enter initial values if no point has been set
-		strstpt = "00,00.000/000,00.000"
-		stpt2 = "0.000000, 0.000000"
+		strEmptyCoords = "00,00.000/000,00.000"
+		strZeroFeet = "0.000000, 0.000000"
 		
 		'for working with CCIP version don't check TE limits
 		If Not blnVersion Then
@@ -116,12 +116,12 @@ Partial Public Class cntDTC
 			strSTPT_N = objCLine.strSTPT_N
 			strSTPT_E = objCLine.strSTPT_E
 			' Builds the combined "north/east" string, for example "00,00.000/000,00.000", in the
-			' same layout as strstpt.
+			' same layout as strEmptyCoords.
 			strCoords = strSTPT_N & "/" & strSTPT_E
 			
 			Dim strFeet As String
-			If strCoords = strstpt Then
-				strFeet = stpt2
+			If strCoords = strEmptyCoords Then
+				strFeet = strZeroFeet
 			Else
 				strFeet = objC.CoordsToFeet(strCoords)
 			End If

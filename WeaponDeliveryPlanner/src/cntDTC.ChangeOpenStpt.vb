@@ -18,7 +18,7 @@ Partial Public Class cntDTC
         Dim strData As String
 
         Dim strDefault As String = "00,00.000/000,00.000"
-        Dim strNotSure As String = "0.000000, 0.000000"
+        Dim strZeroFeet As String = "0.000000, 0.000000"
 
         ' When blnVersion is False, campaign mode is forced, so every write goes to tblCampOpen
         ' and the callsign.ini prompt below is never shown.
@@ -51,7 +51,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     ' strData is north and east joined by "/", in the same shape as strDefault.
                     ' The feet string it returns is the only input to the north and east lookups
@@ -108,7 +108,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
                     strNorth = objC.GetNorthFeet(strCoord)
@@ -147,7 +147,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
 
@@ -187,7 +187,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
 
@@ -227,7 +227,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
 
@@ -267,7 +267,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
 
@@ -307,7 +307,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
 
@@ -347,7 +347,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
 
@@ -389,7 +389,7 @@ Partial Public Class cntDTC
                     'CONVERTING COORDINATES
                     strData = (strSTPT_N & "/" & strSTPT_E)
                     If strData = strDefault Then
-                        strCoord = strNotSure
+                        strCoord = strZeroFeet
                     End If
                     strCoord = objC.CoordsToFeet(strData)
 

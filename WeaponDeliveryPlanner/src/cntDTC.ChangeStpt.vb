@@ -17,11 +17,11 @@ Partial Public Class cntDTC
         Dim strNorth, strEast, strElev, strAction As String
 
         'strings used if no STPT is present
-        Dim strEmpty_Coord, strEmpty_Elv As String
+        Dim strEmpty_Coord, strZeroFeet As String
         ' The layout is "dd,mm.mmm/ddd,mm.mmm", with north and east separated by "/", and it is
         ' the same layout as strPOS below.
         strEmpty_Coord = "00,00.000/000,00.000" 'empty COORDS in format  "dd,mm.mmm/ddd,mm.mmm"
-        strEmpty_Elv = "0.000000, 0.000000"
+        strZeroFeet = "0.000000, 0.000000"
 
         'if true we can change the TE STPT Menu 102
         'else we change the mission STPT
@@ -84,7 +84,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         ' CoordsToFeet returns a single string, and both GetNorthFeet and GetEastFeet
                         ' below take that same string. All three calls must therefore stay in this
@@ -153,7 +153,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -202,7 +202,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -251,7 +251,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -300,7 +300,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -349,7 +349,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -398,7 +398,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -447,7 +447,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -496,7 +496,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -545,7 +545,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -594,7 +594,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -643,7 +643,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -692,7 +692,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -741,7 +741,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -792,7 +792,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -841,7 +841,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -890,7 +890,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -939,7 +939,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -989,7 +989,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -1038,7 +1038,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -1087,7 +1087,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -1136,7 +1136,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -1185,7 +1185,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
@@ -1236,7 +1236,7 @@ Partial Public Class cntDTC
 
                     'convert new STPT to FEET coordinates
                     If strPOS = strEmpty_Coord Then
-                        strNorth_F = strEmpty_Elv
+                        strNorth_F = strZeroFeet
                     Else
                         strNorth_F = objC.CoordsToFeet(strPOS)
                     End If
