@@ -370,10 +370,8 @@ Partial Public Class clsLoadDTC
         End If
 
         If IsNumeric(sclr) = True Then
-            Dim kol As Integer
             ' The stored colour goes through CheckHUDcolor rather than straight into CampHud.
-            kol = CheckHUDcolor(CInt(sclr))
-            fclsMain.CampHud.Color = kol
+            fclsMain.CampHud.Color = CheckHUDcolor(CInt(sclr))
         Else
             ' As a VB hex literal, &HFF00FF00 fits an Integer only as a negative number, so it
             ' must stay a literal and not be converted from an unsigned value.
