@@ -179,8 +179,8 @@ Partial Public Class clsLoadDTC
             fclsMain.CampNavOffsets.VRPPUP.Elv = 0
         End If
 
-        Dim L_mf13 As Integer = 3
-        Dim L_mf24 As Integer = 4
+        Dim firstPairStpt As Integer = 3
+        Dim secondPairStpt As Integer = 4
         ' Finds the first OA1-n key with a value, n from 0 to 23. That index becomes the
         ' steerpoint for the first offset-aimpoint pair, and the next index is used for the second
         ' pair. If no key is found, the pair stays on 3 and 4.
@@ -188,7 +188,7 @@ Partial Public Class clsLoadDTC
             S_N = "OA1-" & CStr(i)
             sa = objIni.INIRead(fName, "NAV OFFSETS", S_N)
             If sa <> "" Then
-                L_mf13 = i
+                firstPairStpt = i
                 Exit For
             End If
 
@@ -196,18 +196,18 @@ Partial Public Class clsLoadDTC
 
         ' The second pair always uses the index right after the first one found, even if the next
         ' key that holds a value sits further on.
-        L_mf24 = L_mf13 + 1
+        secondPairStpt = firstPairStpt + 1
 
         S_N = "0"
         S_R = "0"
         R1 = "0"
         S_E = "0"
-        S_N = "OA1-" & CStr(L_mf13)
+        S_N = "OA1-" & CStr(firstPairStpt)
         sa = objIni.INIRead(fName, "NAV OFFSETS", S_N)
 
         ' For the OA keys the steerpoint comes from the key's number, not from the value. So the
         ' value holds only bearing, range and elevation, one field fewer than VIP and VRP.
-        S_N = CStr(L_mf13)
+        S_N = CStr(firstPairStpt)
         S_R = fclsMain.FirstWordComma(sa)
         sa = fclsMain.CutFirstWordComma(sa)
         R1 = fclsMain.FirstWordComma(sa)
@@ -238,10 +238,10 @@ Partial Public Class clsLoadDTC
         S_R = "0"
         R1 = "0"
         S_E = "0"
-        S_N = "OA2-" & CStr(L_mf13)
+        S_N = "OA2-" & CStr(firstPairStpt)
         sa = objIni.INIRead(fName, "NAV OFFSETS", S_N)
 
-        S_N = CStr(L_mf13)
+        S_N = CStr(firstPairStpt)
         S_R = fclsMain.FirstWordComma(sa)
         sa = fclsMain.CutFirstWordComma(sa)
         R1 = fclsMain.FirstWordComma(sa)
@@ -274,10 +274,10 @@ Partial Public Class clsLoadDTC
         S_R = "0"
         R1 = "0"
         S_E = "0"
-        S_N = "OA1-" & CStr(L_mf24)
+        S_N = "OA1-" & CStr(secondPairStpt)
         sa = objIni.INIRead(fName, "NAV OFFSETS", S_N)
 
-        S_N = CStr(L_mf24)
+        S_N = CStr(secondPairStpt)
         S_R = fclsMain.FirstWordComma(sa)
         sa = fclsMain.CutFirstWordComma(sa)
         R1 = fclsMain.FirstWordComma(sa)
@@ -308,10 +308,10 @@ Partial Public Class clsLoadDTC
         S_R = "0"
         R1 = "0"
         S_E = "0"
-        S_N = "OA2-" & CStr(L_mf24)
+        S_N = "OA2-" & CStr(secondPairStpt)
         sa = objIni.INIRead(fName, "NAV OFFSETS", S_N)
 
-        S_N = CStr(L_mf24)
+        S_N = CStr(secondPairStpt)
         S_R = fclsMain.FirstWordComma(sa)
         sa = fclsMain.CutFirstWordComma(sa)
         R1 = fclsMain.FirstWordComma(sa)
