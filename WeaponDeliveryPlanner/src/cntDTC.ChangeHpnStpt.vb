@@ -91,7 +91,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(0).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(0).FalconZ = CSng(strEL)
                         ' The campaign row gets the action as a number through CInt.
-                        fclsMain.tblCampHpn(0).Action = CInt(intA)
+                        fclsMain.tblCampHpn(0).Action = intA
                         ' Any target previously tied to this steerpoint is replaced with "Not Set"
                         ' on every accepted edit, even when the coordinates did not change.
                         fclsMain.tblCampHpn(0).Target = "Not Set"
@@ -139,7 +139,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(1).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(1).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(1).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(1).Action = CInt(intA)
+                        fclsMain.tblCampHpn(1).Action = intA
                         fclsMain.tblCampHpn(1).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(1).FalconX = CSng(strN)
@@ -179,7 +179,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(2).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(2).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(2).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(2).Action = CInt(intA)
+                        fclsMain.tblCampHpn(2).Action = intA
                         fclsMain.tblCampHpn(2).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(2).FalconX = CSng(strN)
@@ -219,7 +219,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(3).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(3).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(3).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(3).Action = CInt(intA)
+                        fclsMain.tblCampHpn(3).Action = intA
                         fclsMain.tblCampHpn(3).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(3).FalconX = CSng(strN)
@@ -259,7 +259,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(4).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(4).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(4).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(4).Action = CInt(intA)
+                        fclsMain.tblCampHpn(4).Action = intA
                         fclsMain.tblCampHpn(4).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(4).FalconX = CSng(strN)
@@ -299,7 +299,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(5).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(5).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(5).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(5).Action = CInt(intA)
+                        fclsMain.tblCampHpn(5).Action = intA
                         fclsMain.tblCampHpn(5).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(5).FalconX = CSng(strN)
@@ -339,7 +339,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(6).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(6).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(6).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(6).Action = CInt(intA)
+                        fclsMain.tblCampHpn(6).Action = intA
                         fclsMain.tblCampHpn(6).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(6).FalconX = CSng(strN)
@@ -379,7 +379,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(7).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(7).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(7).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(7).Action = CInt(intA)
+                        fclsMain.tblCampHpn(7).Action = intA
                         fclsMain.tblCampHpn(7).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(7).FalconX = CSng(strN)
@@ -419,7 +419,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(8).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(8).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(8).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(8).Action = CInt(intA)
+                        fclsMain.tblCampHpn(8).Action = intA
                         fclsMain.tblCampHpn(8).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(8).FalconX = CSng(strN)
@@ -459,7 +459,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(9).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(9).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(9).FalconZ = CSng(strEL)
-                        fclsMain.tblCampHpn(9).Action = CInt(intA)
+                        fclsMain.tblCampHpn(9).Action = intA
                         fclsMain.tblCampHpn(9).Target = "Not Set"
                     ElseIf blnCamp_TE = False Then
                         fclsMain.tblMissionHpn(9).FalconX = CSng(strN)
