@@ -33,7 +33,7 @@ Partial Public Class cntDTC
         Dim font16 As New Drawing.Font("Arial", 16, FontStyle.Regular)
         Dim bmp As Bitmap
         bmp = New Bitmap(960, 1280, Imaging.PixelFormat.Format32bppPArgb) 'do not use any other format
-        Dim grafik As Graphics = Graphics.FromImage(CType(bmp, System.Drawing.Image))
+        Dim grafik As Graphics = Graphics.FromImage(bmp)
         Dim strName As String
         Dim TgtName As String
         Dim TgtInfo As String
