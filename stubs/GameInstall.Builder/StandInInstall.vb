@@ -41,7 +41,7 @@ Public Class StandInInstall
     Public ReadOnly TablePrefix As String
     Public ReadOnly ConfigFileName As String
     Public ReadOnly TeFileName As String
-    ''' <summary>The aircraft types the Performance page lists (cntPerformance.3.vb), each once.</summary>
+    ''' <summary>The aircraft types the Performance page lists (cntPerformance.AtmosphereAndAirport.vb), each once.</summary>
     Public ReadOnly AircraftTypes As String()
 
     ' Object database.
@@ -100,10 +100,10 @@ Public Class StandInInstall
 
     Public Sub New(repoRoot As String)
         Dim src As String = Path.Combine(repoRoot, "WeaponDeliveryPlanner", "src")
-        TablePrefix = FindInSource(Path.Combine(src, "fclsMain.6.vb"), "objectdir & ""(\w+)\.ct""")
-        ConfigFileName = FindInSource(Path.Combine(src, "fclsMain.4.vb"), "\\User\\Config\\([^""\\]+\.cfg)""")
-        TeFileName = FindInSource(Path.Combine(src, "fclsMain.3.vb"), "campaigndir & ""([^""]+\.tac)""")
-        AircraftTypes = Regex.Matches(IO.File.ReadAllText(Path.Combine(src, "cntPerformance.3.vb")), "cboType\.Items\.Add\(""([^""]+)""\)") _
+        TablePrefix = FindInSource(Path.Combine(src, "fclsMain.GameDatabase.vb"), "objectdir & ""(\w+)\.ct""")
+        ConfigFileName = FindInSource(Path.Combine(src, "fclsMain.TheaterFiles.vb"), "\\User\\Config\\([^""\\]+\.cfg)""")
+        TeFileName = FindInSource(Path.Combine(src, "fclsMain.LoadAndClose.vb"), "campaigndir & ""([^""]+\.tac)""")
+        AircraftTypes = Regex.Matches(IO.File.ReadAllText(Path.Combine(src, "cntPerformance.AtmosphereAndAirport.vb")), "cboType\.Items\.Add\(""([^""]+)""\)") _
             .Cast(Of Match)().Select(Function(m) m.Groups(1).Value).Distinct().ToArray()
         MakeDatabase()
         MakeCampaign()
