@@ -90,7 +90,7 @@ Partial Public Class cntDTC
                         fclsMain.tblCampHpn(0).FalconX = CSng(strN)
                         fclsMain.tblCampHpn(0).FalconY = CSng(strE)
                         fclsMain.tblCampHpn(0).FalconZ = CSng(strEL)
-                        ' The campaign row gets the action as a number through CInt.
+                        ' The campaign row gets the action as a number.
                         fclsMain.tblCampHpn(0).Action = intA
                         ' Any target previously tied to this steerpoint is replaced with "Not Set"
                         ' on every accepted edit, even when the coordinates did not change.
