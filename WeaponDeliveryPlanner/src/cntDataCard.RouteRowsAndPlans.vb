@@ -35,18 +35,16 @@ Partial Public Class cntDataCard
         ' checked against the same count in one pass.
         Dim intNMax As Byte = fclsMain.FlightTable(fclsMain.SelFlightNr).numWaypoints
 
-        ' FromP is the bearing and range origin for every row. It is filled only inside the STPT 1
-        ' block, from waypoint index 0 (the flight's first waypoint), whatever value selector 1
-        ' holds. If selector 1 is 0, FromP stays at (0,0), and swing rows 2 to 9 then measure from
-        ' the grid origin.
+        ' FromP is the bearing and range origin for every row: waypoint index 0 (the flight's first
+        ' waypoint), whatever value selector 1 holds.
         Dim FromP, P2 As Drawing.Point
+
+        ' STPT 1 position
+        FromP.X = CInt(Fix(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX))
+        FromP.Y = CInt(Fix(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridY))
 
         '*********** STPT 1 *********************
         If numRouteStpt1.Value >= 1 Then
-            ' STPT 1 position
-            FromP.X = CInt(Fix(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridX))
-            FromP.Y = CInt(Fix(fclsMain.FlightTable(fclsMain.SelFlightNr).waypoints(0).GridY))
-
             ' A selector above the flight's waypoint count keeps its "STPT n" name but blanks
             ' action and position. FlightPlan is never read past the last waypoint here.
             If numRouteStpt1.Value > intNMax Then
