@@ -24,86 +24,84 @@ Partial Public Class cntDataCard
         Catch ex As Exception
         End Try
 
-        ' All five hold altitudes share one Try. The first value that will not convert stops the
-        ' block, so that package and every later one keep their previous HoldAlt. The empty Catch
-        ' lets the transition altitudes and the rest of the card still load.
+        ' All five hold altitudes share one Try. An empty or missing key reads as 0, so each
+        ' package gets its own value and none keeps the previous card's HoldAlt.
         Try
             Dim alt_str As String
             alt_str = cINI.INIRead(fName, "CommPackage", "HoldAlt1")
-            ' Apostrophes are removed before conversion, so "12'000" becomes 12000.
-            alt_str = Replace(alt_str, "'", "")
-            ' InStr returns the match position, and any non-zero position counts as True. The test
-            ' is case-sensitive. "FL250" becomes 250 * 100 = 25000, but "fl250" goes to the Else
-            ' branch, where CInt throws and ends the block.
+            ' Apostrophes are removed before conversion, so "12'000" becomes 12000, and the text is
+            ' upper-cased, so "fl250" reads like "FL250".
+            alt_str = UCase(Replace(alt_str, "'", ""))
+            ' InStr returns the match position, and any non-zero position counts as True. "FL250"
+            ' becomes 250 * 100 = 25000.
             If InStr(alt_str, "FL") Then
                 alt_str = Replace(alt_str, "FL", "")
                 Packages(0).HoldAlt = CInt(alt_str * 100)
             Else
-                ' An empty or missing key gives CInt(""), which throws and skips the remaining
-                ' hold altitudes.
-                Packages(0).HoldAlt = CInt(alt_str)
+                ' Val reads an empty or missing key as 0.
+                Packages(0).HoldAlt = CInt(Val(alt_str))
             End If
 
             alt_str = cINI.INIRead(fName, "CommPackage", "HoldAlt2")
-            alt_str = Replace(alt_str, "'", "")
+            alt_str = UCase(Replace(alt_str, "'", ""))
             If InStr(alt_str, "FL") Then
                 alt_str = Replace(alt_str, "FL", "")
                 Packages(1).HoldAlt = CInt(alt_str * 100)
             Else
-                Packages(1).HoldAlt = CInt(alt_str)
+                Packages(1).HoldAlt = CInt(Val(alt_str))
             End If
 
             alt_str = cINI.INIRead(fName, "CommPackage", "HoldAlt3")
-            alt_str = Replace(alt_str, "'", "")
+            alt_str = UCase(Replace(alt_str, "'", ""))
             If InStr(alt_str, "FL") Then
                 alt_str = Replace(alt_str, "FL", "")
                 Packages(2).HoldAlt = CInt(alt_str * 100)
             Else
-                Packages(2).HoldAlt = CInt(alt_str)
+                Packages(2).HoldAlt = CInt(Val(alt_str))
             End If
             alt_str = cINI.INIRead(fName, "CommPackage", "HoldAlt4")
-            alt_str = Replace(alt_str, "'", "")
+            alt_str = UCase(Replace(alt_str, "'", ""))
             If InStr(alt_str, "FL") Then
                 alt_str = Replace(alt_str, "FL", "")
                 Packages(3).HoldAlt = CInt(alt_str * 100)
             Else
-                Packages(3).HoldAlt = CInt(alt_str)
+                Packages(3).HoldAlt = CInt(Val(alt_str))
             End If
 
             alt_str = cINI.INIRead(fName, "CommPackage", "HoldAlt5")
-            alt_str = Replace(alt_str, "'", "")
+            alt_str = UCase(Replace(alt_str, "'", ""))
             If InStr(alt_str, "FL") Then
                 alt_str = Replace(alt_str, "FL", "")
                 Packages(4).HoldAlt = CInt(alt_str * 100)
             Else
-                Packages(4).HoldAlt = CInt(alt_str)
+                Packages(4).HoldAlt = CInt(Val(alt_str))
             End If
         Catch ex As Exception
         End Try
 
-        ' Transition altitudes have no flight-level handling. A value such as "FL60" throws here
-        ' and leaves this package and the later ones unchanged.
+        ' Transition altitudes have no flight-level handling. Val reads a value such as "FL60", or
+        ' an empty key, as 0.
         Try
             Dim alt_str As String
             alt_str = cINI.INIRead(fName, "CommPackage", "TransAlt1")
             alt_str = Replace(alt_str, "'", "")
-            Packages(0).TransAlt = CInt(alt_str)
+            Packages(0).TransAlt = CInt(Val(alt_str))
 
             alt_str = cINI.INIRead(fName, "CommPackage", "TransAlt2")
             alt_str = Replace(alt_str, "'", "")
-            Packages(1).TransAlt = CInt(alt_str)
+            Packages(1).TransAlt = CInt(Val(alt_str))
 
             alt_str = cINI.INIRead(fName, "CommPackage", "TransAlt3")
             alt_str = Replace(alt_str, "'", "")
-            Packages(2).TransAlt = CInt(alt_str)
+            Packages(2).TransAlt = CInt(Val(alt_str))
 
             alt_str = cINI.INIRead(fName, "CommPackage", "TransAlt4")
             alt_str = Replace(alt_str, "'", "")
-            Packages(3).TransAlt = CInt(alt_str)
+            Packages(3).TransAlt = CInt(Val(alt_str))
 
             alt_str = cINI.INIRead(fName, "CommPackage", "TransAlt5")
             alt_str = Replace(alt_str, "'", "")
-            Packages(4).TransAlt = CInt(alt_str)
+            Packages(4).TransAlt = CInt(Val(alt_str))
 
         Catch ex As Exception
         End Try
