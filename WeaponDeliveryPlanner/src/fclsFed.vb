@@ -719,10 +719,12 @@ Public Class fclsFed
                         Dim blnIsRepaired As Boolean = False
                         Dim EX As Single = ObjX + fclsMain.FeatureEntryDataTable(ifID).Offset.y
                         Dim EY As Single = ObjY + fclsMain.FeatureEntryDataTable(ifID).Offset.x
+                        ' Each pass searches on from the entry after the last one found.
+                        Dim uNext As Int32 = 0
 FNDCraterEffect:
                         blnIsRepaired = False
                         Dim u As Int32
-                        For u = 0 To fclsMain.PersistantTable.Length - 1
+                        For u = uNext To fclsMain.PersistantTable.Length - 1
                             If fclsMain.ObjectiveTable(SelObjective).id.num_ = fclsMain.PersistantTable(u).unionData.num_ Then
                                 If fclsMain.ObjectiveTable(SelObjective).id.creator_ = fclsMain.PersistantTable(u).unionData.creator_ Then
                                     ' A persistent entry counts when it belongs to this objective
@@ -731,6 +733,7 @@ FNDCraterEffect:
                                         blnFoundEffect = True
                                         If Status = 0 Or Status = 1 Then
                                             blnIsRepaired = True
+                                            uNext = u + 1
                                             Exit For
                                         End If
                                     End If
