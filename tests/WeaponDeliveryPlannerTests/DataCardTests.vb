@@ -79,6 +79,13 @@ Public Class DataCardTests
             Find(Of Control)(card, f).Text = ""
         Next
         Find(Of NumericUpDown)(card, "numRouteStpt3").Value = 1
+        ' Package 1's transition altitude is a flight level, package 2's hold altitude a lowercase one:
+        ' neither stops package 2 from taking the card's values.
+        Dim ini As New clsIni
+        ini.INIWrite(fName, "CommPackage", "HoldAlt2", "fl250")
+        ini.INIWrite(fName, "CommPackage", "TransAlt1", "FL60")
+        ini.INIWrite(fName, "CommPackage", "TransAlt2", "5000'")
+        card.Packages(1).HoldAlt = 1 : card.Packages(1).TransAlt = 1
         card.LoadBriefingCard(fName)
         card.LoadCommCard(fName)
 
@@ -86,6 +93,7 @@ Public Class DataCardTests
             Assert.Equal(f & " value", Find(Of Control)(card, f).Text)
         Next
         Assert.Equal(7D, Find(Of NumericUpDown)(card, "numRouteStpt3").Value)
+        Assert.Equal({25000, 5000}, {card.Packages(1).HoldAlt, card.Packages(1).TransAlt})
         File.Delete(fName)
     End Sub
 
@@ -150,6 +158,24 @@ Public Class DataCardTests
                              fed.Show()
                              Assert.Equal(main.ObjectDataEntries(fed.SelObj).Features, Find(Of DataGridView)(fed, "dgvFed").Rows.Count)
                              Assert.NotNull(Find(Of cntImageControl)(fed, "cntImageControl").BackgroundImage)
+                             ' Apply, with a crater entry of this objective on each feature and no delta row (status
+                             ' 0), ends: each runway crater is passed once.
+                             Dim f As fclsFed = fed
+                             main.PersistantTable = Enumerable.Range(0, main.ObjectDataEntries(fed.SelObj).Features).Select(
+                                 Function(s) New DorveTo.F4Structs.PersistantObject With {
+                                     .x = f.ObjX + main.FeatureEntryDataTable(main.ObjectDataEntries(f.SelObj).FirstFeature + s).Offset.y,
+                                     .y = f.ObjY + main.FeatureEntryDataTable(main.ObjectDataEntries(f.SelObj).FirstFeature + s).Offset.x,
+                                     .unionData = New DorveTo.F4Structs.PackedVUID With {.num_ = main.ObjectiveTable(f.SelObjective).id.num_,
+                                                                                       .creator_ = main.ObjectiveTable(f.SelObjective).id.creator_}}).ToArray()
+                             ' A search that never ends is stopped after 10 s by emptying the table.
+                             Dim hung As Boolean = False
+                             Using watchdog As New Threading.Timer(Sub(state)
+                                                                       hung = True
+                                                                       main.PersistantTable = {}
+                                                                   End Sub, Nothing, 10000, Threading.Timeout.Infinite)
+                                 Find(Of Button)(fed, "btnApply").PerformClick()
+                             End Using
+                             Assert.False(hung)
                              fed.Close()
                          Next
                      End Sub)
@@ -168,6 +194,11 @@ Public Class DataCardTests
                          Assert.Equal({"FAC", "Stealth Strike"}, {Find(Of Label)(card, "lblCommTask1").Text, Find(Of Label)(card, "lblCommTask2").Text})
                          ' Loadout: the flight's fuel tank, as the loadout window hands it to the card.
                          Assert.Equal("1x TANK", Find(Of Label)(card, "lblTanks").Text)
+                         ' Bearing and range with route row 1 empty: row 2, on the first waypoint, is 0 nm from it.
+                         card.SetSwing()
+                         Find(Of NumericUpDown)(card, "numRouteStpt1").Value = 0
+                         Find(Of NumericUpDown)(card, "numRouteStpt2").Value = 1
+                         Assert.Equal("0.0 nm", Find(Of Label)(card, "lblCommLon2").Text)
                      End Sub)
     End Sub
 
