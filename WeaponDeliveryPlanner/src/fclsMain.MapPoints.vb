@@ -496,7 +496,7 @@ Partial Public Class fclsMain
 
     Private Sub Recon()
         ' Recon mode is on while any one of the listed SAM boxes is checked.
-        If chbSA2.CheckState = CheckState.Checked Or chbSA3.CheckState = CheckState.Checked Or chbSA4.CheckState = CheckState.Checked Or chbSA4.CheckState = CheckState.Checked Or chbSA5.CheckState = CheckState.Checked Or chbSA6.CheckState = CheckState.Checked Or chbSA8.CheckState = CheckState.Checked Or chbSA13.CheckState = CheckState.Checked Or chbSA15.CheckState = CheckState.Checked Or chbSA17.CheckState = CheckState.Checked Or chb2S6.CheckState = CheckState.Checked Or chbSkyGuard.CheckState = CheckState.Checked Or chbNike.CheckState = CheckState.Checked Or chbHawk.CheckState = CheckState.Checked Then
+        If chbSA2.CheckState = CheckState.Checked Or chbSA3.CheckState = CheckState.Checked Or chbSA4.CheckState = CheckState.Checked Or chbSA11.CheckState = CheckState.Checked Or chbSA5.CheckState = CheckState.Checked Or chbSA6.CheckState = CheckState.Checked Or chbSA8.CheckState = CheckState.Checked Or chbSA13.CheckState = CheckState.Checked Or chbSA15.CheckState = CheckState.Checked Or chbSA17.CheckState = CheckState.Checked Or chb2S6.CheckState = CheckState.Checked Or chbSkyGuard.CheckState = CheckState.Checked Or chbNike.CheckState = CheckState.Checked Or chbHawk.CheckState = CheckState.Checked Then
             blnRecon = True
         Else
             blnRecon = False

@@ -177,6 +177,17 @@ Public Class MapTests
         IO.Directory.Delete(install, True)
     End Sub
 
+    ' Checking one SAM box, SA-11 alone, turns recon mode on.
+    <Fact>
+    Public Sub SA11BoxAlone_TurnsReconOn()
+        Dim install As String = IO.Path.Combine(IO.Path.GetTempPath(), "wdp-map-" & Guid.NewGuid().ToString("N"))
+        Using m As fclsMain = OpenedOnStandIn(install)
+            Click(m, "chbSA11")
+            Assert.True(m.blnRecon)
+        End Using
+        IO.Directory.Delete(install, True)
+    End Sub
+
     ''' <summary>The program started on the stand-in installation with its campaign opened (Open Mission's ClearTables and LoadTE).</summary>
     Private Shared Function OpenedOnStandIn(ByVal install As String) As fclsMain
         Dim m As fclsMain = DtcTests.StartedOnStandIn(install)
