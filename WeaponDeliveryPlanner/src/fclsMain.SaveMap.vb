@@ -97,7 +97,7 @@ Partial Public Class fclsMain
             MessageBox.Show("Error while creating the MAP." & vbCrLf & "MAP not saved.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        MessageBox.Show(fName & " saved", "Message", MessageBoxButtons.OK)
+        MessageBox.Show(fName & " not saved", "Message", MessageBoxButtons.OK)
         Return ""
 
     End Function
@@ -133,7 +133,7 @@ Partial Public Class fclsMain
             MessageBox.Show("Error while creating the MAP." & vbCrLf & "MAP not saved.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        MessageBox.Show(fName & " saved", "Message", MessageBoxButtons.OK)
+        MessageBox.Show(fName & " not saved", "Message", MessageBoxButtons.OK)
         Return ""
 
     End Function
