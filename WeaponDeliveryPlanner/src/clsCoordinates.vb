@@ -657,6 +657,8 @@ Public Class clsCoordinates
     Private Function CoordStringToDecimal(ByVal strCoord As String) As Decimal
         Dim decMinutes As Decimal
         Dim intDegrees As Integer
+        ' A leading hemisphere letter is dropped and the rest trimmed, as CoordsToFeet does.
+        If IsNumeric(Mid(strCoord, 1, 1)) = False Then strCoord = Trim(Mid(strCoord, 2))
         ' IndexOf is zero-based while Mid is one-based, so Mid(…, 1, firstComma) is the text
         ' before the comma and firstComma + 2 starts just after it.
         Dim firstComma As Integer = strCoord.IndexOf(",")
