@@ -195,7 +195,7 @@ Partial Public Class cntHADB
 
         '// Distance & Heading from VRPPUP to target
 
-        dblDiffrad = Math.Tan(intTurnRadius / intVRPPUPToTgt)
+        dblDiffrad = Math.Atan(intTurnRadius / intVRPPUPToTgt)
         ' dblTurnRad and dblDiffDeg are class fields set here and read by VRPCalculation, so this
         ' method must run first.
         dblTurnRad = Math.PI / 180 * intAngleOff

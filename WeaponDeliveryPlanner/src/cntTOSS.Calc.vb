@@ -75,7 +75,7 @@ Partial Public Class cntTOSS
         dblVRPPUPnm = intVRPPUPToTgt / C.NM_TO_FT
 
         ' dblTurnRad and dblDiffDeg are read by VRP, so this runs first.
-        dblDiffrad = Math.Tan(intTurnRadius / intVRPPUPToTgt)
+        dblDiffrad = Math.Atan(intTurnRadius / intVRPPUPToTgt)
         dblTurnRad = Math.PI / 180 * intAngleOff
         dblDiffrad = Math.Sin(dblTurnRad) * dblDiffrad
         dblDiffDeg = Math.Abs(dblDiffrad * 180 / Math.PI)

@@ -95,6 +95,28 @@ Public Class PlannerTests
         End Using
     End Sub
 
+    ' Right turn off attack heading 0: the pull-up lies off the attack bearing (180) by the angle whose tangent is the
+    ' turn radius over the pull-up's range, times the sine of the angle off (HADB's labels as the program's BMS layout).
+    <Fact>
+    Public Sub HADB_TOSS_PullUpBearingOffTheAttackBearing()
+        Dim hadb As New cntHADB
+        hadb.SetVersion(True)
+        Using frm = Shown(hadb, True)
+            Dim range As Integer = Rng(hadb, "lblVRPPUPrng")
+            Dim radius As Integer = range - Rng(hadb, "lblMAPVal")
+            Dim off As Double = Math.Atan(radius / range) * Math.Sin(Math.PI / 180 * hadb.intAngleOff) * 180 / Math.PI
+            Assert.Equal(Format(180 - off, "##0.0"), Lbl(hadb, "lblVRPPUPbrg").Text)
+        End Using
+        Dim toss As New cntTOSS
+        Using frm = Shown(toss, True)
+            Dim perf As New cntPerformance
+            Dim radius As Integer = CInt(perf.TurnRadius(toss.intPullingGs, CInt(perf.IngressTAS(toss.intIngressCAS, toss.intIngressHeight))))
+            Dim range As Integer = Rng(toss, "lblPUPrng")
+            Dim off As Double = Math.Atan(radius / range) * Math.Sin(Math.PI / 180 * toss.intAngleOff) * 180 / Math.PI
+            Assert.Equal(Format(180 - off, "##0.0"), Lbl(toss, "lblPUPbrg").Text)
+        End Using
+    End Sub
+
     ' The offsets a planner saves are the ones the DTC page takes for its profile (VRP mode: steerpoint 5).
     <Theory>
     <InlineData("PopUp", "lblVIPrng")>
