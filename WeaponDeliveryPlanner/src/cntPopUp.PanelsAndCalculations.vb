@@ -555,7 +555,7 @@ Partial Public Class cntPopUp
         Select Case intDiveAngleDeg
             Case 10 To 14
                 Select Case intReleaseHeight
-                    Case Is < 1200
+                    Case Is < 1500
                         k = 15.0#
                     Case 1500 To 2000
                         k = 14.0#

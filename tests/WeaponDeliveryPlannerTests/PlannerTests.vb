@@ -117,6 +117,21 @@ Public Class PlannerTests
         End Using
     End Sub
 
+    ' Dive 10: the PUP range grows with the release height, from 1100 ft to 1200 ft as at every other step.
+    <Fact>
+    Public Sub PopUp_PullUpRangeGrowsWithReleaseHeightAtDive10()
+        Dim page As New cntPopUp
+        Using frm = Shown(page, True)
+            Dim dive As TrackBar = CType(page.Controls.Find("trbDiveAngle", True)(0), TrackBar)
+            Dim height As TrackBar = CType(page.Controls.Find("trbReleaseHeight", True)(0), TrackBar)
+            dive.Value = 10 : page.ChangeDiveAngle()
+            height.Value = 11 : page.ChangeReleaseHeight()
+            Dim below As Integer = Rng(page, "lblPUPrng")
+            height.Value = 12 : page.ChangeReleaseHeight()
+            Assert.True(Rng(page, "lblPUPrng") > below)
+        End Using
+    End Sub
+
     ' The offsets a planner saves are the ones the DTC page takes for its profile (VRP mode: steerpoint 5).
     <Theory>
     <InlineData("PopUp", "lblVIPrng")>
