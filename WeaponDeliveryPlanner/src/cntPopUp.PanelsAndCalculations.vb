@@ -949,9 +949,9 @@ Partial Public Class cntPopUp
             End If
         ElseIf intAttackBrgDeg < dblOA1toTGTbrg Then
             If dblOA1toTGTbrg - intAttackBrgDeg > 50.0# Then
-                If dblOA1toTGTbrg >= 340 Then
-                    If intAttackBrgDeg < 0 Then
-                        OA1ApxBrg = 360.0# - dblPullBrg
+                If dblOA1toTGTbrg >= 180 Then
+                    If intAttackBrgDeg < dblOA1toTGTbrg - 180 Then
+                        OA1ApxBrg = 360.0# - dblOA1toTGTbrg
                         dblApexbrgDeg = intAttackBrgDeg - (System.Math.Abs(OA1ApxBrg + intAttackBrgDeg) / 2.0#)
                     End If
 

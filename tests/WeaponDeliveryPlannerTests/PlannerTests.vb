@@ -132,6 +132,24 @@ Public Class PlannerTests
         End Using
     End Sub
 
+    ' The apex lies midway between the attack bearing and OA1's bearing. Dive 45, right turn: OA1 lies about 30 degrees
+    ' short of the attack bearing, across north for attack headings 180 to 210.
+    <Fact>
+    Public Sub PopUp_ApexMidwayAcrossNorth()
+        Dim page As New cntPopUp
+        Using frm = Shown(page, True)
+            CType(page.Controls.Find("trbDiveAngle", True)(0), TrackBar).Value = 45 : page.ChangeDiveAngle()
+            Dim heading As TrackBar = CType(page.Controls.Find("trbHeading", True)(0), TrackBar)
+            ' OA1 bearing under 340, then 340 or more
+            For Each hdg As Integer In {190, 200}
+                heading.Value = hdg : page.ChangeHeading()
+                Dim oa1 As Double = CDbl(Lbl(page, "lblOA1brg").Text)
+                Dim apex As Double = CDbl(GetType(cntPopUp).GetField("dblApexbrgDeg", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(page))
+                Assert.Equal((hdg - 180 + oa1 + 360) / 2 Mod 360, apex, 0.1)
+            Next
+        End Using
+    End Sub
+
     ' The offsets a planner saves are the ones the DTC page takes for its profile (VRP mode: steerpoint 5).
     <Theory>
     <InlineData("PopUp", "lblVIPrng")>
