@@ -160,13 +160,12 @@ Public Class DataCardTests
                              Assert.NotNull(Find(Of cntImageControl)(fed, "cntImageControl").BackgroundImage)
                              ' Apply, with a crater entry of this objective on each feature and no delta row (status
                              ' 0), ends: each runway crater is passed once.
-                             Dim f As fclsFed = fed
                              main.PersistantTable = Enumerable.Range(0, main.ObjectDataEntries(fed.SelObj).Features).Select(
                                  Function(s) New DorveTo.F4Structs.PersistantObject With {
-                                     .x = f.ObjX + main.FeatureEntryDataTable(main.ObjectDataEntries(f.SelObj).FirstFeature + s).Offset.y,
-                                     .y = f.ObjY + main.FeatureEntryDataTable(main.ObjectDataEntries(f.SelObj).FirstFeature + s).Offset.x,
-                                     .unionData = New DorveTo.F4Structs.PackedVUID With {.num_ = main.ObjectiveTable(f.SelObjective).id.num_,
-                                                                                       .creator_ = main.ObjectiveTable(f.SelObjective).id.creator_}}).ToArray()
+                                     .x = fed.ObjX + main.FeatureEntryDataTable(main.ObjectDataEntries(fed.SelObj).FirstFeature + s).Offset.y,
+                                     .y = fed.ObjY + main.FeatureEntryDataTable(main.ObjectDataEntries(fed.SelObj).FirstFeature + s).Offset.x,
+                                     .unionData = New DorveTo.F4Structs.PackedVUID With {.num_ = main.ObjectiveTable(fed.SelObjective).id.num_,
+                                                                                       .creator_ = main.ObjectiveTable(fed.SelObjective).id.creator_}}).ToArray()
                              ' A search that never ends is stopped after 10 s by emptying the table.
                              Dim hung As Boolean = False
                              Using watchdog As New Threading.Timer(Sub(state)
