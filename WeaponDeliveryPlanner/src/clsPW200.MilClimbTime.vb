@@ -196,21 +196,21 @@ Partial Public Class clsPW200
         Mil200Array(9) = 13.5
         Mil200Array(10) = 20
         Mil200Array(11) = 20
-        Mil200Array(12) = 13.5
-        Mil200Array(13) = 13.5
-        Mil200Array(14) = 13.5
-        Mil200Array(15) = 13.5
-        Mil200Array(16) = 13.5
-        Mil200Array(17) = 13.5
-        Mil200Array(18) = 13.5
-        Mil200Array(19) = 13.5
-        Mil200Array(20) = 13.5
-        Mil200Array(21) = 13.5
-        Mil200Array(22) = 13.5
-        Mil200Array(23) = 13.5
-        Mil200Array(24) = 13.5
-        Mil200Array(25) = 13.5
-        Mil200Array(26) = 13.5
+        Mil200Array(12) = 20
+        Mil200Array(13) = 20
+        Mil200Array(14) = 20
+        Mil200Array(15) = 20
+        Mil200Array(16) = 20
+        Mil200Array(17) = 20
+        Mil200Array(18) = 20
+        Mil200Array(19) = 20
+        Mil200Array(20) = 20
+        Mil200Array(21) = 20
+        Mil200Array(22) = 20
+        Mil200Array(23) = 20
+        Mil200Array(24) = 20
+        Mil200Array(25) = 20
+        Mil200Array(26) = 20
 
         ' DragIndex 400 column, the highest one. It is read alone at DragIndex = 400 and as the
         ' upper edge for 300 to 400.

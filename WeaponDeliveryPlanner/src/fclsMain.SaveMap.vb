@@ -353,7 +353,7 @@ Partial Public Class fclsMain
             End Using
             MessageBox.Show("BullsEye saved")
         Catch ex As Exception
-
+            MessageBox.Show("BullsEye not saved", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 

@@ -86,6 +86,14 @@ Public Class PerformanceTests
         Assert.Equal((0.6 + 0.95) / 2, obj.ABClimbTime(1.25, 0, 0), 6)
     End Sub
 
+    ' At drag 300 the Mil climb time chart has topped out by climb index 5: a higher index holds that top, never a
+    ' shorter climb.
+    <Fact>
+    Public Sub ClimbTime_HoldsItsTop_PW200()
+        Dim obj As New clsPW200
+        Assert.Equal(obj.MilClimbTime(5, 300, 0), obj.MilClimbTime(6, 300, 0))
+    End Sub
+
     ' The page loaded with a Setup.ini whose taxi fuel was saved at 500: the taxi fuel box keeps it.
     <Fact>
     Public Sub SavedTaxiFuel_IsKeptAtLoad()
